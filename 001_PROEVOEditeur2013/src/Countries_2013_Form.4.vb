@@ -1,0 +1,433 @@
+Imports Microsoft
+Imports System.IO
+
+Partial Public Class Countries_2013_Form
+    Inherits System.Windows.Forms.Form
+
+    Public Sub Export_Countries_As_Txt()
+        Dim NomFichier As String
+
+
+        ' With no Output_Directory the file goes to Docs under the startup folder. StreamWriter
+        ' does not create folders, so Docs must already exist.
+        If Output_Directory = "" Then
+            NomFichier = Application.StartupPath + "\Docs\PES2013_Countries.txt"
+        Else
+            NomFichier = Output_Directory + "\PES2013_Countries.txt"
+        End If
+
+        ' False overwrites a file left by an earlier export. UTF-8 keeps the Japanese, Korean,
+        ' Chinese, Russian, Greek and Arabic names intact, and Encoding.UTF8 writes a byte order
+        ' mark at the start.
+        Dim sw As New StreamWriter(NomFichier, False, System.Text.Encoding.UTF8)
+        Dim j As Integer
+
+        sw.WriteLine("# Countries List" & vbNewLine & " ")
+        sw.WriteLine("# " & My.Application.Info.Title.ToString)
+        sw.WriteLine("# " & My.Application.Info.Version.ToString)
+        ' Date.Now is written in the current culture's format, so this line differs between
+        ' machines.
+        sw.WriteLine("# " & Date.Now)
+
+        sw.WriteLine("# Game DLC : " & Version_DLC_OF)
+        sw.WriteLine("# Game Version : " & Version_Game_OF)
+
+
+        sw.WriteLine(" ")
+        sw.WriteLine("# *******************************************")
+        ' Header order must stay in step with the row writes below: 23 columns and 22 separators.
+        ' Labels differ from the source column names, e.g. "Portuguese" for Name_Portugues and
+        ' "Unknown" for Name_Unk.
+        sw.WriteLine("ID" & CsvSeparator & "English" & CsvSeparator & "French" & CsvSeparator & "German" & CsvSeparator & "Italian" & CsvSeparator & "Spanish" & CsvSeparator & "Japanese" & CsvSeparator & "Korean" & CsvSeparator & "Chinese" & CsvSeparator & "USA" & CsvSeparator & "Polish" & CsvSeparator & "Portuguese" & CsvSeparator & "Mexican" & CsvSeparator & "Russian" & CsvSeparator & "Greek" & CsvSeparator & "Swedish" & CsvSeparator & "Dutch" & CsvSeparator & "Brasilian" & CsvSeparator & "Turkish" & CsvSeparator & "Unknown" & CsvSeparator & "Arabic" & CsvSeparator & "Nationalite PSD" & CsvSeparator & "Flag PSD")
+        sw.WriteLine("# *******************************************")
+        sw.WriteLine(" ")
+
+        ' Rows go out in Table_Nationalites_2013 order, not in vue_triee order. An empty table
+        ' gives a file with only the preamble and header. Each Item is written through its
+        ' ToString, so a DBNull value leaves an empty field.
+        For j = 0 To Main_Form.Table_Nationalites_2013.Rows.Count - 1
+            sw.Write(Main_Form.Table_Nationalites_2013.Rows(j).Item("ID"))
+            sw.Write(CsvSeparator)
+            sw.Write(Main_Form.Table_Nationalites_2013.Rows(j).Item("Name_English"))
+            sw.Write(CsvSeparator)
+            sw.Write(Main_Form.Table_Nationalites_2013.Rows(j).Item("Name_French"))
+            sw.Write(CsvSeparator)
+            sw.Write(Main_Form.Table_Nationalites_2013.Rows(j).Item("Name_German"))
+            sw.Write(CsvSeparator)
+            sw.Write(Main_Form.Table_Nationalites_2013.Rows(j).Item("Name_Italian"))
+            sw.Write(CsvSeparator)
+            sw.Write(Main_Form.Table_Nationalites_2013.Rows(j).Item("Name_Spanish"))
+            sw.Write(CsvSeparator)
+            sw.Write(Main_Form.Table_Nationalites_2013.Rows(j).Item("Name_Japanese"))
+            sw.Write(CsvSeparator)
+            sw.Write(Main_Form.Table_Nationalites_2013.Rows(j).Item("Name_Korean"))
+            sw.Write(CsvSeparator)
+            sw.Write(Main_Form.Table_Nationalites_2013.Rows(j).Item("Name_Chinese"))
+            sw.Write(CsvSeparator)
+            sw.Write(Main_Form.Table_Nationalites_2013.Rows(j).Item("Name_USA"))
+            sw.Write(CsvSeparator)
+            sw.Write(Main_Form.Table_Nationalites_2013.Rows(j).Item("Name_Polish"))
+            sw.Write(CsvSeparator)
+            sw.Write(Main_Form.Table_Nationalites_2013.Rows(j).Item("Name_Portugues"))
+            sw.Write(CsvSeparator)
+            sw.Write(Main_Form.Table_Nationalites_2013.Rows(j).Item("Name_Mexican"))
+            sw.Write(CsvSeparator)
+            sw.Write(Main_Form.Table_Nationalites_2013.Rows(j).Item("Name_Russian"))
+            sw.Write(CsvSeparator)
+            sw.Write(Main_Form.Table_Nationalites_2013.Rows(j).Item("Name_Greek"))
+            sw.Write(CsvSeparator)
+            sw.Write(Main_Form.Table_Nationalites_2013.Rows(j).Item("Name_Swedish"))
+            sw.Write(CsvSeparator)
+            sw.Write(Main_Form.Table_Nationalites_2013.Rows(j).Item("Name_Dutch"))
+            sw.Write(CsvSeparator)
+            sw.Write(Main_Form.Table_Nationalites_2013.Rows(j).Item("Name_Brasilian"))
+            sw.Write(CsvSeparator)
+            sw.Write(Main_Form.Table_Nationalites_2013.Rows(j).Item("Name_Turkish"))
+            sw.Write(CsvSeparator)
+            sw.Write(Main_Form.Table_Nationalites_2013.Rows(j).Item("Name_Unk"))
+
+            sw.Write(CsvSeparator)
+            sw.Write(Main_Form.Table_Nationalites_2013.Rows(j).Item("Name_Arabic"))
+            sw.Write(CsvSeparator)
+            sw.Write(Main_Form.Table_Nationalites_2013.Rows(j).Item("Nationalite_PSD"))
+
+            sw.Write(CsvSeparator)
+            ' WriteLine on the last field ends the row.
+            sw.WriteLine(Main_Form.Table_Nationalites_2013.Rows(j).Item("Flag_PSD"))
+
+        Next j
+
+
+        ' Close flushes the buffered rows. It must stay before Process.Start, or the program that
+        ' opens the file may read it incomplete.
+        sw.Close()
+        If MessageBox.Show("Countries File List has been saved here :" & vbNewLine & vbNewLine & NomFichier & vbNewLine & vbNewLine & "Do you want to open it now ?", "PEES Export", MessageBoxButtons.YesNo, MessageBoxIcon.Information) = Windows.Forms.DialogResult.Yes Then
+            Dim Process As New System.Diagnostics.Process()
+            Process.StartInfo.FileName = NomFichier
+            ' With a document path as FileName, Process.Start opens it in the program Windows
+            ' associates with its extension, since UseShellExecute defaults to True on .NET
+            ' Framework.
+            Process.Start()
+        End If
+
+    End Sub
+
+
+    ''' <summary>
+    ''' Uses the same columns, order and destination rules as Export_Countries_As_Txt, but has no
+    ''' "#" preamble, so the header is the first line of the file.
+    ''' </summary>
+    Public Sub Export_Countries_As_CSV()
+        Dim NomFichier As String
+
+
+        If Output_Directory = "" Then
+            NomFichier = Application.StartupPath + "\Docs\PES2013_Countries.csv"
+        Else
+            NomFichier = Output_Directory + "\PES2013_Countries.csv"
+        End If
+
+        Dim sw As New StreamWriter(NomFichier, False, System.Text.Encoding.UTF8)
+        Dim j As Integer
+
+        ' Keep this header in step with Export_Countries_As_Txt and with the row writes below.
+        sw.WriteLine("ID" & CsvSeparator & "English" & CsvSeparator & "French" & CsvSeparator & "German" & CsvSeparator & "Italian" & CsvSeparator & "Spanish" & CsvSeparator & "Japanese" & CsvSeparator & "Korean" & CsvSeparator & "Chinese" & CsvSeparator & "USA" & CsvSeparator & "Polish" & CsvSeparator & "Portuguese" & CsvSeparator & "Mexican" & CsvSeparator & "Russian" & CsvSeparator & "Greek" & CsvSeparator & "Swedish" & CsvSeparator & "Dutch" & CsvSeparator & "Brasilian" & CsvSeparator & "Turkish" & CsvSeparator & "Unknown" & CsvSeparator & "Arabic" & CsvSeparator & "Nationalite PSD" & CsvSeparator & "Flag PSD")
+
+        For j = 0 To Main_Form.Table_Nationalites_2013.Rows.Count - 1
+            sw.Write(Main_Form.Table_Nationalites_2013.Rows(j).Item("ID"))
+            sw.Write(CsvSeparator)
+            sw.Write(Main_Form.Table_Nationalites_2013.Rows(j).Item("Name_English"))
+            sw.Write(CsvSeparator)
+            sw.Write(Main_Form.Table_Nationalites_2013.Rows(j).Item("Name_French"))
+            sw.Write(CsvSeparator)
+            sw.Write(Main_Form.Table_Nationalites_2013.Rows(j).Item("Name_German"))
+            sw.Write(CsvSeparator)
+            sw.Write(Main_Form.Table_Nationalites_2013.Rows(j).Item("Name_Italian"))
+            sw.Write(CsvSeparator)
+            sw.Write(Main_Form.Table_Nationalites_2013.Rows(j).Item("Name_Spanish"))
+            sw.Write(CsvSeparator)
+            sw.Write(Main_Form.Table_Nationalites_2013.Rows(j).Item("Name_Japanese"))
+            sw.Write(CsvSeparator)
+            sw.Write(Main_Form.Table_Nationalites_2013.Rows(j).Item("Name_Korean"))
+            sw.Write(CsvSeparator)
+            sw.Write(Main_Form.Table_Nationalites_2013.Rows(j).Item("Name_Chinese"))
+            sw.Write(CsvSeparator)
+            sw.Write(Main_Form.Table_Nationalites_2013.Rows(j).Item("Name_USA"))
+            sw.Write(CsvSeparator)
+            sw.Write(Main_Form.Table_Nationalites_2013.Rows(j).Item("Name_Polish"))
+            sw.Write(CsvSeparator)
+            sw.Write(Main_Form.Table_Nationalites_2013.Rows(j).Item("Name_Portugues"))
+            sw.Write(CsvSeparator)
+            sw.Write(Main_Form.Table_Nationalites_2013.Rows(j).Item("Name_Mexican"))
+            sw.Write(CsvSeparator)
+            sw.Write(Main_Form.Table_Nationalites_2013.Rows(j).Item("Name_Russian"))
+            sw.Write(CsvSeparator)
+            sw.Write(Main_Form.Table_Nationalites_2013.Rows(j).Item("Name_Greek"))
+            sw.Write(CsvSeparator)
+            sw.Write(Main_Form.Table_Nationalites_2013.Rows(j).Item("Name_Swedish"))
+            sw.Write(CsvSeparator)
+            sw.Write(Main_Form.Table_Nationalites_2013.Rows(j).Item("Name_Dutch"))
+            sw.Write(CsvSeparator)
+            sw.Write(Main_Form.Table_Nationalites_2013.Rows(j).Item("Name_Brasilian"))
+            sw.Write(CsvSeparator)
+            sw.Write(Main_Form.Table_Nationalites_2013.Rows(j).Item("Name_Turkish"))
+            sw.Write(CsvSeparator)
+            sw.Write(Main_Form.Table_Nationalites_2013.Rows(j).Item("Name_Unk"))
+            sw.Write(CsvSeparator)
+            sw.Write(Main_Form.Table_Nationalites_2013.Rows(j).Item("Name_Arabic"))
+
+            sw.Write(CsvSeparator)
+            sw.Write(Main_Form.Table_Nationalites_2013.Rows(j).Item("Nationalite_PSD"))
+
+            sw.Write(CsvSeparator)
+            sw.WriteLine(Main_Form.Table_Nationalites_2013.Rows(j).Item("Flag_PSD"))
+
+        Next j
+
+
+        sw.Close()
+        If MessageBox.Show("Countries File List has been saved here :" & vbNewLine & vbNewLine & NomFichier & vbNewLine & vbNewLine & "Do you want to open it now ?", "PEES Export", MessageBoxButtons.YesNo, MessageBoxIcon.Information) = Windows.Forms.DialogResult.Yes Then
+            Dim Process As New System.Diagnostics.Process()
+            Process.StartInfo.FileName = NomFichier
+            Process.Start()
+        End If
+
+
+    End Sub
+
+    ''' <summary>
+    ''' Mode 0 searches all as the text changes, while modes 1 (ID) and 2 (country) search on Enter.
+    ''' Modes 1 and 2 disable the four toggle buttons, and mode 0 does not enable them again.
+    ''' </summary>
+    Private Sub ToolStripComboBox_Search_Mode_SelectedIndexChanged(sender As System.Object, e As System.EventArgs)
+
+        ToolStripTextRecherche.Clear()
+
+        Select Case ToolStripComboBox_Search_Mode.SelectedIndex
+            Case 0
+                ''Search All
+
+
+            Case 1
+                ''Case ID
+                ToolStripButtonCaseSensitive.Enabled = False
+                ToolStripButtonSearchContains.Enabled = False
+                ToolStripButtonSearchStartWith.Enabled = False
+                ToolStripButtonSearchExact.Enabled = False
+
+
+            Case 2
+                ToolStripButtonCaseSensitive.Enabled = False
+                ToolStripButtonSearchContains.Enabled = False
+                ToolStripButtonSearchStartWith.Enabled = False
+                ToolStripButtonSearchExact.Enabled = False
+
+
+        End Select
+
+
+    End Sub
+
+    ''' <summary>
+    ''' Searches as the user types only in mode 0, and only while none of the four toggle buttons is
+    ''' checked. FindString is a case-insensitive prefix match that returns the first matching item,
+    ''' or -1.
+    ''' </summary>
+    Private Sub ToolStripTextRecherche_TextChanged(sender As System.Object, e As System.EventArgs)
+
+        ''Caution !! if you activate this, you will get a BIG PBS i case of Exact search !!!
+
+
+
+        ''Search All
+
+        If ToolStripButtonSearchExact.Checked Then
+        ElseIf ToolStripButtonSearchContains.Checked Then
+        ElseIf ToolStripButtonSearchStartWith.Checked Then
+        ElseIf ToolStripButtonCaseSensitive.Checked Then
+        Else
+
+            ' Modes 1 and 2 have no case here; they search in ToolStripTextRecherche_KeyUp.
+            Select Case ToolStripComboBox_Search_Mode.SelectedIndex
+
+                Case 0
+                    Dim Index_Find As Integer
+
+
+                    Index_Find = ToolStripList_Countries.FindString(ToolStripTextRecherche.Text)
+
+                    If Index_Find <> -1 Then
+                        ToolStripList_Countries.SelectedIndex = Index_Find
+                    Else
+                        MessageBox.Show("No Country find !", "PEES Infos", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                        ' Clearing the text raises TextChanged again with an empty string.
+                        ToolStripTextRecherche.Clear()
+
+                    End If
+
+
+            End Select
+
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' The three match buttons act as one choice: checking one unchecks the other two. Unchecking
+    ''' raises their own CheckedChanged, which does nothing when Checked is False, so the handlers
+    ''' do not loop.
+    ''' </summary>
+    Private Sub ToolStripButtonSearchExact_CheckedChanged(sender As System.Object, e As System.EventArgs)
+
+        If ToolStripButtonSearchExact.Checked Then
+            ToolStripButtonSearchContains.Checked = False
+            ToolStripButtonSearchStartWith.Checked = False
+        End If
+
+    End Sub
+
+    Private Sub ToolStripButtonSearchContains_CheckedChanged(sender As System.Object, e As System.EventArgs)
+        If ToolStripButtonSearchContains.Checked Then
+            ToolStripButtonSearchExact.Checked = False
+            ToolStripButtonSearchStartWith.Checked = False
+        End If
+
+    End Sub
+
+    Private Sub ToolStripButtonSearchStartWith_CheckedChanged(sender As System.Object, e As System.EventArgs)
+        If ToolStripButtonSearchStartWith.Checked Then
+            ToolStripButtonSearchExact.Checked = False
+            ToolStripButtonSearchContains.Checked = False
+        End If
+
+    End Sub
+
+    Private Sub ToolStripTextRecherche_KeyUp(sender As System.Object, e As System.Windows.Forms.KeyEventArgs)
+        Dim ChosenName As String
+        Dim FindEntry As Boolean
+        Dim ValueToFind As String
+        Dim nb, i As Integer
+        Dim Index_To_Show As Integer
+
+        ' Searching by ID or by name runs only on Enter. ToolStripComboBox1 picks 0 for exact and
+        ' 1 for contains.
+        If e.KeyCode = Keys.Enter Then
+            Select Case ToolStripComboBox_Search_Mode.SelectedIndex
+                Case 0
+                    ''Search All
+
+                Case 1
+                    ''Search by ID
+                    nb = vue_triee.Count
+                    ChosenName = ToolStripTextRecherche.Text
+                    ValueToFind = ""
+                    FindEntry = False
+
+
+                    Select Case ToolStripComboBox1.SelectedIndex
+
+                        Case 0 ''Exact
+
+                            ' The loop does not stop at the first match, so with duplicate IDs the
+                            ' last matching row is the one left selected. The = comparison is
+                            ' case-sensitive under the default Option Compare Binary.
+                            For i = 0 To nb - 1
+
+                                ValueToFind = vue_triee.Item(i).Item("ID")
+                                Index_To_Show = vue_triee.Item(i).Item("Index")
+                                If ValueToFind = ChosenName Then
+                                    ToolStripList_Countries.SelectedIndex = Index_To_Show
+                                    FindEntry = True
+                                End If
+
+
+                            Next
+
+
+                        Case 1 ''Contains
+                            Index_To_Show = vue_triee.Find(ChosenName)
+
+                            ToolStripList_Countries.SelectedIndex = Index_To_Show
+                            FindEntry = True
+
+                    End Select
+
+
+                    If Not FindEntry Then
+                        MessageBox.Show("No Country find !", "PEES Infos", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                        ToolStripTextRecherche.Clear()
+
+                    End If
+
+
+                Case 2
+
+                    ''Search by Country
+                    nb = vue_triee.Count
+                    ChosenName = ToolStripTextRecherche.Text
+                    ValueToFind = ""
+                    FindEntry = False
+
+
+                    Select Case ToolStripComboBox1.SelectedIndex
+
+                        Case 0 ''Exact
+                            ' Find returns a row position in vue_triee, not its "Index" column, so
+                            ' the entry shown is right only while the view's order matches the
+                            ' list order. A name not found gives -1, which clears the list
+                            ' selection.
+                            Index_To_Show = vue_triee.Find(ChosenName)
+
+                            ToolStripList_Countries.SelectedIndex = Index_To_Show
+                            FindEntry = True
+
+
+                        Case 1 ''Contains
+
+                            For i = 0 To nb - 1
+
+                                ValueToFind = vue_triee.Item(i).Item("Index")
+                                Index_To_Show = vue_triee.Item(i).Item("Index")
+                                If ValueToFind = ChosenName Then
+                                    ToolStripList_Countries.SelectedIndex = Index_To_Show
+                                    FindEntry = True
+                                End If
+
+
+                            Next
+
+                    End Select
+
+
+                    If Not FindEntry Then
+                        MessageBox.Show("No Country find !", "PEES Infos", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+                        ToolStripTextRecherche.Clear()
+
+                    End If
+
+            End Select
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' With a match button checked, a click selects the whole text so the next keystrokes replace
+    ''' the previous search.
+    ''' </summary>
+    Private Sub ToolStripTextRecherche_Click(sender As Object, e As EventArgs)
+
+        If ToolStripButtonSearchExact.Checked Then
+            ToolStripTextRecherche.Select(0, ToolStripTextRecherche.Text.Length)
+        ElseIf ToolStripButtonSearchContains.Checked Then
+            ToolStripTextRecherche.Select(0, ToolStripTextRecherche.Text.Length)
+        ElseIf ToolStripButtonSearchStartWith.Checked Then
+            ToolStripTextRecherche.Select(0, ToolStripTextRecherche.Text.Length)
+        End If
+
+    End Sub
+
+    Private Sub ToolStripButton_Refresh_Click(sender As System.Object, e As System.EventArgs)
+    End Sub
+
+
+End Class

@@ -1,0 +1,61 @@
+Partial Class Options
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Button_Open_Chants_DB_DLC As System.Windows.Forms.Button
+    Friend WithEvents Label76 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox_Chants_DB_DLC As System.Windows.Forms.PictureBox
+    Friend WithEvents XtraTabPage_dt0f_Extras As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents CheckBox_AutoLoad_Extra_DLC_Boots_Preview As System.Windows.Forms.CheckBox
+    Friend WithEvents Label77 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox_Boots_Preview_DLC As System.Windows.Forms.PictureBox
+    Friend WithEvents Button_Open_Boots_Preview_DLC As System.Windows.Forms.Button
+    Friend WithEvents XtraTabPage_dt0c As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents CheckBox_AutoLoad_Boots_Preview As System.Windows.Forms.CheckBox
+    Friend WithEvents Label78 As System.Windows.Forms.Label
+    Friend WithEvents PictureBox_Boots_Preview As System.Windows.Forms.PictureBox
+    Friend WithEvents Button_Open_Boots_Preview As System.Windows.Forms.Button
+    Friend WithEvents Button_Open_DLC_Folder As System.Windows.Forms.Button
+    Friend WithEvents PictureBox_DLC_Folder As System.Windows.Forms.PictureBox
+    Friend WithEvents Label79 As System.Windows.Forms.Label
+    Friend WithEvents TextBox_DLC_Folder As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox11 As System.Windows.Forms.GroupBox
+    Friend WithEvents Button_Open_Callnames_ENG_DB As System.Windows.Forms.Button
+    Friend WithEvents PictureBox_Callnames_ENG As System.Windows.Forms.PictureBox
+    Friend WithEvents Label80 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox_AutoLoad_Callnames_ENG_Data As System.Windows.Forms.CheckBox
+    Friend WithEvents GroupBox12 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox15 As System.Windows.Forms.GroupBox
+    Friend WithEvents Button_Open_Callnames_ENG_DB_DLC As System.Windows.Forms.Button
+    Friend WithEvents PictureBox_Callnames_ENG_DLC As System.Windows.Forms.PictureBox
+    Friend WithEvents Label81 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox_AutoLoad_Extra_DLC_Callnames_ENG_DB As System.Windows.Forms.CheckBox
+    Friend WithEvents Button_Open_Callnames_BRA_DB_DLC As System.Windows.Forms.Button
+    Friend WithEvents PictureBox_Callnames_BRA_DLC As System.Windows.Forms.PictureBox
+    Friend WithEvents Label82 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox_AutoLoad_Extra_DLC_Callnames_BRA_DB As System.Windows.Forms.CheckBox
+    Friend WithEvents Button_Open_Callnames_JAP_DB_DLC As System.Windows.Forms.Button
+    Friend WithEvents PictureBox_Callnames_JAP_DLC As System.Windows.Forms.PictureBox
+    Friend WithEvents Label85 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox_AutoLoad_Extra_DLC_Callnames_JAP_DB As System.Windows.Forms.CheckBox
+    Friend WithEvents Button_Open_Callnames_MEX_DB_DLC As System.Windows.Forms.Button
+    Friend WithEvents PictureBox_Callnames_MEX_DLC As System.Windows.Forms.PictureBox
+    Friend WithEvents Label86 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox_AutoLoad_Extra_DLC_Callnames_MEX_DB As System.Windows.Forms.CheckBox
+    Friend WithEvents Button_Open_Callnames_GRE_DB_DLC As System.Windows.Forms.Button
+    Friend WithEvents PictureBox_Callnames_GRE_DLC As System.Windows.Forms.PictureBox
+    Friend WithEvents Label87 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox_AutoLoad_Extra_DLC_Callnames_GRE_DB As System.Windows.Forms.CheckBox
+    Friend WithEvents Button_Open_Callnames_ITA_DB_DLC As System.Windows.Forms.Button
+    Friend WithEvents PictureBox_Callnames_ITA_DLC As System.Windows.Forms.PictureBox
+    Friend WithEvents Label88 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox_AutoLoad_Extra_DLC_Callnames_ITA_DB As System.Windows.Forms.CheckBox
+    Friend WithEvents Button_Open_Callnames_FRE_DB_DLC As System.Windows.Forms.Button
+    Friend WithEvents PictureBox_Callnames_FRE_DLC As System.Windows.Forms.PictureBox
+    Friend WithEvents Label83 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox_AutoLoad_Extra_DLC_Callnames_FRE_DB As System.Windows.Forms.CheckBox
+    Friend WithEvents Button_Open_Callnames_GER_DB_DLC As System.Windows.Forms.Button
+    Friend WithEvents PictureBox_Callnames_GER_DLC As System.Windows.Forms.PictureBox
+    Friend WithEvents Label84 As System.Windows.Forms.Label
+    Friend WithEvents CheckBox_AutoLoad_Extra_DLC_Callnames_GER_DB As System.Windows.Forms.CheckBox
+
+End Class

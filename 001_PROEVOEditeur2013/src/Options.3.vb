@@ -1,0 +1,7 @@
+Partial Public Class Options
+    Inherits Form
+#Region "Init"
+
+#End Region
+
+End Class

@@ -1,0 +1,54 @@
+Partial Class Players_2013_Form
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolStripComboBox_Search_Mode As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents ToolStripSeparator9 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ExportAllPlayersInCsvToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator10 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ImportAllPlayersFromcsvFileAutomaticallyReplaceAllItemscolumnsFromcsvFileToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContextMenuStrip_Edit_Teams1 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents EditTeam1_ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStrip_Logo As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripButton_Export_PNG As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton_Import_PNG As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator11 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStrip2 As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton2 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator12 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripButton_Show_Hair_Texture As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton_Show_Face_Texture As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator13 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ShapeContainer1 As Microsoft.VisualBasic.PowerPacks.ShapeContainer
+    Friend WithEvents LineShape1 As Microsoft.VisualBasic.PowerPacks.LineShape
+    Friend WithEvents PanelControl3 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents PanelControl2 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents RemoveDuplicatePlayersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RemoveFakePlayersNamesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TextBox_Japanese_Name As System.Windows.Forms.TextBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents ToolStripButton_Refresh As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonSearchExact As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripLabel1 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ContextMenuStrip_Edit_Teams2 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents EditTeam2_ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContextMenuStrip_Edit_Teams3 As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents EditTeam3_ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStrip3 As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripButton_Show_Boots As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator14 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripButton4 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton5 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripLabel2 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents PictureBox_Callnames As System.Windows.Forms.PictureBox
+    Friend WithEvents ImageList_Countries As System.Windows.Forms.ImageList
+    Friend WithEvents ContextMenuStrip_Countries As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents BrasilianToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EnglishToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FrenchToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GermanToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GreekToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ItalianToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents JapaneseToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,0 +1,52 @@
+Partial Class Players_2013_Form
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Label58 As System.Windows.Forms.Label
+    Friend WithEvents Label62 As System.Windows.Forms.Label
+    Friend WithEvents Label57 As System.Windows.Forms.Label
+    Friend WithEvents Label63 As System.Windows.Forms.Label
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents ToolStripStatusLabelNumberPlayers As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabelFreePlayers As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ColorDialog1 As System.Windows.Forms.ColorDialog
+    Friend WithEvents GroupControl2 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl3 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl4 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl5 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents GroupControl1 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents CheckEdit_P01 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_P14 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_P13 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_P12 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_P11 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_P10 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_P09 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_P08 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_P07 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_P06 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_P05 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_P04 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_P03 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_P02 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_P16 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_P15 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckBox_RB As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_RMF As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox_LWF As System.Windows.Forms.CheckBox
+    Friend WithEvents ToolStripDropDownButton1 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ExportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripDropDownButton2 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ImportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExportPlayerAsplayer13FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CopyPlayerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PastePlayerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ErasePlayerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents SearchOnPSDToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SearchOnPSDForumToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents PasteClipboardDataToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExportPlayerToHTMLFormatToClipBoardToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Label27 As System.Windows.Forms.Label
+End Class

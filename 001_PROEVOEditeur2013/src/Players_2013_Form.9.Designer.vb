@@ -1,0 +1,57 @@
+Partial Class Players_2013_Form
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ImportPlayerFromplayer10FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents NumericUpDown1 As System.Windows.Forms.NumericUpDown
+    Friend WithEvents GroupControl19 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents GeneratePlayersToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CreateNewPlayerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripStatusLabel_Edited_Players As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents TextBox_ID_Hex As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_CF_Rating As System.Windows.Forms.TextBox
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents TextBox_SS_Rating As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_RB_Rating As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_LB_Rating As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_DMF_Rating As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_CMF_Rating As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_RMF_Rating As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_LMF_Rating As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_AMF_Rating As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_RWF_Rating As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_LWF_Rating As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_GK_Rating As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_SW_Rating As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox_CB_Rating As System.Windows.Forms.TextBox
+    Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents GroupControl20 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents Button_Equal As System.Windows.Forms.Button
+    Friend WithEvents Button_Moins_Pourcent As System.Windows.Forms.Button
+    Friend WithEvents Button_Plus_Pourcent As System.Windows.Forms.Button
+    Friend WithEvents Button_Moins As System.Windows.Forms.Button
+    Friend WithEvents Button_Plus As System.Windows.Forms.Button
+    Friend WithEvents ToolStripStatusLabel1 As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ImportPlayerFromplayer12FileToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ImageList_Save As System.Windows.Forms.ImageList
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents PictureBox_Hairs_Preview As System.Windows.Forms.PictureBox
+    Friend WithEvents GroupControl21 As DevExpress.XtraEditors.GroupControl
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents CheckEdit_S16 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_S26 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_S24 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_S25 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_S19 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_S20 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_S21 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_S17 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_S15 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_S18 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_S22 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents CheckEdit_S23 As DevExpress.XtraEditors.CheckEdit
+    Friend WithEvents RadioButton_Left_Foot As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton_Right_Foot As System.Windows.Forms.RadioButton
+End Class

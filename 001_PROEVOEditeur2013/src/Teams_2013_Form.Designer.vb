@@ -1,0 +1,56 @@
+Partial Class Teams_2013_Form
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolStrip_Main_Team As System.Windows.Forms.ToolStrip
+    Friend WithEvents ToolStripLabel1 As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents ToolStripListTeam As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents ToolStripButtonSearchExact As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonSearchStartWith As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButtonSearchContains As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripTextRecherche As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripButtonCaseSensitive As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripComboBox1 As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ImageListSub_Tab As System.Windows.Forms.ImageList
+    Friend WithEvents StatusStrip1 As System.Windows.Forms.StatusStrip
+    Friend WithEvents ToolStripStatusLabelNumberTeams As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ToolStripStatusLabel_Number_Players As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ColorDialog1 As System.Windows.Forms.ColorDialog
+    Friend WithEvents ToolStripDropDownButton1 As System.Windows.Forms.ToolStripDropDownButton
+    Friend WithEvents ExportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ImportToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExportTeamnameAsTeamname13FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents ContextMenuStrip_Edit_Player As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents EditPlayerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExportFormationAsFormation13FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExportKitsAsKits13FileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ContextMenuStrip_Add_Teams_Location As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents WorldToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EuropeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AfricaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TheAmericasToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AsiaOceaniaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EnglandToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FranceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ItaliaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NetherlandToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents SpainToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LatinAmericaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PortugalToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExtraMapToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents RemoveFakeTeamsNamesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ExportTeamsListAstxtToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ImageList_Nationalities As System.Windows.Forms.ImageList
+    Friend WithEvents ToolStripSeparator7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripButton_Refresh As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripComboBox_Search_Mode As System.Windows.Forms.ToolStripComboBox
+    Friend WithEvents ToolStripSeparator8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ImportTeamnameAsTeamname13FileToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ImportFormationAsFormation13FileToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+End Class

@@ -1,0 +1,49 @@
+Imports System.Text
+
+Public Class Stadium10DB
+    Public StadiumDataDB() As Byte
+
+    Public Sub New()
+        ReDim StadiumDataDB(-1)
+    End Sub
+
+#Region " Properties "
+
+    Public Property StadiumName() As String
+        Get
+            ' The name field is bytes 137..235: 99 bytes of UTF-8, padded with zeros.
+            Return New UTF8Encoding().GetString(Me.StadiumDataDB, 137, 99).Split(ControlChars.NullChar)(0)
+        End Get
+        Set(ByVal Value As String)
+            Dim i As Integer
+            ' The whole field is cleared before writing, so a shorter name ends at a zero byte.
+            For i = 137 To 235
+                Me.StadiumDataDB(i) = 0
+            Next
+
+            ' The encoded name must be 99 bytes or less to stay inside the field.
+            System.Text.Encoding.UTF8.GetBytes(Value, 0, Value.Length, Me.StadiumDataDB, 137)
+        End Set
+    End Property
+    Public Property Construction() As Integer
+        Get
+            ' Stored as four bytes at offset 36 and read unsigned.
+            Return BitConverter.ToUInt32(Me.StadiumDataDB, 36)
+        End Get
+        Set(ByVal Value As Integer)
+            Buffer.BlockCopy(BitConverter.GetBytes(Value), 0, Me.StadiumDataDB, 36, 4)
+        End Set
+    End Property
+    Public Property Seats() As Integer
+        Get
+            ' The seat count sits in bytes 32..35, just before Construction.
+            Return BitConverter.ToUInt32(Me.StadiumDataDB, 32)
+        End Get
+        Set(ByVal Value As Integer)
+            Buffer.BlockCopy(BitConverter.GetBytes(Value), 0, Me.StadiumDataDB, 32, 4)
+        End Set
+    End Property
+
+#End Region
+
+End Class
