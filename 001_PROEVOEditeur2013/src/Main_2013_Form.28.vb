@@ -22,7 +22,7 @@ Partial Public Class Main_2013_Form
 
     End Sub
 
-    Private Sub OpenWithPresetKitserverFolderToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OpenWithPresetKitserverFolderToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenWithPresetKitserverFolderToolStripMenuItem2.Click
         Dim myResult = True
         ' myResult is always True, so this Select acts as If/Else on whether the saved folder
         ' exists.

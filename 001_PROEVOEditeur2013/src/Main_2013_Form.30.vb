@@ -24,7 +24,7 @@ Partial Public Class Main_2013_Form
 
     Friend WithEvents SaveFilesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
-    Private Sub SaveFilesToolStripMenuItem2_Click(sender As Object, e As EventArgs)
+    Private Sub SaveFilesToolStripMenuItem2_Click(sender As Object, e As EventArgs) Handles SaveFilesToolStripMenuItem2.Click
     End Sub
 
 #Region " OF + Kitserver mode "
@@ -33,7 +33,7 @@ Partial Public Class Main_2013_Form
     ''' Both the option file and the kit image folder must exist before anything is loaded; if
     ''' either is missing, the user is told to set up a profile and nothing is read.
     ''' </summary>
-    Private Sub OptionFileKitserverFilesToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub OptionFileKitserverFilesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OptionFileKitserverFilesToolStripMenuItem.Click
         Dim WBdata As Boolean
         WBdata = True
 

@@ -300,7 +300,7 @@ Partial Public Class Main_2013_Form
     '            ##################################################################
     '            ##################################################################
 
-    Private Sub SaveFilesToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub SaveFilesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SaveFilesToolStripMenuItem.Click
 
         ' The wait form closes only after every step below has returned, including the add-on file
         ' saves.

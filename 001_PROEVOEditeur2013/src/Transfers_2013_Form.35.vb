@@ -8,7 +8,7 @@ Imports ComponentFactory.Krypton.Toolkit
 Partial Public Class Transfers_2013_Form
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents Label1, Label4, Label5, Label6, Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label1 As System.Windows.Forms.Label
 
     ''' <summary>
     ''' Puts the first free edited player slot into formation row index and returns that slot's

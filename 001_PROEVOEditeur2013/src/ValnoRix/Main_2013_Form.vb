@@ -12,7 +12,6 @@ Imports DevExpress.XtraSplashScreen
 Imports System.ComponentModel
 
 
-Namespace Global.ValnoRix
 Partial Public Class Main_2013_Form
     Inherits PESLib.Player.FormExtended
 
@@ -761,4 +760,3 @@ Partial Public Class Main_2013_Form
 
 
 End Class
-End Namespace

@@ -1,0 +1,122 @@
+Imports System.IO
+
+Partial Public Class Main_2013_Form
+    Inherits PESLib.Player.FormExtended
+
+#Region "Start"
+
+    ''' <summary>
+    ''' Runs before the window shows. Without PEES.ini or a profile the defaults of
+    ''' Parametres_Generaux stay in force and nothing is loaded.
+    ''' </summary>
+    Private Sub Main_2013_Form_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+
+        Main_Form = Me
+        MyLog = New cLog()
+
+        Load_Parametres()
+
+        If Directory.Exists(Path_Profils_Folder) Then
+            For Each Fichier As String In My.Computer.FileSystem.GetFiles(Path_Profils_Folder, FileIO.SearchOption.SearchTopLevelOnly, "*.ini")
+                ToolStripComboBox_Profiles.Items.Add(Path.GetFileNameWithoutExtension(Fichier))
+            Next
+        End If
+
+        If Load_Profile Then
+            Load_Profil(Selected_Profil_Name)
+            ToolStripComboBox_Profiles.SelectedItem = Selected_Profil_Name
+        End If
+
+        If Language_Editor = "French" Then
+            french()
+        End If
+
+        Charger_Skills_2013()
+        Charger_Abilities_2013()
+        Charger_Positions_2013()
+
+        If Check_Updates Then
+            auto_check_update()
+        End If
+
+        If AutoLoad_OF Then
+            OptionFileKitserverFilesToolStripMenuItem_Click(sender, e)
+        End If
+
+    End Sub
+
+#End Region
+
+#Region "Editors"
+
+    Private Sub ToolStripButton_Countries_Click(sender As Object, e As EventArgs) Handles ToolStripButton_Countries.Click
+        Me.CheckMdiChildren(New Countries_2013_Form)
+    End Sub
+
+    Private Sub ToolStripButton_Leagues_Click(sender As Object, e As EventArgs) Handles ToolStripButton_Leagues.Click
+        Me.CheckMdiChildren(New Leagues_2013_Form)
+    End Sub
+
+    Private Sub ToolStripButton_Teams_Click(sender As Object, e As EventArgs) Handles ToolStripButton_Teams.Click
+        Me.CheckMdiChildren(New Teams_2013_Form)
+    End Sub
+
+    Private Sub ToolStripButton_Players_Click(sender As Object, e As EventArgs) Handles ToolStripButton_Players.Click
+        Me.CheckMdiChildren(New Players_2013_Form)
+    End Sub
+
+    Private Sub ToolStripButtonTransfert_Click(sender As Object, e As EventArgs) Handles ToolStripButtonTransfert.Click
+        Me.CheckMdiChildren(New Transfers_2013_Form)
+    End Sub
+
+    Private Sub ToolStripButtonStades_Click(sender As Object, e As EventArgs) Handles ToolStripButtonStades.Click
+        Me.CheckMdiChildren(New Stadiums_2013_Form)
+    End Sub
+
+    Private Sub ToolStripButtonBalls_Click(sender As Object, e As EventArgs) Handles ToolStripButtonBalls.Click
+        Me.CheckMdiChildren(New Balls_2013_Form)
+    End Sub
+
+    Private Sub ToolStripButtonBoots_Click(sender As Object, e As EventArgs) Handles ToolStripButtonBoots.Click
+        Me.CheckMdiChildren(New Boots_2013_Form)
+    End Sub
+
+    Private Sub ToolStripButtonGlobalEdit_Click(sender As Object, e As EventArgs) Handles ToolStripButtonGlobalEdit.Click
+        Me.CheckMdiChildren(New Global_Editing_2013_Form)
+    End Sub
+
+    Private Sub ToolStripButtonKitserver_Click(sender As Object, e As EventArgs) Handles ToolStripButtonKitserver.Click
+        Me.CheckMdiChildren(New Kitserver_2013_Form)
+    End Sub
+
+    Private Sub ToolStripButton_FIFA_Click(sender As Object, e As EventArgs) Handles ToolStripButton_FIFA.Click
+        Me.CheckMdiChildren(New FIFAtoPES)
+    End Sub
+
+    Private Sub ToolStripButton_PES_DB_Click(sender As Object, e As EventArgs) Handles ToolStripButton_PES_DB.Click
+        Me.CheckMdiChildren(New PES_DB_2013_Form)
+    End Sub
+
+#End Region
+
+#Region "Menus"
+
+    Private Sub FaceScanConverterConvertPES2009ToPES2010ScanFaceToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FaceScanConverterConvertPES2009ToPES2010ScanFaceToolStripMenuItem.Click
+        Scan_Faces.ShowDialog()
+    End Sub
+
+    Private Sub PatchMakerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PatchMakerToolStripMenuItem.Click
+        MessageBox.Show("Not implemented yet !", "PEES Info", MessageBoxButtons.OK, MessageBoxIcon.Information)
+    End Sub
+
+    Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click
+        Me.Close()
+    End Sub
+
+    Private Sub AboutToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AboutToolStripMenuItem.Click
+        MessageBox.Show(Me.Text & vbCrLf & "Version : " & Editor_Version & Suffix_Version & vbCrLf & Editor_Copyright, "About P.E.E.S.", MessageBoxButtons.OK, MessageBoxIcon.Information)
+    End Sub
+
+#End Region
+
+End Class
