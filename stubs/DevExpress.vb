@@ -168,7 +168,8 @@ Namespace DevExpress.XtraEditors
         End Sub
     End Class
 
-    ''' <summary>A label that shows Appearance.Image, swapped for HoverImage and PressedImage under the mouse.</summary>
+    ''' <summary>A label that shows Appearance.Image, swapped for HoverImage and PressedImage under the mouse, and
+    ''' sizes itself to its text and image.</summary>
     Public Class LabelControl
         Inherits Label
 
@@ -183,7 +184,26 @@ Namespace DevExpress.XtraEditors
             Dim img As Image = Appearance.Image
             If _hover AndAlso Appearance.HoverImage IsNot Nothing Then img = Appearance.HoverImage
             If _pressed AndAlso Appearance.PressedImage IsNot Nothing Then img = Appearance.PressedImage
-            If img IsNot Image Then Image = img
+            If img IsNot Image Then
+                Image = img
+                FitSize()
+            End If
+        End Sub
+
+        Private Sub FitSize()
+            Dim s As Size = TextRenderer.MeasureText(Text, Font)
+            If Image IsNot Nothing Then s = New Size(Math.Max(s.Width, Image.Width), Math.Max(s.Height, Image.Height))
+            Size = s
+        End Sub
+
+        Protected Overrides Sub OnTextChanged(e As EventArgs)
+            MyBase.OnTextChanged(e)
+            FitSize()
+        End Sub
+
+        Protected Overrides Sub OnFontChanged(e As EventArgs)
+            MyBase.OnFontChanged(e)
+            FitSize()
         End Sub
 
         Protected Overrides Sub OnMouseEnter(e As EventArgs)

@@ -6,7 +6,7 @@ Imports System.Text
 Partial Public Class Countries_2013_Form
     Inherits System.Windows.Forms.Form
 
-    Private Sub ComboBox_Nationalities_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox_Nationalities_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_Countries_Groups.SelectedIndexChanged
 
         ListView5.Items.Clear()
 
@@ -123,7 +123,7 @@ Partial Public Class Countries_2013_Form
 
     End Sub
 
-    Private Sub ListView11_ItemDrag(ByVal sender As Object, ByVal e As System.Windows.Forms.ItemDragEventArgs)
+    Private Sub ListView11_ItemDrag(ByVal sender As Object, ByVal e As System.Windows.Forms.ItemDragEventArgs) Handles ListView11.ItemDrag
 
         If sender IsNot Nothing Then
             If Not TypeOf sender Is ListView Then
@@ -140,7 +140,7 @@ Partial Public Class Countries_2013_Form
     End Sub
 
 
-    Private Sub ListView5_DragOver(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub ListView5_DragOver(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles ListView5.DragOver
 
 
         If sender IsNot Nothing Then
@@ -189,7 +189,7 @@ Partial Public Class Countries_2013_Form
     End Sub
 
 
-    Private Sub ListView5_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub ListView5_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles ListView5.DragDrop
 
 
         Dim ListItemCopy As ListViewItem = New ListViewItem()
@@ -334,12 +334,12 @@ Partial Public Class Countries_2013_Form
 
     End Sub
 
-    Private Sub ListView5_ItemDrag(ByVal sender As Object, ByVal e As System.Windows.Forms.ItemDragEventArgs)
+    Private Sub ListView5_ItemDrag(ByVal sender As Object, ByVal e As System.Windows.Forms.ItemDragEventArgs) Handles ListView5.ItemDrag
 
     End Sub
 
 
-    Private Sub RemoveSelectedTeamToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RemoveSelectedTeamToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveSelectedTeamToolStripMenuItem.Click
 
 
         Dim Temp As Integer = ListView5.Items.Count
@@ -382,7 +382,7 @@ Partial Public Class Countries_2013_Form
 
     End Sub
 
-    Private Sub DeleteSelectedTeamToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DeleteSelectedTeamToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteSelectedTeamToolStripMenuItem.Click
 
         Dim Temp As Integer = ListView5.Items.Count
 
@@ -424,17 +424,17 @@ Partial Public Class Countries_2013_Form
 
     End Sub
 
-    Private Sub ImportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ImportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImportToolStripMenuItem.Click
 
     End Sub
 
-    Private Sub CountriesAstxtFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CountriesAstxtFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CountriesAstxtFileToolStripMenuItem.Click
 
         Export_Countries_As_Txt()
 
     End Sub
 
-    Private Sub CountriesAscsvFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CountriesAscsvFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CountriesAscsvFileToolStripMenuItem.Click
 
         Export_Countries_As_CSV()
 

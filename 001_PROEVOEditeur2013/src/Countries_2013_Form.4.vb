@@ -199,7 +199,7 @@ Partial Public Class Countries_2013_Form
     ''' Mode 0 searches all as the text changes, while modes 1 (ID) and 2 (country) search on Enter.
     ''' Modes 1 and 2 disable the four toggle buttons, and mode 0 does not enable them again.
     ''' </summary>
-    Private Sub ToolStripComboBox_Search_Mode_SelectedIndexChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripComboBox_Search_Mode_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles ToolStripComboBox_Search_Mode.SelectedIndexChanged
 
         ToolStripTextRecherche.Clear()
 
@@ -233,7 +233,7 @@ Partial Public Class Countries_2013_Form
     ''' checked. FindString is a case-insensitive prefix match that returns the first matching item,
     ''' or -1.
     ''' </summary>
-    Private Sub ToolStripTextRecherche_TextChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripTextRecherche_TextChanged(sender As System.Object, e As System.EventArgs) Handles ToolStripTextRecherche.TextChanged
 
         ''Caution !! if you activate this, you will get a BIG PBS i case of Exact search !!!
 
@@ -277,7 +277,7 @@ Partial Public Class Countries_2013_Form
     ''' raises their own CheckedChanged, which does nothing when Checked is False, so the handlers
     ''' do not loop.
     ''' </summary>
-    Private Sub ToolStripButtonSearchExact_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripButtonSearchExact_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles ToolStripButtonSearchExact.CheckedChanged
 
         If ToolStripButtonSearchExact.Checked Then
             ToolStripButtonSearchContains.Checked = False
@@ -286,7 +286,7 @@ Partial Public Class Countries_2013_Form
 
     End Sub
 
-    Private Sub ToolStripButtonSearchContains_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripButtonSearchContains_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles ToolStripButtonSearchContains.CheckedChanged
         If ToolStripButtonSearchContains.Checked Then
             ToolStripButtonSearchExact.Checked = False
             ToolStripButtonSearchStartWith.Checked = False
@@ -294,7 +294,7 @@ Partial Public Class Countries_2013_Form
 
     End Sub
 
-    Private Sub ToolStripButtonSearchStartWith_CheckedChanged(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripButtonSearchStartWith_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles ToolStripButtonSearchStartWith.CheckedChanged
         If ToolStripButtonSearchStartWith.Checked Then
             ToolStripButtonSearchExact.Checked = False
             ToolStripButtonSearchContains.Checked = False
@@ -302,7 +302,7 @@ Partial Public Class Countries_2013_Form
 
     End Sub
 
-    Private Sub ToolStripTextRecherche_KeyUp(sender As System.Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub ToolStripTextRecherche_KeyUp(sender As System.Object, e As System.Windows.Forms.KeyEventArgs) Handles ToolStripTextRecherche.KeyUp
         Dim ChosenName As String
         Dim FindEntry As Boolean
         Dim ValueToFind As String
@@ -414,7 +414,7 @@ Partial Public Class Countries_2013_Form
     ''' With a match button checked, a click selects the whole text so the next keystrokes replace
     ''' the previous search.
     ''' </summary>
-    Private Sub ToolStripTextRecherche_Click(sender As Object, e As EventArgs)
+    Private Sub ToolStripTextRecherche_Click(sender As Object, e As EventArgs) Handles ToolStripTextRecherche.Click
 
         If ToolStripButtonSearchExact.Checked Then
             ToolStripTextRecherche.Select(0, ToolStripTextRecherche.Text.Length)
@@ -426,7 +426,7 @@ Partial Public Class Countries_2013_Form
 
     End Sub
 
-    Private Sub ToolStripButton_Refresh_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub ToolStripButton_Refresh_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButton_Refresh.Click
     End Sub
 
 

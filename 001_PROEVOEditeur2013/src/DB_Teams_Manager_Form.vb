@@ -20,6 +20,13 @@ Partial Public Class DB_Teams_Manager_Form
 
     Private _previouslySortedColumn As Integer
 
+    ''' <summary>Number of team manager rows loaded in Main_Form.Table_Teams_Manager_2013.</summary>
+    Private ReadOnly Property NB_Teams_Manager As Integer
+        Get
+            Return Main_Form.Table_Teams_Manager_2013.Rows.Count
+        End Get
+    End Property
+
     ''' <summary>
     ''' Rebuilds the list with one item per team manager row, in table row order, with the columns
     ''' Index, ID, Team, Country, Continent, License and Rank.
@@ -124,7 +131,7 @@ Partial Public Class DB_Teams_Manager_Form
     End Sub
 
     ' Allow the user to edit item text.
-    Private Sub listViewEx1_SubItemClicked(ByVal sender As Object, ByVal e As ListViewEx.SubItemEventArgs)
+    Private Sub listViewEx1_SubItemClicked(ByVal sender As Object, ByVal e As ListViewEx.SubItemEventArgs) Handles listViewEx1.SubItemClicked
 
         ' Start editing only if a subitem other than the first was clicked.
         Select Case e.SubItem
@@ -138,7 +145,7 @@ Partial Public Class DB_Teams_Manager_Form
     End Sub
 
 
-    Private Sub ComboBoxCountry_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBoxCountry_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxCountry.SelectedIndexChanged
         Dim str As String
         Dim Index_Country As Integer
 
@@ -166,7 +173,7 @@ Partial Public Class DB_Teams_Manager_Form
     End Sub
 
 
-    Private Sub ComboBoxContinent_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBoxContinent_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxContinent.SelectedIndexChanged
         Dim str As String
         Dim Index_Country As Integer
 
@@ -216,7 +223,7 @@ Partial Public Class DB_Teams_Manager_Form
 
     End Sub
 
-    Private Sub ComboBoxLicense_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBoxLicense_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxLicense.SelectedIndexChanged
         Dim str As String
         Dim Index_Country As Integer
 
@@ -251,7 +258,7 @@ Partial Public Class DB_Teams_Manager_Form
 
     End Sub
 
-    Private Sub TextBoxID_11_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TextBoxID_11_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxID_11.LostFocus
         Dim str As String
         Dim Index_Country As Integer
 
@@ -279,7 +286,7 @@ Partial Public Class DB_Teams_Manager_Form
 
     End Sub
 
-    Private Sub TextBoxTeam_11_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TextBoxTeam_11_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxTeam_11.LostFocus
         Dim str As String
         Dim Index_Country As Integer
 
@@ -293,7 +300,7 @@ Partial Public Class DB_Teams_Manager_Form
 
     End Sub
 
-    Private Sub TextBoxRank_11_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TextBoxRank_11_LostFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBoxRank_11.LostFocus
         Dim str As String
         Dim Index_Country As Integer
 
@@ -307,7 +314,7 @@ Partial Public Class DB_Teams_Manager_Form
 
 
 
-    Private Sub ExportToCSVFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ExportToCSVFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExportToCSVFileToolStripMenuItem.Click
         Dim saveFileDialog As New SaveFileDialog()
         saveFileDialog.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
         saveFileDialog.Title = "Export Teams Managers datas in .csv file"
@@ -390,7 +397,7 @@ Partial Public Class DB_Teams_Manager_Form
 
     End Sub
 
-    Private Sub ImportCSVFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ImportCSVFileToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImportCSVFileToolStripMenuItem.Click
 
         OpenFileDialog2.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
         OpenFileDialog2.Title = "Import Teams Managers datas in .csv file"
@@ -473,17 +480,17 @@ Partial Public Class DB_Teams_Manager_Form
         End If
     End Sub
 
-    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         LinkLabel1.LinkVisited = True
         System.Diagnostics.Process.Start("http://www.club-coefficients.example/uefa/data/method4/trank2010.html")
     End Sub
 
-    Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
         LinkLabel2.LinkVisited = True
         System.Diagnostics.Process.Start("http://www.club-coefficients.example/uefa/data/method4/trank2011.html")
     End Sub
 
-    Public Sub listviewex1_ColumnClick(ByVal sender As Object, ByVal e As ColumnClickEventArgs)
+    Public Sub listviewex1_ColumnClick(ByVal sender As Object, ByVal e As ColumnClickEventArgs) Handles listViewEx1.ColumnClick
         ' Create a comparer.
         Dim comparer As ListViewComparer
         If listViewEx1.ListViewItemSorter Is Nothing Then
@@ -520,7 +527,7 @@ Partial Public Class DB_Teams_Manager_Form
     End Sub
 
 
-    Private Sub FrmMain_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub FrmMain_FormClosing(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Dim result As DialogResult = MessageBox.Show("Do you really want to quit ?", "PEES Info", _
                                            MessageBoxButtons.YesNo, MessageBoxIcon.Warning)
         If result = DialogResult.No Then
@@ -546,7 +553,7 @@ Partial Public Class DB_Teams_Manager_Form
 
     End Sub
 
-    Private Sub LinkLabel2_LinkClicked_1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub LinkLabel2_LinkClicked_1(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
 
     End Sub
 End Class

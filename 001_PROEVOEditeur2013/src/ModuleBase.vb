@@ -93,6 +93,7 @@ Module ModuleBase
     ''' and chant arrays go to 500. Indices beyond the upper bound throw.
     ''' </summary>
     Public Block_Nationalities_Groups(0 To 100)() As Byte
+    Public Block_Nationalities_Manager(0 To 100)() As Byte
     Public BlockTeams_Manager(0 To 100)() As Byte
     Public BlockTeams_Location(0 To 100)() As Byte
     Public Block_Locked_Players(0 To 100)() As Byte
@@ -193,6 +194,8 @@ Module ModuleBase
 
     Public BlockTeam_Manager As Byte()
     Public src_Teams_Location As Byte()
+    Public src_Locked_Players As Byte()
+    Public src_Nationalities_Manager As Byte()
     Public BlockTeam_Location As Byte()
     Public Block_Locked_Player As Byte()
     Public Block_League_DB As Byte()
@@ -1375,40 +1378,8 @@ Module ModuleBase
                                                                                             ByVal nDefault As Long,
                                                                                             ByVal lpFileName As String) As Long
 
-    '---------------------------------------------------------------------------------
-    ' FONCTION QUI CHERCHE LA VALEUR "pVariable" DANS LA SECTION "pEntete" DU FICHIER
-    ' WINDOWS PASSé EN PARAMETRE "pFichier". SI ELLE SE TROUVE LES CARACTERES SUIVANT
-    ' LE SIGNE "=" SONT RENVOYES, SINON LA PROCEDURE RENVOIE UNE CHAINE VIDE.
-    '---------------------------------------------------------------------------------
-    <System.Diagnostics.CodeAnalysis.SuppressMessage("Interoperability", "CA1401:PInvokesShouldNotBeVisible")>
-    Public Declare Function GetPrivateProfileString Lib "Kernel32" Alias "GetPrivateProfileStringA" (ByVal lpApplicationName As String,
-                                                                                                      ByVal lpKeyName As String,
-                                                                                                      ByVal lpDefault As String,
-                                                                                                      ByVal lpReturnedString As String,
-                                                                                                      ByVal nSize As Short,
-                                                                                                      ByVal lpFileName As String) As Integer
-
-    '---------------------------------------------------------------------------------
-    ' FONCTION QUI CHERCHE LA VALEUR "pVariable" DANS LA SECTION "pEntete" DU FICHIER
-    ' WINDOWS PASSé EN PARAMETRE "pFichier". SI ELLE SE TROUVE LES CARACTERES SUIVANT
-    ' LE SIGNE "=" SONT RENVOYES, SINON LA PROCEDURE RENVOIE UNE CHAINE VIDE.
-    '---------------------------------------------------------------------------------
-    <System.Diagnostics.CodeAnalysis.SuppressMessage("Interoperability", "CA1401:PInvokesShouldNotBeVisible")>
-    Public Declare Function GetPrivateProfileString2 Lib "Kernel32" Alias "GetPrivateProfileStringW" (ByVal lpApplicationName As String,
-                                                                                                       ByVal lpKeyName As String,
-                                                                                                       ByVal lpDefault As String,
-                                                                                                       ByVal lpReturnedString As String,
-                                                                                                       ByVal nSize As Short,
-                                                                                                       ByVal lpFileName As String) As Integer
-
-    '------------------------------------------------------------------------
-    ' FONCTION QUI ECRIT DANS UN FICHIER INI
-    '------------------------------------------------------------------------
-    <System.Diagnostics.CodeAnalysis.SuppressMessage("Interoperability", "CA1401:PInvokesShouldNotBeVisible")>
-    Public Declare Function WritePrivateProfileString Lib "Kernel32" Alias "WritePrivateProfileStringA" (ByVal lpApplicationName As String,
-                                                                                                           ByVal lpKeyName As String,
-                                                                                                           ByVal lpString As String,
-                                                                                                           ByVal lplFileName As String) As Long
+    ' GetPrivateProfileString, GetPrivateProfileString2 and WritePrivateProfileString, which read and write
+    ' the INI files below, are those of the managed PrivateProfile module (stubs).
 
     ''' <summary>
     ''' Shows a message box and returns "" when the file is missing. The LireINI variants differ
@@ -1990,6 +1961,18 @@ Module ModuleBase
         End Try
 
     End Function
+
+    ''' <summary>
+    ''' Writes into a save file the CRC-32 of its data, computed by GetCRC32 over everything after
+    ''' the 416-byte header and stored little-endian in the header's first four bytes. It reads the
+    ''' file from disk, so it runs after the file is written.
+    ''' </summary>
+    Public Sub make_crc(ByVal filename As String)
+        Dim data As Byte() = System.IO.File.ReadAllBytes(filename)
+        Dim crc As UInteger = Convert.ToUInt32(GetCRC32(New System.IO.MemoryStream(data, 416, data.Length - 416)), 16)
+        Buffer.BlockCopy(BitConverter.GetBytes(crc), 0, data, 0, 4)
+        System.IO.File.WriteAllBytes(filename, data)
+    End Sub
 
 
     ' Utility method that returns contents of CSV file in a DataTable.

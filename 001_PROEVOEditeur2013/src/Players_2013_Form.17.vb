@@ -309,7 +309,7 @@ Partial Public Class Players_2013_Form
     ''' <summary>
     ''' Same steps as the English handler, with the MEX path and buffer and "Mexican" for OF_MODE.
     ''' </summary>
-    Private Sub MexicanToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub MexicanToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MexicanToolStripMenuItem.Click
         BrasilianToolStripMenuItem.Checked = False
         EnglishToolStripMenuItem.Checked = False
         FrenchToolStripMenuItem.Checked = False
@@ -358,7 +358,7 @@ Partial Public Class Players_2013_Form
     ''' Same steps as the English handler, with the POR path and buffer and "Portuguese" for
     ''' OF_MODE.
     ''' </summary>
-    Private Sub PortugueseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PortugueseToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PortugueseToolStripMenuItem.Click
         BrasilianToolStripMenuItem.Checked = False
         EnglishToolStripMenuItem.Checked = False
         FrenchToolStripMenuItem.Checked = False
@@ -406,7 +406,7 @@ Partial Public Class Players_2013_Form
     ''' <summary>
     ''' Same steps as the English handler, with the SPA path and buffer and "Spanish" for OF_MODE.
     ''' </summary>
-    Private Sub SpanishToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SpanishToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SpanishToolStripMenuItem.Click
         BrasilianToolStripMenuItem.Checked = False
         EnglishToolStripMenuItem.Checked = False
         FrenchToolStripMenuItem.Checked = False
