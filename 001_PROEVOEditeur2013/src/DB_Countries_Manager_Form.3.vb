@@ -19,7 +19,7 @@ Partial Public Class DB_Countries_Manager_Form
 
         ComboBox_Nationalities.Items.Clear()
 
-        Dim reader_test As StreamReader = New StreamReader(Path_Nationalities_Manager_cfg, Encoding.Default)
+        Dim reader_test As StreamReader = New StreamReader(Path_Nationalities_Groups_cfg, Encoding.Default)
         ' One cfg line is read per block, so this must run after Load_Nationalities_Data_DB has
         ' set the count, and combo index i names block i.
         For i As Integer = 0 To Nb_Nationalities_Block - 1

@@ -9,7 +9,7 @@ Partial Public Class Kitserver_2013_Form
 
 #Region "PERF"
 
-    Private Sub Kitserver_2013_Form_Load(sender As Object, e As EventArgs)
+    Private Sub Kitserver_2013_Form_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Double buffering only takes effect when UserPaint and AllPaintingInWmPaint are also set,
         ' so these three styles must stay together. They apply to this form's own painting, not to
         ' its child controls.

@@ -100,7 +100,7 @@ Partial Public Class Leagues_2013_Form
     End Sub
 
 
-    Private Sub ToolStripButton_Export_PNG_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton_Export_PNG_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton_Export_PNG.Click
         Dim SFD As New SaveFileDialog
         SFD.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
         SFD.Title = "Save image as PNG"
@@ -108,6 +108,7 @@ Partial Public Class Leagues_2013_Form
 
         If SFD.ShowDialog(Me) = DialogResult.OK Then
 
+            Stream_League_Emblem.Seek(0, IO.SeekOrigin.Begin)
             Dim Bitmap As New FIBITMAP
             Bitmap = FreeImage.LoadFromStream(Stream_League_Emblem, FREE_IMAGE_LOAD_FLAGS.DEFAULT, FREE_IMAGE_FORMAT.FIF_PNG)
             FreeImage.Save(FREE_IMAGE_FORMAT.FIF_PNG, Bitmap, SFD.FileName, FREE_IMAGE_SAVE_FLAGS.PNG_Z_DEFAULT_COMPRESSION)
@@ -171,6 +172,7 @@ Partial Public Class Leagues_2013_Form
         SFD.Filter = "PNG-32 (Alpha Transp) (*.png)|*.png"
 
         If SFD.ShowDialog(Me) = DialogResult.OK Then
+            Stream_League_Emblem.Seek(0, IO.SeekOrigin.Begin)
             Dim bitmap As New FIBITMAP
             bitmap = FreeImage.LoadFromStream(Stream_League_Emblem, FREE_IMAGE_LOAD_FLAGS.DEFAULT, FREE_IMAGE_FORMAT.FIF_PNG)
             Dim dst As New FIBITMAP

@@ -21,6 +21,7 @@ Partial Class Leagues_2013_Form
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
     Friend WithEvents ToolStrip2 As System.Windows.Forms.ToolStrip
     Friend WithEvents ToolStripButton_Show_Emblem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton_Export_PNG As System.Windows.Forms.ToolStripButton
     Friend WithEvents PictureBox_Leagues As System.Windows.Forms.PictureBox
     Friend WithEvents Label1422 As System.Windows.Forms.Label
     Friend WithEvents TextBox_Name_2 As System.Windows.Forms.TextBox

@@ -368,6 +368,7 @@ Partial Public Class Leagues_2013_Form
                     PictureBox_Leagues.BackgroundImage = Nothing
                     PictureBox_Leagues.Image = Nothing
                     ContextMenuStrip_Image.Enabled = False
+                    ToolStripButton_Export_PNG.Enabled = False
                     ToolStripLabel_Image_info.Text = ""
                 ' index_changed is always True, so a checked Show Emblem button always reloads the
                 ' emblem from the row's Emblems_Slots.

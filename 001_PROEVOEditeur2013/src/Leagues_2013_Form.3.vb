@@ -124,6 +124,7 @@ Partial Public Class Leagues_2013_Form
                 PictureBox_Leagues.Image = Nothing
 
                 ContextMenuStrip_Image.Enabled = False
+                ToolStripButton_Export_PNG.Enabled = False
                 ToolStripLabel_Image_info.Text = ""
             Else
                 ' The upper bound is length minus one, so the array holds exactly the length. For
@@ -143,6 +144,7 @@ Partial Public Class Leagues_2013_Form
                 ' Height comes before width, for example "64x64| 32bit".
                 ToolStripLabel_Image_info.Text = Ori_Image_League_Emblem.Height & "x" & Ori_Image_League_Emblem.Width & "| " & Ori_Image_League_Emblem.ColorDepth & "bit"
                 ContextMenuStrip_Image.Enabled = True
+                ToolStripButton_Export_PNG.Enabled = True
 
             End If
 
@@ -151,6 +153,7 @@ Partial Public Class Leagues_2013_Form
             PictureBox_Leagues.Image = Nothing
 
             ContextMenuStrip_Image.Enabled = False
+            ToolStripButton_Export_PNG.Enabled = False
             ToolStripLabel_Image_info.Text = ""
         End If
 
@@ -170,6 +173,7 @@ Partial Public Class Leagues_2013_Form
                 PictureBox_Leagues.BackgroundImage = Nothing
                 PictureBox_Leagues.Image = Nothing
                 ContextMenuStrip_Image.Enabled = False
+                ToolStripButton_Export_PNG.Enabled = False
                 ToolStripLabel_Image_info.Text = ""
 
             Case True

@@ -57,6 +57,7 @@ Partial Class Leagues_2013_Form
         Me.GroupControl4 = New DevExpress.XtraEditors.GroupControl()
         Me.ToolStrip2 = New System.Windows.Forms.ToolStrip()
         Me.ToolStripButton_Show_Emblem = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripButton_Export_PNG = New System.Windows.Forms.ToolStripButton()
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
         Me.ToolStripTextBox_Img_Emblem = New System.Windows.Forms.ToolStripTextBox()
         Me.ToolStripLabel5 = New System.Windows.Forms.ToolStripLabel()
@@ -867,7 +868,7 @@ Partial Class Leagues_2013_Form
         '
         Me.ToolStrip2.BackColor = System.Drawing.SystemColors.GradientInactiveCaption
         Me.ToolStrip2.Dock = System.Windows.Forms.DockStyle.Bottom
-        Me.ToolStrip2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripButton_Show_Emblem, Me.ToolStripSeparator1, Me.ToolStripTextBox_Img_Emblem, Me.ToolStripLabel5, Me.ToolStripTextBox_Bin_Emblem, Me.ToolStripLabel4, Me.ToolStripLabel_Image_info})
+        Me.ToolStrip2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripButton_Show_Emblem, Me.ToolStripSeparator1, Me.ToolStripButton_Export_PNG, Me.ToolStripTextBox_Img_Emblem, Me.ToolStripLabel5, Me.ToolStripTextBox_Bin_Emblem, Me.ToolStripLabel4, Me.ToolStripLabel_Image_info})
         Me.ToolStrip2.Location = New System.Drawing.Point(2, 285)
         Me.ToolStrip2.Name = "ToolStrip2"
         Me.ToolStrip2.Size = New System.Drawing.Size(268, 25)
@@ -884,6 +885,16 @@ Partial Class Leagues_2013_Form
         Me.ToolStripButton_Show_Emblem.Name = "ToolStripButton_Show_Emblem"
         Me.ToolStripButton_Show_Emblem.Size = New System.Drawing.Size(23, 22)
         Me.ToolStripButton_Show_Emblem.ToolTipText = "Show texture"
+        '
+        'ToolStripButton_Export_PNG
+        '
+        Me.ToolStripButton_Export_PNG.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
+        Me.ToolStripButton_Export_PNG.Enabled = false
+        Me.ToolStripButton_Export_PNG.Image = My.Resources.Resources.Export
+        Me.ToolStripButton_Export_PNG.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.ToolStripButton_Export_PNG.Name = "ToolStripButton_Export_PNG"
+        Me.ToolStripButton_Export_PNG.Size = New System.Drawing.Size(23, 22)
+        Me.ToolStripButton_Export_PNG.Text = "Export PNG"
         '
         'ToolStripSeparator1
         '

@@ -2562,7 +2562,7 @@ Partial Class Players_2013_Form
         Me.ComboBox_Beard_Type.Location = New System.Drawing.Point(122, 24)
         Me.ComboBox_Beard_Type.Name = "ComboBox_Beard_Type"
         Me.ComboBox_Beard_Type.Size = New System.Drawing.Size(80, 20)
-        Me.ComboBox_Beard_Type.Items.AddRange(New Object() {"No Beard", "1", "2", "3", "4", "5", "6", "7", "8", "9", "10", "11", "12", "13", "14", "15", "16", "17", "18", "19", "20", "21", "22", "23", "24", "25", "26", "27", "28", "29"})
+        Me.ComboBox_Beard_Type.Items.AddRange(New Object() {"No Beard", "1", "2", "3", "4", "5", "6", "7", "8", "9", "10", "11", "12", "13", "14", "15", "16", "17", "18", "19", "20", "21", "22", "23", "24", "25", "26", "27", "28", "29", "30", "31"})
         Me.Label1312.Location = New System.Drawing.Point(8, 48)
         Me.Label1312.Name = "Label1312"
         Me.Label1312.Size = New System.Drawing.Size(110, 20)
@@ -2677,7 +2677,7 @@ Partial Class Players_2013_Form
         Me.Label1389.Location = New System.Drawing.Point(8, 144)
         Me.Label1389.Name = "Label1389"
         Me.Label1389.Size = New System.Drawing.Size(120, 20)
-        Me.Label1389.Text = "Eye Position (Distance)"
+        Me.Label1389.Text = "Eye Distance"
         Me.NumericUpDown153.Location = New System.Drawing.Point(132, 144)
         Me.NumericUpDown153.Name = "NumericUpDown153"
         Me.NumericUpDown153.Size = New System.Drawing.Size(50, 20)
@@ -2686,7 +2686,7 @@ Partial Class Players_2013_Form
         Me.Label1390.Location = New System.Drawing.Point(8, 168)
         Me.Label1390.Name = "Label1390"
         Me.Label1390.Size = New System.Drawing.Size(120, 20)
-        Me.Label1390.Text = "Eye Position (Height)"
+        Me.Label1390.Text = "Eye Height"
         Me.NumericUpDown154.Location = New System.Drawing.Point(132, 168)
         Me.NumericUpDown154.Name = "NumericUpDown154"
         Me.NumericUpDown154.Size = New System.Drawing.Size(50, 20)
@@ -2847,7 +2847,7 @@ Partial Class Players_2013_Form
         Me.Label1409.Location = New System.Drawing.Point(8, 144)
         Me.Label1409.Name = "Label1409"
         Me.Label1409.Size = New System.Drawing.Size(120, 20)
-        Me.Label1409.Text = "Nasal Bridge Width (W)"
+        Me.Label1409.Text = "Bridge Width (W)"
         Me.NumericUpDown173.Location = New System.Drawing.Point(132, 144)
         Me.NumericUpDown173.Name = "NumericUpDown173"
         Me.NumericUpDown173.Size = New System.Drawing.Size(50, 20)
@@ -2856,7 +2856,7 @@ Partial Class Players_2013_Form
         Me.Label1410.Location = New System.Drawing.Point(8, 168)
         Me.Label1410.Name = "Label1410"
         Me.Label1410.Size = New System.Drawing.Size(120, 20)
-        Me.Label1410.Text = "Nasal Bridge Width (L)"
+        Me.Label1410.Text = "Bridge Width (L)"
         Me.NumericUpDown174.Location = New System.Drawing.Point(132, 168)
         Me.NumericUpDown174.Name = "NumericUpDown174"
         Me.NumericUpDown174.Size = New System.Drawing.Size(50, 20)
@@ -3301,14 +3301,14 @@ Partial Class Players_2013_Form
         Me.ToolStripButton_Refresh.Text = "Refresh"
         Me.ToolStripListPlayer.Name = "ToolStripListPlayer"
         Me.ToolStripListPlayer.MaxDropDownItems = 40
-        Me.ToolStripListPlayer.Size = New System.Drawing.Size(250, 25)
+        Me.ToolStripListPlayer.Size = New System.Drawing.Size(220, 25)
         Me.ToolStripSeparator1.Name = "ToolStripSeparator1"
         Me.ToolStripComboBox1.Name = "ToolStripComboBox1"
         Me.ToolStripComboBox1.Items.AddRange(New Object() {"Sorted by Index", "Sorted by Name", "Nationality", "Team", "Registered Position", "Players without club", "Players without club and national team", "Sorted by Ability", "Skills and Playing Styles", "Duplicate players", "Duplicate players (same stats)", "Search results", "Special faces"})
-        Me.ToolStripComboBox1.Size = New System.Drawing.Size(200, 25)
+        Me.ToolStripComboBox1.Size = New System.Drawing.Size(170, 25)
         Me.ToolStripComboBox1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ToolStripComboSelec.Name = "ToolStripComboSelec"
-        Me.ToolStripComboSelec.Size = New System.Drawing.Size(200, 25)
+        Me.ToolStripComboSelec.Size = New System.Drawing.Size(150, 25)
         Me.ToolStripComboSelec.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ToolStripComboSelec.MaxDropDownItems = 40
         Me.ToolStripSeparator2.Name = "ToolStripSeparator2"
@@ -3316,15 +3316,15 @@ Partial Class Players_2013_Form
         Me.ToolStripLabel1.Text = "Search :"
         Me.ToolStripComboBox_Search_Mode.Name = "ToolStripComboBox_Search_Mode"
         Me.ToolStripComboBox_Search_Mode.Items.AddRange(New Object() {"Name", "ID", "Index"})
-        Me.ToolStripComboBox_Search_Mode.Size = New System.Drawing.Size(70, 25)
+        Me.ToolStripComboBox_Search_Mode.Size = New System.Drawing.Size(60, 25)
         Me.ToolStripComboBox_Search_Mode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ToolStripTextRecherche.Name = "ToolStripTextRecherche"
-        Me.ToolStripTextRecherche.Size = New System.Drawing.Size(130, 25)
+        Me.ToolStripTextRecherche.Size = New System.Drawing.Size(110, 25)
         Me.ToolStripButtonSearchExact.Name = "ToolStripButtonSearchExact"
         Me.ToolStripButtonSearchExact.Text = "Exact"
         Me.ToolStripButtonSearchExact.CheckOnClick = True
         Me.ToolStripButtonSearchStartWith.Name = "ToolStripButtonSearchStartWith"
-        Me.ToolStripButtonSearchStartWith.Text = "Start with"
+        Me.ToolStripButtonSearchStartWith.Text = "Start"
         Me.ToolStripButtonSearchStartWith.CheckOnClick = True
         Me.ToolStripButtonSearchContains.Name = "ToolStripButtonSearchContains"
         Me.ToolStripButtonSearchContains.Text = "Contains"
@@ -3383,7 +3383,7 @@ Partial Class Players_2013_Form
         Me.RemoveFakePlayersNamesToolStripMenuItem.Text = "Remove fake players names"
         'ToolStripDropDownButton2
         Me.ToolStripDropDownButton2.Name = "ToolStripDropDownButton2"
-        Me.ToolStripDropDownButton2.Text = "PES STATS DATABASE"
+        Me.ToolStripDropDownButton2.Text = "PSD"
         Me.ToolStripDropDownButton2.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SearchOnPSDToolStripMenuItem, Me.SearchOnPSDForumToolStripMenuItem, Me.ToolStripSeparator5, Me.PasteClipboardDataToolStripMenuItem, Me.ExportPlayerToHTMLFormatToClipBoardToolStripMenuItem})
         Me.SearchOnPSDToolStripMenuItem.Name = "SearchOnPSDToolStripMenuItem"
         Me.SearchOnPSDToolStripMenuItem.Text = "Search on PSD"

@@ -1,7 +1,7 @@
 Partial Public Class Teams_2013_Form
     Inherits System.Windows.Forms.Form
 
-    Private Sub ListViewForm_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs)
+    Private Sub ListViewForm_DragDrop(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles ListViewForm.DragDrop
         ' Drop operation: drop item.
 
         Select Case EDIT_MODE
@@ -284,7 +284,7 @@ Partial Public Class Teams_2013_Form
 
     End Sub
 
-    Private Sub ListViewForm_click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ListViewForm_click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListViewForm.Click
 
     End Sub
 

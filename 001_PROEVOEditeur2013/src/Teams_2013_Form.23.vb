@@ -147,7 +147,7 @@ Partial Public Class Teams_2013_Form
     End Sub
 
 
-    Private Sub ToolStripButton_Kits_Relink_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripButton_Kits_Relink_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton_Kits_Relink.Click
 
         ' Modal, so the caller waits until the relink window closes.
         KitsRelink.ShowDialog()
@@ -155,7 +155,7 @@ Partial Public Class Teams_2013_Form
     End Sub
 
 
-    Private Sub Panel_Kit_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Panel_Kit_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel_Kit.DoubleClick
 
         ' Modeless, so the enlarged view stays open while editing, and the handlers above keep its
         ' panels in step.
@@ -164,7 +164,7 @@ Partial Public Class Teams_2013_Form
     End Sub
 
 
-    Private Sub ComboBox_kit_loc_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox_kit_loc_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_kit_loc.SelectedIndexChanged
 
         ' Each location handler sets the other box to "N/A". This early exit stops the two from
         ' clearing each other in turn.
@@ -186,7 +186,7 @@ Partial Public Class Teams_2013_Form
 
     End Sub
 
-    Private Sub ComboBox_dt0f_LOC_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox_dt0f_LOC_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_dt0f_LOC.SelectedIndexChanged
 
         If ComboBox_dt0f_LOC.Text = "N/A" Then Exit Sub
         ComboBox_kit_loc.Text = "N/A"
@@ -205,7 +205,7 @@ Partial Public Class Teams_2013_Form
 
     End Sub
 
-    Private Sub NumericUpDown_Collar_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub NumericUpDown_Collar_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NumericUpDown_Collar.ValueChanged
 
         ' Values above 8 leave the preview as it is. Image.FromFile throws if a resource file is
         ' missing under the startup folder.
@@ -227,7 +227,7 @@ Partial Public Class Teams_2013_Form
     ''' KitsView shows the same layout at twice the scale, so (220, 12) here is (440, 24) there.
     ''' Both previews must be moved together.
     ''' </summary>
-    Private Sub ComboBox_Backname_Pos_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox_Backname_Pos_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_Backname_Pos.SelectedIndexChanged
 
         Select Case ComboBox_Backname_Pos.SelectedIndex
             Case 0
@@ -260,7 +260,7 @@ Partial Public Class Teams_2013_Form
     End Sub
 
 
-    Private Sub ComboBox_NameShape_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox_NameShape_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_NameShape.SelectedIndexChanged
 
         Select Case ComboBox_NameShape.SelectedIndex
             Case 0
@@ -287,7 +287,7 @@ Partial Public Class Teams_2013_Form
 
     End Sub
 
-    Private Sub ComboBox_Front_Num_Pos_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox_Front_Num_Pos_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_Front_Num_Pos.SelectedIndexChanged
 
         Select Case ComboBox_Front_Num_Pos.SelectedIndex
             Case 0
@@ -308,7 +308,7 @@ Partial Public Class Teams_2013_Form
 
     End Sub
 
-    Private Sub ComboBox_Short_Num_Pos_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox_Short_Num_Pos_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_Short_Num_Pos.SelectedIndexChanged
 
         Select Case ComboBox_Short_Num_Pos.SelectedIndex
             Case 0
@@ -330,7 +330,7 @@ Partial Public Class Teams_2013_Form
 
     End Sub
 
-    Private Sub CheckBox_Kit_FLag_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckBox_Kit_FLag_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox_Kit_Flag.CheckedChanged
 
         If CheckBox_Kit_Flag.Checked Then
             CheckBox_Kit_Flag.Font = New Font("Trebuchet MS", 9, FontStyle.Bold)

@@ -219,15 +219,24 @@ Partial Public Class Teams_2013_Form
     ''' Records the team chosen in ToolStripListTeam as the source for a later paste. With no
     ''' selection, SelectedIndex is -1 and the view lookup throws.
     ''' </summary>
-    Private Sub CopyAllToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CopyAllToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CopyAllToolStripMenuItem.Click
         Dim SI3 As Integer = ToolStripListTeam.SelectedIndex
         ' This stores the row's "Index" column, not the list position, so the choice still points
         ' to the same team if the list order changes later.
         Selected_Copy_Team = vue_triee.Item(SI3).Item("Index")
     End Sub
-    Private Sub PasteAllToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
-
-
+    ''' <summary>
+    ''' Gives the team shown every kit column (goalkeeper and player, home and away, with their
+    ''' locations) of the team recorded by Copy all.
+    ''' </summary>
+    Private Sub PasteAllToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PasteAllToolStripMenuItem.Click
+        If ToolStripListTeam.SelectedIndex < 0 Then Exit Sub
+        For Each Column As DataColumn In Main_Form.Table_Teams_2013.Columns
+            If Column.ColumnName.StartsWith("GK") Or Column.ColumnName.StartsWith("Pl") Or Column.ColumnName.StartsWith("ActivGK") Or Column.ColumnName.StartsWith("ActivPl") Then
+                Main_Form.Table_Teams_2013.Rows(Current_Team_Index)(Column) = Main_Form.Table_Teams_2013.Rows(Selected_Copy_Team)(Column)
+            End If
+        Next
+        Afficher_Kits(Current_Team_Index)
     End Sub
 #End Region
 

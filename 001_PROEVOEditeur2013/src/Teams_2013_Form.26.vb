@@ -11,6 +11,8 @@ Partial Public Class Teams_2013_Form
         If Main_Form.TableFormationTmp_2013.Rows.Count = 0 Then Remplir_Tables_Formations()
         ToolStripComboBox_Search_Mode.SelectedIndex = 0
         Charger_ComboBox_Team_Infos()
+        Charger_ComboBox_Kits_OF()
+        ToolStripComboBox_Kits.SelectedIndex = 0
         If Main_Form.Table_Teams_2013.Rows.Count > 0 Then
             ToolStripComboBox1.SelectedIndex = 0
         End If

@@ -1408,17 +1408,14 @@ Partial Class Teams_2013_Form
         Me.ToolStripComboBox1.MaxDropDownItems = 23
         Me.ToolStripComboBox1.Size = New System.Drawing.Size(170, 25)
         Me.ToolStripComboBox1.Name = "ToolStripComboBox1"
-        Me.ToolTip1.Name = "ToolTip1"
         Me.ToolStripSeparator2.Name = "ToolStripSeparator2"
         Me.ImageListSub_Tab.ColorDepth = System.Windows.Forms.ColorDepth.Depth32Bit
-        Me.ImageListSub_Tab.Name = "ImageListSub_Tab"
         Me.StatusStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripStatusLabelNumberTeams, Me.ToolStripStatusLabel_Number_Players, Me.ToolStripStatusLabel1})
         Me.StatusStrip1.Name = "StatusStrip1"
         Me.ToolStripStatusLabelNumberTeams.Text = ""
         Me.ToolStripStatusLabelNumberTeams.Name = "ToolStripStatusLabelNumberTeams"
         Me.ToolStripStatusLabel_Number_Players.Text = ""
         Me.ToolStripStatusLabel_Number_Players.Name = "ToolStripStatusLabel_Number_Players"
-        Me.ColorDialog1.Name = "ColorDialog1"
         Me.ToolStripDropDownButton1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ExportToolStripMenuItem, Me.ImportToolStripMenuItem, Me.ToolStripSeparator3, Me.RemoveFakeTeamsNamesToolStripMenuItem, Me.ToolStripSeparator5, Me.ExportTeamsListAstxtToolStripMenuItem, Me.ToolStripSeparator6, Me.AddTeamsManagerToolStripMenuItem, Me.AddNewLogosToolStripMenuItem})
         Me.ToolStripDropDownButton1.Text = "TOOLS"
         Me.ToolStripDropDownButton1.Name = "ToolStripDropDownButton1"
@@ -1432,7 +1429,6 @@ Partial Class Teams_2013_Form
         Me.ExportTeamnameAsTeamname13FileToolStripMenuItem.Name = "ExportTeamnameAsTeamname13FileToolStripMenuItem"
         Me.ToolStripSeparator3.Name = "ToolStripSeparator3"
         Me.OpenFileDialog1.FileName = ""
-        Me.OpenFileDialog1.Name = "OpenFileDialog1"
         Me.ContextMenuStrip_Edit_Player.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.EditPlayerToolStripMenuItem})
         Me.ContextMenuStrip_Edit_Player.Name = "ContextMenuStrip_Edit_Player"
         Me.EditPlayerToolStripMenuItem.Text = "Edit player"
@@ -1481,7 +1477,6 @@ Partial Class Teams_2013_Form
         Me.ExportTeamsListAstxtToolStripMenuItem.Name = "ExportTeamsListAstxtToolStripMenuItem"
         Me.ImageList_Nationalities.ColorDepth = System.Windows.Forms.ColorDepth.Depth32Bit
         Me.ImageList_Nationalities.ImageSize = New System.Drawing.Size(16, 16)
-        Me.ImageList_Nationalities.Name = "ImageList_Nationalities"
         Me.ToolStripSeparator7.Name = "ToolStripSeparator7"
         Me.ToolStripButton_Refresh.Text = "Refresh"
         Me.ToolStripButton_Refresh.Name = "ToolStripButton_Refresh"

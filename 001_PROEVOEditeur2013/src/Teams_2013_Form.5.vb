@@ -197,11 +197,11 @@ Partial Public Class Teams_2013_Form
 
                 Case "Unknown"
 
-                    If vue_triee(i)("Teamname_Unknown") = "" Then
+                    If vue_triee(i)("TeamName_Unk") = "" Then
                         Me.ToolStripListTeam.Items.Add("unnamed_team_ " & i)
 
                     Else
-                        Me.ToolStripListTeam.Items.Add(vue_triee(i)("Teamname_Unknown"))
+                        Me.ToolStripListTeam.Items.Add(vue_triee(i)("TeamName_Unk"))
                     End If
                 Case "Arabic"
 

@@ -8,7 +8,7 @@ Partial Public Class Transfers_2013_Form
     Protected WithEvents ColumnHeader10 As System.Windows.Forms.ColumnHeader
 
 
-    Private Sub Transfers_2013_Form_Load(sender As Object, e As EventArgs)
+    Private Sub Transfers_2013_Form_Load(sender As Object, e As EventArgs) Handles Me.Load
 
         ' Registers this instance in the shared settings so other code can reach the open form.
         Parametres_Generaux.Transfers_Form = Me
@@ -21,6 +21,11 @@ Partial Public Class Transfers_2013_Form
         Me.SetStyle(ControlStyles.AllPaintingInWmPaint, True)
 
         Transfers_Form_Load = True
+
+        ' The team lists need the 32 slot rows of the formation work tables, and the team mode of
+        ' ListPlayer its own copy of the list table.
+        If Main_Form.TableFormationTmp_2013.Rows.Count = 0 Then Remplir_Tables_Formations()
+        TableFormationListPlayer_2013_Bis = Main_Form.TableFormationListPlayer_2013.Copy()
 
         ' The panel is enabled only when the OF2 data has been loaded.
         If PES2013_OF2_Load Then

@@ -210,7 +210,7 @@ Partial Public Class Transfers_2013_Form
                     Main_Form.TableFormationTmp1_2013.Rows(rowsrc)("Nom") = ""
                     Main_Form.TableFormationTmp1_2013.Rows(rowsrc)("IDJoueur") = 0
                     Main_Form.TableFormationTmp1_2013.Rows(rowsrc)("Index") = 0
-                    Main_Form.TableFormationTmp1_2013.Rows(rowsrc)("N°") = ""
+                    Main_Form.TableFormationTmp1_2013.Rows(rowsrc)("N°") = 255
                 End If
             End If
 
@@ -268,7 +268,7 @@ Partial Public Class Transfers_2013_Form
                     Main_Form.TableFormationTmp1_2013.Rows(rowsrc)("Nom") = ""
                     Main_Form.TableFormationTmp1_2013.Rows(rowsrc)("IDJoueur") = 0
                     Main_Form.TableFormationTmp1_2013.Rows(rowsrc)("Index") = 0
-                    Main_Form.TableFormationTmp1_2013.Rows(rowsrc)("N°") = ""
+                    Main_Form.TableFormationTmp1_2013.Rows(rowsrc)("N°") = 255
 
                 End If
             End If

@@ -305,142 +305,6 @@ Partial Public Class Transfers_2013_Form
                 Next
 
             Case 2
-                vuetriee_OF2013.Sort = "Equilibre DESC"
-                vuetriee_OF2013.RowFilter = "PlayerID >0"
-
-                For ik As Integer = 0 To vuetriee_OF2013.Count - 1
-                    Call Afficher_ListPlayer_OF2013(ik)
-                Next
-
-            Case 3
-                vuetriee_OF2013.Sort = "ConditionPhysique DESC"
-                vuetriee_OF2013.RowFilter = "PlayerID >0"
-
-                For ik As Integer = 0 To vuetriee_OF2013.Count - 1
-                    Call Afficher_ListPlayer_OF2013(ik)
-                Next
-
-            Case 4
-                vuetriee_OF2013.Sort = "Vitessemaximum DESC"
-                vuetriee_OF2013.RowFilter = "PlayerID >0"
-
-                For ik As Integer = 0 To vuetriee_OF2013.Count - 1
-                    Call Afficher_ListPlayer_OF2013(ik)
-                Next
-
-            Case 5
-                vuetriee_OF2013.Sort = "Acceleration DESC"
-                vuetriee_OF2013.RowFilter = "PlayerID >0"
-
-                For ik As Integer = 0 To vuetriee_OF2013.Count - 1
-                    Call Afficher_ListPlayer_OF2013(ik)
-                Next
-
-            Case 6
-                vuetriee_OF2013.Sort = "Reaction DESC"
-                vuetriee_OF2013.RowFilter = "PlayerID >0"
-
-                For ik As Integer = 0 To vuetriee_OF2013.Count - 1
-                    Call Afficher_ListPlayer_OF2013(ik)
-                Next
-
-            Case 7
-                vuetriee_OF2013.Sort = "Agilite DESC"
-                vuetriee_OF2013.RowFilter = "PlayerID >0"
-
-                For ik As Integer = 0 To vuetriee_OF2013.Count - 1
-                    Call Afficher_ListPlayer_OF2013(ik)
-                Next
-
-            Case 8
-                vuetriee_OF2013.Sort = "PrDribble DESC"
-                vuetriee_OF2013.RowFilter = "PlayerID >0"
-
-                For ik As Integer = 0 To vuetriee_OF2013.Count - 1
-                    Call Afficher_ListPlayer_OF2013(ik)
-                Next
-
-            Case 9
-                vuetriee_OF2013.Sort = "VtDribble DESC"
-                vuetriee_OF2013.RowFilter = "PlayerID >0"
-
-                For ik As Integer = 0 To vuetriee_OF2013.Count - 1
-                    Call Afficher_ListPlayer_OF2013(ik)
-                Next
-
-            Case 10
-                vuetriee_OF2013.Sort = "PrPasseCourte DESC"
-                vuetriee_OF2013.RowFilter = "PlayerID >0"
-
-                For ik As Integer = 0 To vuetriee_OF2013.Count - 1
-                    Call Afficher_ListPlayer_OF2013(ik)
-                Next
-
-            Case 11
-                vuetriee_OF2013.Sort = "VtPasseCourte DESC"
-                vuetriee_OF2013.RowFilter = "PlayerID >0"
-
-                For ik As Integer = 0 To vuetriee_OF2013.Count - 1
-                    Call Afficher_ListPlayer_OF2013(ik)
-                Next
-
-            Case 12
-                vuetriee_OF2013.Sort = "PrPasseLongue DESC"
-                vuetriee_OF2013.RowFilter = "PlayerID >0"
-
-                For ik As Integer = 0 To vuetriee_OF2013.Count - 1
-                    Call Afficher_ListPlayer_OF2013(ik)
-                Next
-
-            Case 13
-                vuetriee_OF2013.Sort = "VtPasseLongue DESC"
-                vuetriee_OF2013.RowFilter = "PlayerID >0"
-
-                For ik As Integer = 0 To vuetriee_OF2013.Count - 1
-                    Call Afficher_ListPlayer_OF2013(ik)
-                Next
-
-            Case 14
-                vuetriee_OF2013.Sort = "PrecisionTir DESC"
-                vuetriee_OF2013.RowFilter = "PlayerID >0"
-
-                For ik As Integer = 0 To vuetriee_OF2013.Count - 1
-                    Call Afficher_ListPlayer_OF2013(ik)
-                Next
-
-            Case 15
-                vuetriee_OF2013.Sort = "PuissanceTir DESC"
-                vuetriee_OF2013.RowFilter = "PlayerID >0"
-
-                For ik As Integer = 0 To vuetriee_OF2013.Count - 1
-                    Call Afficher_ListPlayer_OF2013(ik)
-                Next
-
-            Case 16
-                vuetriee_OF2013.Sort = "TechniqueTir DESC"
-                vuetriee_OF2013.RowFilter = "PlayerID >0"
-
-                For ik As Integer = 0 To vuetriee_OF2013.Count - 1
-                    Call Afficher_ListPlayer_OF2013(ik)
-                Next
-
-            Case 17
-                vuetriee_OF2013.Sort = "PrecisionCF DESC"
-                vuetriee_OF2013.RowFilter = "PlayerID >0"
-
-                For ik As Integer = 0 To vuetriee_OF2013.Count - 1
-                    Call Afficher_ListPlayer_OF2013(ik)
-                Next
-
-            Case 18
-                vuetriee_OF2013.Sort = "Effet DESC"
-                vuetriee_OF2013.RowFilter = "PlayerID >0"
-
-                For ik As Integer = 0 To vuetriee_OF2013.Count - 1
-                    Call Afficher_ListPlayer_OF2013(ik)
-                Next
-
-            Case 19
                 vuetriee_OF2013.Sort = "Tete DESC"
                 vuetriee_OF2013.RowFilter = "PlayerID >0"
 
@@ -448,15 +312,71 @@ Partial Public Class Transfers_2013_Form
                     Call Afficher_ListPlayer_OF2013(ik)
                 Next
 
-            Case 20
-                vuetriee_OF2013.Sort = "Detente DESC"
+            Case 3
+                vuetriee_OF2013.Sort = "PrDribble DESC"
                 vuetriee_OF2013.RowFilter = "PlayerID >0"
 
                 For ik As Integer = 0 To vuetriee_OF2013.Count - 1
                     Call Afficher_ListPlayer_OF2013(ik)
                 Next
 
-            Case 21
+            Case 4
+                vuetriee_OF2013.Sort = "PrPasseCourte DESC"
+                vuetriee_OF2013.RowFilter = "PlayerID >0"
+
+                For ik As Integer = 0 To vuetriee_OF2013.Count - 1
+                    Call Afficher_ListPlayer_OF2013(ik)
+                Next
+
+            Case 5
+                vuetriee_OF2013.Sort = "VtPasseCourte DESC"
+                vuetriee_OF2013.RowFilter = "PlayerID >0"
+
+                For ik As Integer = 0 To vuetriee_OF2013.Count - 1
+                    Call Afficher_ListPlayer_OF2013(ik)
+                Next
+
+            Case 6
+                vuetriee_OF2013.Sort = "PrPasseLongue DESC"
+                vuetriee_OF2013.RowFilter = "PlayerID >0"
+
+                For ik As Integer = 0 To vuetriee_OF2013.Count - 1
+                    Call Afficher_ListPlayer_OF2013(ik)
+                Next
+
+            Case 7
+                vuetriee_OF2013.Sort = "VtPasseLongue DESC"
+                vuetriee_OF2013.RowFilter = "PlayerID >0"
+
+                For ik As Integer = 0 To vuetriee_OF2013.Count - 1
+                    Call Afficher_ListPlayer_OF2013(ik)
+                Next
+
+            Case 8
+                vuetriee_OF2013.Sort = "PrecisionTir DESC"
+                vuetriee_OF2013.RowFilter = "PlayerID >0"
+
+                For ik As Integer = 0 To vuetriee_OF2013.Count - 1
+                    Call Afficher_ListPlayer_OF2013(ik)
+                Next
+
+            Case 9
+                vuetriee_OF2013.Sort = "PrecisionCF DESC"
+                vuetriee_OF2013.RowFilter = "PlayerID >0"
+
+                For ik As Integer = 0 To vuetriee_OF2013.Count - 1
+                    Call Afficher_ListPlayer_OF2013(ik)
+                Next
+
+            Case 10
+                vuetriee_OF2013.Sort = "Effet DESC"
+                vuetriee_OF2013.RowFilter = "PlayerID >0"
+
+                For ik As Integer = 0 To vuetriee_OF2013.Count - 1
+                    Call Afficher_ListPlayer_OF2013(ik)
+                Next
+
+            Case 11
                 vuetriee_OF2013.Sort = "Technique DESC"
                 vuetriee_OF2013.RowFilter = "PlayerID >0"
 
@@ -464,23 +384,23 @@ Partial Public Class Transfers_2013_Form
                     Call Afficher_ListPlayer_OF2013(ik)
                 Next
 
-            Case 22
-                vuetriee_OF2013.Sort = "Agressivite DESC"
+            Case 12
+                vuetriee_OF2013.Sort = "PrPiedFaible DESC"
                 vuetriee_OF2013.RowFilter = "PlayerID >0"
 
                 For ik As Integer = 0 To vuetriee_OF2013.Count - 1
                     Call Afficher_ListPlayer_OF2013(ik)
                 Next
 
-            Case 23
-                vuetriee_OF2013.Sort = "Mental DESC"
+            Case 13
+                vuetriee_OF2013.Sort = "FrPiedFaible DESC"
                 vuetriee_OF2013.RowFilter = "PlayerID >0"
 
                 For ik As Integer = 0 To vuetriee_OF2013.Count - 1
                     Call Afficher_ListPlayer_OF2013(ik)
                 Next
 
-            Case 24
+            Case 14
                 vuetriee_OF2013.Sort = "TechniqueGardien DESC"
                 vuetriee_OF2013.RowFilter = "PlayerID >0"
 
@@ -488,8 +408,88 @@ Partial Public Class Transfers_2013_Form
                     Call Afficher_ListPlayer_OF2013(ik)
                 Next
 
+            Case 15
+                vuetriee_OF2013.Sort = "Reaction DESC"
+                vuetriee_OF2013.RowFilter = "PlayerID >0"
+
+                For ik As Integer = 0 To vuetriee_OF2013.Count - 1
+                    Call Afficher_ListPlayer_OF2013(ik)
+                Next
+
+            Case 16
+                vuetriee_OF2013.Sort = "Agilite DESC"
+                vuetriee_OF2013.RowFilter = "PlayerID >0"
+
+                For ik As Integer = 0 To vuetriee_OF2013.Count - 1
+                    Call Afficher_ListPlayer_OF2013(ik)
+                Next
+
+            Case 17
+                vuetriee_OF2013.Sort = "VtDribble DESC"
+                vuetriee_OF2013.RowFilter = "PlayerID >0"
+
+                For ik As Integer = 0 To vuetriee_OF2013.Count - 1
+                    Call Afficher_ListPlayer_OF2013(ik)
+                Next
+
+            Case 18
+                vuetriee_OF2013.Sort = "Vitessemaximum DESC"
+                vuetriee_OF2013.RowFilter = "PlayerID >0"
+
+                For ik As Integer = 0 To vuetriee_OF2013.Count - 1
+                    Call Afficher_ListPlayer_OF2013(ik)
+                Next
+
+            Case 19
+                vuetriee_OF2013.Sort = "Equilibre DESC"
+                vuetriee_OF2013.RowFilter = "PlayerID >0"
+
+                For ik As Integer = 0 To vuetriee_OF2013.Count - 1
+                    Call Afficher_ListPlayer_OF2013(ik)
+                Next
+
+            Case 20
+                vuetriee_OF2013.Sort = "ConditionPhysique DESC"
+                vuetriee_OF2013.RowFilter = "PlayerID >0"
+
+                For ik As Integer = 0 To vuetriee_OF2013.Count - 1
+                    Call Afficher_ListPlayer_OF2013(ik)
+                Next
+
+            Case 21
+                vuetriee_OF2013.Sort = "PuissanceTir DESC"
+                vuetriee_OF2013.RowFilter = "PlayerID >0"
+
+                For ik As Integer = 0 To vuetriee_OF2013.Count - 1
+                    Call Afficher_ListPlayer_OF2013(ik)
+                Next
+
+            Case 22
+                vuetriee_OF2013.Sort = "Detente DESC"
+                vuetriee_OF2013.RowFilter = "PlayerID >0"
+
+                For ik As Integer = 0 To vuetriee_OF2013.Count - 1
+                    Call Afficher_ListPlayer_OF2013(ik)
+                Next
+
+            Case 23
+                vuetriee_OF2013.Sort = "FrequenceBlessure"
+                vuetriee_OF2013.RowFilter = "PlayerID >0"
+
+                For ik As Integer = 0 To vuetriee_OF2013.Count - 1
+                    Call Afficher_ListPlayer_OF2013(ik)
+                Next
+
+            Case 24
+                vuetriee_OF2013.Sort = "Agressivite DESC"
+                vuetriee_OF2013.RowFilter = "PlayerID >0"
+
+                For ik As Integer = 0 To vuetriee_OF2013.Count - 1
+                    Call Afficher_ListPlayer_OF2013(ik)
+                Next
+
             Case 25
-                vuetriee_OF2013.Sort = "Jeud'Equipe DESC"
+                vuetriee_OF2013.Sort = "Acceleration DESC"
                 vuetriee_OF2013.RowFilter = "PlayerID >0"
 
                 For ik As Integer = 0 To vuetriee_OF2013.Count - 1
@@ -505,7 +505,7 @@ Partial Public Class Transfers_2013_Form
                 Next
 
             Case 27
-                vuetriee_OF2013.Sort = "PrPiedFaible DESC"
+                vuetriee_OF2013.Sort = "Mental DESC"
                 vuetriee_OF2013.RowFilter = "PlayerID >0"
 
                 For ik As Integer = 0 To vuetriee_OF2013.Count - 1
@@ -513,7 +513,7 @@ Partial Public Class Transfers_2013_Form
                 Next
 
             Case 28
-                vuetriee_OF2013.Sort = "FrPiedFaible DESC"
+                vuetriee_OF2013.Sort = "Jeud'Equipe DESC"
                 vuetriee_OF2013.RowFilter = "PlayerID >0"
 
                 For ik As Integer = 0 To vuetriee_OF2013.Count - 1

@@ -2,7 +2,7 @@ Partial Public Class Transfers_2013_Form
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Lists in ListPlayer the players whose flag for the chosen special skill is True. IndexCap 0
+    ''' Lists in ListPlayers_OF2013 the players whose flag for the chosen special skill is True. IndexCap 0
     ''' to 17 selects columns P01 to P18, and 18 to 20 select the three named columns. 21 to 43
     ''' select S04 to S26, so the S number is IndexCap minus 17 (21 gives S04, 43 gives S26). Any
     ''' other value leaves the list empty.
@@ -10,7 +10,7 @@ Partial Public Class Transfers_2013_Form
     Private Sub TriJoueursParCapaciteSpec_OF2013(ByVal IndexCap As Integer)
         ' Clearing first means each call shows only the current skill's players, never a mix with
         ' the previous selection.
-        ListPlayer.Items.Clear()
+        ListPlayers_OF2013.Items.Clear()
         ' A fresh view on every call replaces vuetriee_OF2013, so an earlier RowFilter never
         ' carries over. The index i passed below counts rows of this filtered view, not of the
         ' table.

@@ -588,6 +588,10 @@ Partial Class Transfers_2013_Form
         Me.UntuckedToolStripMenuItem.Name = "UntuckedToolStripMenuItem"
         Me.RemovePlayerFromThisTeamToolStripMenuItem1.Text = "Remove player from this team"
         Me.RemovePlayerFromThisTeamToolStripMenuItem1.Name = "RemovePlayerFromThisTeamToolStripMenuItem1"
+        Me.ToolStripSeparator1.Name = "ToolStripSeparator1"
+        Me.ToolStripSeparator27.Name = "ToolStripSeparator27"
+        Me.ToolStripSeparator28.Name = "ToolStripSeparator28"
+        Me.ToolStripSeparator2.Name = "ToolStripSeparator2"
         '
         'ToolStripComboBox_Nb_Players_Fill
         '
@@ -2859,18 +2863,12 @@ Partial Class Transfers_2013_Form
         Me.DataGridView_Table_Players_OF2013.Dock = System.Windows.Forms.DockStyle.Fill
         Me.DataGridView_Table_Players_OF2013.ReadOnly = True
         Me.DataGridView_Table_Players_OF2013.Name = "DataGridView_Table_Players_OF2013"
-        Me.ToolTip1.Name = "ToolTip1"
         Me.ImageListSub_Tab.ColorDepth = System.Windows.Forms.ColorDepth.Depth32Bit
         Me.ImageListSub_Tab.ImageSize = New System.Drawing.Size(16, 16)
-        Me.ImageListSub_Tab.Name = "ImageListSub_Tab"
         Me.ImageList_Nationalities.ColorDepth = System.Windows.Forms.ColorDepth.Depth32Bit
         Me.ImageList_Nationalities.ImageSize = New System.Drawing.Size(16, 16)
-        Me.ImageList_Nationalities.Name = "ImageList_Nationalities"
         Me.ImageList_Nationalites_2012.ColorDepth = System.Windows.Forms.ColorDepth.Depth32Bit
         Me.ImageList_Nationalites_2012.ImageSize = New System.Drawing.Size(16, 16)
-        Me.ImageList_Nationalites_2012.Name = "ImageList_Nationalites_2012"
-        Me.ColorDialog1.Name = "ColorDialog1"
-        Me.OpenFileDialog1.Name = "OpenFileDialog1"
         Me.ToolTip1.SetToolTip(Me.TextBox_Nb_Player_1, "Shirt number (Enter to save)")
         Me.ToolTip1.SetToolTip(Me.TextBox173, "Registered position")
         Me.ToolTip1.SetToolTip(Me.TextBox98, "Face / Hair slots")

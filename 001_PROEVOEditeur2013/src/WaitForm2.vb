@@ -1,0 +1,5 @@
+''' <summary>
+''' Wait form that the SplashScreenManager of Main shows while data is read or written.
+''' </summary>
+Public Class WaitForm2
+End Class
