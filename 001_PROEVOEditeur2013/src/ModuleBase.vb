@@ -241,8 +241,8 @@ Module ModuleBase
     ''' <summary>
     ''' Shared by every call of excelToTable, so calls must not overlap.
     ''' </summary>
-    Private connectionXLS As New OleDbConnection()
-    Private commandXLS As New OleDbCommand()
+    Private connectionXLS As OleDbConnection
+    Private commandXLS As OleDbCommand
 
     Public Sub TrouverPathOF(ByVal filename As String)
         ' FileInfo does not require the file to exist, so this only derives the folder from the
@@ -1588,6 +1588,8 @@ Module ModuleBase
 
         ' The Jet 4.0 provider with "Excel 8.0" reads .xls workbooks and is available only to
         ' 32-bit processes.
+        connectionXLS = New OleDbConnection()
+        commandXLS = New OleDbCommand()
         connectionXLS.ConnectionString = "Data Source=" + xlsFile + "; Provider=Microsoft.Jet.OLEDB.4.0;Extended Properties=Excel 8.0;"
 
         commandXLS.Connection = connectionXLS

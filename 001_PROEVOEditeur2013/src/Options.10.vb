@@ -408,5 +408,172 @@ Partial Public Class Options
         End If
     End Sub
 
+    Private Sub CheckBox_backup_un9_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox_backup_un9.CheckedChanged
+        If CheckBox_backup_un9.Checked Then
+            If My.Computer.FileSystem.FileExists(Path_Boots_Data_DB) Then
+                CheckBox_backup_un9.Font = New Font("Arial", 9, FontStyle.Bold)
+            Else
+                MsgBox("File Not Found !")
+                CheckBox_backup_un9.Font = Me.Font
+                CheckBox_backup_un9.Checked = False
+            End If
+        Else
+            CheckBox_backup_un9.Font = Me.Font
+            CheckBoxAll.Checked = False
+        End If
+    End Sub
+
+    Private Sub CheckBox_backup_un10_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox_backup_un10.CheckedChanged
+        If CheckBox_backup_un10.Checked Then
+            If My.Computer.FileSystem.FileExists(Path_Formations_Data_DB) Then
+                CheckBox_backup_un10.Font = New Font("Arial", 9, FontStyle.Bold)
+            Else
+                MsgBox("File Not Found !")
+                CheckBox_backup_un10.Font = Me.Font
+                CheckBox_backup_un10.Checked = False
+            End If
+        Else
+            CheckBox_backup_un10.Font = Me.Font
+            CheckBoxAll.Checked = False
+        End If
+    End Sub
+
+    Private Sub CheckBox_backup_un11_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox_backup_un11.CheckedChanged
+        If CheckBox_backup_un11.Checked Then
+            If My.Computer.FileSystem.FileExists(Path_Teams_Data_DB) Then
+                CheckBox_backup_un11.Font = New Font("Arial", 9, FontStyle.Bold)
+            Else
+                MsgBox("File Not Found !")
+                CheckBox_backup_un11.Font = Me.Font
+                CheckBox_backup_un11.Checked = False
+            End If
+        Else
+            CheckBox_backup_un11.Font = Me.Font
+            CheckBoxAll.Checked = False
+        End If
+    End Sub
+
+    Private Sub CheckBox_backup_un12_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox_backup_un12.CheckedChanged
+        If CheckBox_backup_un12.Checked Then
+            If My.Computer.FileSystem.FileExists(Path_Leagues_Data_DB) Then
+                CheckBox_backup_un12.Font = New Font("Arial", 9, FontStyle.Bold)
+            Else
+                MsgBox("File Not Found !")
+                CheckBox_backup_un12.Font = Me.Font
+                CheckBox_backup_un12.Checked = False
+            End If
+        Else
+            CheckBox_backup_un12.Font = Me.Font
+            CheckBoxAll.Checked = False
+        End If
+    End Sub
+
+    Private Sub CheckBox_backup_un13_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox_backup_un13.CheckedChanged
+        If CheckBox_backup_un13.Checked Then
+            If My.Computer.FileSystem.FileExists(Path_Kits_Data_DB) Then
+                CheckBox_backup_un13.Font = New Font("Arial", 9, FontStyle.Bold)
+            Else
+                MsgBox("File Not Found !")
+                CheckBox_backup_un13.Font = Me.Font
+                CheckBox_backup_un13.Checked = False
+            End If
+        Else
+            CheckBox_backup_un13.Font = Me.Font
+            CheckBoxAll.Checked = False
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' The map boxes check the map.txt that the backup copies, in the GDB folder of Kitserver.
+    ''' </summary>
+    Private Sub CheckBoxMapFaces_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBoxMapFaces.CheckedChanged
+        If CheckBoxMapFaces.Checked Then
+            If My.Computer.FileSystem.FileExists(Path_Kitserver & "GDB\Faces\map.txt") Then
+                CheckBoxMapFaces.Font = New Font("Arial", 9, FontStyle.Bold)
+            Else
+                MsgBox("File Not Found !")
+                CheckBoxMapFaces.Font = Me.Font
+                CheckBoxMapFaces.Checked = False
+            End If
+        Else
+            CheckBoxMapFaces.Font = Me.Font
+            CheckBoxAll.Checked = False
+        End If
+    End Sub
+
+    Private Sub CheckBoxMapBoots_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBoxMapBoots.CheckedChanged
+        If CheckBoxMapBoots.Checked Then
+            If My.Computer.FileSystem.FileExists(Path_Kitserver & "GDB\Boots\map.txt") Then
+                CheckBoxMapBoots.Font = New Font("Arial", 9, FontStyle.Bold)
+            Else
+                MsgBox("File Not Found !")
+                CheckBoxMapBoots.Font = Me.Font
+                CheckBoxMapBoots.Checked = False
+            End If
+        Else
+            CheckBoxMapBoots.Font = Me.Font
+            CheckBoxAll.Checked = False
+        End If
+    End Sub
+
+    Private Sub CheckBoxMapBalls_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBoxMapBalls.CheckedChanged
+        If CheckBoxMapBalls.Checked Then
+            If My.Computer.FileSystem.FileExists(Path_Kitserver & "GDB\Balls\map.txt") Then
+                CheckBoxMapBalls.Font = New Font("Arial", 9, FontStyle.Bold)
+            Else
+                MsgBox("File Not Found !")
+                CheckBoxMapBalls.Font = Me.Font
+                CheckBoxMapBalls.Checked = False
+            End If
+        Else
+            CheckBoxMapBalls.Font = Me.Font
+            CheckBoxAll.Checked = False
+        End If
+    End Sub
+
+    Private Sub CheckBoxMapStadiums_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBoxMapStadiums.CheckedChanged
+        If CheckBoxMapStadiums.Checked Then
+            If My.Computer.FileSystem.FileExists(Path_Kitserver & "GDB\Stadiums\map.txt") Then
+                CheckBoxMapStadiums.Font = New Font("Arial", 9, FontStyle.Bold)
+            Else
+                MsgBox("File Not Found !")
+                CheckBoxMapStadiums.Font = Me.Font
+                CheckBoxMapStadiums.Checked = False
+            End If
+        Else
+            CheckBoxMapStadiums.Font = Me.Font
+            CheckBoxAll.Checked = False
+        End If
+    End Sub
+
+    Private Sub CheckBoxMapUni_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBoxMapUni.CheckedChanged
+        If CheckBoxMapUni.Checked Then
+            If My.Computer.FileSystem.FileExists(Path_Kitserver & "GDB\Uni\map.txt") Then
+                CheckBoxMapUni.Font = New Font("Arial", 9, FontStyle.Bold)
+            Else
+                MsgBox("File Not Found !")
+                CheckBoxMapUni.Font = Me.Font
+                CheckBoxMapUni.Checked = False
+            End If
+        Else
+            CheckBoxMapUni.Font = Me.Font
+            CheckBoxAll.Checked = False
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Ticks every file box that can be ticked; each box then checks its own file. Unticking it
+    ''' leaves the other boxes as they are, because unticking one of them clears this box.
+    ''' </summary>
+    Private Sub CheckBoxAll_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBoxAll.CheckedChanged
+        If CheckBoxAll.Checked Then
+            CheckBoxAll.Font = New Font("Arial", 9, FontStyle.Bold)
+            For Each Box As Control In GroupBox3.Controls
+                If TypeOf Box Is CheckBox AndAlso Box IsNot CheckBoxAll AndAlso Box.Enabled Then DirectCast(Box, CheckBox).Checked = True
+            Next
+        Else
+            CheckBoxAll.Font = Me.Font
+        End If
+    End Sub
 
 End Class

@@ -16,7 +16,7 @@ Imports System.Security
 Partial Public Class Options
     Inherits System.Windows.Forms.Form
 
-    Private Sub Options_Load(sender As System.Object, e As System.EventArgs)
+    Private Sub Options_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         ' Numbers_Profils is assigned inside Charger_Listbox_Profils, so it already holds the
         ' count of profile files when Load_Parametres runs after it.
@@ -303,5 +303,114 @@ Partial Public Class Options
         CheckBox_AutoLoad_Extra_DLC_Callnames_SPA_DB.Checked = Parametres_Generaux.AutoLoad_Extra_DLC_Callnames_SPA_Data_DB
 
     End Sub
+
+#Region "Preferences"
+
+    Private Sub CheckBox_Updates_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox_Updates.CheckedChanged
+        If CheckBox_Updates.Checked Then
+            CheckBox_Updates.Font = New Font("Arial", 9, FontStyle.Bold)
+            Parametres_Generaux.Check_Updates = True
+        Else
+            CheckBox_Updates.Font = Me.Font
+            Parametres_Generaux.Check_Updates = False
+        End If
+    End Sub
+
+    Private Sub CheckBox_Player_Cards_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBox_Player_Cards.CheckedChanged
+        If CheckBox_Player_Cards.Checked Then
+            CheckBox_Player_Cards.Font = New Font("Arial", 9, FontStyle.Bold)
+            Parametres_Generaux.Check_Player_Cards_Limitation = True
+        Else
+            CheckBox_Player_Cards.Font = Me.Font
+            Parametres_Generaux.Check_Player_Cards_Limitation = False
+        End If
+    End Sub
+
+    Private Sub ComboBox_Callnames_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox_Callnames.SelectedIndexChanged
+        If ComboBox_Callnames.SelectedItem IsNot Nothing Then Parametres_Generaux.Callnames_Country = CStr(ComboBox_Callnames.SelectedItem)
+    End Sub
+
+    ''' <summary>
+    ''' Same 0 to 3 codes as Afficher_Parametres: 0 default, 1 ASCII, 2 Unicode, 3 UTF-8.
+    ''' </summary>
+    Private Sub RadioButtonExport_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButtonDefaultExport.CheckedChanged, RadioButtonAsciiExport.CheckedChanged, RadioButtonUnicodeExport.CheckedChanged, RadioButtonUTF8Export.CheckedChanged
+        If RadioButtonDefaultExport.Checked Then Parametres_Generaux.Export_Encoding = CStr(0)
+        If RadioButtonAsciiExport.Checked Then Parametres_Generaux.Export_Encoding = CStr(1)
+        If RadioButtonUnicodeExport.Checked Then Parametres_Generaux.Export_Encoding = CStr(2)
+        If RadioButtonUTF8Export.Checked Then Parametres_Generaux.Export_Encoding = CStr(3)
+    End Sub
+
+    Private Sub RadioButtonImport_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButtonDefaultImport.CheckedChanged, RadioButtonAsciiImport.CheckedChanged, RadioButtonUnicodeImport.CheckedChanged, RadioButtonUTF8Import.CheckedChanged
+        If RadioButtonDefaultImport.Checked Then Parametres_Generaux.Import_Encoding = CStr(0)
+        If RadioButtonAsciiImport.Checked Then Parametres_Generaux.Import_Encoding = CStr(1)
+        If RadioButtonUnicodeImport.Checked Then Parametres_Generaux.Import_Encoding = CStr(2)
+        If RadioButtonUTF8Import.Checked Then Parametres_Generaux.Import_Encoding = CStr(3)
+    End Sub
+
+    Private Sub Button_Output_Directory_Click(sender As Object, e As EventArgs) Handles Button_Output_Directory.Click
+        Dim FBD As New FolderBrowserDialog
+        FBD.Description = "Select the output directory"
+        FBD.SelectedPath = TextBox_Output_Directory.Text
+        If FBD.ShowDialog = DialogResult.Cancel Then Exit Sub
+        ' The exports add "\" and the file name themselves, so no backslash is added here.
+        TextBox_Output_Directory.Text = FBD.SelectedPath
+        Parametres_Generaux.Output_Directory = FBD.SelectedPath
+    End Sub
+
+    ''' <summary>
+    ''' An empty output directory sends the exports to their default folder.
+    ''' </summary>
+    Private Sub Button_reset_Click(sender As Object, e As EventArgs) Handles Button_reset.Click
+        TextBox_Output_Directory.Text = ""
+        Parametres_Generaux.Output_Directory = ""
+    End Sub
+
+    ''' <summary>
+    ''' The check boxes and radio buttons set their options as they change; the separator and the
+    ''' debug mode are taken here, then every general option is written to PEES.ini.
+    ''' </summary>
+    Private Sub Button_Save_Preferences_Click(sender As Object, e As EventArgs) Handles Button_Save_Preferences.Click
+        Parametres_Generaux.CsvSeparator = TextBoxCSVSeparator.Text
+        Parametres_Generaux.Mode_Debug = CheckBox_Mode_Debug.Checked
+        Parametres_Generaux.Save_Parametres()
+    End Sub
+
+#End Region
+
+#Region "Languages"
+
+    Private Sub ListViewLanguage_Click(sender As Object, e As EventArgs) Handles ListViewLanguage.Click
+        If ListViewLanguage.SelectedItems.Count = 0 Then Exit Sub
+        ' The fifth column holds the .lng file name in the Languages folder.
+        PathLanguage = Application.StartupPath & "\Languages\" & ListViewLanguage.SelectedItems(0).SubItems(4).Text
+        BtnSaveLanguage.Enabled = True
+    End Sub
+
+    ''' <summary>
+    ''' The editor language is the .lng file name without its extension, the name the main window
+    ''' reads its menu texts by (Languages\French.lng for "French").
+    ''' </summary>
+    Private Sub BtnSaveLanguage_Click(sender As Object, e As EventArgs) Handles BtnSaveLanguage.Click
+        If PathLanguage Is Nothing Then Exit Sub
+        Parametres_Generaux.Language_Editor = Path.GetFileNameWithoutExtension(PathLanguage)
+        Parametres_Generaux.Save_Parametres()
+    End Sub
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        Parametres_Generaux.Language_OF = ComboBox_OF_Language.Text
+        Parametres_Generaux.Save_Parametres()
+    End Sub
+
+    Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        Parametres_Generaux.Language_DB = ComboBox_DB_Language.Text
+        Parametres_Generaux.Save_Parametres()
+    End Sub
+
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
+        Parametres_Generaux.Language_OF2 = ComboBox_OF2_Language.Text
+        Parametres_Generaux.Save_Parametres()
+    End Sub
+
+#End Region
 
 End Class

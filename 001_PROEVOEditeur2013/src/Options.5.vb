@@ -607,4 +607,34 @@ Partial Public Class Options
 
     End Sub
 
+    ''' <summary>
+    ''' Opens the selected profile's .ini file in the program the shell associates with it.
+    ''' </summary>
+    Private Sub Button_Edit_Profile_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Button_Edit_Profile.Click
+
+        If ListBox_Profils.SelectedItem = "" Then
+
+            MsgBox("Create a profile before !")
+
+        Else
+
+            Try
+                Dim p As New Process
+                p.StartInfo.FileName = Parametres_Generaux.Path_Profils_Folder & Parametres_Generaux.Selected_Profil_Name & ".ini"
+                p.Start()
+                p.Close()
+            Catch ex As Exception
+                Parametres_Generaux.MyLog.Write(ex.Message, cLog.LEVEL._ERROR)
+            End Try
+
+        End If
+
+    End Sub
+
+    Private Sub Cancel_Button_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Cancel_Button.Click
+
+        Me.Close()
+
+    End Sub
+
 End Class
