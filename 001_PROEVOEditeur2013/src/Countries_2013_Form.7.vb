@@ -74,7 +74,7 @@ Partial Public Class Countries_2013_Form
         For i As Integer = 0 To Nb_Nationalities_Block - 1
             Dim Offset As Integer = CInt(BitConverter.ToUInt32(Nationalities_Groups_DB_dt04_Unz, 8 + i * 12))
             ' Whole IDs only: an odd length loses its last byte.
-            Dim Lenght As Integer = CInt(BitConverter.ToUInt32(Nationalities_Groups_DB_dt04_Unz, 12 + i * 12)) \ 2 * 2
+            Dim Lenght As Integer = (CInt(BitConverter.ToUInt32(Nationalities_Groups_DB_dt04_Unz, 12 + i * 12)) \ 2) * 2
 
             Dim row As DataRow = Main_Form.Table_Nationalities_DB.NewRow
             row("Index") = i

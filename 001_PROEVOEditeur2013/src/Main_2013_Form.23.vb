@@ -629,7 +629,7 @@ Partial Public Class Main_2013_Form
         Save_Teams_DB_Datas_In_Database()
 
         Save_Boots_DB()
-        Save_Balls_DB()
+        Balls_2013_Form.Save_Balls_DB()
         Save_Leagues_Data_DB()
 
         Save_Nationalities_DB()

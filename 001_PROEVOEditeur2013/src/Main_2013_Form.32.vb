@@ -330,7 +330,7 @@ Partial Public Class Main_2013_Form
         ' The switch and the path are wrapped in one pair of quotes, so a path with spaces reaches
         ' the tool as a single argument.
         dec.StartInfo.Arguments = """" & "/decrypt: " & Parametres_Generaux.Path_OF & """"
-        dec.StartInfo.FileName = """" & path_decrypt & "decrypt.exe" & """"
+        dec.StartInfo.FileName = path_decrypt & "decrypt.exe"
         dec.Start()
         ' WaitForExit keeps the tool runs and the write strictly in sequence, so the file is never
         ' written while decrypt.exe still has it.
@@ -345,7 +345,7 @@ Partial Public Class Main_2013_Form
         ' The same tool is run again with the encrypt switch, so the option file on disk ends up
         ' encrypted.
         enc.StartInfo.Arguments = """" & "/encrypt: " & Parametres_Generaux.Path_OF & """"
-        enc.StartInfo.FileName = """" & path_decrypt & "decrypt.exe" & """"
+        enc.StartInfo.FileName = path_decrypt & "decrypt.exe"
         enc.Start()
         enc.WaitForExit()
 
@@ -414,7 +414,7 @@ Partial Public Class Main_2013_Form
 
         Else
 
-            Save_Balls_DB()
+            Balls_2013_Form.Save_Balls_DB()
 
             ' ########
 

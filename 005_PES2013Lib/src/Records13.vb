@@ -1,5 +1,5 @@
-' Records that Parametres_2013 and ModuleBase create one instance of and that nothing reads yet,
-' so they carry no fields of their own.
+' Records that Parametres_2013 and ModuleBase create one instance of. Those that nothing reads carry no
+' fields of their own; Balls13 carries the one field its editor reads beyond Balls11.
 
 Public Class Other13_DB
 End Class
