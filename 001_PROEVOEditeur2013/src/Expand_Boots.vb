@@ -25,7 +25,7 @@ Public Class Expand_Boots
         Me.Text = "P.E.E.S. | Expand Boots Wizard " & Expand_Boots_Wizard_Version
         DataGridView1.DataSource = Nothing
         DataGridView2.DataSource = Nothing
-        ' Load never decompresses the data file itself; it shows what Editeur.TableBoots already
+        ' Load never decompresses the data file itself; it shows what Main_Form.Table_Boots_2013 already
         ' holds and reloads only the preview file.
         If Not Parametres_Generaux.ExistFile(Path_Boots_Data_DB) And Not Parametres_Generaux.ExistFile(Path_Extra_DLC_Boots_Preview_File) Then
             CheckBox1.Checked = False
@@ -182,13 +182,13 @@ Public Class Expand_Boots
             ' Value must lie within the current Minimum and Maximum (31 to 60 from the designer)
             ' or the control throws. Minimum is raised afterwards so the count can only grow from
             ' here.
-            NUD_Nb_Boots.Value = Editeur.TableBoots.Rows.Count
-            If Editeur.TableBoots.Rows.Count < NB_Boots_Base Then
+            NUD_Nb_Boots.Value = Main_Form.Table_Boots_2013.Rows.Count
+            If Main_Form.Table_Boots_2013.Rows.Count < NB_Boots_Base Then
                 NUD_Nb_Boots.Minimum = NB_Boots_Base
             Else
-                NUD_Nb_Boots.Minimum = Editeur.TableBoots.Rows.Count
+                NUD_Nb_Boots.Minimum = Main_Form.Table_Boots_2013.Rows.Count
             End If
-            DataGridView1.DataSource = Editeur.TableBoots
+            DataGridView1.DataSource = Main_Form.Table_Boots_2013
         End If
         DataGridView2.DataSource = Table_Extra_DLC_Boots_Preview
     End Sub
@@ -423,14 +423,14 @@ Public Class Expand_Boots
         ElseIf Not Path_Boots_Data_DB = "" And Path_Extra_DLC_Boots_Preview_File = "" Then
             Editeur.CheckBox143.Checked = True
             Editeur.CheckBox147.Checked = False
-            Editeur.Afficher_Boots_Datas()
+            Boots_2013_Form.Afficher_Boots_Datas()
         ElseIf Path_Boots_Data_DB = "" And Not Path_Extra_DLC_Boots_Preview_File = "" Then
             Editeur.CheckBox143.Checked = False
             Editeur.CheckBox147.Checked = True
         ElseIf Not Path_Boots_Data_DB = "" And Not Path_Extra_DLC_Boots_Preview_File = "" Then
             Editeur.CheckBox143.Checked = True
             Editeur.CheckBox147.Checked = True
-            Editeur.Afficher_Boots_Datas()
+            Boots_2013_Form.Afficher_Boots_Datas()
         End If
     End Sub
 End Class

@@ -12,139 +12,138 @@ Partial Public Class FIFAtoPES
 
     Private Sub ButtonImportTeam_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonImportTeam.Click
         Dim i, j, tm1, tm2, line, idx As Integer
-        tm1 = Editeur.ComboBox1.SelectedIndex
+        tm1 = Players_Form.ToolStripComboBox1.SelectedIndex
 
-        j = Editeur.ListPlayer.SelectedIndex
+        j = Players_Form.ToolStripListPlayer.SelectedIndex
 
-        ' tm2 is the team position shared by DtTeam, ListTeam, ComboLST1 and ComboLST2. The rename
-        ' below relies on all four keeping the same order.
-        tm2 = Editeur.ComboSelec.SelectedIndex
+        ' tm2 is the team position shared by the players editor's dvTeam and its team list. The
+        ' rename below relies on both keeping the same order.
+        tm2 = Players_Form.ToolStripComboSelec.SelectedIndex
 
         ' Index 3 of both ComboBox1 controls is the team filter, so the main editor's ListPlayer
         ' and this form's list each hold a single team's squad. Any other pairing only shows one
         ' of the three messages below.
-        If Editeur.ComboBox1.SelectedIndex = 3 And ComboBox1.SelectedIndex = 3 Then
+        If Players_Form.ToolStripComboBox1.SelectedIndex = 3 And ComboBox1.SelectedIndex = 3 Then
 
-            Dim nb As Integer = Editeur.ListPlayer.Items.Count
+            Dim nb As Integer = Players_Form.ToolStripListPlayer.Items.Count
 
             ' Check if joueur are importing same numbers of players
 
             If CInt(TextBoxSelectedPlayers.Text) = nb Then
 
-                ' The team is renamed to this form's team in the table and in all three lists
-                ' together, so they show the same name.
-                Editeur.DtTeam.Rows(tm2).Item("Teamname1") = ComboSelec.Text
+                ' The team is renamed to this form's team in the table and in the players editor's
+                ' team list together, so they show the same name.
+                Players_Form.dvTeam(tm2).Item("Teamname1") = ComboSelec.Text
 
-                Editeur.ListTeam.Items(tm2) = ComboSelec.Text
-                Editeur.ComboLST1.Items(tm2) = ComboSelec.Text
-                Editeur.ComboLST2.Items(tm2) = ComboSelec.Text
+                Players_Form.ToolStripComboSelec.Items(tm2) = ComboSelec.Text
 
                 For i = 0 To nb - 1
                     line = i
                     ' Row i of the main editor's formation list maps through its "Index" column to
-                    ' the player's row in Editeur.table. All writes below go to that row, not to
+                    ' the player's row in Table_Players_2013. All writes below go to that row, not to
                     ' row i.
-                    idx = CInt(Editeur.TableFormationListPlayer.Rows(i).Item("Index"))
+                    idx = CInt(Main_Form.TableFormationListPlayer_2013.Rows(i).Item("Index"))
                     ' Scans forward from list row i to the first ticked row. If no row from there
                     ' on is ticked, ListView1.Items(line) runs past the end of the list and
                     ' throws.
                     While True
                         If ListView1.Items(line).Checked = True Then
                             ListView1.Items(i).Selected = True
-                            Editeur.table.Rows(idx).Item("Nom") = TextNom.Text
-                            Editeur.table.Rows(idx).Item("NomDos") = TextNom.Text.ToUpper
-                            ' The item is set on the main editor's combo first, so its
-                            ' SelectedIndex can be read as a row of TableNationalite. This needs
-                            ' that combo's order to match the table's rows.
-                            Editeur.ComboNation.SelectedItem = ComboNation.SelectedItem
-                            Editeur.table.Rows(idx).Item("Nationalite") = Editeur.TableNationalite.Rows(Editeur.ComboNation.SelectedIndex).Item("ID")
-                            Editeur.table.Rows(idx).Item("Age") = NUDAge.Value
+                            Main_Form.Table_Players_2013.Rows(idx).Item("Nom") = TextNom.Text
+                            Main_Form.Table_Players_2013.Rows(idx).Item("NomDos") = TextNom.Text.ToUpper
+                            ' ComboNation lists Table_Nationalites_2013 in row order, so its
+                            ' SelectedIndex is a row of that table.
+                            Main_Form.Table_Players_2013.Rows(idx).Item("Nationalite") = Main_Form.Table_Nationalites_2013.Rows(ComboNation.SelectedIndex).Item("ID")
+                            Main_Form.Table_Players_2013.Rows(idx).Item("Age") = NUDAge.Value
                             ' A height of 0 is treated as unknown and replaced by 175. For
                             ' example, 0 is stored as 175, and 182 is stored as 182.
                             If NUDTaille.Value = 0 Then
-                                Editeur.table.Rows(idx).Item("Taille") = 175
+                                Main_Form.Table_Players_2013.Rows(idx).Item("Taille") = 175
                             Else
-                                Editeur.table.Rows(idx).Item("Taille") = NUDTaille.Value
+                                Main_Form.Table_Players_2013.Rows(idx).Item("Taille") = NUDTaille.Value
                             End If
 
                             ' A weight of 0 is treated as unknown and replaced by 70, in the same
                             ' way as height.
                             If NUDPoids.Value = 0 Then
-                                Editeur.table.Rows(idx).Item("Poids") = 70
+                                Main_Form.Table_Players_2013.Rows(idx).Item("Poids") = 70
                             Else
-                                Editeur.table.Rows(idx).Item("Poids") = NUDPoids.Value
+                                Main_Form.Table_Players_2013.Rows(idx).Item("Poids") = NUDPoids.Value
                             End If
 
-                            Editeur.table.Rows(idx).Item("PiedFort") = ComboPiedFort.Text
-                            Editeur.table.Rows(idx).Item("FrequenceBlessure") = ComboFreqBles.Text
-                            ' Commentaire is always written as -1, whatever the form shows.
-                            Editeur.table.Rows(idx).Item("Commentaire") = -1
-                            Editeur.table.Rows(idx).Item("Coteprefere") = ComboCotePref.Text
-                            Editeur.table.Rows(idx).Item("Positionenregistree") = ComboPosEnreg.Text
-                            Editeur.table.Rows(idx).Item("AV") = CheckBoxCF.Checked
-                            Editeur.table.Rows(idx).Item("SA") = CheckBoxSS.Checked
-                            Editeur.table.Rows(idx).Item("AI") = CheckBoxWF.Checked
-                            Editeur.table.Rows(idx).Item("MO") = CheckBoxAMF.Checked
-                            Editeur.table.Rows(idx).Item("ML") = CheckBoxSMF.Checked
-                            Editeur.table.Rows(idx).Item("MC") = CheckBoxCMF.Checked
-                            Editeur.table.Rows(idx).Item("AL") = CheckBoxWB.Checked
-                            Editeur.table.Rows(idx).Item("MDf") = CheckBoxDMF.Checked
-                            Editeur.table.Rows(idx).Item("AR") = CheckBoxSB.Checked
-                            Editeur.table.Rows(idx).Item("SAC") = CheckBoxCB.Checked
-                            Editeur.table.Rows(idx).Item("LAC") = CheckBoxCWP.Checked
-                            Editeur.table.Rows(idx).Item("GB") = CheckBoxGK.Checked
-                            Editeur.table.Rows(idx).Item("Attaque") = NUDAttaque.Value
-                            Editeur.table.Rows(idx).Item("Defense") = NUDDefense.Value
-                            Editeur.table.Rows(idx).Item("Equilibre") = NUDEqui.Value
-                            Editeur.table.Rows(idx).Item("ConditionPhysique") = NUDCondPhys.Value
-                            Editeur.table.Rows(idx).Item("VitesseMaximum") = NUDVitMax.Value
-                            Editeur.table.Rows(idx).Item("Acceleration") = NUDAccel.Value
-                            Editeur.table.Rows(idx).Item("Reaction") = NUDReac.Value
-                            Editeur.table.Rows(idx).Item("Agilite") = NUDAgilite.Value
-                            Editeur.table.Rows(idx).Item("PrDribble") = NUDPrecDrib.Value
-                            Editeur.table.Rows(idx).Item("VtDribble") = NUDVitDrib.Value
-                            Editeur.table.Rows(idx).Item("PrPasseCourte") = NUDPrecPasCt.Value
-                            Editeur.table.Rows(idx).Item("VtPasseCourte") = NUDVitPasCt.Value
-                            Editeur.table.Rows(idx).Item("PrPasseLongue") = NUDPrecPasLg.Value
-                            Editeur.table.Rows(idx).Item("VtPasseLongue") = NUDVitPasLg.Value
-                            Editeur.table.Rows(idx).Item("PrecisionTir") = NUDPrecTir.Value
-                            Editeur.table.Rows(idx).Item("PuissanceTir") = NUDPuisTir.Value
-                            Editeur.table.Rows(idx).Item("TechniqueTir") = NUDTechTir.Value
-                            Editeur.table.Rows(idx).Item("PrecisionCF") = NUDPrecCF.Value
-                            Editeur.table.Rows(idx).Item("Effet") = NUDEffet.Value
-                            Editeur.table.Rows(idx).Item("Tete") = NUDTete.Value
-                            Editeur.table.Rows(idx).Item("Detente") = NUDDetente.Value
-                            Editeur.table.Rows(idx).Item("Technique") = NUDTech.Value
-                            Editeur.table.Rows(idx).Item("Agressivite") = NUDAgres.Value
-                            Editeur.table.Rows(idx).Item("Mental") = NUDMental.Value
-                            Editeur.table.Rows(idx).Item("TechniqueGardien") = NUDTechGB.Value
-                            Editeur.table.Rows(idx).Item("Jeud'equipe") = NUDJeuEquipe.Value
-                            Editeur.table.Rows(idx).Item("Dribble") = CheckBoxDribble.Checked
-                            Editeur.table.Rows(idx).Item("GarderleBallonenDribble") = CheckBoxGarderBalDrib.Checked
-                            Editeur.table.Rows(idx).Item("Placement") = CheckBoxPlacement.Checked
-                            Editeur.table.Rows(idx).Item("Reflexe") = CheckBoxReflexe.Checked
-                            Editeur.table.Rows(idx).Item("Leader") = CheckBoxLeader.Checked
-                            Editeur.table.Rows(idx).Item("Passeur") = CheckBoxPasseur.Checked
-                            Editeur.table.Rows(idx).Item("Buteur") = CheckBoxButeur.Checked
-                            Editeur.table.Rows(idx).Item("Buteur1contre1") = CheckBoxBut1vs1.Checked
-                            Editeur.table.Rows(idx).Item("JoueurdePointe") = CheckBoxJoueurPointe.Checked
-                            Editeur.table.Rows(idx).Item("Lignes") = CheckBoxLignes.Checked
-                            Editeur.table.Rows(idx).Item("Tiraucentre") = CheckBoxTirCentre.Checked
-                            Editeur.table.Rows(idx).Item("Cote") = CheckBoxCote.Checked
-                            Editeur.table.Rows(idx).Item("Centre") = CheckBoxCentre.Checked
-                            Editeur.table.Rows(idx).Item("Penalty") = CheckBoxTirPenalty.Checked
-                            Editeur.table.Rows(idx).Item("PasseSansControle") = CheckBoxPasseSSCont.Checked
-                            Editeur.table.Rows(idx).Item("Exterieur") = CheckBoxExt.Checked
-                            Editeur.table.Rows(idx).Item("Marquage") = CheckBoxMarquage.Checked
-                            Editeur.table.Rows(idx).Item("TacleGlisse") = CheckBoxTacleGlis.Checked
-                            Editeur.table.Rows(idx).Item("Couverture") = CheckBoxCouv.Checked
-                            Editeur.table.Rows(idx).Item("DefenseenLigne") = CheckBoxDefenLigne.Checked
-                            Editeur.table.Rows(idx).Item("GardiensurPenalty") = CheckBoxGBTab.Checked
-                            Editeur.table.Rows(idx).Item("Gardien1contre1") = CheckBoxGB1vs1.Checked
-                            Editeur.table.Rows(idx).Item("ToucheLongue") = CheckBoxToucheLg.Checked
-                            Editeur.table.Rows(idx).Item("Endurance") = NUDEndu.Value
-                            Editeur.table.Rows(idx).Item("PrPiedFaible") = NUDPrecPiedFai.Value
-                            Editeur.table.Rows(idx).Item("FrPiedFaible") = NUDFrPiedFai.Value
+                            Main_Form.Table_Players_2013.Rows(idx).Item("PiedFort") = ComboPiedFort.Text
+                            Main_Form.Table_Players_2013.Rows(idx).Item("FrequenceBlessure") = 3 - ComboFreqBles.SelectedIndex
+                            ' Commentaire is always written as -1 (all bits set), whatever the form
+                            ' shows.
+                            Main_Form.Table_Players_2013.Rows(idx).Item("Commentaire") = UInteger.MaxValue
+                            Main_Form.Table_Players_2013.Rows(idx).Item("Coteprefere") = ComboCotePref.Text
+                            Main_Form.Table_Players_2013.Rows(idx).Item("Positionenregistree") = Position_2013(ComboPosEnreg.Text)
+                            Main_Form.Table_Players_2013.Rows(idx).Item("CF") = CheckBoxCF.Checked
+                            Main_Form.Table_Players_2013.Rows(idx).Item("SS") = CheckBoxSS.Checked
+                            Main_Form.Table_Players_2013.Rows(idx).Item("LWF") = CheckBoxWF.Checked And ComboCotePref.Text <> "Right"
+                            Main_Form.Table_Players_2013.Rows(idx).Item("RWF") = CheckBoxWF.Checked And ComboCotePref.Text <> "Left"
+                            Main_Form.Table_Players_2013.Rows(idx).Item("AMF") = CheckBoxAMF.Checked
+                            Main_Form.Table_Players_2013.Rows(idx).Item("LMF") = CheckBoxSMF.Checked And ComboCotePref.Text <> "Right"
+                            Main_Form.Table_Players_2013.Rows(idx).Item("RMF") = CheckBoxSMF.Checked And ComboCotePref.Text <> "Left"
+                            Main_Form.Table_Players_2013.Rows(idx).Item("CMF") = CheckBoxCMF.Checked
+                            Main_Form.Table_Players_2013.Rows(idx).Item("DMF") = CheckBoxDMF.Checked
+                            Main_Form.Table_Players_2013.Rows(idx).Item("LB") = CheckBoxSB.Checked And ComboCotePref.Text <> "Right"
+                            Main_Form.Table_Players_2013.Rows(idx).Item("RB") = CheckBoxSB.Checked And ComboCotePref.Text <> "Left"
+                            Main_Form.Table_Players_2013.Rows(idx).Item("CB") = CheckBoxCB.Checked
+                            Main_Form.Table_Players_2013.Rows(idx).Item("SW") = CheckBoxCWP.Checked
+                            Main_Form.Table_Players_2013.Rows(idx).Item("GK") = CheckBoxGK.Checked
+                            Main_Form.Table_Players_2013.Rows(idx).Item("Attaque") = NUDAttaque.Value
+                            Main_Form.Table_Players_2013.Rows(idx).Item("Defense") = NUDDefense.Value
+                            Main_Form.Table_Players_2013.Rows(idx).Item("Equilibre") = NUDEqui.Value
+                            Main_Form.Table_Players_2013.Rows(idx).Item("ConditionPhysique") = NUDCondPhys.Value
+                            Main_Form.Table_Players_2013.Rows(idx).Item("VitesseMaximum") = NUDVitMax.Value
+                            Main_Form.Table_Players_2013.Rows(idx).Item("Acceleration") = NUDAccel.Value
+                            Main_Form.Table_Players_2013.Rows(idx).Item("Reaction") = NUDReac.Value
+                            Main_Form.Table_Players_2013.Rows(idx).Item("Agilite") = NUDAgilite.Value
+                            Main_Form.Table_Players_2013.Rows(idx).Item("PrDribble") = NUDPrecDrib.Value
+                            Main_Form.Table_Players_2013.Rows(idx).Item("VtDribble") = NUDVitDrib.Value
+                            Main_Form.Table_Players_2013.Rows(idx).Item("PrPasseCourte") = NUDPrecPasCt.Value
+                            Main_Form.Table_Players_2013.Rows(idx).Item("VtPasseCourte") = NUDVitPasCt.Value
+                            Main_Form.Table_Players_2013.Rows(idx).Item("PrPasseLongue") = NUDPrecPasLg.Value
+                            Main_Form.Table_Players_2013.Rows(idx).Item("VtPasseLongue") = NUDVitPasLg.Value
+                            Main_Form.Table_Players_2013.Rows(idx).Item("PrecisionTir") = NUDPrecTir.Value
+                            Main_Form.Table_Players_2013.Rows(idx).Item("PuissanceTir") = NUDPuisTir.Value
+                            Main_Form.Table_Players_2013.Rows(idx).Item("TechniqueTir") = NUDTechTir.Value
+                            Main_Form.Table_Players_2013.Rows(idx).Item("PrecisionCF") = NUDPrecCF.Value
+                            Main_Form.Table_Players_2013.Rows(idx).Item("Effet") = NUDEffet.Value
+                            Main_Form.Table_Players_2013.Rows(idx).Item("Tete") = NUDTete.Value
+                            Main_Form.Table_Players_2013.Rows(idx).Item("Detente") = NUDDetente.Value
+                            Main_Form.Table_Players_2013.Rows(idx).Item("Technique") = NUDTech.Value
+                            Main_Form.Table_Players_2013.Rows(idx).Item("Agressivite") = NUDAgres.Value
+                            Main_Form.Table_Players_2013.Rows(idx).Item("Mental") = NUDMental.Value
+                            Main_Form.Table_Players_2013.Rows(idx).Item("TechniqueGardien") = NUDTechGB.Value
+                            Main_Form.Table_Players_2013.Rows(idx).Item("Jeud'equipe") = NUDJeuEquipe.Value
+                            Main_Form.Table_Players_2013.Rows(idx).Item("Dribble") = CheckBoxDribble.Checked
+                            Main_Form.Table_Players_2013.Rows(idx).Item("GarderleBallonenDribble") = CheckBoxGarderBalDrib.Checked
+                            Main_Form.Table_Players_2013.Rows(idx).Item("Placement") = CheckBoxPlacement.Checked
+                            Main_Form.Table_Players_2013.Rows(idx).Item("Reflexe") = CheckBoxReflexe.Checked
+                            Main_Form.Table_Players_2013.Rows(idx).Item("Leader") = CheckBoxLeader.Checked
+                            Main_Form.Table_Players_2013.Rows(idx).Item("Passeur") = CheckBoxPasseur.Checked
+                            Main_Form.Table_Players_2013.Rows(idx).Item("Buteur") = CheckBoxButeur.Checked
+                            Main_Form.Table_Players_2013.Rows(idx).Item("Buteur1contre1") = CheckBoxBut1vs1.Checked
+                            Main_Form.Table_Players_2013.Rows(idx).Item("JoueurdePointe") = CheckBoxJoueurPointe.Checked
+                            Main_Form.Table_Players_2013.Rows(idx).Item("Lignes") = CheckBoxLignes.Checked
+                            Main_Form.Table_Players_2013.Rows(idx).Item("Tiraucentre") = CheckBoxTirCentre.Checked
+                            Main_Form.Table_Players_2013.Rows(idx).Item("Cote") = CheckBoxCote.Checked
+                            Main_Form.Table_Players_2013.Rows(idx).Item("Centre") = CheckBoxCentre.Checked
+                            Main_Form.Table_Players_2013.Rows(idx).Item("Penalty") = CheckBoxTirPenalty.Checked
+                            Main_Form.Table_Players_2013.Rows(idx).Item("PasseSansControle") = CheckBoxPasseSSCont.Checked
+                            Main_Form.Table_Players_2013.Rows(idx).Item("Exterieur") = CheckBoxExt.Checked
+                            Main_Form.Table_Players_2013.Rows(idx).Item("Marquage") = CheckBoxMarquage.Checked
+                            Main_Form.Table_Players_2013.Rows(idx).Item("TacleGlisse") = CheckBoxTacleGlis.Checked
+                            Main_Form.Table_Players_2013.Rows(idx).Item("Couverture") = CheckBoxCouv.Checked
+                            Main_Form.Table_Players_2013.Rows(idx).Item("DefenseenLigne") = CheckBoxDefenLigne.Checked
+                            Main_Form.Table_Players_2013.Rows(idx).Item("GardiensurPenalty") = CheckBoxGBTab.Checked
+                            Main_Form.Table_Players_2013.Rows(idx).Item("Gardien1contre1") = CheckBoxGB1vs1.Checked
+                            Main_Form.Table_Players_2013.Rows(idx).Item("ToucheLongue") = CheckBoxToucheLg.Checked
+                            Main_Form.Table_Players_2013.Rows(idx).Item("Endurance") = NUDEndu.Value
+                            Main_Form.Table_Players_2013.Rows(idx).Item("PrPiedFaible") = NUDPrecPiedFai.Value
+                            Main_Form.Table_Players_2013.Rows(idx).Item("FrPiedFaible") = NUDFrPiedFai.Value
                             Exit While
                         End If
                         line += 1
@@ -154,20 +153,20 @@ Partial Public Class FIFAtoPES
                 ' Setting SelectedIndex to the value it already has raises no
                 ' SelectedIndexChanged. Stepping through 0 before 3 makes the main editor refilter
                 ' by team and show the rows written above.
-                Editeur.ComboBox1.SelectedIndex = 0
-                Editeur.ComboBox1.SelectedIndex = 3
+                Players_Form.ToolStripComboBox1.SelectedIndex = 0
+                Players_Form.ToolStripComboBox1.SelectedIndex = 3
                 ' The refilter moves the team selection, so it is set back to the team that was
                 ' just written.
-                Editeur.ComboSelec.SelectedIndex = tm2
+                Players_Form.ToolStripComboSelec.SelectedIndex = tm2
 
 
             End If
 
-        ElseIf Editeur.ComboBox1.SelectedIndex <> 3 And ComboBox1.SelectedIndex = 3 Then
+        ElseIf Players_Form.ToolStripComboBox1.SelectedIndex <> 3 And ComboBox1.SelectedIndex = 3 Then
 
             MsgBox("You must filter by Teams in OF1")
 
-        ElseIf Editeur.ComboBox1.SelectedIndex = 3 And ComboBox1.SelectedIndex <> 3 Then
+        ElseIf Players_Form.ToolStripComboBox1.SelectedIndex = 3 And ComboBox1.SelectedIndex <> 3 Then
 
             MsgBox("You must filter by Teams in FM to PES converter")
 

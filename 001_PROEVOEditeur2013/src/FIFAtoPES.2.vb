@@ -152,7 +152,7 @@ Partial Public Class FIFAtoPES
                 AfficherEquipes()
 
                 Dim FloneIndex As Integer
-                FloneIndex = Editeur.ComboBox1.SelectedIndex
+                FloneIndex = Players_Form.ToolStripComboBox1.SelectedIndex
                 ' Index 3 of the editor's own combo is its team filter. The label only reports
                 ' whether that filter is set; it does not block the listing.
                 If FloneIndex = 3 Then
@@ -185,7 +185,7 @@ Partial Public Class FIFAtoPES
 
                 TriJoueursParEquipe()
                 Dim FloneIndex As Integer
-                FloneIndex = Editeur.ComboBox1.SelectedIndex
+                FloneIndex = Players_Form.ToolStripComboBox1.SelectedIndex
                 If FloneIndex = 3 Then
                     Label6.Text = "ok !"
                 Else

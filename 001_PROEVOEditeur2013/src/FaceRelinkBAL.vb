@@ -37,14 +37,14 @@ Public Class FaceRelinkBAL
         Dim DEFAULTFACE As DataColumn
         DEFAULTFACE = tableFace.Columns.Add("DefaultFace", Type.GetType("System.String"))
 
-        ' Editeur.table must have the columns FaceSlot, HairSlot, LinkingFace, LinkingHair, Nom
+        ' Main_Form.Table_Players_2013 must have the columns FaceSlot, HairSlot, LinkingFace, LinkingHair, Nom
         ' and Index.
-        vueFaceList = New DataView(Editeur.table)
+        vueFaceList = New DataView(Main_Form.Table_Players_2013)
         vueFaceList.Sort = "FaceSlot"
         ' Only players flagged as linked count. A player holding a slot number without the flag is
         ' not shown as its owner.
         vueFaceList.RowFilter = "LinkingFace =  True"
-        vueHairList = New DataView(Editeur.table)
+        vueHairList = New DataView(Main_Form.Table_Players_2013)
         vueHairList.Sort = "HairSlot"
         vueHairList.RowFilter = "LinkingHair =  True"
 
@@ -154,7 +154,7 @@ Public Class FaceRelinkBAL
             BAL_Editor.CheckBoxSpecialFace.Checked = True
             BAL_Editor.CheckBoxSpecialHair.Checked = True
             ' This only sets the editor's controls and the list's display. Neither tableFace nor
-            ' Editeur.table is written here.
+            ' Main_Form.Table_Players_2013 is written here.
             BAL_Editor.ComboBoxSpecialFace.Text = sFace
             BAL_Editor.ComboBoxSpecialHair.Text = sHair
             ' Label1 holds the player name read from BAL_Editor when the dialog loaded.
@@ -237,74 +237,74 @@ Public Class FaceRelinkBAL
         FileName = OpenFileDialog1.SafeFileName
         NomSelec = OpenFileDialog1.FileName
         Try
-            Editeur.ComboBoxFaceMode.SelectedItem = "Special"
+            Players_Form.ComboBoxFaceMode.SelectedItem = "Special"
             Dim index As Integer
             Dim FACESLOT As Integer = ListViewFaces.SelectedIndices.Item(0)
             Dim fs As Integer = CInt(ListViewFaces.Items.Item(FACESLOT).SubItems(1).Text)
             Dim NOM As String = Label1.Text
-            index = Editeur.ComboBox1.SelectedIndex
-            Dim selectionN As Integer = Editeur.ListPlayer.SelectedIndex
-            Dim selectionM As Integer = Editeur.ComboSelec.SelectedIndex
+            index = Players_Form.ToolStripComboBox1.SelectedIndex
+            Dim selectionN As Integer = Players_Form.ToolStripListPlayer.SelectedIndex
+            Dim selectionM As Integer = Players_Form.ToolStripComboSelec.SelectedIndex
             ' The value of ComboBox1 decides which list ListPlayer's index refers to. That row's
-            ' "Index" is the row number in Editeur.table. Any other value leaves the record and
+            ' "Index" is the row number in Main_Form.Table_Players_2013. Any other value leaves the record and
             ' the mod folder untouched, but the code after the Select still runs.
             Select Case index
                 Case 0, 1, 2, 4, 5, 6, 7, 8
                     ' With no player selected, nothing is written and no file is copied, yet the
                     ' combo and the list below are still updated.
                     If selectionN >= 0 Then
-                        Dim selec As Integer = Editeur.vuetriee.Item(selectionN).Item("Index")
-                        Editeur.table.Rows(selec).Item("LinkingFace") = True
+                        Dim selec As Integer = Players_Form.vue_triee.Item(selectionN).Item("Index")
+                        Main_Form.Table_Players_2013.Rows(selec).Item("LinkingFace") = True
                         ' Importing a face alone clears the hair link, so the player no longer
                         ' uses a special hair slot.
-                        Editeur.table.Rows(selec).Item("LinkingHair") = False
-                        Editeur.table.Rows(selec).Item("FaceSlot") = fs
-                        Editeur.table.Rows(selec).Item("FaceMode") = "Special"
+                        Main_Form.Table_Players_2013.Rows(selec).Item("LinkingHair") = False
+                        Main_Form.Table_Players_2013.Rows(selec).Item("FaceSlot") = fs
+                        Main_Form.Table_Players_2013.Rows(selec).Item("FaceMode") = "Special"
                         ' The copy overwrites any existing file. For player ABC on slot 1000 the
                         ' target is face_ABC_1000.bin.
                         My.Computer.FileSystem.CopyFile(NomSelec, Parametres_Generaux.Path_Kitserver & "\img\cv06.img\face_" & NOM & "_" & fs & ".bin", True)
                     End If
                 Case 3
                     If selectionN >= 0 Then
-                        Dim selec As Integer = Editeur.TableFormationListPlayer.Rows(selectionN).Item("Index")
-                        Editeur.table.Rows(selec).Item("LinkingFace") = True
-                        Editeur.table.Rows(selec).Item("LinkingHair") = False
-                        Editeur.table.Rows(selec).Item("FaceSlot") = fs
-                        Editeur.table.Rows(selec).Item("FaceMode") = "Special"
+                        Dim selec As Integer = Main_Form.TableFormationListPlayer_2013.Rows(selectionN).Item("Index")
+                        Main_Form.Table_Players_2013.Rows(selec).Item("LinkingFace") = True
+                        Main_Form.Table_Players_2013.Rows(selec).Item("LinkingHair") = False
+                        Main_Form.Table_Players_2013.Rows(selec).Item("FaceSlot") = fs
+                        Main_Form.Table_Players_2013.Rows(selec).Item("FaceMode") = "Special"
                         My.Computer.FileSystem.CopyFile(NomSelec, Parametres_Generaux.Path_Kitserver & "\img\cv06.img\face_" & NOM & "_" & fs & ".bin", True)
                     End If
                 Case 9
                     If selectionN >= 0 Then
-                        Dim selec As Integer = Editeur.tableDuplicate.Rows(selectionN).Item("Index")
-                        Editeur.table.Rows(selec).Item("LinkingFace") = True
-                        Editeur.table.Rows(selec).Item("LinkingHair") = False
-                        Editeur.table.Rows(selec).Item("FaceSlot") = fs
-                        Editeur.table.Rows(selec).Item("FaceMode") = "Special"
+                        Dim selec As Integer = Players_Form.tableDuplicate.Rows(selectionN).Item("Index")
+                        Main_Form.Table_Players_2013.Rows(selec).Item("LinkingFace") = True
+                        Main_Form.Table_Players_2013.Rows(selec).Item("LinkingHair") = False
+                        Main_Form.Table_Players_2013.Rows(selec).Item("FaceSlot") = fs
+                        Main_Form.Table_Players_2013.Rows(selec).Item("FaceMode") = "Special"
                         My.Computer.FileSystem.CopyFile(NomSelec, Parametres_Generaux.Path_Kitserver & "\img\cv06.img\face_" & NOM & "_" & fs & ".bin", True)
                     End If
                 Case 10
                     If selectionN >= 0 Then
-                        Dim selec As Integer = Editeur.tableDuplicate2.Rows(selectionN).Item("Index")
-                        Editeur.table.Rows(selec).Item("LinkingFace") = True
-                        Editeur.table.Rows(selec).Item("LinkingHair") = False
-                        Editeur.table.Rows(selec).Item("FaceSlot") = fs
-                        Editeur.table.Rows(selec).Item("FaceMode") = "Special"
+                        Dim selec As Integer = Players_Form.tableDuplicate2.Rows(selectionN).Item("Index")
+                        Main_Form.Table_Players_2013.Rows(selec).Item("LinkingFace") = True
+                        Main_Form.Table_Players_2013.Rows(selec).Item("LinkingHair") = False
+                        Main_Form.Table_Players_2013.Rows(selec).Item("FaceSlot") = fs
+                        Main_Form.Table_Players_2013.Rows(selec).Item("FaceMode") = "Special"
                         My.Computer.FileSystem.CopyFile(NomSelec, Parametres_Generaux.Path_Kitserver & "\img\cv06.img\face_" & NOM & "_" & fs & ".bin", True)
                     End If
                 Case 11
                     If selectionN >= 0 Then
-                        Dim selec As Integer = Editeur.tableSearch.Rows(selectionN).Item("Index")
-                        Editeur.table.Rows(selec).Item("LinkingFace") = True
-                        Editeur.table.Rows(selec).Item("LinkingHair") = False
-                        Editeur.table.Rows(selec).Item("FaceSlot") = fs
-                        Editeur.table.Rows(selec).Item("FaceMode") = "Special"
+                        Dim selec As Integer = Players_Form.tableSearch.Rows(selectionN).Item("Index")
+                        Main_Form.Table_Players_2013.Rows(selec).Item("LinkingFace") = True
+                        Main_Form.Table_Players_2013.Rows(selec).Item("LinkingHair") = False
+                        Main_Form.Table_Players_2013.Rows(selec).Item("FaceSlot") = fs
+                        Main_Form.Table_Players_2013.Rows(selec).Item("FaceMode") = "Special"
                         My.Computer.FileSystem.CopyFile(NomSelec, Parametres_Generaux.Path_Kitserver & "\img\cv06.img\face_" & NOM & "_" & fs & ".bin", True)
                     End If
             End Select
 
-            Editeur.ComboBoxSpecialFace.Enabled = True
-            Editeur.ComboBoxSpecialHair.Enabled = False
-            Editeur.ComboBoxSpecialFace.Text = fs
+            Players_Form.ComboBoxSpecialFace.Enabled = True
+            Players_Form.ComboBoxSpecialHair.Enabled = False
+            Players_Form.ComboBoxSpecialFace.Text = fs
             ' FACESLOT is the list row index, reused as a position in vueFaceTriee; this holds
             ' only while tableFace has one row per slot in the same order as the list and the view
             ' stays unsorted and unfiltered.
@@ -331,74 +331,74 @@ Public Class FaceRelinkBAL
         FileName = OpenFileDialog1.SafeFileName
         NomSelec = OpenFileDialog1.FileName
         Try
-            Editeur.ComboBoxFaceMode.SelectedItem = "Special"
+            Players_Form.ComboBoxFaceMode.SelectedItem = "Special"
             Dim index As Integer
             Dim FACESLOT As Integer = ListViewFaces.SelectedIndices.Item(0)
             Dim fs As Integer = CInt(ListViewFaces.Items.Item(FACESLOT).SubItems(1).Text)
             Dim hs As Integer = CInt(ListViewFaces.Items.Item(FACESLOT).SubItems(3).Text)
             Dim NOM As String = Label1.Text
-            index = Editeur.ComboBox1.SelectedIndex
-            Dim selectionN As Integer = Editeur.ListPlayer.SelectedIndex
-            Dim selectionM As Integer = Editeur.ComboSelec.SelectedIndex
+            index = Players_Form.ToolStripComboBox1.SelectedIndex
+            Dim selectionN As Integer = Players_Form.ToolStripListPlayer.SelectedIndex
+            Dim selectionM As Integer = Players_Form.ToolStripComboSelec.SelectedIndex
             ' Same dispatch as the face import, but both links are set, since the hair slot is
             ' always the one paired with the face slot on that row.
             Select Case index
                 Case 0, 1, 2, 4, 5, 6, 7, 8
                     If selectionN >= 0 Then
-                        Dim selec As Integer = Editeur.vuetriee.Item(selectionN).Item("Index")
-                        Editeur.table.Rows(selec).Item("LinkingFace") = True
-                        Editeur.table.Rows(selec).Item("LinkingHair") = True
-                        Editeur.table.Rows(selec).Item("FaceSlot") = fs
-                        Editeur.table.Rows(selec).Item("Hairslot") = hs
-                        Editeur.table.Rows(selec).Item("FaceMode") = "Special"
+                        Dim selec As Integer = Players_Form.vue_triee.Item(selectionN).Item("Index")
+                        Main_Form.Table_Players_2013.Rows(selec).Item("LinkingFace") = True
+                        Main_Form.Table_Players_2013.Rows(selec).Item("LinkingHair") = True
+                        Main_Form.Table_Players_2013.Rows(selec).Item("FaceSlot") = fs
+                        Main_Form.Table_Players_2013.Rows(selec).Item("Hairslot") = hs
+                        Main_Form.Table_Players_2013.Rows(selec).Item("FaceMode") = "Special"
                         ' The file is named after the hair slot, for example hair_ABC_4592.bin for
                         ' row 273.
                         My.Computer.FileSystem.CopyFile(NomSelec, Parametres_Generaux.Path_Kitserver & "\img\cv06.img\hair_" & NOM & "_" & hs & ".bin", True)
                     End If
                 Case 3
                     If selectionN >= 0 Then
-                        Dim selec As Integer = Editeur.TableFormationListPlayer.Rows(selectionN).Item("Index")
-                        Editeur.table.Rows(selec).Item("LinkingFace") = True
-                        Editeur.table.Rows(selec).Item("LinkingHair") = True
-                        Editeur.table.Rows(selec).Item("FaceSlot") = fs
-                        Editeur.table.Rows(selec).Item("Hairslot") = hs
-                        Editeur.table.Rows(selec).Item("FaceMode") = "Special"
+                        Dim selec As Integer = Main_Form.TableFormationListPlayer_2013.Rows(selectionN).Item("Index")
+                        Main_Form.Table_Players_2013.Rows(selec).Item("LinkingFace") = True
+                        Main_Form.Table_Players_2013.Rows(selec).Item("LinkingHair") = True
+                        Main_Form.Table_Players_2013.Rows(selec).Item("FaceSlot") = fs
+                        Main_Form.Table_Players_2013.Rows(selec).Item("Hairslot") = hs
+                        Main_Form.Table_Players_2013.Rows(selec).Item("FaceMode") = "Special"
                         My.Computer.FileSystem.CopyFile(NomSelec, Parametres_Generaux.Path_Kitserver & "\img\cv06.img\hair_" & NOM & "_" & hs & ".bin", True)
                     End If
                 Case 9
                     If selectionN >= 0 Then
-                        Dim selec As Integer = Editeur.tableDuplicate.Rows(selectionN).Item("Index")
-                        Editeur.table.Rows(selec).Item("LinkingFace") = True
-                        Editeur.table.Rows(selec).Item("LinkingHair") = True
-                        Editeur.table.Rows(selec).Item("FaceSlot") = fs
-                        Editeur.table.Rows(selec).Item("Hairslot") = hs
-                        Editeur.table.Rows(selec).Item("FaceMode") = "Special"
+                        Dim selec As Integer = Players_Form.tableDuplicate.Rows(selectionN).Item("Index")
+                        Main_Form.Table_Players_2013.Rows(selec).Item("LinkingFace") = True
+                        Main_Form.Table_Players_2013.Rows(selec).Item("LinkingHair") = True
+                        Main_Form.Table_Players_2013.Rows(selec).Item("FaceSlot") = fs
+                        Main_Form.Table_Players_2013.Rows(selec).Item("Hairslot") = hs
+                        Main_Form.Table_Players_2013.Rows(selec).Item("FaceMode") = "Special"
                         My.Computer.FileSystem.CopyFile(NomSelec, Parametres_Generaux.Path_Kitserver & "\img\cv06.img\hair_" & NOM & "_" & hs & ".bin", True)
                     End If
                 Case 10
                     If selectionN >= 0 Then
-                        Dim selec As Integer = Editeur.tableDuplicate2.Rows(selectionN).Item("Index")
-                        Editeur.table.Rows(selec).Item("LinkingFace") = True
-                        Editeur.table.Rows(selec).Item("LinkingHair") = True
-                        Editeur.table.Rows(selec).Item("FaceSlot") = fs
-                        Editeur.table.Rows(selec).Item("Hairslot") = hs
-                        Editeur.table.Rows(selec).Item("FaceMode") = "Special"
+                        Dim selec As Integer = Players_Form.tableDuplicate2.Rows(selectionN).Item("Index")
+                        Main_Form.Table_Players_2013.Rows(selec).Item("LinkingFace") = True
+                        Main_Form.Table_Players_2013.Rows(selec).Item("LinkingHair") = True
+                        Main_Form.Table_Players_2013.Rows(selec).Item("FaceSlot") = fs
+                        Main_Form.Table_Players_2013.Rows(selec).Item("Hairslot") = hs
+                        Main_Form.Table_Players_2013.Rows(selec).Item("FaceMode") = "Special"
                         My.Computer.FileSystem.CopyFile(NomSelec, Parametres_Generaux.Path_Kitserver & "\img\cv06.img\hair_" & NOM & "_" & hs & ".bin", True)
                     End If
                 Case 11
                     If selectionN >= 0 Then
-                        Dim selec As Integer = Editeur.tableSearch.Rows(selectionN).Item("Index")
-                        Editeur.table.Rows(selec).Item("LinkingFace") = True
-                        Editeur.table.Rows(selec).Item("LinkingHair") = True
-                        Editeur.table.Rows(selec).Item("FaceSlot") = fs
-                        Editeur.table.Rows(selec).Item("Hairslot") = hs
-                        Editeur.table.Rows(selec).Item("FaceMode") = "Special"
+                        Dim selec As Integer = Players_Form.tableSearch.Rows(selectionN).Item("Index")
+                        Main_Form.Table_Players_2013.Rows(selec).Item("LinkingFace") = True
+                        Main_Form.Table_Players_2013.Rows(selec).Item("LinkingHair") = True
+                        Main_Form.Table_Players_2013.Rows(selec).Item("FaceSlot") = fs
+                        Main_Form.Table_Players_2013.Rows(selec).Item("Hairslot") = hs
+                        Main_Form.Table_Players_2013.Rows(selec).Item("FaceMode") = "Special"
                         My.Computer.FileSystem.CopyFile(NomSelec, Parametres_Generaux.Path_Kitserver & "\img\cv06.img\hair_" & NOM & "_" & hs & ".bin", True)
                     End If
             End Select
 
-            Editeur.ComboBoxSpecialFace.Enabled = True
-            Editeur.ComboBoxSpecialHair.Enabled = True
+            Players_Form.ComboBoxSpecialFace.Enabled = True
+            Players_Form.ComboBoxSpecialHair.Enabled = True
             vueFaceTriee(FACESLOT).Item("SlotFace") = fs
             vueFaceTriee(FACESLOT).Item("SlotHair") = hs
             vueFaceTriee(FACESLOT).Item("NomFace") = Label1.Text

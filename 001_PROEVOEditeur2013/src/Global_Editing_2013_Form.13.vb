@@ -91,14 +91,14 @@ Partial Public Class Global_Editing_2013_Form
                 ListFileSortByTeam.WriteLine(" ")
                 ListFileSortByTeam.WriteLine("# " & index_team & " " & Main_Form.Table_Teams_2013.Rows(index_team).Item("TeamName1"))
                 ListFileSortByTeam.WriteLine(" ")
-                ' This reloads Editeur.TableFormationListPlayer for index_team. It must run before
+                ' This reloads Main_Form.TableFormationTmp_2013 for index_team. It must run before
                 ' the slot loop below, or the rows read would belong to the previous team.
-                Editeur.ChargerTeamdansTableFormationListPlayer(index_team)
+                Teams_Form.ChargerTeamdansTableFormationTMP(index_team)
 
                 ' Each team is read as 32 slots, 0 through 31, so the loaded table must hold at
                 ' least 32 rows.
                 For emplacement_relatif = 0 To 31
-                    res = Editeur.TableFormationListPlayer.Rows(emplacement_relatif).Item("Index")
+                    res = Main_Form.TableFormationTmp_2013.Rows(emplacement_relatif).Item("Index")
                     ' Only slots whose Index is above 0 are written. A slot holding 0 counts as
                     ' empty, so player row 0 never appears in a by-team list.
                     If res > 0 Then
@@ -244,10 +244,10 @@ Partial Public Class Global_Editing_2013_Form
                 ListFileSortByTeam.WriteLine("# " & index_team & " " & Main_Form.Table_Teams_2013.Rows(index_team).Item("TeamName1"))
                 ListFileSortByTeam.WriteLine(" ")
                 ' As in the player ID list, the team must be loaded before its 32 slots are read.
-                Editeur.ChargerTeamdansTableFormationListPlayer(index_team)
+                Teams_Form.ChargerTeamdansTableFormationTMP(index_team)
 
                 For emplacement_relatif = 0 To 31
-                    res = Editeur.TableFormationListPlayer.Rows(emplacement_relatif).Item("Index")
+                    res = Main_Form.TableFormationTmp_2013.Rows(emplacement_relatif).Item("Index")
                     ' Index 0 again counts as an empty slot and is skipped.
                     If res > 0 Then
                         ListFileSortByTeam.WriteLine(LSet(Main_Form.Table_Players_2013.Rows(res).Item("PlayerID"), 10) & LSet(Main_Form.Table_Players_2013.Rows(res).Item("Nom"), 23) & LireINI3("Callnames", Main_Form.Table_Players_2013.Rows(res).Item("Commentaire").ToString, Application.StartupPath & "\Callnames.ini"))
@@ -333,10 +333,10 @@ Partial Public Class Global_Editing_2013_Form
                 ListFileSortByTeam.WriteLine("# " & index_team & " " & Main_Form.Table_Teams_2013.Rows(index_team).Item("TeamName1"))
                 ListFileSortByTeam.WriteLine(" ")
                 ' The team must be loaded before its 32 slots are read.
-                Editeur.ChargerTeamdansTableFormationListPlayer(index_team)
+                Teams_Form.ChargerTeamdansTableFormationTMP(index_team)
 
                 For emplacement_relatif = 0 To 31
-                    res = Editeur.TableFormationListPlayer.Rows(emplacement_relatif).Item("Index")
+                    res = Main_Form.TableFormationTmp_2013.Rows(emplacement_relatif).Item("Index")
                     If res > 0 Then
                         ListFileSortByTeam.WriteLine(LSet(Main_Form.Table_Players_2013.Rows(res).Item("PlayerID"), 10) & LSet(Main_Form.Table_Players_2013.Rows(res).Item("Nom"), 23) & LireINI("GROWTH TYPE", Main_Form.Table_Players_2013.Rows(res).Item("TypedeProgression").ToString, Application.StartupPath & "\Growth Types.ini"))
                     End If
@@ -419,17 +419,17 @@ Partial Public Class Global_Editing_2013_Form
             ListFile.WriteLine(" ")
             ListFile.WriteLine("# " & index & " " & Main_Form.Table_Teams_2013.Rows(index).Item("TeamName1"))
             ListFile.WriteLine("----------------")
-            ' Fills Editeur.TableFormationTmp, not TableFormationListPlayer, for this team. Rows 0
+            ' Fills Main_Form.TableFormationTmp_2013, not TableFormationListPlayer, for this team. Rows 0
             ' to 31 are read right after, so the call must come first.
-            Editeur.ChargerTeamdansTableFormationTMP(index)
+            Teams_Form.ChargerTeamdansTableFormationTMP(index)
             For x = 0 To 31
 
-                Dim TMP_Index_Joueur_Dans_TableFormationTMP As Integer = Editeur.TableFormationTmp.Rows(x).Item("Index")
+                Dim TMP_Index_Joueur_Dans_TableFormationTMP As Integer = Main_Form.TableFormationTmp_2013.Rows(x).Item("Index")
                 ' Index 0 counts as an empty slot and is skipped, as in the other by-team lists.
                 If TMP_Index_Joueur_Dans_TableFormationTMP > 0 Then
                     ' Position and the "N°" value each take 5 characters, and longer values are
                     ' cut, so the name starts in column 11.
-                    ListFile.WriteLine(LSet(Main_Form.Table_Players_2013.Rows(TMP_Index_Joueur_Dans_TableFormationTMP).Item("PositionEnregistree"), 5) & LSet(Editeur.TableFormationTmp.Rows(x).Item("N°"), 5) & Main_Form.Table_Players_2013.Rows(TMP_Index_Joueur_Dans_TableFormationTMP).Item("Nom"))
+                    ListFile.WriteLine(LSet(Main_Form.Table_Players_2013.Rows(TMP_Index_Joueur_Dans_TableFormationTMP).Item("PositionEnregistree"), 5) & LSet(Main_Form.TableFormationTmp_2013.Rows(x).Item("N°"), 5) & Main_Form.Table_Players_2013.Rows(TMP_Index_Joueur_Dans_TableFormationTMP).Item("Nom"))
                 End If
             Next
         Next

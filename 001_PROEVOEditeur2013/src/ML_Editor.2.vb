@@ -7,7 +7,7 @@ Partial Public Class ML_Editor
     Inherits System.Windows.Forms.Form
 
 #Region "chargement de l'editeur ML"
-    Private Sub ML_Editor_Load(sender As Object, e As EventArgs)
+    Private Sub ML_Editor_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Text = "PEES | Master League Editor " & ML_Editor_Version
         My.Forms.Editeur.LireIDTeams()
         My.Forms.Editeur.LireChants()

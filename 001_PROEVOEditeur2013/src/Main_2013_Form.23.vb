@@ -111,6 +111,7 @@ Partial Public Class Main_2013_Form
             End If
             ' charge le fichier "dt0f.img" ==> Contient les fichiers DLC
             ' --------------------------------------------------
+            ModuleBase.Path_dt0f = Parametres_Generaux.Path_PES & "img\dt0f.img"
             If File.Exists(Path_dt0f) Then
 
             Else
@@ -587,10 +588,10 @@ Partial Public Class Main_2013_Form
 
     Private Sub Initialisation_DB_After_DLC()
 
-        SaveDatabaseToolStripMenuItem.Enabled = True
-        ' In this mode only the first save item is enabled, and its handler writes the sections
-        ' and then dt04.
-        SaveDatabaseToolStripMenuItem1.Enabled = False
+        SaveDatabaseToolStripMenuItem.Enabled = False
+        ' In this mode only the DLC save item is enabled: its handler writes the sections into
+        ' dt04 and dt0f, where they were read.
+        SaveDatabaseToolStripMenuItem1.Enabled = True
         ToolStripButton_Countries.Enabled = True
         ToolStripButton_Leagues.Enabled = True
         ToolStripButton_Teams.Enabled = True
@@ -638,6 +639,8 @@ Partial Public Class Main_2013_Form
         ' The archive write runs after every section save above, so new section saves belong
         ' before it.
         Save_dt04_Base_Game()
+        Save_Chants_DB()
+        Save_dt03_Base_Game()
         MessageBox.Show("Database Saved !", "PEES Info", MessageBoxButtons.OK, MessageBoxIcon.Information)
 
 
@@ -662,11 +665,11 @@ Partial Public Class Main_2013_Form
         Dim OffsetBase_dt03 As Int32
 
 
-        ' The write location in dt03 is taken from the dt04 index table, at row number
-        ' Parametres_2013.Chants_DB_2013.
-        OffsetBase_dt03 = table_dt04.Rows(Parametres_2013.Chants_DB_2013).Item("Offset")
-        TailleBase_dt03 = table_dt04.Rows(Parametres_2013.Chants_DB_2013).Item("Taille")
-        TailleMaxBase_dt03 = table_dt04.Rows(Parametres_2013.Chants_DB_2013).Item("TailleMax")
+        ' The write location is taken from the dt03 index table that Read_dt03 filled, at row
+        ' number Parametres_2013.Chants_DB_2013.
+        OffsetBase_dt03 = table_dt03.Rows(Parametres_2013.Chants_DB_2013).Item("Offset")
+        TailleBase_dt03 = table_dt03.Rows(Parametres_2013.Chants_DB_2013).Item("Taille")
+        TailleMaxBase_dt03 = table_dt03.Rows(Parametres_2013.Chants_DB_2013).Item("TailleMax")
 
         If File.Length < TailleBase_dt03 Then
 
@@ -684,6 +687,8 @@ Partial Public Class Main_2013_Form
         '------------
         Stream_dt03.Seek(OffsetBase_dt03, SeekOrigin.Begin)
         Stream_dt03.Write(File, 0, File.Length)
+        If File.Length > TailleBase_dt03 Then Stream_dt03.Seek(12 + Parametres_2013.Chants_DB_2013 * 8, SeekOrigin.Begin) : Stream_dt03.Write(BitConverter.GetBytes(File.Length), 0, 4)
+        Stream_dt03.Close()
 
     End Sub
 

@@ -46,7 +46,7 @@ Partial Public Class Main_2013_Form
         ElseIf Balls_Compressed_Data.Length >= Balls_Max_Size Then
             ' The limit excludes TailleMax itself. With a TailleMax of 2000, 1999 bytes are
             ' written, while 2000 bytes stop the save. A length between Taille and TailleMax - 1
-            ' is written unpadded and runs past Taille.
+            ' is written unpadded and its entry's size becomes its length.
             MessageBox.Show("File too long !", "PEES info", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End If
@@ -57,6 +57,7 @@ Partial Public Class Main_2013_Form
         ' The whole array is written, which is either exactly Taille bytes or the longer
         ' compressed length.
         Stream_dt04.Write(Balls_Compressed_Data, 0, Balls_Compressed_Data.Length)
+        If Balls_Compressed_Data.Length > Balls_Size Then Stream_dt04.Seek(12 + Balls_DB_2013 * 8, SeekOrigin.Begin) : Stream_dt04.Write(BitConverter.GetBytes(Balls_Compressed_Data.Length), 0, 4)
 
         Dim Nationalities_Compressed_Data = New Zlib().Compress(Nationalities_DB_dt04_Unz)
         Check_After_Decompress_Bytes(Nationalities_Compressed_Data)
@@ -70,10 +71,10 @@ Partial Public Class Main_2013_Form
             MessageBox.Show("File too long !", "PEES info", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End If
-        ReDim Preserve Nationalities_Compressed_Data(Nationalities_Size - 1)
 
         Stream_dt04.Seek(Nationalities_Offset, SeekOrigin.Begin)
         Stream_dt04.Write(Nationalities_Compressed_Data, 0, Nationalities_Compressed_Data.Length)
+        If Nationalities_Compressed_Data.Length > Nationalities_Size Then Stream_dt04.Seek(12 + Nationalities_DB_2013 * 8, SeekOrigin.Begin) : Stream_dt04.Write(BitConverter.GetBytes(Nationalities_Compressed_Data.Length), 0, 4)
 
         Dim Nationalities_Groups_Compressed_Data = New Zlib().Compress(Nationalities_Groups_DB_dt04_Unz)
         Check_After_Decompress_Bytes(Nationalities_Groups_Compressed_Data)
@@ -89,6 +90,7 @@ Partial Public Class Main_2013_Form
 
         Stream_dt04.Seek(Nationalities_Groups_Offset, SeekOrigin.Begin)
         Stream_dt04.Write(Nationalities_Groups_Compressed_Data, 0, Nationalities_Groups_Compressed_Data.Length)
+        If Nationalities_Groups_Compressed_Data.Length > Nationalities_Groups_Size Then Stream_dt04.Seek(12 + Nationalities_Groups_DB_2013 * 8, SeekOrigin.Begin) : Stream_dt04.Write(BitConverter.GetBytes(Nationalities_Groups_Compressed_Data.Length), 0, 4)
 
         Dim Players_Compressed_Data = New Zlib().Compress(Players_DB_dt04_Unz)
         Check_After_Decompress_Bytes(Players_Compressed_Data)
@@ -104,6 +106,7 @@ Partial Public Class Main_2013_Form
 
         Stream_dt04.Seek(Players_Offset, SeekOrigin.Begin)
         Stream_dt04.Write(Players_Compressed_Data, 0, Players_Compressed_Data.Length)
+        If Players_Compressed_Data.Length > Players_Size Then Stream_dt04.Seek(12 + Players_DB_2013 * 8, SeekOrigin.Begin) : Stream_dt04.Write(BitConverter.GetBytes(Players_Compressed_Data.Length), 0, 4)
 
         Dim Boots_Compressed_Data = New Zlib().Compress(Boots_dt04_Unz)
         Check_After_Decompress_Bytes(Boots_Compressed_Data)
@@ -119,6 +122,7 @@ Partial Public Class Main_2013_Form
 
         Stream_dt04.Seek(Boots_Offset, SeekOrigin.Begin)
         Stream_dt04.Write(Boots_Compressed_Data, 0, Boots_Compressed_Data.Length)
+        If Boots_Compressed_Data.Length > Boots_Size Then Stream_dt04.Seek(12 + Boots_DB_2013 * 8, SeekOrigin.Begin) : Stream_dt04.Write(BitConverter.GetBytes(Boots_Compressed_Data.Length), 0, 4)
 
         Dim Formations_Compressed_Data = New Zlib().Compress(Formations_DB_dt04_Unz)
         Check_After_Decompress_Bytes(Formations_Compressed_Data)
@@ -134,6 +138,7 @@ Partial Public Class Main_2013_Form
 
         Stream_dt04.Seek(Formations_Offset, SeekOrigin.Begin)
         Stream_dt04.Write(Formations_Compressed_Data, 0, Formations_Compressed_Data.Length)
+        If Formations_Compressed_Data.Length > Formations_Size Then Stream_dt04.Seek(12 + Formations_DB_2013 * 8, SeekOrigin.Begin) : Stream_dt04.Write(BitConverter.GetBytes(Formations_Compressed_Data.Length), 0, 4)
 
         ' Team names follow the same compress, fit and write steps as the sections above.
         Dim Teams_Names_Compressed_Data = New Zlib().Compress(Teams_Names_DB_dt04_Unz)
@@ -151,6 +156,7 @@ Partial Public Class Main_2013_Form
 
         Stream_dt04.Seek(Teams_Names_Offset, SeekOrigin.Begin)
         Stream_dt04.Write(Teams_Names_Compressed_Data, 0, Teams_Names_Compressed_Data.Length)
+        If Teams_Names_Compressed_Data.Length > Teams_Names_Size Then Stream_dt04.Seek(12 + Teams_Names_DB_2013 * 8, SeekOrigin.Begin) : Stream_dt04.Write(BitConverter.GetBytes(Teams_Names_Compressed_Data.Length), 0, 4)
 
         Dim Rosters_Compressed_Data = New Zlib().Compress(Rosters_DB_dt04_Unz)
         Check_After_Decompress_Bytes(Rosters_Compressed_Data)
@@ -167,6 +173,7 @@ Partial Public Class Main_2013_Form
 
         Stream_dt04.Seek(Rosters_Offset, SeekOrigin.Begin)
         Stream_dt04.Write(Rosters_Compressed_Data, 0, Rosters_Compressed_Data.Length)
+        If Rosters_Compressed_Data.Length > Rosters_Size Then Stream_dt04.Seek(12 + Rosters_DB_2013 * 8, SeekOrigin.Begin) : Stream_dt04.Write(BitConverter.GetBytes(Rosters_Compressed_Data.Length), 0, 4)
 
         ' Teams use the slot recorded under Teams_DB_2013, which is separate from the team names
         ' slot.
@@ -185,6 +192,7 @@ Partial Public Class Main_2013_Form
 
         Stream_dt04.Seek(Teams_Offset, SeekOrigin.Begin)
         Stream_dt04.Write(Teams_Compressed_Data, 0, Teams_Compressed_Data.Length)
+        If Teams_Compressed_Data.Length > Teams_Size Then Stream_dt04.Seek(12 + Teams_DB_2013 * 8, SeekOrigin.Begin) : Stream_dt04.Write(BitConverter.GetBytes(Teams_Compressed_Data.Length), 0, 4)
 
         Dim Leagues_Compressed_Data = New Zlib().Compress(Leagues_DB_dt04_Unz)
         Check_After_Decompress_Bytes(Leagues_Compressed_Data)
@@ -200,6 +208,7 @@ Partial Public Class Main_2013_Form
 
         Stream_dt04.Seek(Leagues_Offset, SeekOrigin.Begin)
         Stream_dt04.Write(Leagues_Compressed_Data, 0, Leagues_Compressed_Data.Length)
+        If Leagues_Compressed_Data.Length > Leagues_Size Then Stream_dt04.Seek(12 + Leagues_DB_2013 * 8, SeekOrigin.Begin) : Stream_dt04.Write(BitConverter.GetBytes(Leagues_Compressed_Data.Length), 0, 4)
 
         Dim Kits_Compressed_Data = New Zlib().Compress(Kits_DB_dt04_Unz)
         Check_After_Decompress_Bytes(Kits_Compressed_Data)
@@ -216,6 +225,7 @@ Partial Public Class Main_2013_Form
 
         Stream_dt04.Seek(Kits_Offset, SeekOrigin.Begin)
         Stream_dt04.Write(Kits_Compressed_Data, 0, Kits_Compressed_Data.Length)
+        If Kits_Compressed_Data.Length > Kits_Size Then Stream_dt04.Seek(12 + Kits_DB_2013 * 8, SeekOrigin.Begin) : Stream_dt04.Write(BitConverter.GetBytes(Kits_Compressed_Data.Length), 0, 4)
 
         ' The stream is only closed here, after the kits section, which is the last one written.
         Stream_dt04.Close()

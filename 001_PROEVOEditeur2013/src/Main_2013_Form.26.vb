@@ -95,7 +95,20 @@ Partial Public Class Main_2013_Form
     End Sub
 
     Private Sub SaveDatabaseToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles SaveDatabaseToolStripMenuItem1.Click
-
+        Save_Rosters_Numbers_DB()
+        Save_Players_DB()
+        Save_Teamname_DB()
+        Save_kits_DB()
+        Save_Formations_DB()
+        Save_Teams_DB_Datas_In_Database()
+        Save_Boots_DB()
+        Balls_2013_Form.Save_Balls_DB()
+        Save_Leagues_Data_DB()
+        Save_Nationalities_DB()
+        Save_Nationalities_Groups_Data_DB()
+        Save_Chants_DB()
+        Save_dt0f_After_DLC()
+        MessageBox.Show("Database Saved !", "PEES Info", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
     Private Sub OpenSelectKitserverFolderToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles OpenSelectKitserverFolderToolStripMenuItem1.Click
@@ -209,6 +222,7 @@ Partial Public Class Main_2013_Form
             Teams_DB_Datas_2013.Load_Teams_DB_Datas()
             'chargement des datas teams_manager
             Teams_2013_Form.Lire_DB_Teams_Manager()
+            Teams_2013_Form.Lire_DB_Teams_Banners()
             'leaders d'opinion
             Teams_2013_Form.Lire_Teams_Chants_DB()
             'Lire StadiumName
@@ -239,8 +253,7 @@ Partial Public Class Main_2013_Form
     End Sub
 
     ''' <summary>
-    ''' Enables the editing tools once the data has loaded. Save Database is turned on and the
-    ''' second save item stays off.
+    ''' Enables the editing tools once the data has loaded, and Save Files of this mode.
     ''' </summary>
     Private Sub Initialisation_Kitserver_Base_Game()
 
@@ -248,8 +261,7 @@ Partial Public Class Main_2013_Form
         'Initialisation propriétés Menu (Global)
         '***********************************************************************************************************
 
-        SaveDatabaseToolStripMenuItem.Enabled = True
-        SaveDatabaseToolStripMenuItem1.Enabled = False
+        SaveFilesToolStripMenuItem1.Enabled = True
 
         ToolStripButton_Countries.Enabled = True
         ToolStripButton_Leagues.Enabled = True

@@ -4,6 +4,14 @@ Partial Public Class Main_2013_Form
     Inherits PESLib.Player.FormExtended
 
     Private Sub SaveFilesToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveFilesToolStripMenuItem1.Click
+        Save_Rosters_Numbers_DB()
+        Save_Players_DB()
+        Save_Teamname_DB()
+        Save_kits_DB()
+        Save_Formations_DB()
+        My.Computer.FileSystem.WriteAllBytes(If(Version_DLC_OF = "0.00", Path_Players_Data_DB, Path_Extra_DLC_Players_Data_DB), New PESLib.Misc.Zlib().Compress(Players_DB_dt04_Unz), False)
+        Save_Kitserver_Files()
+        MessageBox.Show("Kitserver Files Save !", "PEES Info", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
     Private Sub OpenSelectKitserverFolderToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenSelectKitserverFolderToolStripMenuItem2.Click
@@ -91,7 +99,7 @@ Partial Public Class Main_2013_Form
                 Teams_2013_Form.Lire_CL_Kits_DB()
 
 
-                Initialisation_Kitserver_Base_Game()
+                Initialisation_Kitserver_After_DLC_1()
                 MyLog.Write("[PES 2013] Kitserver Files from Game Base loaded", cLog.LEVEL._NORMAL)
                 ' The wait form shown above is closed only here, after every read has finished.
                 SplashScreenManager1.CloseWaitForm()
@@ -101,12 +109,11 @@ Partial Public Class Main_2013_Form
     End Sub
 
     ''' <summary>
-    ''' Turns on the editor buttons; only the first save item is enabled.
+    ''' Turns on the editor buttons and Save Files of this mode.
     ''' </summary>
     Private Sub Initialisation_Kitserver_After_DLC_1()
 
-        SaveDatabaseToolStripMenuItem.Enabled = True
-        SaveDatabaseToolStripMenuItem1.Enabled = False
+        SaveFilesToolStripMenuItem2.Enabled = True
 
         ToolStripButton_Countries.Enabled = True
         ToolStripButton_Leagues.Enabled = True

@@ -25,6 +25,14 @@ Partial Public Class Main_2013_Form
     Friend WithEvents SaveFilesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 
     Private Sub SaveFilesToolStripMenuItem2_Click(sender As Object, e As EventArgs) Handles SaveFilesToolStripMenuItem2.Click
+        Save_Rosters_Numbers_DB()
+        Save_Players_DB()
+        Save_Teamname_DB()
+        Save_kits_DB()
+        Save_Formations_DB()
+        My.Computer.FileSystem.WriteAllBytes(If(Version_DLC_OF = "0.00", Path_Players_Data_DB, Path_Extra_DLC_Players_Data_DB), New PESLib.Misc.Zlib().Compress(Players_DB_dt04_Unz), False)
+        Save_Kitserver_Files()
+        MessageBox.Show("Kitserver Files Save !", "PEES Info", MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
 #Region " OF + Kitserver mode "

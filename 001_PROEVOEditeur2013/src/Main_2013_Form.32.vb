@@ -312,7 +312,7 @@ Partial Public Class Main_2013_Form
         Save_Teamname_OF()
         Save_kits_OF()
         Save_Formations_OF()
-        Save_Stadiums_OF()
+        Stadiums_2013_Form.Save_Stadiums_OF()
         Save_Leagues_OF()
         Save_Leagues_Structure_OF()
 
@@ -740,7 +740,7 @@ Partial Public Class Main_2013_Form
         End If
 
         ' ###################### LEAGUES  FLAGS
-        If IO.File.Exists(Parametres_Generaux.Path_PES_EXE) Then
+        If IO.File.Exists(Parametres_Generaux.Path_PES_EXE) AndAlso Parametres_2013.Leagues_Flags_EXE IsNot Nothing Then
             ' League flags are saved only when the game executable exists at Path_PES_EXE.
             ' Otherwise this step is skipped and nothing is logged.
             Leagues_2013_Form.Save_Leagues_Flags()

@@ -256,7 +256,7 @@ Module ModuleBase
         Dim result As String
 
         Dim Found As New DataView
-        Found.Table = Editeur.TableIDPlayers
+        Found.Table = Parametres_Generaux.Main_Form.TableIDPlayers
         Dim tmp As String = Player_ID.ToString
         Found.RowFilter = "ID =  '" & tmp & "' "
 
@@ -267,7 +267,7 @@ Module ModuleBase
             Dim var As Integer = Found(0)("Index")
             ' The Index found through the view is used as a row position in TableIDPlayers, so
             ' each row's Index must equal its position in the table.
-            result = Editeur.TableIDPlayers.Rows(var)("Name")
+            result = Parametres_Generaux.Main_Form.TableIDPlayers.Rows(var)("Name")
 
         Else
 
@@ -843,24 +843,24 @@ Module ModuleBase
     ''' </summary>
     Public Sub Remplir_Tables_Formations_OF2010()
 
-        Editeur.TableFormationTmp_OF2.Clear()
-        Editeur.TableFormationListPlayer_OF2.Clear()
+        Parametres_Generaux.Main_Form.TableFormationTmp_OF2.Clear()
+        Parametres_Generaux.Main_Form.TableFormationListPlayer_OF2.Clear()
 
         For i As Integer = 0 To 31 Step 1
 
-            Arow = Editeur.TableFormationListPlayer_OF2.NewRow
+            Arow = Parametres_Generaux.Main_Form.TableFormationListPlayer_OF2.NewRow
             Arow("IDJoueur") = 0
             Arow("N°") = 0
             Arow("Index") = 0
             Arow("IDLigne") = i
-            Editeur.TableFormationListPlayer_OF2.Rows.Add(Arow)
+            Parametres_Generaux.Main_Form.TableFormationListPlayer_OF2.Rows.Add(Arow)
 
         Next i
 
 
         For i As Integer = 0 To 31 Step 1
 
-            Arow = Editeur.TableFormationTmp_OF2.NewRow
+            Arow = Parametres_Generaux.Main_Form.TableFormationTmp_OF2.NewRow
             Arow("Nom") = ""
             Arow("N°") = 0
             Arow("IDJoueur") = 0
@@ -926,13 +926,13 @@ Module ModuleBase
             Arow("DefensiveLinePB") = 0
             Arow("CompactnessPB") = 0
             Arow("DefensiveStrategyPB") = 0
-            Editeur.TableFormationTmp_OF2.Rows.Add(Arow)
+            Parametres_Generaux.Main_Form.TableFormationTmp_OF2.Rows.Add(Arow)
 
         Next i
 
         For i As Integer = 0 To 31 Step 1
 
-            Arow = Editeur.TableFormationTMPImport_OF2.NewRow
+            Arow = Parametres_Generaux.Main_Form.TableFormationTMPImport_OF2.NewRow
             Arow("Nom") = ""
             Arow("N°") = 0
             Arow("IDJoueur") = 0
@@ -973,13 +973,13 @@ Module ModuleBase
             Arow("JoueurMontantAttaque3") = 255
             Arow("RelinkID") = 0
             Arow("ActivCL") = 0
-            Editeur.TableFormationTMPImport_OF2.Rows.Add(Arow)
+            Parametres_Generaux.Main_Form.TableFormationTMPImport_OF2.Rows.Add(Arow)
 
         Next i
 
         For i As Integer = 0 To 31 Step 1
 
-            Arow = Editeur.TableFormationTmpOF1.NewRow
+            Arow = Parametres_Generaux.Main_Form.TableFormationTmpOF1.NewRow
             Arow("Nom") = ""
             Arow("N°") = 0
             Arow("Index") = 0
@@ -1025,19 +1025,19 @@ Module ModuleBase
             Arow("HorsJeuA") = 0
             Arow("LigneArriereB") = 0
             Arow("HorsJeuB") = 0
-            Editeur.TableFormationTmpOF1.Rows.Add(Arow)
+            Parametres_Generaux.Main_Form.TableFormationTmpOF1.Rows.Add(Arow)
 
         Next i
 
         For i As Integer = 0 To 31 Step 1
 
-            Arow = Editeur.TableShowOF2.NewRow
+            Arow = Parametres_Generaux.Main_Form.TableShowOF2.NewRow
             Arow("Nom") = ""
             Arow("IDJoueur") = 0
             Arow("Index") = 0
             Arow("N°") = 0
             Arow("IDLigne") = i
-            Editeur.TableShowOF2.Rows.Add(Arow)
+            Parametres_Generaux.Main_Form.TableShowOF2.Rows.Add(Arow)
 
         Next i
 
@@ -1576,7 +1576,7 @@ Module ModuleBase
     End Function
 
     ''' <summary>
-    ''' Reads every row of one worksheet into Editeur.TableXls, one column per sheet column in sheet
+    ''' Reads every row of one worksheet into Parametres_Generaux.Main_Form.TableXls, one column per sheet column in sheet
     ''' order.
     ''' </summary>
     Public Function excelToTable(ByVal xlsFile As String, ByVal xlsSheet As String) As DataTable
@@ -1606,27 +1606,27 @@ Module ModuleBase
             schemaRow = schemaTable.Rows(i)
             Dim colName As String = schemaRow("ColumnName").ToString
             colToAdd = New DataColumn(colName)
-            ' Columns go into the shared Editeur.TableXls, and Columns.Add throws on a name the
+            ' Columns go into the shared Parametres_Generaux.Main_Form.TableXls, and Columns.Add throws on a name the
             ' table already holds, so it must not have these columns before the call. The returned
             ' table is that shared instance, not a copy.
-            Editeur.TableXls.Columns.Add(colToAdd)
+            Parametres_Generaux.Main_Form.TableXls.Columns.Add(colToAdd)
             i = i + 1
         Loop
         Do While (readerRequete.Read())
 
-            rowToAdd = Editeur.TableXls.NewRow
+            rowToAdd = Parametres_Generaux.Main_Form.TableXls.NewRow
             Dim j As Integer = 0
             Do While (j < readerRequete.FieldCount)
                 rowToAdd(j) = readerRequete(j)
                 j = j + 1
             Loop
-            Editeur.TableXls.Rows.Add(rowToAdd)
+            Parametres_Generaux.Main_Form.TableXls.Rows.Add(rowToAdd)
 
         Loop
         readerRequete.Close()
         connectionXLS.Close()
 
-        excelToTable = Editeur.TableXls
+        excelToTable = Parametres_Generaux.Main_Form.TableXls
 
     End Function
 

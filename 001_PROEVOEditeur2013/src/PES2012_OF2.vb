@@ -27,8 +27,8 @@ Module PES2012_OF2
             Exit Sub
         ElseIf File_OK = True Then
 
-            Version_DLC_OF_2012 = Get_DLC_Version_OF2012(src)
-            Version_Game_OF_2012 = Get_Game_Version_OF2012(src)
+            Version_DLC_OF_2012 = Get_DLC_Version_OF2012(src_OF2012)
+            Version_Game_OF_2012 = Get_Game_Version_OF2012(src_OF2012)
             ' Must come first: Lire_Teamname_OF2_2012 uses Table_ID_Teams_2012_OF2 to set
             ' Order_Base, and the linking step uses it to pick each team's category.
             LireIDTeams_OF2_2012()

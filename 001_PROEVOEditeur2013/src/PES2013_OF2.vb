@@ -51,11 +51,11 @@ Module PES2013_OF2
             '=====================================================================================================================
 
             ' Version du DLC
-            Version_DLC_OF_2013 = Get_DLC_Version_OF2013(src)
+            Version_DLC_OF_2013 = Get_DLC_Version_OF2013(src_OF2013)
 
             '=====================================================================================================================
             ' Lecture de la version du jeu sauvegardee dans le OF
-            Version_Game_OF_2013 = Get_Game_Version_OF2013(src)
+            Version_Game_OF_2013 = Get_Game_Version_OF2013(src_OF2013)
 
             ''Creation des tables Formations
             Remplir_Tables_Formations_OF2013()

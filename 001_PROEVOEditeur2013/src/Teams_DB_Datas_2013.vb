@@ -28,6 +28,8 @@ Module Teams_DB_Datas_2013
     End Sub
 
     Public Sub Save_Teams_DB_Datas_In_Database()
+        Teams_2013_Form.Save_DB_Teams_Manager()
+        Teams_2013_Form.Save_DB_Teams_Banners()
         Dim Buff() As Byte = Teams_DB_dt04_Unz
         Dim NB_Blocks As Integer = CInt(BitConverter.ToUInt32(Buff, 0))
 

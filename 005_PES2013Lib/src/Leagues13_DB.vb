@@ -20,64 +20,111 @@ Public Class Leagues13_DB
 
     Public LeagueData() As Byte = {}
 
-    Public ReadOnly Property League_Name() As String
+    Public Property League_Name() As String
         Get
             Return New System.Text.UTF8Encoding().GetString(LeagueData, League_Name_Offset, League_Name_Lenght).Split(vbNullChar)(0)
         End Get
+        Set(ByVal value As String)
+            Set_Name(League_Name_Offset, value)
+        End Set
     End Property
 
-    Public ReadOnly Property League_Name1() As String
+    Public Property League_Name1() As String
         Get
             Return New System.Text.UTF8Encoding().GetString(LeagueData, League_Name1_Offset, League_Name_Lenght).Split(vbNullChar)(0)
         End Get
+        Set(ByVal value As String)
+            Set_Name(League_Name1_Offset, value)
+        End Set
     End Property
 
-    Public ReadOnly Property ID_Logo() As Integer
+    Public Property ID_Logo() As Integer
         Get
             Return BitConverter.ToUInt16(LeagueData, League_ID_Logo_Offset)
         End Get
+        Set(ByVal value As Integer)
+            Buffer.BlockCopy(BitConverter.GetBytes(CUShort(value)), 0, LeagueData, League_ID_Logo_Offset, 2)
+        End Set
     End Property
 
-    Public ReadOnly Property Badge() As Integer
+    Public Property Badge() As Integer
         Get
             Return BitConverter.ToUInt16(LeagueData, League_Badge_Offset)
         End Get
+        Set(ByVal value As Integer)
+            Buffer.BlockCopy(BitConverter.GetBytes(CUShort(value)), 0, LeagueData, League_Badge_Offset, 2)
+        End Set
     End Property
 
-    Public ReadOnly Property Standing_Ranking() As Integer
+    Public Property Standing_Ranking() As Integer
         Get
             Return BitConverter.ToInt16(LeagueData, League_Standing_Ranking_Offset)
         End Get
+        Set(ByVal value As Integer)
+            Buffer.BlockCopy(BitConverter.GetBytes(CShort(value)), 0, LeagueData, League_Standing_Ranking_Offset, 2)
+        End Set
     End Property
 
-    Public ReadOnly Property Cards_Collected() As Integer
+    Public Property Cards_Collected() As Integer
         Get
             Return BitConverter.ToInt16(LeagueData, League_Cards_Collected_Offset)
         End Get
+        Set(ByVal value As Integer)
+            Buffer.BlockCopy(BitConverter.GetBytes(CShort(value)), 0, LeagueData, League_Cards_Collected_Offset, 2)
+        End Set
     End Property
 
-    Public ReadOnly Property Ball_Type() As Integer
+    Public Property Ball_Type() As Integer
         Get
             Return BitConverter.ToUInt16(LeagueData, League_Ball_Type_Offset)
         End Get
+        Set(ByVal value As Integer)
+            Buffer.BlockCopy(BitConverter.GetBytes(CUShort(value)), 0, LeagueData, League_Ball_Type_Offset, 2)
+        End Set
     End Property
 
-    Public ReadOnly Property Activ_Edited() As Boolean
+    Public Property Activ_Edited() As Boolean
         Get
             Return (LeagueData(League_Flags_Offset) And 1) <> 0
         End Get
+        Set(ByVal value As Boolean)
+            Set_Flag(1, value)
+        End Set
     End Property
 
-    Public ReadOnly Property Activ_Edited_Logo() As Boolean
+    Public Property Activ_Edited_Logo() As Boolean
         Get
             Return (LeagueData(League_Flags_Offset) And 2) <> 0
         End Get
+        Set(ByVal value As Boolean)
+            Set_Flag(2, value)
+        End Set
     End Property
 
-    Public ReadOnly Property Cup_Match() As Boolean
+    Public Property Cup_Match() As Boolean
         Get
             Return (LeagueData(League_Flags_Offset) And 4) <> 0
         End Get
+        Set(ByVal value As Boolean)
+            Set_Flag(4, value)
+        End Set
     End Property
+
+    ''' <summary>
+    ''' Clears the whole name field, then writes the name's UTF-8 bytes, cut to the field.
+    ''' </summary>
+    Private Sub Set_Name(ByVal offset As Integer, ByVal value As String)
+        Dim bytes() As Byte = New System.Text.UTF8Encoding().GetBytes(value)
+        Array.Clear(LeagueData, offset, League_Name_Lenght)
+        Buffer.BlockCopy(bytes, 0, LeagueData, offset, Math.Min(bytes.Length, League_Name_Lenght))
+    End Sub
+
+    Private Sub Set_Flag(ByVal bit As Byte, ByVal value As Boolean)
+        If value Then
+            LeagueData(League_Flags_Offset) = LeagueData(League_Flags_Offset) Or bit
+        Else
+            LeagueData(League_Flags_Offset) = LeagueData(League_Flags_Offset) And Not bit
+        End If
+    End Sub
 
 End Class
