@@ -84,7 +84,9 @@ Partial Public Class FIFAtoPES
                     Players_Form.vue_triee(indexjoueur)("Equilibre") = NUDEqui.Value
                     Players_Form.vue_triee(indexjoueur)("ConditionPhysique") = NUDCondPhys.Value
                     Players_Form.vue_triee(indexjoueur)("VitesseMaximum") = NUDVitMax.Value
-                    Players_Form.vue_triee(indexjoueur)("Acceleration") = NUDAccel.Value
+                    ' Acceleration and Agressivite hold the defence and attack resistance (1 to 3) in the
+                    ' 2013 table, so they get 2, as in Players_2013_Form's PES 2010 import.
+                    Players_Form.vue_triee(indexjoueur)("Acceleration") = 2
                     Players_Form.vue_triee(indexjoueur)("Reaction") = NUDReac.Value
                     Players_Form.vue_triee(indexjoueur)("Agilite") = NUDAgilite.Value
                     Players_Form.vue_triee(indexjoueur)("PrDribble") = NUDPrecDrib.Value
@@ -101,7 +103,7 @@ Partial Public Class FIFAtoPES
                     Players_Form.vue_triee(indexjoueur)("Tete") = NUDTete.Value
                     Players_Form.vue_triee(indexjoueur)("Detente") = NUDDetente.Value
                     Players_Form.vue_triee(indexjoueur)("Technique") = NUDTech.Value
-                    Players_Form.vue_triee(indexjoueur)("Agressivite") = NUDAgres.Value
+                    Players_Form.vue_triee(indexjoueur)("Agressivite") = 2
                     Players_Form.vue_triee(indexjoueur)("Mental") = NUDMental.Value
                     Players_Form.vue_triee(indexjoueur)("TechniqueGardien") = NUDTechGB.Value
                     Players_Form.vue_triee(indexjoueur)("Jeud'equipe") = NUDJeuEquipe.Value
@@ -184,7 +186,7 @@ Partial Public Class FIFAtoPES
                     Main_Form.Table_Players_2013.Rows(indexjoueur2)("Equilibre") = NUDEqui.Value
                     Main_Form.Table_Players_2013.Rows(indexjoueur2)("ConditionPhysique") = NUDCondPhys.Value
                     Main_Form.Table_Players_2013.Rows(indexjoueur2)("VitesseMaximum") = NUDVitMax.Value
-                    Main_Form.Table_Players_2013.Rows(indexjoueur2)("Acceleration") = NUDAccel.Value
+                    Main_Form.Table_Players_2013.Rows(indexjoueur2)("Acceleration") = 2
                     Main_Form.Table_Players_2013.Rows(indexjoueur2)("Reaction") = NUDReac.Value
                     Main_Form.Table_Players_2013.Rows(indexjoueur2)("Agilite") = NUDAgilite.Value
                     Main_Form.Table_Players_2013.Rows(indexjoueur2)("PrDribble") = NUDPrecDrib.Value
@@ -201,7 +203,7 @@ Partial Public Class FIFAtoPES
                     Main_Form.Table_Players_2013.Rows(indexjoueur2)("Tete") = NUDTete.Value
                     Main_Form.Table_Players_2013.Rows(indexjoueur2)("Detente") = NUDDetente.Value
                     Main_Form.Table_Players_2013.Rows(indexjoueur2)("Technique") = NUDTech.Value
-                    Main_Form.Table_Players_2013.Rows(indexjoueur2)("Agressivite") = NUDAgres.Value
+                    Main_Form.Table_Players_2013.Rows(indexjoueur2)("Agressivite") = 2
                     Main_Form.Table_Players_2013.Rows(indexjoueur2)("Mental") = NUDMental.Value
                     Main_Form.Table_Players_2013.Rows(indexjoueur2)("TechniqueGardien") = NUDTechGB.Value
                     Main_Form.Table_Players_2013.Rows(indexjoueur2)("Jeud'equipe") = NUDJeuEquipe.Value
@@ -274,7 +276,7 @@ Partial Public Class FIFAtoPES
                     Main_Form.Table_Players_2013.Rows(index2)("Equilibre") = NUDEqui.Value
                     Main_Form.Table_Players_2013.Rows(index2)("ConditionPhysique") = NUDCondPhys.Value
                     Main_Form.Table_Players_2013.Rows(index2)("VitesseMaximum") = NUDVitMax.Value
-                    Main_Form.Table_Players_2013.Rows(index2)("Acceleration") = NUDAccel.Value
+                    Main_Form.Table_Players_2013.Rows(index2)("Acceleration") = 2
                     Main_Form.Table_Players_2013.Rows(index2)("Reaction") = NUDReac.Value
                     Main_Form.Table_Players_2013.Rows(index2)("Agilite") = NUDAgilite.Value
                     Main_Form.Table_Players_2013.Rows(index2)("PrDribble") = NUDPrecDrib.Value
@@ -291,7 +293,7 @@ Partial Public Class FIFAtoPES
                     Main_Form.Table_Players_2013.Rows(index2)("Tete") = NUDTete.Value
                     Main_Form.Table_Players_2013.Rows(index2)("Detente") = NUDDetente.Value
                     Main_Form.Table_Players_2013.Rows(index2)("Technique") = NUDTech.Value
-                    Main_Form.Table_Players_2013.Rows(index2)("Agressivite") = NUDAgres.Value
+                    Main_Form.Table_Players_2013.Rows(index2)("Agressivite") = 2
                     Main_Form.Table_Players_2013.Rows(index2)("Mental") = NUDMental.Value
                     Main_Form.Table_Players_2013.Rows(index2)("TechniqueGardien") = NUDTechGB.Value
                     Main_Form.Table_Players_2013.Rows(index2)("Jeud'equipe") = NUDJeuEquipe.Value
@@ -364,7 +366,7 @@ Partial Public Class FIFAtoPES
                     Main_Form.Table_Players_2013.Rows(index2)("Equilibre") = NUDEqui.Value
                     Main_Form.Table_Players_2013.Rows(index2)("ConditionPhysique") = NUDCondPhys.Value
                     Main_Form.Table_Players_2013.Rows(index2)("VitesseMaximum") = NUDVitMax.Value
-                    Main_Form.Table_Players_2013.Rows(index2)("Acceleration") = NUDAccel.Value
+                    Main_Form.Table_Players_2013.Rows(index2)("Acceleration") = 2
                     Main_Form.Table_Players_2013.Rows(index2)("Reaction") = NUDReac.Value
                     Main_Form.Table_Players_2013.Rows(index2)("Agilite") = NUDAgilite.Value
                     Main_Form.Table_Players_2013.Rows(index2)("PrDribble") = NUDPrecDrib.Value
@@ -381,7 +383,7 @@ Partial Public Class FIFAtoPES
                     Main_Form.Table_Players_2013.Rows(index2)("Tete") = NUDTete.Value
                     Main_Form.Table_Players_2013.Rows(index2)("Detente") = NUDDetente.Value
                     Main_Form.Table_Players_2013.Rows(index2)("Technique") = NUDTech.Value
-                    Main_Form.Table_Players_2013.Rows(index2)("Agressivite") = NUDAgres.Value
+                    Main_Form.Table_Players_2013.Rows(index2)("Agressivite") = 2
                     Main_Form.Table_Players_2013.Rows(index2)("Mental") = NUDMental.Value
                     Main_Form.Table_Players_2013.Rows(index2)("TechniqueGardien") = NUDTechGB.Value
                     Main_Form.Table_Players_2013.Rows(index2)("Jeud'equipe") = NUDJeuEquipe.Value
@@ -454,7 +456,7 @@ Partial Public Class FIFAtoPES
                     Main_Form.Table_Players_2013.Rows(index2)("Equilibre") = NUDEqui.Value
                     Main_Form.Table_Players_2013.Rows(index2)("ConditionPhysique") = NUDCondPhys.Value
                     Main_Form.Table_Players_2013.Rows(index2)("VitesseMaximum") = NUDVitMax.Value
-                    Main_Form.Table_Players_2013.Rows(index2)("Acceleration") = NUDAccel.Value
+                    Main_Form.Table_Players_2013.Rows(index2)("Acceleration") = 2
                     Main_Form.Table_Players_2013.Rows(index2)("Reaction") = NUDReac.Value
                     Main_Form.Table_Players_2013.Rows(index2)("Agilite") = NUDAgilite.Value
                     Main_Form.Table_Players_2013.Rows(index2)("PrDribble") = NUDPrecDrib.Value
@@ -471,7 +473,7 @@ Partial Public Class FIFAtoPES
                     Main_Form.Table_Players_2013.Rows(index2)("Tete") = NUDTete.Value
                     Main_Form.Table_Players_2013.Rows(index2)("Detente") = NUDDetente.Value
                     Main_Form.Table_Players_2013.Rows(index2)("Technique") = NUDTech.Value
-                    Main_Form.Table_Players_2013.Rows(index2)("Agressivite") = NUDAgres.Value
+                    Main_Form.Table_Players_2013.Rows(index2)("Agressivite") = 2
                     Main_Form.Table_Players_2013.Rows(index2)("Mental") = NUDMental.Value
                     Main_Form.Table_Players_2013.Rows(index2)("TechniqueGardien") = NUDTechGB.Value
                     Main_Form.Table_Players_2013.Rows(index2)("Jeud'equipe") = NUDJeuEquipe.Value

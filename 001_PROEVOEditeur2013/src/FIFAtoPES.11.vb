@@ -97,7 +97,9 @@ Partial Public Class FIFAtoPES
                             Main_Form.Table_Players_2013.Rows(idx).Item("Equilibre") = NUDEqui.Value
                             Main_Form.Table_Players_2013.Rows(idx).Item("ConditionPhysique") = NUDCondPhys.Value
                             Main_Form.Table_Players_2013.Rows(idx).Item("VitesseMaximum") = NUDVitMax.Value
-                            Main_Form.Table_Players_2013.Rows(idx).Item("Acceleration") = NUDAccel.Value
+                            ' Acceleration and Agressivite hold the defence and attack resistance (1 to 3) in the
+                            ' 2013 table, so they get 2, as in Players_2013_Form's PES 2010 import.
+                            Main_Form.Table_Players_2013.Rows(idx).Item("Acceleration") = 2
                             Main_Form.Table_Players_2013.Rows(idx).Item("Reaction") = NUDReac.Value
                             Main_Form.Table_Players_2013.Rows(idx).Item("Agilite") = NUDAgilite.Value
                             Main_Form.Table_Players_2013.Rows(idx).Item("PrDribble") = NUDPrecDrib.Value
@@ -114,7 +116,7 @@ Partial Public Class FIFAtoPES
                             Main_Form.Table_Players_2013.Rows(idx).Item("Tete") = NUDTete.Value
                             Main_Form.Table_Players_2013.Rows(idx).Item("Detente") = NUDDetente.Value
                             Main_Form.Table_Players_2013.Rows(idx).Item("Technique") = NUDTech.Value
-                            Main_Form.Table_Players_2013.Rows(idx).Item("Agressivite") = NUDAgres.Value
+                            Main_Form.Table_Players_2013.Rows(idx).Item("Agressivite") = 2
                             Main_Form.Table_Players_2013.Rows(idx).Item("Mental") = NUDMental.Value
                             Main_Form.Table_Players_2013.Rows(idx).Item("TechniqueGardien") = NUDTechGB.Value
                             Main_Form.Table_Players_2013.Rows(idx).Item("Jeud'equipe") = NUDJeuEquipe.Value

@@ -35,7 +35,9 @@ Partial Public Class FIFAtoPES
                     Players_Form.vue_triee.Item(index)("Equilibre") = NUDEqui.Value
                     Players_Form.vue_triee.Item(index)("ConditionPhysique") = NUDCondPhys.Value
                     Players_Form.vue_triee.Item(index)("VitesseMaximum") = NUDVitMax.Value
-                    Players_Form.vue_triee.Item(index)("Acceleration") = NUDAccel.Value
+                    ' Acceleration and Agressivite hold the defence and attack resistance (1 to 3) in the
+                    ' 2013 table, so they get 2, as in Players_2013_Form's PES 2010 import.
+                    Players_Form.vue_triee.Item(index)("Acceleration") = 2
                     Players_Form.vue_triee.Item(index)("Reaction") = NUDReac.Value
                     Players_Form.vue_triee.Item(index)("Agilite") = NUDAgilite.Value
                     Players_Form.vue_triee.Item(index)("PrDribble") = NUDPrecDrib.Value
@@ -52,7 +54,7 @@ Partial Public Class FIFAtoPES
                     Players_Form.vue_triee.Item(index)("Tete") = NUDTete.Value
                     Players_Form.vue_triee.Item(index)("Detente") = NUDDetente.Value
                     Players_Form.vue_triee.Item(index)("Technique") = NUDTech.Value
-                    Players_Form.vue_triee.Item(index)("Agressivite") = NUDAgres.Value
+                    Players_Form.vue_triee.Item(index)("Agressivite") = 2
                     Players_Form.vue_triee.Item(index)("Mental") = NUDMental.Value
                     Players_Form.vue_triee.Item(index)("TechniqueGardien") = NUDTechGB.Value
                     Players_Form.vue_triee.Item(index)("Jeud'equipe") = NUDJeuEquipe.Value
@@ -105,7 +107,7 @@ Partial Public Class FIFAtoPES
                     Main_Form.Table_Players_2013.Rows(iPlayerInTable)("Equilibre") = NUDEqui.Value
                     Main_Form.Table_Players_2013.Rows(iPlayerInTable)("ConditionPhysique") = NUDCondPhys.Value
                     Main_Form.Table_Players_2013.Rows(iPlayerInTable)("VitesseMaximum") = NUDVitMax.Value
-                    Main_Form.Table_Players_2013.Rows(iPlayerInTable)("Acceleration") = NUDAccel.Value
+                    Main_Form.Table_Players_2013.Rows(iPlayerInTable)("Acceleration") = 2
                     Main_Form.Table_Players_2013.Rows(iPlayerInTable)("Reaction") = NUDReac.Value
                     Main_Form.Table_Players_2013.Rows(iPlayerInTable)("Agilite") = NUDAgilite.Value
                     Main_Form.Table_Players_2013.Rows(iPlayerInTable)("PrDribble") = NUDPrecDrib.Value
@@ -122,7 +124,7 @@ Partial Public Class FIFAtoPES
                     Main_Form.Table_Players_2013.Rows(iPlayerInTable)("Tete") = NUDTete.Value
                     Main_Form.Table_Players_2013.Rows(iPlayerInTable)("Detente") = NUDDetente.Value
                     Main_Form.Table_Players_2013.Rows(iPlayerInTable)("Technique") = NUDTech.Value
-                    Main_Form.Table_Players_2013.Rows(iPlayerInTable)("Agressivite") = NUDAgres.Value
+                    Main_Form.Table_Players_2013.Rows(iPlayerInTable)("Agressivite") = 2
                     Main_Form.Table_Players_2013.Rows(iPlayerInTable)("Mental") = NUDMental.Value
                     Main_Form.Table_Players_2013.Rows(iPlayerInTable)("TechniqueGardien") = NUDTechGB.Value
                     Main_Form.Table_Players_2013.Rows(iPlayerInTable)("Jeud'equipe") = NUDJeuEquipe.Value

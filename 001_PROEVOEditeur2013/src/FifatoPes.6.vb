@@ -175,46 +175,7 @@ Partial Class FIFAtoPES
             ComboFreqBles.SelectedItem = "C"
         End If
 
-        'Affichage des différents postes évolués et basiques
-
-        If CType(TextBoxGK.Text, Integer) = 20 Then
-            ' The registered position is the first rating of exactly 20 in this order, so GK beats
-            ' everything else. DL and DR both map to SB, WBL and WBR both map to WB, ML and MR to
-            ' SMF, and AML and AMR to WF. If no rating is 20, the previous selection stays.
-            ComboPosEnreg.SelectedItem = "GK"
-        ElseIf CType(TextBoxSW.Text, Integer) = 20 Then
-            ComboPosEnreg.SelectedItem = "CWP"
-        ElseIf CType(TextBoxDL.Text, Integer) = 20 Then
-            ComboPosEnreg.SelectedItem = "SB"
-        ElseIf CType(TextBoxDC.Text, Integer) = 20 Then
-            ComboPosEnreg.SelectedItem = "CB"
-        ElseIf CType(TextBoxDR.Text, Integer) = 20 Then
-            ComboPosEnreg.SelectedItem = "SB"
-        ElseIf CType(TextBoxDM.Text, Integer) = 20 Then
-            ComboPosEnreg.SelectedItem = "DMF"
-        ElseIf CType(TextBoxWBL.Text, Integer) = 20 Then
-            ComboPosEnreg.SelectedItem = "WB"
-        ElseIf CType(TextBoxWBR.Text, Integer) = 20 Then
-            ComboPosEnreg.SelectedItem = "WB"
-        ElseIf CType(TextBoxML.Text, Integer) = 20 Then
-            ComboPosEnreg.SelectedItem = "SMF"
-        ElseIf CType(TextBoxMC.Text, Integer) = 20 Then
-            ComboPosEnreg.SelectedItem = "CMF"
-        ElseIf CType(TextBoxMR.Text, Integer) = 20 Then
-            ComboPosEnreg.SelectedItem = "SMF"
-
-        ElseIf CType(TextBoxAML.Text, Integer) = 20 Then
-            ComboPosEnreg.SelectedItem = "WF"
-        ElseIf CType(TextBoxAMC.Text, Integer) = 20 Then
-            ComboPosEnreg.SelectedItem = "AMF"
-        ElseIf CType(TextBoxAMR.Text, Integer) = 20 Then
-            ComboPosEnreg.SelectedItem = "WF"
-        ElseIf CType(TextBoxST.Text, Integer) = 20 Then
-            ComboPosEnreg.SelectedItem = "CF"
-        ElseIf CType(TextBoxFR.Text, Integer) = 20 Then
-        End If
-
-        ' Playable positions use a threshold of 15. Unlike the fields above, each checkbox is
+        ' Playable positions use a threshold of 15. Unlike the other fields, each checkbox is
         ' always set to True or False, so no earlier state survives.
         If CType(TextBoxGK.Text, Integer) >= 15 Then
             CheckBoxGK.Checked = True
@@ -285,6 +246,46 @@ Partial Class FIFAtoPES
         End If
 
         If CType(TextBoxFR.Text, Integer) >= 15 Then
+        End If
+
+        'Affichage des différents postes évolués et basiques
+
+        If CType(TextBoxGK.Text, Integer) = 20 Then
+            ' The registered position is the first rating of exactly 20 in this order, so GK beats
+            ' everything else. DL and DR both map to SB, WBL and WBR both map to WB, ML and MR to
+            ' SMF, and AML and AMR to WF. If no rating is 20, the previous selection stays. The
+            ' playable checkboxes above have already put the code into ComboPosEnreg's list.
+            ComboPosEnreg.SelectedItem = "GK"
+        ElseIf CType(TextBoxSW.Text, Integer) = 20 Then
+            ComboPosEnreg.SelectedItem = "CWP"
+        ElseIf CType(TextBoxDL.Text, Integer) = 20 Then
+            ComboPosEnreg.SelectedItem = "SB"
+        ElseIf CType(TextBoxDC.Text, Integer) = 20 Then
+            ComboPosEnreg.SelectedItem = "CB"
+        ElseIf CType(TextBoxDR.Text, Integer) = 20 Then
+            ComboPosEnreg.SelectedItem = "SB"
+        ElseIf CType(TextBoxDM.Text, Integer) = 20 Then
+            ComboPosEnreg.SelectedItem = "DMF"
+        ElseIf CType(TextBoxWBL.Text, Integer) = 20 Then
+            ComboPosEnreg.SelectedItem = "WB"
+        ElseIf CType(TextBoxWBR.Text, Integer) = 20 Then
+            ComboPosEnreg.SelectedItem = "WB"
+        ElseIf CType(TextBoxML.Text, Integer) = 20 Then
+            ComboPosEnreg.SelectedItem = "SMF"
+        ElseIf CType(TextBoxMC.Text, Integer) = 20 Then
+            ComboPosEnreg.SelectedItem = "CMF"
+        ElseIf CType(TextBoxMR.Text, Integer) = 20 Then
+            ComboPosEnreg.SelectedItem = "SMF"
+
+        ElseIf CType(TextBoxAML.Text, Integer) = 20 Then
+            ComboPosEnreg.SelectedItem = "WF"
+        ElseIf CType(TextBoxAMC.Text, Integer) = 20 Then
+            ComboPosEnreg.SelectedItem = "AMF"
+        ElseIf CType(TextBoxAMR.Text, Integer) = 20 Then
+            ComboPosEnreg.SelectedItem = "WF"
+        ElseIf CType(TextBoxST.Text, Integer) = 20 Then
+            ComboPosEnreg.SelectedItem = "CF"
+        ElseIf CType(TextBoxFR.Text, Integer) = 20 Then
         End If
 
         ' Preferred side reads TextBoxLeft and TextBoxRight, which are separate from the foot

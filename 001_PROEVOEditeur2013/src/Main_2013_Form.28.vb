@@ -129,6 +129,7 @@ Partial Public Class Main_2013_Form
 
         ToolStripButtonKitserver.Enabled = True
         ToolStripButtonGlobalEdit.Enabled = True
+        ToolStripButton_FIFA.Enabled = True
 
     End Sub
 End Class

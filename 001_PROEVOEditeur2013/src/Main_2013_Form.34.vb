@@ -14,7 +14,8 @@ Partial Public Class Main_2013_Form
         Main_Form = Me
         MyLog = New cLog()
 
-        Load_Parametres()
+        ' Without PEES.ini the defaults of Parametres_Generaux stay in force.
+        If File.Exists(File_PEES_INI) Then Load_Parametres()
 
         If Directory.Exists(Path_Profils_Folder) Then
             For Each Fichier As String In My.Computer.FileSystem.GetFiles(Path_Profils_Folder, FileIO.SearchOption.SearchTopLevelOnly, "*.ini")

@@ -2541,8 +2541,8 @@ Partial Class Players_2013_Form
         Me.NumericUpDown162.Location = New System.Drawing.Point(132, 72)
         Me.NumericUpDown162.Name = "NumericUpDown162"
         Me.NumericUpDown162.Size = New System.Drawing.Size(50, 20)
-        Me.NumericUpDown162.Maximum = New Decimal(New Integer() {16, 0, 0, 0})
-        Me.NumericUpDown162.Minimum = New Decimal(New Integer() {1, 0, 0, 0})
+        Me.NumericUpDown162.Maximum = New Decimal(New Integer() {7, 0, 0, 0})
+        Me.NumericUpDown162.Minimum = New Decimal(New Integer() {7, 0, 0, -2147483648})
         'GroupBox181
         Me.GroupBox181.Location = New System.Drawing.Point(428, 114)
         Me.GroupBox181.Name = "GroupBox181"

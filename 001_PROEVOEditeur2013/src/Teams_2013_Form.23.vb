@@ -211,14 +211,14 @@ Partial Public Class Teams_2013_Form
         ' missing under the startup folder.
         Select Case NumericUpDown_Collar.Value
             Case 0 : PictureBox_Collar.BackgroundImage = Nothing
-            Case 1 : PictureBox_Collar.BackgroundImage = Image.FromFile(Application.StartupPath & "\Ressources\Edit mode\edit_collar_001.tex.png") : Label903.Text = "On Round"
-            Case 2 : PictureBox_Collar.BackgroundImage = Image.FromFile(Application.StartupPath & "\Ressources\Edit mode\edit_collar_002.tex.png") : Label903.Text = "Off Round"
-            Case 3 : PictureBox_Collar.BackgroundImage = Image.FromFile(Application.StartupPath & "\Ressources\Edit mode\edit_collar_003.tex.png") : Label903.Text = "On V Shape"
-            Case 4 : PictureBox_Collar.BackgroundImage = Image.FromFile(Application.StartupPath & "\Ressources\Edit mode\edit_collar_004.tex.png") : Label903.Text = "Off V Shape"
-            Case 5 : PictureBox_Collar.BackgroundImage = Image.FromFile(Application.StartupPath & "\Ressources\Edit mode\edit_collar_005.tex.png") : Label903.Text = "??"
-            Case 6 : PictureBox_Collar.BackgroundImage = Image.FromFile(Application.StartupPath & "\Ressources\Edit mode\edit_collar_006.tex.png") : Label903.Text = "??"
-            Case 7 : PictureBox_Collar.BackgroundImage = Image.FromFile(Application.StartupPath & "\Ressources\Edit mode\edit_collar_007.tex.png") : Label903.Text = "??"
-            Case 8 : PictureBox_Collar.BackgroundImage = Image.FromFile(Application.StartupPath & "\Ressources\Edit mode\edit_collar_008.tex.png") : Label903.Text = "??"
+            Case 1 : PictureBox_Collar.BackgroundImage = Image.FromFile(Application.StartupPath & "/Ressources/Edit mode/edit_collar_001.tex.png") : Label903.Text = "On Round"
+            Case 2 : PictureBox_Collar.BackgroundImage = Image.FromFile(Application.StartupPath & "/Ressources/Edit mode/edit_collar_002.tex.png") : Label903.Text = "Off Round"
+            Case 3 : PictureBox_Collar.BackgroundImage = Image.FromFile(Application.StartupPath & "/Ressources/Edit mode/edit_collar_003.tex.png") : Label903.Text = "On V Shape"
+            Case 4 : PictureBox_Collar.BackgroundImage = Image.FromFile(Application.StartupPath & "/Ressources/Edit mode/edit_collar_004.tex.png") : Label903.Text = "Off V Shape"
+            Case 5 : PictureBox_Collar.BackgroundImage = Image.FromFile(Application.StartupPath & "/Ressources/Edit mode/edit_collar_005.tex.png") : Label903.Text = "??"
+            Case 6 : PictureBox_Collar.BackgroundImage = Image.FromFile(Application.StartupPath & "/Ressources/Edit mode/edit_collar_006.tex.png") : Label903.Text = "??"
+            Case 7 : PictureBox_Collar.BackgroundImage = Image.FromFile(Application.StartupPath & "/Ressources/Edit mode/edit_collar_007.tex.png") : Label903.Text = "??"
+            Case 8 : PictureBox_Collar.BackgroundImage = Image.FromFile(Application.StartupPath & "/Ressources/Edit mode/edit_collar_008.tex.png") : Label903.Text = "??"
         End Select
 
     End Sub
@@ -249,10 +249,10 @@ Partial Public Class Teams_2013_Form
                 NumericUpDown114.Value = 2
                 ComboBox_NameShape.Enabled = False
                 Panel9.Location = New Point(220, 100)
-                Panel9.BackgroundImage = Image.FromFile(Application.StartupPath & "\Ressources\Kits\Back_font_1 .png")
+                Panel9.BackgroundImage = Image.FromFile(Application.StartupPath & "/Ressources/Kits/Back_font_1 .png")
                 Panel9.Visible = True
                 KitsView.Panel9.Location = New Point(440, 200)
-                KitsView.Panel9.BackgroundImage = Image.FromFile(Application.StartupPath & "\Ressources\Kits\Back_font_1 .png")
+                KitsView.Panel9.BackgroundImage = Image.FromFile(Application.StartupPath & "/Ressources/Kits/Back_font_1 .png")
                 KitsView.Panel9.Visible = True
 
         End Select
@@ -264,24 +264,24 @@ Partial Public Class Teams_2013_Form
 
         Select Case ComboBox_NameShape.SelectedIndex
             Case 0
-                Panel9.BackgroundImage = Image.FromFile(Application.StartupPath & "\Ressources\Kits\Back_font_1 .png")
-                KitsView.Panel9.BackgroundImage = Image.FromFile(Application.StartupPath & "\Ressources\Kits\Back_font_1 .png")
+                Panel9.BackgroundImage = Image.FromFile(Application.StartupPath & "/Ressources/Kits/Back_font_1 .png")
+                KitsView.Panel9.BackgroundImage = Image.FromFile(Application.StartupPath & "/Ressources/Kits/Back_font_1 .png")
 
             Case 1
-                Panel9.BackgroundImage = Image.FromFile(Application.StartupPath & "\Ressources\Kits\Back_font_2 .png")
-                KitsView.Panel9.BackgroundImage = Image.FromFile(Application.StartupPath & "\Ressources\Kits\Back_font_2 .png")
+                Panel9.BackgroundImage = Image.FromFile(Application.StartupPath & "/Ressources/Kits/Back_font_2 .png")
+                KitsView.Panel9.BackgroundImage = Image.FromFile(Application.StartupPath & "/Ressources/Kits/Back_font_2 .png")
             Case 2
                 ' Shapes 2 and 3 sit 2 pixels lower, which is 4 pixels on the double-scale view.
                 Panel9.Location = New Point(220, 14)
-                Panel9.BackgroundImage = Image.FromFile(Application.StartupPath & "\Ressources\Kits\Back_font_3 .png")
+                Panel9.BackgroundImage = Image.FromFile(Application.StartupPath & "/Ressources/Kits/Back_font_3 .png")
                 KitsView.Panel9.Location = New Point(440, 28)
-                KitsView.Panel9.BackgroundImage = Image.FromFile(Application.StartupPath & "\Ressources\Kits\Back_font_3 .png")
+                KitsView.Panel9.BackgroundImage = Image.FromFile(Application.StartupPath & "/Ressources/Kits/Back_font_3 .png")
             Case 3
 
                 Panel9.Location = New Point(220, 14)
-                Panel9.BackgroundImage = Image.FromFile(Application.StartupPath & "\Ressources\Kits\Back_font_4 .png")
+                Panel9.BackgroundImage = Image.FromFile(Application.StartupPath & "/Ressources/Kits/Back_font_4 .png")
                 KitsView.Panel9.Location = New Point(440, 28)
-                KitsView.Panel9.BackgroundImage = Image.FromFile(Application.StartupPath & "\Ressources\Kits\Back_font_4 .png")
+                KitsView.Panel9.BackgroundImage = Image.FromFile(Application.StartupPath & "/Ressources/Kits/Back_font_4 .png")
 
         End Select
 

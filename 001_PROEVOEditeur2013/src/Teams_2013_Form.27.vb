@@ -151,7 +151,7 @@ Partial Public Class Teams_2013_Form
         With Main_Form.Table_Logos_2013.Rows(ComboBoxLogo.SelectedIndex)
             Main_Form.Table_Teams_2013.Rows(Current_Team_Index).Item("IDLogo") = .Item("ID")
             TextBox_Logo_Text.Text = .Item("Name").ToString
-            Dim File_Logo As String = Application.StartupPath & "\Ressources\Flags\128x128\" & .Item("Slot") & ".png"
+            Dim File_Logo As String = Application.StartupPath & "/Ressources/Flags/128x128/" & .Item("Slot") & ".png"
             If IO.File.Exists(File_Logo) Then
                 PictureBoxLogo128.BackgroundImage = Image.FromFile(File_Logo)
             Else

@@ -120,9 +120,9 @@ Public Class cLog
         Dim sVersion As String = ""
         Try
             ' The name is yyyyMMdd_AssemblyName.log. Append mode makes a restart on the same day
-            ' continue the same file.
+            ' continue the same file, and a second log of the same day (another instance) shares it.
             _Name = Format(Now(), "yyyyMMdd") & "_" & My.Application.Info.AssemblyName & ".log"
-            _Stream = New StreamWriter(_Path & _Name, True, System.Text.Encoding.Default)
+            _Stream = New StreamWriter(New FileStream(_Path & _Name, FileMode.Append, FileAccess.Write, FileShare.ReadWrite), System.Text.Encoding.Default)
             _Stream.AutoFlush = True
             sVersion = "v" & My.Application.Info.Version.Major & "." & My.Application.Info.Version.Minor & "." & My.Application.Info.Version.Build & "." & My.Application.Info.Version.Revision
             Write(My.Application.Info.AssemblyName & " " & sVersion)

@@ -28,10 +28,10 @@ Public Class PlayersFormTests
 
     Private Shared Sub AddPlayer(ByVal players As DataTable, ByVal index As Integer, ByVal name As String, ByVal attack As Integer)
         ' No callname (4294967295), no team, no beard change and no face or hair mode, so showing
-        ' the player reads no picture file.
+        ' the player reads no picture file. Ear_Shape is signed (-7 to 7) as the reader gives it.
         AddRow(players, "Index", index, "PlayerID", 100 + index, "Nom", name, "Attaque", attack, "Age", 25, "Taille", 180,
                "Commentaire", 4294967295UI, "TypedeProgression", 81, "Team", -1, "SelNat", -1, "Classic", -1, "Other", -1,
-               "Beard_Type", -1, "Boots", 0, "Accessory_Hair_Color1_R", "1")
+               "Beard_Type", -1, "Boots", 0, "Accessory_Hair_Color1_R", "1", "Ear_Shape", -3)
     End Sub
 
     <Fact>
@@ -58,11 +58,16 @@ Public Class PlayersFormTests
                 Assert.Equal("Henry", nom.Text)
                 Assert.Equal(88D, attaque.Value)
 
-                ' Accepting writes the edited controls into his row only.
+                ' Accepting writes the edited controls into his row only. Each accept button is clicked on
+                ' its own tab (a hidden button ignores PerformClick). Skills go first: accepting the
+                ' profile rebuilds the list and shows the player again from his row.
                 nom.Text = "Thierry Henry"
                 attaque.Value = 91
-                CType(Member(form, "BtnSave_Basic_Infos"), Button).PerformClick()
-                CType(Member(form, "BtnSave_Skills"), Button).PerformClick()
+                For Each accept In {"BtnSave_Skills", "BtnSave_Basic_Infos"}
+                    Dim button = CType(Member(form, accept), Button)
+                    CType(Member(form, "TabControl1"), TabControl).SelectedTab = CType(button.Parent, TabPage)
+                    button.PerformClick()
+                Next
                 Assert.Equal("Thierry Henry", players.Rows(1)("Nom"))
                 Assert.Equal(91, players.Rows(1)("Attaque"))
                 Assert.Equal("Zidane", players.Rows(0)("Nom"))
