@@ -114,8 +114,8 @@ Partial Public Class ML_Editor
             ' Logo files are named by list index, so index 7 reads 7.Png from each size folder. If
             ' either file is missing or unreadable, both boxes fall back to the built-in flag
             ' images.
-            Me.PictureBoxLogo128ML.Image = Image.FromFile(Application.StartupPath & "\Ressources\Flags\128x128\" & logo & ".Png")
-            Me.PictureBoxLogo64ML.Image = Image.FromFile(Application.StartupPath & "\Ressources\Flags\64x64\" & logo & ".Png")
+            Me.PictureBoxLogo128ML.Image = Image.FromFile((Application.StartupPath & "\Ressources\Flags\128x128\" & logo & ".Png").Replace("\", "/"))
+            Me.PictureBoxLogo64ML.Image = Image.FromFile((Application.StartupPath & "\Ressources\Flags\64x64\" & logo & ".Png").Replace("\", "/"))
         Catch ex As Exception
             Me.PictureBoxLogo128ML.Image = My.Resources.flag128
             Me.PictureBoxLogo64ML.Image = My.Resources.flag64

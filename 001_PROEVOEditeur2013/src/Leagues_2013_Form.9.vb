@@ -620,7 +620,7 @@ Partial Public Class Leagues_2013_Form
             Case Else
                 ' Image.FromFile keeps the file open until the image is disposed, and it throws if
                 ' the file does not exist.
-                PictureBox_League_Flag.Image = Image.FromFile(System.Windows.Forms.Application.StartupPath + "\" + "Ressources\Leagues Flags" + "\" + CType(ComboBox_Flag.SelectedIndex, String) + ".png")
+                PictureBox_League_Flag.Image = Image.FromFile((System.Windows.Forms.Application.StartupPath + "\" + "Ressources\Leagues Flags" + "\" + CType(ComboBox_Flag.SelectedIndex, String) + ".png").Replace("\", "/"))
 
         End Select
 

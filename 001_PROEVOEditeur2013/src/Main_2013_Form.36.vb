@@ -82,6 +82,7 @@ Partial Public Class Main_2013_Form
         ToolStripButtonTransfert.Enabled = True
         ToolStripButtonStades.Enabled = True
         ToolStripButtonGlobalEdit.Enabled = True
+        ToolStripButton_FIFA.Enabled = True
 
         OpenOF2_ToolStripMenuItem.Enabled = True
         ChangeOFToVersionToolStripMenuItem.Enabled = True

@@ -12,8 +12,8 @@ Public Class Map_Editor
         If Editeur.ListTeam.SelectedIndex >= 0 AndAlso Editeur.RadioButton_Regions_Map.Checked Then
             ' The image file is named after ComboBox41's index, so index 3 loads "3.png". Without
             ' a selected team and the region radio button, the panel gets no background.
-            Panel_Map.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & _
-                                                                     "\Ressources\Maps\" & Editeur.ComboBox41.SelectedIndex & ".png")
+            Panel_Map.BackgroundImage = System.Drawing.Image.FromFile((Application.StartupPath & _
+                                                                     "\Ressources\Maps\" & Editeur.ComboBox41.SelectedIndex & ".png").Replace("\", "/"))
         End If
     End Sub
 

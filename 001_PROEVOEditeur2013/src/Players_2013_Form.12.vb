@@ -309,22 +309,22 @@ Partial Public Class Players_2013_Form
         Select Case Pos
             ' Image.FromFile throws if the file is missing under Ressources\Positions next to the
             ' executable, and it keeps that file open while the image is in use.
-            Case "GK" : PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath & "\Ressources\Positions\Position_GK.png") : ComboCotePref.Enabled = False
-            Case "SW" : PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath & "\Ressources\Positions\Position_SW.png") : ComboCotePref.Enabled = False
-            Case "CB" : PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath & "\Ressources\Positions\Position_CB.png") : ComboCotePref.Enabled = False
+            Case "GK" : PictureBox_Registered_Position.BackgroundImage = Image.FromFile((Application.StartupPath & "\Ressources\Positions\Position_GK.png").Replace("\", "/")) : ComboCotePref.Enabled = False
+            Case "SW" : PictureBox_Registered_Position.BackgroundImage = Image.FromFile((Application.StartupPath & "\Ressources\Positions\Position_SW.png").Replace("\", "/")) : ComboCotePref.Enabled = False
+            Case "CB" : PictureBox_Registered_Position.BackgroundImage = Image.FromFile((Application.StartupPath & "\Ressources\Positions\Position_CB.png").Replace("\", "/")) : ComboCotePref.Enabled = False
             ' The preferred-side combo is enabled only for wide positions (LB, RB, LMF, RMF, LWF,
             ' RWF). Central positions and GK disable it.
-            Case "LB" : PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath & "\Ressources\Positions\Position_LB.png") : ComboCotePref.Enabled = True
-            Case "RB" : PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath & "\Ressources\Positions\Position_RB.png") : ComboCotePref.Enabled = True
-            Case "DMF" : PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath & "\Ressources\Positions\Position_DMF.png") : ComboCotePref.Enabled = False
-            Case "CMF" : PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath & "\Ressources\Positions\Position_CMF.png") : ComboCotePref.Enabled = False
-            Case "LMF" : PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath & "\Ressources\Positions\Position_LMF.png") : ComboCotePref.Enabled = True
-            Case "RMF" : PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath & "\Ressources\Positions\Position_RMF.png") : ComboCotePref.Enabled = True
-            Case "AMF" : PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath & "\Ressources\Positions\Position_AMF.png") : ComboCotePref.Enabled = False
-            Case "LWF" : PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath & "\Ressources\Positions\Position_LWF.png") : ComboCotePref.Enabled = True
-            Case "RWF" : PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath & "\Ressources\Positions\Position_RWF.png") : ComboCotePref.Enabled = True
-            Case "SS" : PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath & "\Ressources\Positions\Position_SS.png") : ComboCotePref.Enabled = False
-            Case "CF" : PictureBox_Registered_Position.BackgroundImage = Image.FromFile(Application.StartupPath & "\Ressources\Positions\Position_CF.png") : ComboCotePref.Enabled = False
+            Case "LB" : PictureBox_Registered_Position.BackgroundImage = Image.FromFile((Application.StartupPath & "\Ressources\Positions\Position_LB.png").Replace("\", "/")) : ComboCotePref.Enabled = True
+            Case "RB" : PictureBox_Registered_Position.BackgroundImage = Image.FromFile((Application.StartupPath & "\Ressources\Positions\Position_RB.png").Replace("\", "/")) : ComboCotePref.Enabled = True
+            Case "DMF" : PictureBox_Registered_Position.BackgroundImage = Image.FromFile((Application.StartupPath & "\Ressources\Positions\Position_DMF.png").Replace("\", "/")) : ComboCotePref.Enabled = False
+            Case "CMF" : PictureBox_Registered_Position.BackgroundImage = Image.FromFile((Application.StartupPath & "\Ressources\Positions\Position_CMF.png").Replace("\", "/")) : ComboCotePref.Enabled = False
+            Case "LMF" : PictureBox_Registered_Position.BackgroundImage = Image.FromFile((Application.StartupPath & "\Ressources\Positions\Position_LMF.png").Replace("\", "/")) : ComboCotePref.Enabled = True
+            Case "RMF" : PictureBox_Registered_Position.BackgroundImage = Image.FromFile((Application.StartupPath & "\Ressources\Positions\Position_RMF.png").Replace("\", "/")) : ComboCotePref.Enabled = True
+            Case "AMF" : PictureBox_Registered_Position.BackgroundImage = Image.FromFile((Application.StartupPath & "\Ressources\Positions\Position_AMF.png").Replace("\", "/")) : ComboCotePref.Enabled = False
+            Case "LWF" : PictureBox_Registered_Position.BackgroundImage = Image.FromFile((Application.StartupPath & "\Ressources\Positions\Position_LWF.png").Replace("\", "/")) : ComboCotePref.Enabled = True
+            Case "RWF" : PictureBox_Registered_Position.BackgroundImage = Image.FromFile((Application.StartupPath & "\Ressources\Positions\Position_RWF.png").Replace("\", "/")) : ComboCotePref.Enabled = True
+            Case "SS" : PictureBox_Registered_Position.BackgroundImage = Image.FromFile((Application.StartupPath & "\Ressources\Positions\Position_SS.png").Replace("\", "/")) : ComboCotePref.Enabled = False
+            Case "CF" : PictureBox_Registered_Position.BackgroundImage = Image.FromFile((Application.StartupPath & "\Ressources\Positions\Position_CF.png").Replace("\", "/")) : ComboCotePref.Enabled = False
         End Select
     End Sub
     ''' <summary>

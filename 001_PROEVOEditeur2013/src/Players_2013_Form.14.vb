@@ -156,7 +156,7 @@ Partial Public Class Players_2013_Form
                     ' absent.
                     Case 0 To NB_Teams_Logos_128_2013
                         If File.Exists(Application.StartupPath & "\" & "Ressources" & "\" & "Flags" & "\" & "128x128" & "\" & Slot_Logo & ".png") Then
-                            Panel_Team1.BackgroundImage = Image.FromFile(Application.StartupPath & "\" & "Ressources" & "\" & "Flags" & "\" & "128x128" & "\" & Slot_Logo & ".png")
+                            Panel_Team1.BackgroundImage = Image.FromFile((Application.StartupPath & "\" & "Ressources" & "\" & "Flags" & "\" & "128x128" & "\" & Slot_Logo & ".png").Replace("\", "/"))
                         Else
                             Panel_Team1.BackgroundImage = My.Resources.flag128
                         End If
@@ -217,7 +217,7 @@ Partial Public Class Players_2013_Form
                 Select Case Slot_Logo
                     Case 0 To NB_Teams_Logos_128_2013
                         If File.Exists(Application.StartupPath & "\" & "Ressources" & "\" & "Flags" & "\" & "128x128" & "\" & Slot_Logo & ".png") Then
-                            Panel_Team2.BackgroundImage = Image.FromFile(Application.StartupPath & "\" & "Ressources" & "\" & "Flags" & "\" & "128x128" & "\" & Slot_Logo & ".png")
+                            Panel_Team2.BackgroundImage = Image.FromFile((Application.StartupPath & "\" & "Ressources" & "\" & "Flags" & "\" & "128x128" & "\" & Slot_Logo & ".png").Replace("\", "/"))
                         Else
                             Panel_Team2.BackgroundImage = My.Resources.flag128
                         End If
@@ -278,7 +278,7 @@ Partial Public Class Players_2013_Form
                 Select Case Slot_Logo
                     Case 0 To NB_Teams_Logos_128_2013
                         If File.Exists(Application.StartupPath & "\" & "Ressources" & "\" & "Flags" & "\" & "128x128" & "\" & Slot_Logo & ".png") Then
-                            Panel_Team3.BackgroundImage = Image.FromFile(Application.StartupPath & "\" & "Ressources" & "\" & "Flags" & "\" & "128x128" & "\" & Slot_Logo & ".png")
+                            Panel_Team3.BackgroundImage = Image.FromFile((Application.StartupPath & "\" & "Ressources" & "\" & "Flags" & "\" & "128x128" & "\" & Slot_Logo & ".png").Replace("\", "/"))
                         Else
                             Panel_Team3.BackgroundImage = My.Resources.flag128
                         End If

@@ -80,11 +80,11 @@ Affichage:
                     ' edit_hair_001, 9 gives edit_hair_010 and 99 gives edit_hair_100. An index of
                     ' -1 matches no case, so the previous image stays.
                     Case 0 To 8
-                        PictureBox_Edit_Hairs.BackgroundImage = Image.FromFile(Application.StartupPath + "\Ressources\Hairs\edit_hair_00" & ComboBoxSpecialHair.SelectedIndex + 1 & ".tex.png")
+                        PictureBox_Edit_Hairs.BackgroundImage = Image.FromFile((Application.StartupPath + "\Ressources\Hairs\edit_hair_00" & ComboBoxSpecialHair.SelectedIndex + 1 & ".tex.png").Replace("\", "/"))
                     Case 9 To 98
-                        PictureBox_Edit_Hairs.BackgroundImage = Image.FromFile(Application.StartupPath + "\Ressources\Hairs\edit_hair_0" & ComboBoxSpecialHair.SelectedIndex + 1 & ".tex.png")
+                        PictureBox_Edit_Hairs.BackgroundImage = Image.FromFile((Application.StartupPath + "\Ressources\Hairs\edit_hair_0" & ComboBoxSpecialHair.SelectedIndex + 1 & ".tex.png").Replace("\", "/"))
                     Case 99 To 998
-                        PictureBox_Edit_Hairs.BackgroundImage = Image.FromFile(Application.StartupPath + "\Ressources\Hairs\edit_hair_" & ComboBoxSpecialHair.SelectedIndex + 1 & ".tex.png")
+                        PictureBox_Edit_Hairs.BackgroundImage = Image.FromFile((Application.StartupPath + "\Ressources\Hairs\edit_hair_" & ComboBoxSpecialHair.SelectedIndex + 1 & ".tex.png").Replace("\", "/"))
                 End Select
             Case (1)
                 ' Hair mode 1 shows no special hair preview.
@@ -92,11 +92,11 @@ Affichage:
             Case (2)
                 Select Case ComboBoxSpecialHair.SelectedIndex
                     Case 0 To 8
-                        PictureBox_Edit_Hairs.BackgroundImage = Image.FromFile(Application.StartupPath + "\Ressources\Hairs\edit_hair_00" & ComboBoxSpecialHair.SelectedIndex + 1 & ".tex.png")
+                        PictureBox_Edit_Hairs.BackgroundImage = Image.FromFile((Application.StartupPath + "\Ressources\Hairs\edit_hair_00" & ComboBoxSpecialHair.SelectedIndex + 1 & ".tex.png").Replace("\", "/"))
                     Case 9 To 98
-                        PictureBox_Edit_Hairs.BackgroundImage = Image.FromFile(Application.StartupPath + "\Ressources\Hairs\edit_hair_0" & ComboBoxSpecialHair.SelectedIndex + 1 & ".tex.png")
+                        PictureBox_Edit_Hairs.BackgroundImage = Image.FromFile((Application.StartupPath + "\Ressources\Hairs\edit_hair_0" & ComboBoxSpecialHair.SelectedIndex + 1 & ".tex.png").Replace("\", "/"))
                     Case 99 To 998
-                        PictureBox_Edit_Hairs.BackgroundImage = Image.FromFile(Application.StartupPath + "\Ressources\Hairs\edit_hair_" & ComboBoxSpecialHair.SelectedIndex + 1 & ".tex.png")
+                        PictureBox_Edit_Hairs.BackgroundImage = Image.FromFile((Application.StartupPath + "\Ressources\Hairs\edit_hair_" & ComboBoxSpecialHair.SelectedIndex + 1 & ".tex.png").Replace("\", "/"))
                 End Select
         End Select
 
@@ -296,15 +296,15 @@ Affichage:
                 ComboBox42.Enabled = False
                 PictureBox_Beard_Color.Enabled = False
                 PictureBox_Beard_Color.BackColor = Color.WhiteSmoke
-                PictureBox_Edit_Beard.BackgroundImage = Image.FromFile(Application.StartupPath + "\Ressources\Beards\edit_hige_00" & ComboBox_Beard_Type.SelectedIndex & ".tex.png")
+                PictureBox_Edit_Beard.BackgroundImage = Image.FromFile((Application.StartupPath + "\Ressources\Beards\edit_hige_00" & ComboBox_Beard_Type.SelectedIndex & ".tex.png").Replace("\", "/"))
             Case (1), (2), (3), (4), (5), (6), (7), (8), (9)
                 ComboBox42.Enabled = True
                 PictureBox_Beard_Color.Enabled = True
-                PictureBox_Edit_Beard.BackgroundImage = Image.FromFile(Application.StartupPath + "\Ressources\Beards\edit_hige_00" & ComboBox_Beard_Type.SelectedIndex & ".tex.png")
+                PictureBox_Edit_Beard.BackgroundImage = Image.FromFile((Application.StartupPath + "\Ressources\Beards\edit_hige_00" & ComboBox_Beard_Type.SelectedIndex & ".tex.png").Replace("\", "/"))
             Case (10), (11), (12), (13), (14), (15), (16), (17), (18), (19), (20), (21), (22), (23), (24), (25), (26), (27), (28), (29)
                 ComboBox42.Enabled = True
                 PictureBox_Beard_Color.Enabled = True
-                PictureBox_Edit_Beard.BackgroundImage = Image.FromFile(Application.StartupPath + "\Ressources\Beards\edit_hige_0" & ComboBox_Beard_Type.SelectedIndex & ".tex.png")
+                PictureBox_Edit_Beard.BackgroundImage = Image.FromFile((Application.StartupPath + "\Ressources\Beards\edit_hige_0" & ComboBox_Beard_Type.SelectedIndex & ".tex.png").Replace("\", "/"))
         End Select
     End Sub
 

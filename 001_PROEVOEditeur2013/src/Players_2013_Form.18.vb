@@ -72,7 +72,7 @@ Partial Public Class Players_2013_Form
 
 					' A missing PNG clears the background instead of raising an error.
 					If (ExistFile(Application.StartupPath & "\Ressources\Boots\edit_spike_" & txt_Path & ".tex.png") = True) Then
-						PictureBoxBoots.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "\Ressources\Boots\edit_spike_" & txt_Path & ".tex.png")
+						PictureBoxBoots.BackgroundImage = System.Drawing.Image.FromFile((Application.StartupPath & "\Ressources\Boots\edit_spike_" & txt_Path & ".tex.png").Replace("\", "/"))
 					Else
 						PictureBoxBoots.BackgroundImage = Nothing
 					End If
@@ -91,7 +91,7 @@ Partial Public Class Players_2013_Form
 				End Select
 
 				If (ExistFile(Application.StartupPath & "\Ressources\Boots\edit_spike_" & txt_Path & ".tex.png") = True) Then
-					PictureBoxBoots.BackgroundImage = System.Drawing.Image.FromFile(Application.StartupPath & "\Ressources\Boots\edit_spike_" & txt_Path & ".tex.png")
+					PictureBoxBoots.BackgroundImage = System.Drawing.Image.FromFile((Application.StartupPath & "\Ressources\Boots\edit_spike_" & txt_Path & ".tex.png").Replace("\", "/"))
 				Else
 					PictureBoxBoots.BackgroundImage = Nothing
 				End If

@@ -45,22 +45,14 @@ Public Class TeamsFormTests
         Setting("Parametres_Generaux", "EDIT_MODE").SetValue(Nothing, "OF_MODE")
     End Sub
 
-    ' Showing a team's kit reads its back-name shape picture from Ressources next to the program
-    ' (here the runner); the program's pictures are not in the tree, so a blank one stands in.
-    Private Shared Sub Kit_Picture()
-        Dim folder As String = IO.Path.Combine(Application.StartupPath, "Ressources", "Kits")
-        IO.Directory.CreateDirectory(folder)
-        Using picture As New Drawing.Bitmap(1, 1)
-            picture.Save(IO.Path.Combine(folder, "Back_font_1 .png"), Drawing.Imaging.ImageFormat.Png)
-        End Using
-    End Sub
-
-    ' Reads the teams part of src into the main window's tables, as opening the option file does.
+    ' Reads the players and teams parts of src into the main window's tables, as opening the option
+    ' file does (the squad list reads the players' rows).
     Private Shared Sub Read_Option_File(ByVal main As Form)
         For Each table As String In {"Table_Teams_2013", "Table_Formations_2013", "Table_Kits_2013", "Table_Rosters_2013"}
             CType(Member(main, table), DataTable).Clear()
         Next
         Using reader As New PROEVOEditeur2013.Teams_2013_Form, players As New PROEVOEditeur2013.Players_2013_Form
+            players.Read_data_players_OF()
             reader.Lire_Teamname_OF()
             reader.Lire_Formations_OF()
             players.Lire_Rosters_Numbers_OF()
@@ -74,7 +66,6 @@ Public Class TeamsFormTests
             main.Show()
             Build_Option_File()
             Read_Option_File(main)
-            Kit_Picture()
             Using form As New PROEVOEditeur2013.Teams_2013_Form
                 form.Show()
                 Dim list = CType(Member(form, "ToolStripListTeam"), ToolStripComboBox)
