@@ -841,7 +841,7 @@ Module Parametres_Generaux
     ''' Paths built on Application.StartupPath are evaluated once, when the module is first used,
     ''' and point into the folder of the running executable.
     ''' </summary>
-    Public Path_Kit_Base As String = Application.StartupPath & "\Ressources\Kits\kit_model.Png"
+    Public Path_Kit_Base As String = Application.StartupPath & "/Ressources/Kits/kit_model.Png"
 
 
     Public Path_Nationalities_cfg As String = Application.StartupPath & "\cfg\PES2013_Nationalities.cfg"

@@ -36,6 +36,8 @@ Public Class PlayersFormTests
 
     <Fact>
     Public Sub PickingAcceptingAndSearching_GoThroughTable_Players_2013()
+        ' The tables below are the option file's: an earlier test may have left another mode set.
+        GetType(PROEVOEditeur2013.Main_2013_Form).Assembly.GetType("PROEVOEditeur2013.Parametres_Generaux").GetField("EDIT_MODE").SetValue(Nothing, "OF_MODE")
         Using main As New PROEVOEditeur2013.Main_2013_Form
             main.Show()
             Dim players = CType(Member(main, "Table_Players_2013"), DataTable)
