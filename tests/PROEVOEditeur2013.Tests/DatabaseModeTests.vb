@@ -10,42 +10,20 @@ Imports PES2013Lib
 ' are loaded again. Needs the test project to reference 001_PROEVOEditeur2013; modules and tables
 ' are Friend, hence the reflection. The boxes the loaders and saves show are closed by a timer.
 Public Class DatabaseModeTests
-
-    Private Shared ReadOnly Program As Assembly = GetType(PROEVOEditeur2013.Main_2013_Form).Assembly
-    Private Const Flags As BindingFlags = BindingFlags.Instance Or BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic
-
-    Private Shared Function Setting(ByVal moduleName As String, ByVal name As String) As FieldInfo
-        Return Program.GetType("PROEVOEditeur2013." & moduleName, True).GetField(name, Flags)
-    End Function
+    Inherits KeepsProgramState
 
     Private Shared Function P(ByVal name As String) As Integer
-        Return CInt(Setting("Parametres_2013", name).GetValue(Nothing))
+        Return CInt(ModuleValue("Parametres_2013", name))
     End Function
 
     ' The tables are WithEvents fields, so properties.
     Private Shared Function Table(ByVal main As Form, ByVal name As String) As DataTable
-        Return CType(main.GetType().GetProperty(name, Flags).GetValue(main), DataTable)
+        Return CType(Member(main, name), DataTable)
     End Function
 
     Private Shared Sub Run(ByVal main As Form, ByVal method As String, ParamArray args() As Object)
         main.GetType().GetMethod(method, Flags).Invoke(main, args)
     End Sub
-
-    ''' <summary>Closes every box shown, keeping the texts it held.</summary>
-    Private Shared Function Answering(ByVal texts As List(Of String)) As Timer
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick, Sub()
-                               For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
-                                   If Not f.Modal Then Continue For
-                                   For Each field In f.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic).Where(Function(x) x.FieldType Is GetType(String))
-                                       texts.Add(CStr(field.GetValue(f)))
-                                   Next
-                                   f.DialogResult = DialogResult.OK
-                               Next
-                           End Sub
-        t.Start()
-        Return t
-    End Function
 
     ' A database file: the block count at 0, then from 8 one 12-byte entry per block (offset,
     ' length, text offset), then the blocks.
@@ -133,7 +111,7 @@ Public Class DatabaseModeTests
     End Sub
 
     Private Shared Function Folder() As String
-        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), "dbmode-" & Guid.NewGuid().ToString("N")) & "/"
+        Dim path As String = TempFolder() & "/"
         Directory.CreateDirectory(path & "img")
         File.WriteAllBytes(path & "pes2013.exe", New Byte(P("Data_DB_Stadiums_Lenght_2013") * P("NB_Stadiums_DB_2013") - 1) {})
         Return path
@@ -168,7 +146,7 @@ Public Class DatabaseModeTests
             Write_Archive(path & "img/" & name & ".img", 1, New Dictionary(Of Integer, Byte()))
         Next
         Dim texts As New List(Of String)
-        Using main As New PROEVOEditeur2013.Main_2013_Form, t = Answering(texts)
+        Using main As New PROEVOEditeur2013.Main_2013_Form, t = Answering(DialogResult.OK, texts)
             main.Show()
             main.Charger_DB_Base_Game(path)
             Assert_Loaded(main, "Zidane", "Lyon", "France", "Predator", 231)
@@ -195,10 +173,10 @@ Public Class DatabaseModeTests
             IO.File.WriteAllBytes(path & folder & "unnamed_" & file.Key & ".bin", data)
         Next
         File.Move(path & "pes2013.exe", path & "img/pes2013.exe")
-        Setting("Parametres_Generaux", "Path_Kitserver_Img").SetValue(Nothing, path & "img/")
-        Setting("Parametres_Generaux", "Version_DLC_OF").SetValue(Nothing, "0.00")
+        SetSetting("Path_Kitserver_Img", path & "img/")
+        SetSetting("Version_DLC_OF", "0.00")
         Dim texts As New List(Of String)
-        Using main As New PROEVOEditeur2013.Main_2013_Form, t = Answering(texts)
+        Using main As New PROEVOEditeur2013.Main_2013_Form, t = Answering(DialogResult.OK, texts)
             main.Show()
             main.Charger_Kitserver_Base_Game(path & "img/")
             Assert_Loaded(main, "Zidane", "Lyon", "France", "Predator", 231)
@@ -220,7 +198,7 @@ Public Class DatabaseModeTests
         Dim path As String = Folder()
         Write_Archive(path & "img/dt03.img", 1, New Dictionary(Of Integer, Byte()))
         Dim texts As New List(Of String)
-        Using main As New PROEVOEditeur2013.Main_2013_Form, t = Answering(texts)
+        Using main As New PROEVOEditeur2013.Main_2013_Form, t = Answering(DialogResult.OK, texts)
             main.Show()
             Table(main, "Table_Players_2013").Clear()
             main.Charger_DB_Base_Game(path)

@@ -6,13 +6,7 @@ Imports Xunit
 ' and the import of a converted player into Table_Players_2013 through the players editor. The
 ' Access databases can't be opened here, so the source player is a row of the form's own table.
 Public Class FifaToPesTests
-
-    Private Const Flags As BindingFlags = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic
-
-    Private Shared Function Member(ByVal owner As Object, ByVal name As String) As Object
-        Dim p As PropertyInfo = owner.GetType().GetProperty(name, Flags)
-        Return If(p IsNot Nothing, p.GetValue(owner), owner.GetType().GetField(name, Flags).GetValue(owner))
-    End Function
+    Inherits KeepsProgramState
 
     Private Shared Function Nud(ByVal form As Object, ByVal name As String) As Decimal
         Return CType(Member(form, name), NumericUpDown).Value
@@ -47,6 +41,8 @@ Public Class FifaToPesTests
 
     <Fact>
     Public Sub ImportPlayer_WritesTheConvertedPlayerIntoTable_Players_2013()
+        ' An option file's players: the editor reads no database file.
+        SetSetting("EDIT_MODE", "OF_MODE")
         Using main As New PROEVOEditeur2013.Main_2013_Form
             main.Show()
             Dim players = CType(Member(main, "Table_Players_2013"), DataTable)

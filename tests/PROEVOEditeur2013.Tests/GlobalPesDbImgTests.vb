@@ -7,49 +7,11 @@ Imports Xunit
 ' the test project to reference 001_PROEVOEditeur2013; the controls are Friend, hence the
 ' reflection. Their "Done !" boxes and the IMG open dialog are answered by a timer.
 Public Class GlobalPesDbImgTests
-
-    Private Shared Function Member(owner As Object, name As String) As Object
-        Const flags As BindingFlags = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic
-        Dim p = owner.GetType().GetProperty(name, flags)
-        Return If(p IsNot Nothing, p.GetValue(owner), owner.GetType().GetField(name, flags).GetValue(owner))
-    End Function
-
-    ' A row with every column set (numbers 0, flags False, texts empty), as a reader leaves it.
-    Private Shared Function AddRow(table As Object, ParamArray values() As Object) As DataRow
-        Dim t = CType(table, DataTable)
-        Dim row As DataRow = t.NewRow()
-        For Each c As DataColumn In t.Columns
-            row(c) = If(c.DataType Is GetType(Boolean), CObj(False), If(c.DataType Is GetType(String), CObj(""), CObj(0)))
-        Next
-        For i As Integer = 0 To values.Length - 1 Step 2
-            row(CStr(values(i))) = values(i + 1)
-        Next
-        t.Rows.Add(row)
-        Return row
-    End Function
-
-    ''' <summary>Closes each message box (No) and answers a file dialog with fileName.</summary>
-    Private Shared Function Answering(Optional fileName As String = Nothing) As Timer
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick, Sub()
-                               For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
-                                   If Not f.Modal Then Continue For
-                                   Dim name = f.Controls.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
-                                   If name Is Nothing Then
-                                       f.DialogResult = DialogResult.No
-                                   Else
-                                       name.Text = fileName
-                                       f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open").PerformClick()
-                                   End If
-                               Next
-                           End Sub
-        t.Start()
-        Return t
-    End Function
+    Inherits KeepsProgramState
 
     <Fact>
     Public Sub GlobalEditing_SetsAStatForTheTeamsPlayersOnly_AndConvertsInjuryGrades()
-        Using main As New PROEVOEditeur2013.Main_2013_Form, t = Answering()
+        Using main As New PROEVOEditeur2013.Main_2013_Form, t = Answering(DialogResult.No, Nothing)
             main.Show()
             AddRow(Member(main, "Table_Teams_2013"), "Index", 0, "ID", 7, "TeamName1", "France", "Order_Base", 0)
             AddRow(Member(main, "Table_ID_Teams_2013"), "ID", 7, "Index", 0)
@@ -84,7 +46,7 @@ Public Class GlobalPesDbImgTests
         Dim dbDir As String = Path.Combine(Application.StartupPath, "Ressources", "DB")
         Directory.CreateDirectory(dbDir)
         Dim csv As String = Path.Combine(dbDir, "Konami_Players_DB_2013_2.00.csv")
-        Using main As New PROEVOEditeur2013.Main_2013_Form, t = Answering()
+        Using main As New PROEVOEditeur2013.Main_2013_Form, t = Answering(DialogResult.No, Nothing)
             main.Show()
             AddRow(Member(main, "Table_Nationalites_2013"), "ID", 12, "Name_English", "France")
             AddRow(Member(main, "Table_Players_2013"), "PlayerID", 100, "Nom", "Zidane", "Nationalite", 12, "Age", 30, "Taille", 185,
@@ -123,7 +85,7 @@ Public Class GlobalPesDbImgTests
         IO.File.WriteAllBytes(file, img.ToArray())
         Directory.CreateDirectory(Path.Combine(Application.StartupPath, "tmp", "tmp2"))
         Try
-            Using main As New PROEVOEditeur2013.Main_2013_Form, t = Answering(file)
+            Using main As New PROEVOEditeur2013.Main_2013_Form, t = Answering(DialogResult.No, Nothing, file)
                 main.Show()
                 Using form As New PROEVOEditeur2013.IMG_Explorer_2013_Form
                     form.Show()

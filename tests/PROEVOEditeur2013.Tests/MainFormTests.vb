@@ -4,11 +4,7 @@ Imports Xunit
 ' The main window as the program starts it: its Load on a machine with no PEES.ini and no
 ' profile, then a toolbar button that opens its editor inside it.
 Public Class MainFormTests
-
-    Private Shared Function Setting(name As String) As Object
-        Dim m = GetType(PROEVOEditeur2013.Main_2013_Form).Assembly.GetType("PROEVOEditeur2013.Parametres_Generaux", True)
-        Return m.GetField(name).GetValue(Nothing)
-    End Function
+    Inherits KeepsProgramState
 
     <Fact>
     Public Sub Load_WithoutSettings_ShowsTheWindowAndRegistersIt()

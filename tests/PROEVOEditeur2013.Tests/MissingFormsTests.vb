@@ -10,31 +10,7 @@ Imports Xunit
 ' edited and written back; the new-profile name check; the image, list-sorting and database-block
 ' helpers the editors rest on.
 Public Class MissingFormsTests
-
-    Private Shared ReadOnly Programme As Assembly = GetType(PROEVOEditeur2013.Main_2013_Form).Assembly
-
-    Private Shared Sub Fixer(nomModule As String, champ As String, valeur As Object)
-        Programme.GetType("PROEVOEditeur2013." & nomModule, True).GetField(champ).SetValue(Nothing, valeur)
-    End Sub
-
-    Private Shared Function Lire(nomModule As String, champ As String) As Object
-        Return Programme.GetType("PROEVOEditeur2013." & nomModule, True).GetField(champ).GetValue(Nothing)
-    End Function
-
-    Private Shared Function Appeler(nomModule As String, methode As String, ParamArray args() As Object) As Object
-        Return Programme.GetType("PROEVOEditeur2013." & nomModule, True).GetMethod(methode).Invoke(Nothing, args)
-    End Function
-
-    ' A control or table that the designer declares Friend WithEvents.
-    Private Shared Function Membre(objet As Object, nom As String) As Object
-        Return objet.GetType().GetProperty(nom, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(objet)
-    End Function
-
-    Private Shared Function Principale() As PROEVOEditeur2013.Main_2013_Form
-        Dim main As New PROEVOEditeur2013.Main_2013_Form
-        Fixer("Parametres_Generaux", "Main_Form", main)
-        Return main
-    End Function
+    Inherits KeepsProgramState
 
     Private Shared Function Png(couleur As Color, taille As Integer) As Byte()
         Using image As New Bitmap(taille, taille), ms As New MemoryStream
@@ -48,7 +24,7 @@ Public Class MissingFormsTests
 
     <Fact>
     Public Sub Balls_ReadEditedAndSaved_WriteOnlyTheEditedRecord()
-        Using main = Principale(), balls As New PROEVOEditeur2013.Balls_2013_Form
+        Using main = StartMain(), balls As New PROEVOEditeur2013.Balls_2013_Form
             ' Container: one entry at 8, the block of two 72-byte records at 32.
             Dim unz(32 + 144 - 1) As Byte
             unz(0) = 1 : unz(8) = 32 : unz(12) = 144
@@ -56,11 +32,11 @@ Public Class MissingFormsTests
             unz(32 + &H40) = 5 : unz(32 + &H42) = 1 : unz(32 + &H46) = 1
             Encoding.UTF8.GetBytes("Seitiro", 0, 7, unz, 104)
             unz(104 + &H42) = 2 : unz(104 + &H47) = 99
-            Fixer("Parametres_2013", "Balls_dt04_Unz", unz)
+            SetModuleValue("Parametres_2013", "Balls_dt04_Unz", unz)
             Dim avant As Byte() = CType(unz.Clone(), Byte())
 
             balls.Lire_Balls_DB()
-            Dim table As DataTable = CType(Membre(main, "Table_Balls_2013"), DataTable)
+            Dim table As DataTable = CType(Member(main, "Table_Balls_2013"), DataTable)
             Assert.Equal("Tango", table.Rows(0)("Nom"))
             Assert.Equal("Adidas", table.Rows(0)("Brand"))
             Assert.True(CBool(table.Rows(0)("Visible")))
@@ -71,7 +47,7 @@ Public Class MissingFormsTests
             table.Rows(1)("Visible") = True
             balls.Save_Balls_DB()
 
-            Dim apres As Byte() = CType(Lire("Parametres_2013", "Balls_dt04_Unz"), Byte())
+            Dim apres As Byte() = CType(ModuleValue("Parametres_2013", "Balls_dt04_Unz"), Byte())
             Assert.Equal(avant.Take(104), apres.Take(104))
             Assert.Equal("Ordem", Encoding.UTF8.GetString(apres, 104, 5))
             Assert.Equal(0, apres(109))
@@ -83,15 +59,15 @@ Public Class MissingFormsTests
 
     <Fact>
     Public Sub Stadiums_ReadFromTheOptionFile_RenameWritesBothNameCopies()
-        Using main = Principale(), stades As New PROEVOEditeur2013.Stadiums_2013_Form
-            Dim debut As Integer = CInt(Lire("Parametres_2013", "Offset_Stadiums_OF_2013"))
+        Using main = StartMain(), stades As New PROEVOEditeur2013.Stadiums_2013_Form
+            Dim debut As Integer = CInt(ModuleValue("Parametres_2013", "Offset_Stadiums_OF_2013"))
             Dim src(debut + 89 * 194 - 1) As Byte
             Encoding.UTF8.GetBytes("Velodrome", 0, 9, src, debut + 3 * 194 + &H61)
             src(debut + 4 * 194 + &H70) = 7
-            Fixer("ModuleBase", "src", src)
+            SetModuleValue("ModuleBase", "src", src)
 
             stades.Lire_Stadiums_OF()
-            Dim table As DataTable = CType(Membre(main, "Table_Stadiums_2013"), DataTable)
+            Dim table As DataTable = CType(Member(main, "Table_Stadiums_2013"), DataTable)
             Assert.Equal(89, table.Rows.Count)
             Assert.Equal("Velodrome", table.Rows(3)("Nom"))
 
@@ -107,8 +83,8 @@ Public Class MissingFormsTests
     <Fact>
     Public Sub NewProfile_RefusesAnEmptyName()
         Using dialogue As New PROEVOEditeur2013.NewProfile
-            Dim nom = CType(Membre(dialogue, "TextBox_Profile_Name"), TextBox)
-            Dim ok = CType(Membre(dialogue, "Button_OK"), Button)
+            Dim nom = CType(Member(dialogue, "TextBox_Profile_Name"), TextBox)
+            Dim ok = CType(Member(dialogue, "Button_OK"), Button)
             nom.Text = "   "
             Assert.False(ok.Enabled)
             nom.Text = "Profile_" & Guid.NewGuid().ToString("N")
@@ -133,16 +109,16 @@ Public Class MissingFormsTests
         Encoding.ASCII.GetBytes("logo", 0, 4, unz, 32 + taille)
 
         Dim subfile = unz.Skip(32).Take(taille).ToArray()
-        Assert.Equal(ancien, CType(Appeler("Traitement_Images", "Decode_Image_To_Byte", subfile), Byte()))
+        Assert.Equal(ancien, CType(CallModule("Traitement_Images", "Decode_Image_To_Byte", subfile), Byte()))
 
         Dim nouveau = Png(Color.Blue, 8)
-        Dim resultat = CType(Appeler("Traitement_Images", "Encode_Image", unz, New MemoryStream(nouveau), Nothing), Byte())
+        Dim resultat = CType(CallModule("Traitement_Images", "Encode_Image", unz, New MemoryStream(nouveau), Nothing), Byte())
         Assert.Equal(16 + nouveau.Length, BitConverter.ToInt32(resultat, 12))
         Assert.Equal("WE00", Encoding.ASCII.GetString(resultat, 32, 4))
         Dim texte = BitConverter.ToInt32(resultat, 16)
         Assert.Equal(32 + 16 + nouveau.Length, texte)
         Assert.Equal("logo", Encoding.ASCII.GetString(resultat, texte, 4))
-        Using apercu = Image.FromStream(CType(Appeler("Traitement_Images", "Decode_Image", resultat.Skip(32).Take(16 + nouveau.Length).ToArray()), Stream))
+        Using apercu = Image.FromStream(CType(CallModule("Traitement_Images", "Decode_Image", resultat.Skip(32).Take(16 + nouveau.Length).ToArray()), Stream))
             Assert.Equal(8, apercu.Width)
         End Using
     End Sub
@@ -157,7 +133,7 @@ Public Class MissingFormsTests
         Buffer.BlockCopy(BitConverter.GetBytes(&HF800US), 0, dds, 128, 2)
         Buffer.BlockCopy(BitConverter.GetBytes(&H1FUS), 0, dds, 130, 2)
         dds(132) = &H4
-        Using image As New Bitmap(CType(Appeler("Traitement_Images", "Decode_Image", dds), Stream))
+        Using image As New Bitmap(CType(CallModule("Traitement_Images", "Decode_Image", dds), Stream))
             Assert.Equal(Color.Red.ToArgb(), image.GetPixel(0, 0).ToArgb())
             Assert.Equal(Color.Blue.ToArgb(), image.GetPixel(1, 0).ToArgb())
         End Using
@@ -182,10 +158,10 @@ Public Class MissingFormsTests
             liste.Columns.Add("ID") : liste.Columns.Add("Name")
             liste.Sorting = SortOrder.Ascending
             Dim args As Object() = {liste, 0, 0}
-            Appeler("LVSort", "SetSortIcons", args)
+            CallModule("LVSort", "SetSortIcons", args)
             liste.Sorting = SortOrder.Descending
             args(2) = 1
-            Appeler("LVSort", "SetSortIcons", args)
+            CallModule("LVSort", "SetSortIcons", args)
             Assert.Equal("ID", liste.Columns(0).Text)
             Assert.Equal("Name " & ChrW(&H25BC), liste.Columns(1).Text)
             Assert.Equal(1, args(1))
@@ -194,19 +170,19 @@ Public Class MissingFormsTests
 
     <Fact>
     Public Sub TeamsDbDatas_GrownBlockMovesTheBlocksBehindIt()
-        Using main = Principale()
+        Using main = StartMain()
             ' Two blocks: 4 bytes at 32, 4 bytes at 36.
             Dim unz As Byte() = New Byte(39) {}
             unz(0) = 2 : unz(8) = 32 : unz(12) = 4 : unz(20) = 36 : unz(24) = 4
             unz(36) = 77
-            Fixer("Parametres_2013", "Teams_DB_dt04_Unz", unz)
-            Appeler("Teams_DB_Datas_2013", "Load_Teams_DB_Datas")
+            SetModuleValue("Parametres_2013", "Teams_DB_dt04_Unz", unz)
+            CallModule("Teams_DB_Datas_2013", "Load_Teams_DB_Datas")
 
-            Dim blocs = CType(Lire("ModuleBase", "BlockTeams_Manager"), Byte()())
+            Dim blocs = CType(ModuleValue("ModuleBase", "BlockTeams_Manager"), Byte()())
             blocs(0) = New Byte(11) {}
-            Appeler("Teams_DB_Datas_2013", "Save_Teams_DB_Datas_In_Database")
+            CallModule("Teams_DB_Datas_2013", "Save_Teams_DB_Datas_In_Database")
 
-            Dim resultat = CType(Lire("Parametres_2013", "Teams_DB_dt04_Unz"), Byte())
+            Dim resultat = CType(ModuleValue("Parametres_2013", "Teams_DB_dt04_Unz"), Byte())
             Assert.Equal(48, resultat.Length)
             Assert.Equal(12, BitConverter.ToInt32(resultat, 12))
             Assert.Equal(44, BitConverter.ToInt32(resultat, 20))
@@ -216,7 +192,7 @@ Public Class MissingFormsTests
 
     <Fact>
     Public Sub Logos128_ReadNamesAndBlocks_EmblemNamesGiveTheLogoIds()
-        Using main = Principale(), expand As New PROEVOEditeur2013.Expand_Logos, manager As New PROEVOEditeur2013.Add_Teams_Manager_2013
+        Using main = StartMain(), expand As New PROEVOEditeur2013.Expand_Logos, manager As New PROEVOEditeur2013.Add_Teams_Manager_2013
             ' Two logos, offsets counting from 16: the first empty, the second 4 bytes at 40 named
             ' emblem_8080_0123 at 48.
             Dim flags(16 + 48 + 17 - 1) As Byte
@@ -224,14 +200,14 @@ Public Class MissingFormsTests
             flags(36) = 40 : flags(40) = 4 : flags(44) = 48
             flags(56) = 9
             Encoding.ASCII.GetBytes("emblem_8080_0123", 0, 16, flags, 64)
-            Fixer("Parametres_2013", "Flags_128_dt04", flags)
+            SetModuleValue("Parametres_2013", "Flags_128_dt04", flags)
 
             expand.Load_Logos128_Data_From_DB()
-            Dim blocs = CType(Lire("Parametres_2013", "Block_Logos_128"), Byte()())
+            Dim blocs = CType(ModuleValue("Parametres_2013", "Block_Logos_128"), Byte()())
             Assert.Equal(New Byte() {9, 0, 0, 0}, blocs(1))
             manager.Update_Table_Logos_2013()
 
-            Dim logos = CType(Membre(main, "Table_Logos_2013"), DataTable)
+            Dim logos = CType(Member(main, "Table_Logos_2013"), DataTable)
             Assert.Equal(1, logos.Rows.Count)
             Assert.Equal(123, logos.Rows(0)("ID"))
             Assert.Equal(1S, logos.Rows(0)("Slot"))

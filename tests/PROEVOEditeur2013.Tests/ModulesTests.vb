@@ -9,61 +9,7 @@ Imports PES2013Lib
 ' and Leagues editors. Needs the test project to reference 001_PROEVOEditeur2013; the program's
 ' modules and controls are Friend, hence the reflection.
 Public Class ModulesTests
-    Implements IDisposable
-
-    Private Shared ReadOnly Program As Reflection.Assembly = GetType(PROEVOEditeur2013.Countries_2013_Form).Assembly
-    Private ReadOnly saved As Object() = {Setting("Main_Form"), Setting("EDIT_MODE"), Setting("Output_Directory")}
-
-    Private Shared Function Setting(name As String) As Object
-        Return Program.GetType("PROEVOEditeur2013.Parametres_Generaux", True).GetField(name).GetValue(Nothing)
-    End Function
-
-    Private Shared Sub SetSetting(name As String, value As Object)
-        Program.GetType("PROEVOEditeur2013.Parametres_Generaux", True).GetField(name).SetValue(Nothing, value)
-    End Sub
-
-    Private Shared Function CallModule(moduleName As String, method As String, ParamArray args As Object()) As Object
-        Return Program.GetType("PROEVOEditeur2013." & moduleName, True).GetMethod(method).Invoke(Nothing, args)
-    End Function
-
-    ''' <summary>A Friend control or table of a form (WithEvents fields are properties).</summary>
-    Private Shared Function Member(owner As Object, name As String) As Object
-        Const flags As Reflection.BindingFlags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic
-        Dim p = owner.GetType().GetProperty(name, flags)
-        Return If(p IsNot Nothing, p.GetValue(owner), owner.GetType().GetField(name, flags).GetValue(owner))
-    End Function
-
-    ''' <summary>Answers the modal dialogs a handler opens: a file dialog gets fileName and its
-    ''' Save/Open button, a message box is closed (No).</summary>
-    Private Shared Function Answering(fileName As String) As Timer
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick, Sub()
-                               For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
-                                   If Not f.Modal Then Continue For
-                                   Dim name = f.Controls.OfType(Of ComboBox)().FirstOrDefault(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
-                                   If name Is Nothing Then
-                                       f.DialogResult = DialogResult.No
-                                   Else
-                                       name.Text = fileName
-                                       f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Save" OrElse b.Text = "Open").PerformClick()
-                                   End If
-                               Next
-                           End Sub
-        t.Start()
-        Return t
-    End Function
-
-    Private Shared Function TempDir() As String
-        Dim dir As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))
-        Directory.CreateDirectory(dir)
-        Return dir
-    End Function
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        SetSetting("Main_Form", saved(0))
-        SetSetting("EDIT_MODE", saved(1))
-        SetSetting("Output_Directory", saved(2))
-    End Sub
+    Inherits KeepsProgramState
 
     <Fact>
     Public Sub Ini_EcrireINI_IsReadBackByLireINI_AMissingKeyReadsError()
@@ -79,16 +25,15 @@ Public Class ModulesTests
 
     <Fact>
     Public Sub Countries_ExportMenus_WriteTheCountriesAsTxtAndCsv()
-        Dim dir As String = TempDir()
-        Using main As New PROEVOEditeur2013.Main_2013_Form, form As New PROEVOEditeur2013.Countries_2013_Form
-            SetSetting("Main_Form", main)
+        Dim dir As String = TempFolder()
+        Using main = StartMain(), form As New PROEVOEditeur2013.Countries_2013_Form
             SetSetting("Output_Directory", dir)
             Dim table As DataTable = CType(Member(main, "Table_Nationalites_2013"), DataTable)
             table.Rows.Clear()
             Dim row As DataRow = table.NewRow()
             row("ID") = 7 : row("Name_English") = "France" : row("Name_French") = "La France"
             table.Rows.Add(row)
-            Using Answering("")
+            Using Answering(DialogResult.No, Nothing, "")
                 Member(form, "CountriesAstxtFileToolStripMenuItem").PerformClick()
                 Member(form, "CountriesAscsvFileToolStripMenuItem").PerformClick()
             End Using
@@ -103,8 +48,7 @@ Public Class ModulesTests
 
     <Fact>
     Public Sub Boots_AcceptAfterRename_WritesTheNameIntoTheTableAndList()
-        Using main As New PROEVOEditeur2013.Main_2013_Form
-            SetSetting("Main_Form", main)
+        Using main = StartMain()
             SetSetting("EDIT_MODE", "KITSERVER_MODE")
             Dim table As DataTable = CType(Member(main, "Table_Boots_2013"), DataTable)
             table.Rows.Clear()
@@ -131,18 +75,18 @@ Public Class ModulesTests
             plain(i) = CByte(i Mod 253)
         Next
         Buffer.BlockCopy(BitConverter.GetBytes(100US), 0, plain, 396, 2)
-        Dim file As String = Path.Combine(TempDir(), "EDIT.bin")
+        Dim file As String = Path.Combine(TempFolder(), "EDIT.bin")
         Dim data As Byte() = CType(plain.Clone(), Byte())
         Load_Option_File._encrypt(data, data.Length)
         IO.File.WriteAllBytes(file, data)
         Using form As New PROEVOEditeur2013.Checksum_2013
             form.Show()
-            Using Answering(file)
+            Using Answering(DialogResult.No, Nothing, file)
                 Member(form, "BtnLoad_File").PerformClick()
             End Using
             Assert.Equal("1.00", CStr(Member(form, "TextBox2").Text))
             Member(form, "ComboBox1").SelectedItem = "3.00"
-            Using Answering("")
+            Using Answering(DialogResult.No, Nothing, "")
                 Member(form, "Button_Save").PerformClick()
             End Using
         End Using
@@ -154,7 +98,7 @@ Public Class ModulesTests
 
     <Fact>
     Public Sub Leagues_ExportPng_SavesTheShownEmblem()
-        Dim file As String = Path.Combine(TempDir(), "emblem.png")
+        Dim file As String = Path.Combine(TempFolder(), "emblem.png")
         Using form As New PROEVOEditeur2013.Leagues_2013_Form, emblem As New Bitmap(16, 8)
             emblem.SetPixel(3, 2, Color.Red)
             Dim stream As New MemoryStream()
@@ -163,7 +107,7 @@ Public Class ModulesTests
             form.Stream_League_Emblem = stream
             Dim button As ToolStripButton = CType(Member(form, "ToolStripButton_Export_PNG"), ToolStripButton)
             button.Enabled = True
-            Using Answering(file)
+            Using Answering(DialogResult.No, Nothing, file)
                 button.PerformClick()
             End Using
         End Using

@@ -7,33 +7,13 @@ Imports Xunit
 ' kits relink, the boots expansion and the players generator. Controls and modules are Friend,
 ' hence the reflection.
 Public Class OtherFormsTests
-
-    Private Const Flags As BindingFlags = BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic
-
-    Private Shared Function Member(ByVal owner As Object, ByVal name As String) As Object
-        Dim p As PropertyInfo = owner.GetType().GetProperty(name, Flags)
-        Return If(p IsNot Nothing, p.GetValue(owner), owner.GetType().GetField(name, Flags).GetValue(owner))
-    End Function
-
-    Private Shared Function ModuleField(ByVal moduleName As String, ByVal name As String) As FieldInfo
-        Return GetType(PROEVOEditeur2013.Main_2013_Form).Assembly.GetType("PROEVOEditeur2013." & moduleName, True).GetField(name)
-    End Function
-
-    Private Shared Function AddRow(ByVal table As DataTable, ByVal ParamArray values() As Object) As DataRow
-        Dim row As DataRow = table.NewRow()
-        For i As Integer = 0 To values.Length - 1 Step 2
-            row(CStr(values(i))) = values(i + 1)
-        Next
-        table.Rows.Add(row)
-        Return row
-    End Function
+    Inherits KeepsProgramState
 
     <Fact>
     Public Sub FaceRelink_ShowsTheLinkedPlayerOnHisSlotAndLeavesTheOthersFree()
-        Using main As New PROEVOEditeur2013.Main_2013_Form
-            ModuleField("Parametres_Generaux", "Main_Form").SetValue(Nothing, main)
+        Using main = StartMain()
             Dim faces = CType(Member(main, "Table_Faces"), DataTable)
-            Dim slots = CInt(ModuleField("Parametres_2013", "NB_Faces_2013").GetValue(Nothing)) + CInt(ModuleField("Parametres_2013", "NB_ExtraFaces_2013").GetValue(Nothing))
+            Dim slots = CInt(ModuleValue("Parametres_2013", "NB_Faces_2013")) + CInt(ModuleValue("Parametres_2013", "NB_ExtraFaces_2013"))
             For i As Integer = 0 To slots - 1
                 AddRow(faces, "Index", i, "SlotFace", i, "SlotHair", i)
             Next
@@ -55,11 +35,10 @@ Public Class OtherFormsTests
 
     <Fact>
     Public Sub KitsRelink_ListsTeamsOnTheirSlotsAndLinksAMappedTeamToAnother()
-        Using main As New PROEVOEditeur2013.Main_2013_Form
-            ModuleField("Parametres_Generaux", "Main_Form").SetValue(Nothing, main)
-            ModuleField("ModuleBase", "Current_Team_Index").SetValue(Nothing, 0)
+        Using main = StartMain()
+            SetModuleValue("ModuleBase", "Current_Team_Index", 0)
             Dim teams = CType(Member(main, "Table_Teams_2013"), DataTable)
-            Dim count = CInt(ModuleField("Parametres_2013", "NB_Teams_DB_2013").GetValue(Nothing))
+            Dim count = CInt(ModuleValue("Parametres_2013", "NB_Teams_DB_2013"))
             ' Two teams share base slot 3, one uses extra slot 5, the others are not relinked.
             For i As Integer = 0 To count - 1
                 Dim active As Integer = If(i < 2, 0, If(i = 2, 1, 255))
@@ -91,7 +70,7 @@ Public Class OtherFormsTests
 
     <Fact>
     Public Sub ExpandBoots_AddsCopiesOfTheFirstBootToBlockZeroAndSavesTheFile()
-        Dim size = CInt(ModuleField("Parametres_2011", "Data_Boots_Lenght").GetValue(Nothing))
+        Dim size = CInt(ModuleValue("Parametres_2011", "Data_Boots_Lenght"))
         ' One block of two boots at offset 20: count at 0, offset at 8 and length at 12.
         Dim src(20 + 2 * size - 1) As Byte
         src(0) = 1
@@ -101,9 +80,9 @@ Public Class OtherFormsTests
         Dim first(size - 1) As Byte
         Buffer.BlockCopy(src, 20, first, 0, size)
         Dim path = IO.Path.GetTempFileName()
-        ModuleField("ModuleBase", "src_Boots").SetValue(Nothing, src)
-        CType(ModuleField("Parametres_2012", "boots_OF2012").GetValue(Nothing), Byte()())(0) = first
-        ModuleField("Parametres_Generaux", "Path_Boots_Data_DB").SetValue(Nothing, path)
+        SetModuleValue("ModuleBase", "src_Boots", src)
+        CType(ModuleValue("Parametres_2012", "boots_OF2012"), Byte()())(0) = first
+        SetModuleValue("Parametres_Generaux", "Path_Boots_Data_DB", path)
 
         Using expand As New PROEVOEditeur2013.Expand_Boots
             expand.Expand_Boots_DB(4)
@@ -119,8 +98,7 @@ Public Class OtherFormsTests
 
     <Fact>
     Public Sub AddPlayersManager_GivesTheFreeSlotsFollowingIdsFromTheFirstOne()
-        Using main As New PROEVOEditeur2013.Main_2013_Form
-            ModuleField("Parametres_Generaux", "Main_Form").SetValue(Nothing, main)
+        Using main = StartMain()
             Dim players = CType(Member(main, "Table_Players_2013"), DataTable)
             AddRow(players, "Index", 0, "PlayerID", 10UI, "Nom", "Zidane")
             AddRow(players, "Index", 1, "PlayerID", 4294967295UI, "Nom", " ")

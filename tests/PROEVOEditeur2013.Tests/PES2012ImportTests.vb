@@ -5,19 +5,14 @@ Imports Xunit
 ' 001_PROEVOEditeur2013. The program's modules and most of the main form's tables are Friend, hence
 ' the reflection.
 Public Class PES2012ImportTests
-
-    Private Shared ReadOnly Program As Assembly = GetType(Global.PROEVOEditeur2013.Main_2013_Form).Assembly
-
-    Private Shared Function ModuleField(ByVal moduleName As String, ByVal field As String) As FieldInfo
-        Return Program.GetType("PROEVOEditeur2013." & moduleName).GetField(field)
-    End Function
+    Inherits KeepsProgramState
 
     Private Shared Function Int(ByVal field As String) As Integer
-        Return CInt(ModuleField("Parametres_2012", field).GetValue(Nothing))
+        Return CInt(ModuleValue("Parametres_2012", field))
     End Function
 
     Private Shared Function Table(ByVal form As Object, ByVal name As String) As DataTable
-        Return CType(form.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic).GetValue(form), DataTable)
+        Return CType(Member(form, name), DataTable)
     End Function
 
     <Fact>
@@ -46,8 +41,7 @@ Public Class PES2012ImportTests
         Text.Encoding.UTF8.GetBytes("Marsilia", 0, 8, plain, formation + &H55A)
         Global.PES2013Lib.Load_Option_File._encrypt(plain, plain.Length)
 
-        Dim dir As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
-        IO.Directory.CreateDirectory(dir)
+        Dim dir As String = TempFolder()
         Try
             Dim path As String = IO.Path.Combine(dir, "EDIT.bin")
             IO.File.WriteAllBytes(path, plain)
@@ -56,13 +50,12 @@ Public Class PES2012ImportTests
             IO.File.WriteAllLines(ids, {"Index;ID;Name;Real_Name", "0;113;OM;Olympique de Marseille"})
             Dim nations As String = IO.Path.Combine(dir, "nations.cfg")
             IO.File.WriteAllLines(nations, Enumerable.Range(0, Int("NB_Nationalities_DB_2012")).Select(Function(i) i & New String(";"c, 22)))
-            ModuleField("Parametres_2012", "Path_ID_Teams_2012_cfg").SetValue(Nothing, ids)
-            ModuleField("Parametres_2012", "Path_Nationalities_2012_cfg").SetValue(Nothing, nations)
-            Dim form As New Global.PROEVOEditeur2013.Main_2013_Form()
-            ModuleField("Parametres_Generaux", "Main_Form").SetValue(Nothing, form)
-            ModuleField("Parametres_Generaux", "MyLog").SetValue(Nothing, New Global.PROEVOEditeur2013.cLog(False, dir))
+            SetModuleValue("Parametres_2012", "Path_ID_Teams_2012_cfg", ids)
+            SetModuleValue("Parametres_2012", "Path_Nationalities_2012_cfg", nations)
+            Dim form = StartMain()
+            SetSetting("MyLog", New Global.PROEVOEditeur2013.cLog(False, dir))
             ' Charger_OF2_2012 reads the DLC version from src, the option file being edited.
-            ModuleField("ModuleBase", "src").SetValue(Nothing, New Byte(800) {})
+            SetModuleValue("ModuleBase", "src", New Byte(800) {})
 
             Program.GetType("PROEVOEditeur2013.PES2012_OF2").GetMethod("Charger_OF2_2012").Invoke(Nothing, {path})
 

@@ -7,40 +7,10 @@ Imports Xunit
 ' and an OF2 whose team 0 holds players 21 and 22. The program's modules are Friend, hence the
 ' reflection.
 Public Class TransfersFormTests
-
-    Private Shared ReadOnly Prog As Assembly = GetType(PROEVOEditeur2013.Transfers_2013_Form).Assembly
-
-    Private Shared Function Setting(modul As String, name As String) As FieldInfo
-        Return Prog.GetType("PROEVOEditeur2013." & modul, True).GetField(name)
-    End Function
+    Inherits KeepsProgramState
 
     Private Shared Sub Call_(form As Object, name As String, ParamArray args() As Object)
         form.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form, args)
-    End Sub
-
-    ' The forms' controls and tables are Friend.
-    Private Shared Function Get_(form As Object, name As String) As Object
-        Dim flags = BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.Instance
-        Dim p = form.GetType().GetProperty(name, flags)
-        Return If(p IsNot Nothing, p.GetValue(form), form.GetType().GetField(name, flags).GetValue(form))
-    End Function
-
-    ' Adds a row whose cells hold the empty value of their type, then the given column/value pairs.
-    Private Shared Sub Row(table As DataTable, ParamArray values() As Object)
-        Dim r As DataRow = table.NewRow()
-        For Each c As DataColumn In table.Columns
-            If c.DataType Is GetType(String) Then
-                r(c) = ""
-            ElseIf c.DataType Is GetType(Boolean) Then
-                r(c) = False
-            ElseIf c.DataType.IsPrimitive Then
-                r(c) = Convert.ChangeType(0, c.DataType)
-            End If
-        Next
-        For i As Integer = 0 To values.Length - 1 Step 2
-            r(CStr(values(i))) = values(i + 1)
-        Next
-        table.Rows.Add(r)
     End Sub
 
     Private Shared Function Roster(ParamArray ids() As Integer) As Byte()
@@ -52,43 +22,42 @@ Public Class TransfersFormTests
     End Function
 
     Private Shared Function Table(main As Object, name As String) As DataTable
-        Return CType(Get_(main, name), DataTable)
+        Return CType(Member(main, name), DataTable)
     End Function
 
     Private Shared Function Loaded() As PROEVOEditeur2013.Main_2013_Form
-        Dim main As New PROEVOEditeur2013.Main_2013_Form
-        Setting("Parametres_Generaux", "Main_Form").SetValue(Nothing, main)
-        Setting("Parametres_Generaux", "EDIT_MODE").SetValue(Nothing, "OF_MODE")
-        Setting("ModuleBase", "Calibri_FF").SetValue(Nothing, Drawing.FontFamily.GenericSansSerif)
-        Row(Table(main, "Table_Nationalites_2013"), "ID", 0, "Index", 0, "Name_English", "Nowhere")
+        Dim main = StartMain()
+        SetSetting("EDIT_MODE", "OF_MODE")
+        SetModuleValue("ModuleBase", "Calibri_FF", Drawing.FontFamily.GenericSansSerif)
+        AddRow(Table(main, "Table_Nationalites_2013"), "ID", 0, "Index", 0, "Name_English", "Nowhere")
         For i As Integer = 0 To 8
-            Row(Table(main, "Table_Players_2013"), "Index", i, "PlayerID", If(i = 0, 0, 10 + i), "Nom", If(i > 4, "[Added Player]", "Player " & i), "PositionEnregistree", "CF")
+            AddRow(Table(main, "Table_Players_2013"), "Index", i, "PlayerID", If(i = 0, 0, 10 + i), "Nom", If(i > 4, "[Added Player]", "Player " & i), "PositionEnregistree", "CF")
         Next
         For i As Integer = 0 To 2
-            Row(Table(main, "Table_Players_2013_OF2"), "Index", i, "PlayerID", If(i = 0, 0, 20 + i), "Nom", If(i = 0, "", "Import " & i), "PositionEnregistree", "GK")
+            AddRow(Table(main, "Table_Players_2013_OF2"), "Index", i, "PlayerID", If(i = 0, 0, 20 + i), "Nom", If(i = 0, "", "Import " & i), "PositionEnregistree", "GK")
         Next
-        For t As Integer = 0 To CInt(Setting("Parametres_2013", "NB_Max_Teams_OF_2013").GetValue(Nothing)) - 1
-            Row(Table(main, "Table_Teams_2013"), "Index", t, "ID", 100 + t, "Order_Base", t, "Teamname1", "Team " & t)
-            Row(Table(main, "Table_Teams_2013_OF2"), "Index", t, "ID", 100 + t, "Order_Base", t, "Teamname1", "OF2 Team " & t)
+        For t As Integer = 0 To CInt(ModuleValue("Parametres_2013", "NB_Max_Teams_OF_2013")) - 1
+            AddRow(Table(main, "Table_Teams_2013"), "Index", t, "ID", 100 + t, "Order_Base", t, "Teamname1", "Team " & t)
+            AddRow(Table(main, "Table_Teams_2013_OF2"), "Index", t, "ID", 100 + t, "Order_Base", t, "Teamname1", "OF2 Team " & t)
         Next
-        Row(Table(main, "Table_Rosters_2013"), "ID", 100, "Index", 0)
-        Row(Table(main, "Table_Rosters_2013"), "ID", 101, "Index", 1)
-        Row(Table(main, "Table_Rosters_2013_OF2"), "ID", 100, "Index", 0)
-        Dim rosters = CType(Setting("Parametres_2013", "rosters_OF2013").GetValue(Nothing), Byte()())
+        AddRow(Table(main, "Table_Rosters_2013"), "ID", 100, "Index", 0)
+        AddRow(Table(main, "Table_Rosters_2013"), "ID", 101, "Index", 1)
+        AddRow(Table(main, "Table_Rosters_2013_OF2"), "ID", 100, "Index", 0)
+        Dim rosters = CType(ModuleValue("Parametres_2013", "rosters_OF2013"), Byte()())
         rosters(0) = Roster(11, 12) : rosters(1) = Roster(13, 14)
-        CType(Setting("Parametres_2013", "rosters_OF2_2013").GetValue(Nothing), Byte()())(0) = Roster(21, 22)
+        CType(ModuleValue("Parametres_2013", "rosters_OF2_2013"), Byte()())(0) = Roster(21, 22)
         For Each n In {"numbers_OF2013", "numbers_OF2_2013"}
-            Dim numbers = CType(Setting("Parametres_2013", n).GetValue(Nothing), Byte()())
+            Dim numbers = CType(ModuleValue("Parametres_2013", n), Byte()())
             numbers(0) = Enumerable.Repeat(CByte(255), 32).ToArray()
             numbers(1) = Enumerable.Repeat(CByte(255), 32).ToArray()
         Next
-        Setting("Parametres_2013", "Rosters_Numbers_Data_OF2013").SetValue(Nothing, New Byte(4 + 2 * 164 - 1) {})
-        Prog.GetType("PROEVOEditeur2013.PES2013_OF2", True).GetMethod("Remplir_Tables_Formations_OF2013").Invoke(Nothing, Nothing)
+        SetModuleValue("Parametres_2013", "Rosters_Numbers_Data_OF2013", New Byte(4 + 2 * 164 - 1) {})
+        Program.GetType("PROEVOEditeur2013.PES2013_OF2", True).GetMethod("Remplir_Tables_Formations_OF2013").Invoke(Nothing, Nothing)
         Return main
     End Function
 
     Private Shared Function RosterIDs(index As Integer) As Integer()
-        Dim r = CType(Setting("Parametres_2013", "rosters_OF2013").GetValue(Nothing), Byte()())(index)
+        Dim r = CType(ModuleValue("Parametres_2013", "rosters_OF2013"), Byte()())(index)
         Return {BitConverter.ToInt32(r, 0), BitConverter.ToInt32(r, 4)}
     End Function
 
@@ -96,8 +65,8 @@ Public Class TransfersFormTests
     Public Sub DragFromTeam1OntoTeam2_ExchangesThePlayersInTheRosters()
         Using main = Loaded(), form As New PROEVOEditeur2013.Transfers_2013_Form
             form.Show()
-            Dim team1 = CType(Get_(form, "ListView1"), ListView), team2 = CType(Get_(form, "ListView2"), ListView)
-            CType(Get_(form, "ComboLST2"), ComboBox).SelectedIndex = 1
+            Dim team1 = CType(Member(form, "ListView1"), ListView), team2 = CType(Member(form, "ListView2"), ListView)
+            CType(Member(form, "ComboLST2"), ComboBox).SelectedIndex = 1
             Assert.Equal("Player 3", team2.Items(0).SubItems(2).Text)
             team2.Items(0).Selected = True
             team1.Focus()
@@ -114,9 +83,9 @@ Public Class TransfersFormTests
     Public Sub OF2TeamImport_PutsItsPlayersIntoFreePlayersOfTheTeam()
         Using main = Loaded(), form As New PROEVOEditeur2013.Transfers_2013_Form
             form.Show()
-            CType(Get_(form, "ComboBox1_OF2013"), ComboBox).SelectedIndex = 3
-            CType(Get_(form, "ComboSelec_OF2013"), ComboBox).SelectedIndex = 0
-            Assert.Equal(2, CType(Get_(form, "ListPlayers_OF2013"), ListView).Items.Count)
+            CType(Member(form, "ComboBox1_OF2013"), ComboBox).SelectedIndex = 3
+            CType(Member(form, "ComboSelec_OF2013"), ComboBox).SelectedIndex = 0
+            Assert.Equal(2, CType(Member(form, "ListPlayers_OF2013"), ListView).Items.Count)
             ' The import button's single-team path, without its message box.
             Call_(form, "ChargerTeamdansTableFormationTMPOF1_2013", 0)
             Call_(form, "ChargerTeamdansTableFormationTMP_OF2_2013", 0)
