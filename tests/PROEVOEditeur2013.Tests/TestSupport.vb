@@ -3,8 +3,9 @@ Imports System.Reflection
 Imports System.Windows.Forms
 
 ' What the test classes share. The program's modules, controls and tables are Friend, hence the
-' reflection; the boxes and file dialogs a job opens are answered by a timer. The whole suite runs
-' in one process, so a class that drives the program inherits KeepsProgramState.
+' reflection; the boxes and file dialogs a job opens are answered by a timer. The tests of a class
+' share one process and the program's globals, so a class that drives the program inherits
+' KeepsProgramState.
 Friend Module TestSupport
 
     Friend ReadOnly Program As Assembly = GetType(PROEVOEditeur2013.Main_2013_Form).Assembly
