@@ -13,6 +13,8 @@ Partial Public Class Main_2013_Form
 
         Main_Form = Me
         MyLog = New cLog()
+        ' The font of the transfers player lists; another family stands in where Calibri is missing.
+        Calibri_FF = New Font("Calibri", 9).FontFamily
 
         ' Without PEES.ini the defaults of Parametres_Generaux stay in force.
         If File.Exists(File_PEES_INI) Then Load_Parametres()
@@ -32,6 +34,7 @@ Partial Public Class Main_2013_Form
             french()
         End If
 
+        LireIDTeams_2013()
         Charger_Skills_2013()
         Charger_Abilities_2013()
         Charger_Positions_2013()
@@ -44,6 +47,16 @@ Partial Public Class Main_2013_Form
             OptionFileKitserverFilesToolStripMenuItem_Click(sender, e)
         End If
 
+    End Sub
+
+    ''' <summary>
+    ''' The profile picked in the status strip becomes the selected profile and is loaded, as the
+    ''' Options' Load button does. Clearing the list leaves no item and loads nothing.
+    ''' </summary>
+    Private Sub ToolStripComboBox_Profiles_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ToolStripComboBox_Profiles.SelectedIndexChanged
+        If ToolStripComboBox_Profiles.SelectedItem Is Nothing Then Exit Sub
+        Selected_Profil_Name = ToolStripComboBox_Profiles.SelectedItem
+        Load_Profil(Selected_Profil_Name)
     End Sub
 
 #End Region
@@ -116,6 +129,12 @@ Partial Public Class Main_2013_Form
 
     Private Sub AboutToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AboutToolStripMenuItem.Click
         MessageBox.Show(Me.Text & vbCrLf & "Version : " & Editor_Version & Suffix_Version & vbCrLf & Editor_Copyright, "About P.E.E.S.", MessageBoxButtons.OK, MessageBoxIcon.Information)
+    End Sub
+
+    ''' <summary>
+    ''' Nothing in the program calls BackgroundWorker2.RunWorkerAsync, so there is no work for it.
+    ''' </summary>
+    Private Sub BackgroundWorker2_DoWork(sender As Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker2.DoWork
     End Sub
 
 #End Region

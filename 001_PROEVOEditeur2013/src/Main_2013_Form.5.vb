@@ -237,7 +237,7 @@ Partial Public Class Main_2013_Form
         '
         'TableFormationTmp_2013
         '
-        Me.TableFormationTmp_2013.Columns.AddRange(New System.Data.DataColumn() {Me.DataColumn4055, Me.DataColumn4056, Me.DataColumn4057, Me.DataColumn4058, Me.DataColumn4059, Me.DataColumn4060, Me.DataColumn4061, Me.DataColumn4062, Me.DataColumn4063, Me.DataColumn4064, Me.DataColumn4065, Me.DataColumn4066, Me.DataColumn4067, Me.DataColumn4068, Me.DataColumn4069, Me.DataColumn4096, Me.DataColumn4099, Me.DataColumn4100, Me.DataColumn4070, Me.DataColumn4071, Me.DataColumn4072})
+        Me.TableFormationTmp_2013.Columns.AddRange(New System.Data.DataColumn() {Me.DataColumn4055, Me.DataColumn4056, Me.DataColumn4057, Me.DataColumn4058, Me.DataColumn4059, Me.DataColumn4060, Me.DataColumn4061, Me.DataColumn4062, Me.DataColumn4063, Me.DataColumn4064, Me.DataColumn4065, Me.DataColumn4066, Me.DataColumn4067, Me.DataColumn4068, Me.DataColumn4069, Me.DataColumn4096, Me.DataColumn4099, Me.DataColumn4100, Me.DataColumn4070, Me.DataColumn4071, Me.DataColumn4072, New System.Data.DataColumn("PlayerSupport", GetType(Short)), New System.Data.DataColumn("SupportRange", GetType(Short)), New System.Data.DataColumn("PositionSwitch", GetType(Short)), New System.Data.DataColumn("AttackingStyle", GetType(Short)), New System.Data.DataColumn("Pressing", GetType(Short)), New System.Data.DataColumn("DefensiveLine", GetType(Short)), New System.Data.DataColumn("Compactness", GetType(Short))})
         Me.TableFormationTmp_2013.TableName = "TableFormationTmp_2013"
         '
         'DataColumn4055

@@ -296,6 +296,14 @@ Partial Public Class Teams_2013_Form
             ' only.
             Main_Form.TableFormationTmp_2013.Rows(0).Item("RelinkID") = form13_DB.TeamID
             Main_Form.TableFormationTmp_2013.Rows(0).Item("ActivCL") = form13_DB.IDActiv
+            ' The first tactic's seven values, which Global Editing's team style edit changes.
+            Main_Form.TableFormationTmp_2013.Rows(0).Item("PlayerSupport") = form13_DB.Player_Support_PT1
+            Main_Form.TableFormationTmp_2013.Rows(0).Item("SupportRange") = form13_DB.Support_Range_PT1
+            Main_Form.TableFormationTmp_2013.Rows(0).Item("PositionSwitch") = form13_DB.Position_Switch_PT1
+            Main_Form.TableFormationTmp_2013.Rows(0).Item("AttackingStyle") = form13_DB.Attacking_Style_PT1
+            Main_Form.TableFormationTmp_2013.Rows(0).Item("Pressing") = form13_DB.Pressing_PT1
+            Main_Form.TableFormationTmp_2013.Rows(0).Item("DefensiveLine") = form13_DB.Defensive_Line_PT1
+            Main_Form.TableFormationTmp_2013.Rows(0).Item("Compactness") = form13_DB.Compactness_PT1
 
             ' The PT1 X column is filled from the record's Y fields and the Y column from its X
             ' fields. Keep both blocks in step if either changes. Only rows 1 to 10 get

@@ -56,6 +56,14 @@ Partial Public Class Teams_2013_Form
             ' row 0. The other rows' cells in these columns are not touched here.
             Parametres_Generaux.Main_Form.TableFormationTmp_2013.Rows(0).Item("RelinkID") = form13_OF.IDTeam
             Parametres_Generaux.Main_Form.TableFormationTmp_2013.Rows(0).Item("ActivCL") = form13_OF.IDActiv
+            ' The first tactic's seven values, which Global Editing's team style edit changes.
+            Parametres_Generaux.Main_Form.TableFormationTmp_2013.Rows(0).Item("PlayerSupport") = form13_OF.Player_Support_PT1
+            Parametres_Generaux.Main_Form.TableFormationTmp_2013.Rows(0).Item("SupportRange") = form13_OF.Support_Range_PT1
+            Parametres_Generaux.Main_Form.TableFormationTmp_2013.Rows(0).Item("PositionSwitch") = form13_OF.Position_Switch_PT1
+            Parametres_Generaux.Main_Form.TableFormationTmp_2013.Rows(0).Item("AttackingStyle") = form13_OF.Attacking_Style_PT1
+            Parametres_Generaux.Main_Form.TableFormationTmp_2013.Rows(0).Item("Pressing") = form13_OF.Pressing_PT1
+            Parametres_Generaux.Main_Form.TableFormationTmp_2013.Rows(0).Item("DefensiveLine") = form13_OF.Defensive_Line_PT1
+            Parametres_Generaux.Main_Form.TableFormationTmp_2013.Rows(0).Item("Compactness") = form13_OF.Compactness_PT1
             ' Squad order fills all 32 rows: Po1 goes to row 0 and Po32 to row 31.
             Parametres_Generaux.Main_Form.TableFormationTmp_2013.Rows(0).Item("PlayerOrder") = form13_OF.Po1
 

@@ -26,4 +26,21 @@ Public Class MainFormTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ProfilePickedInTheStatusStrip_IsLoaded()
+        Dim folder As String = TempFolder() & IO.Path.DirectorySeparatorChar
+        SetSetting("Path_Profils_Folder", folder)
+        CallModule("Parametres_Generaux", "Clear_Values_Profile")
+        SetSetting("Path_OF", "/games/save/EDIT.bin")
+        CallModule("Parametres_Generaux", "Save_Profil", "Derby")
+        CallModule("Parametres_Generaux", "Clear_Values_Profile")
+        Using main As New PROEVOEditeur2013.Main_2013_Form
+            main.Show()
+            Dim profiles = CType(main.Controls.OfType(Of StatusStrip)().First().Items("ToolStripComboBox_Profiles"), ToolStripComboBox)
+            profiles.SelectedItem = "Derby"
+            Assert.Equal({"Derby", "/games/save/EDIT.bin"}, {Setting("Selected_Profil_Name"), Setting("Path_OF")})
+        End Using
+        IO.Directory.Delete(folder, True)
+    End Sub
+
 End Class

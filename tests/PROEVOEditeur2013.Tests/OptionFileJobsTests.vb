@@ -18,18 +18,20 @@ Public Class OptionFileJobsTests
         Return CType(Member(main, "Table_Players_2013"), DataTable)
     End Function
 
-    ' An option file with player 1 "Dupont" in the first player record and team 1 "Olympique" in
-    ' the first team records, encrypted as the game keeps it, and the cfg lists the load reads.
+    ' An option file with player 1 "Dupont" in the first player record, teams 1 "Olympique", 2, 3...
+    ' in the team records and team 1 in the first roster record, encrypted as the game keeps it, and the cfg lists the load reads.
     Private Shared Function Build_Option_File(ByVal folder As String) As String
         Dim src(P("OF_Lenght_2013") - 1) As Byte
         Dim player As New Player13 With {.playerData = New Byte(P("Data_Players_Lenght_2013") - 1) {}}
         player.PlayedID = 1
         player.PlayerName = "Dupont"
         Buffer.BlockCopy(player.playerData, 0, src, P("Offset_OF_Players_2013"), player.playerData.Length)
-        Dim team As New Team13 With {.TeamByte = New Byte(P("Data_TeamNames_Lenght_2013") - 1) {}}
-        team.TeamName = "Olympique"
-        team.IDTeam = 1
-        Buffer.BlockCopy(team.teamData, 0, src, P("Offset_OF_TeamsNames_2013"), team.teamData.Length)
+        For i As Integer = 0 To P("NB_Max_Teams_OF_2013") - 1
+            Dim team As New Team13 With {.TeamByte = New Byte(P("Data_TeamNames_Lenght_2013") - 1) {}}
+            team.TeamName = If(i = 0, "Olympique", "Team " & i)
+            team.IDTeam = i + 1
+            Buffer.BlockCopy(team.teamData, 0, src, P("Offset_OF_TeamsNames_2013") + i * team.teamData.Length, team.teamData.Length)
+        Next
         Dim roster As New Rosters_Numbers13 With {.Rosters_NumbersData = New Byte(P("Data_Rosters_Numbers_Lenght_2013") - 1) {}}
         roster.IDTeam = 1
         Buffer.BlockCopy(roster.Rosters_NumbersData, 0, src, P("Offset_OF_Rosters_Numbers_2013"), roster.Rosters_NumbersData.Length)
@@ -134,6 +136,22 @@ Public Class OptionFileJobsTests
         End Using
         Assert.True(File.ReadAllBytes(IO.Path.Combine(dir, "data.zlib")).Length < data.Length)
         Assert.Equal(data, File.ReadAllBytes(IO.Path.Combine(dir, "back.bin")))
+    End Sub
+
+    <Fact>
+    Public Sub TeamsOfTheIdList_TakeTheirPlaceInTheBaseOrder_SoTheTransfersEditorListsThem()
+        Dim folder As String = TempFolder()
+        Dim list As String = IO.Path.Combine(folder, "PES2013_Teams.cfg")
+        File.WriteAllLines(list, {"# Index;ID;Teams Names;Real Names"}.Concat(Enumerable.Range(0, P("NB_Teams_DB_2013")).Select(Function(i) i & ";" & (i + 1) & ";Team " & i & ";")))
+        SetSetting("Path_ID_Teams_cfg", list)
+        Using main As New PROEVOEditeur2013.Main_2013_Form, t = Answering(DialogResult.OK, Nothing)
+            main.Show()
+            Open(main, Build_Option_File(folder))
+            Assert.Equal({0, 1}, CType(Member(main, "Table_Teams_2013"), DataTable).Rows.Cast(Of DataRow)().Take(2).Select(Function(r) CInt(r("Order_Base"))).ToArray())
+            CType(Member(main, "ToolStripButtonTransfert"), ToolStripButton).PerformClick()
+            Dim transfers = Assert.Single(main.MdiChildren.OfType(Of PROEVOEditeur2013.Transfers_2013_Form)())
+            Assert.Equal("Olympique", CType(Member(transfers, "ComboLST1"), ComboBox).Items(0))
+        End Using
     End Sub
 
 End Class

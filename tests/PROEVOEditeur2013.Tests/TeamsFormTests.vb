@@ -5,18 +5,11 @@ Imports PES2013Lib
 
 ' The teams editor on an option file that the test builds in src and that the program's own
 ' readers read: it lists the teams and shows one, an edited name and captain saved by the
-' option-file writers come back when the file is read again, and the teams list is exported.
-' Needs the test project to reference 001_PROEVOEditeur2013; modules and controls are Friend,
-' hence the reflection.
+' option-file writers come back when the file is read again, the teams list is exported, and
+' Global Editing's team style edit reaches the team's formation record. Modules and controls are
+' Friend, hence the reflection.
 Public Class TeamsFormTests
-
-    Private Shared ReadOnly Program As Assembly = GetType(PROEVOEditeur2013.Teams_2013_Form).Assembly
-    Private Const Flags As BindingFlags = BindingFlags.Instance Or BindingFlags.Static Or BindingFlags.Public Or BindingFlags.NonPublic
-
-    Private Shared Function Member(ByVal owner As Object, ByVal name As String) As Object
-        Dim p As PropertyInfo = owner.GetType().GetProperty(name, Flags)
-        Return If(p IsNot Nothing, p.GetValue(owner), owner.GetType().GetField(name, Flags).GetValue(owner))
-    End Function
+    Inherits KeepsProgramState
 
     Private Shared Function Setting(ByVal moduleName As String, ByVal name As String) As FieldInfo
         Return Program.GetType("PROEVOEditeur2013." & moduleName, True).GetField(name, Flags)
@@ -89,6 +82,28 @@ Public Class TeamsFormTests
                 Assert.Equal("Olympique de Marseille", CType(Member(form, "TextBox_ENG"), TextBox).Text)
                 Assert.Equal(5, CType(Member(form, "ComboBoxCap"), ComboBox).SelectedIndex)
             End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GlobalEditing_TeamStyle_SetsTheTacticsOfTheTeamsFormationRecord()
+        Using main As New PROEVOEditeur2013.Main_2013_Form, t = Answering(DialogResult.OK, Nothing)
+            main.Show()
+            Build_Option_File()
+            Read_Option_File(main)
+            Using teams As New PROEVOEditeur2013.Teams_2013_Form, form As New PROEVOEditeur2013.Global_Editing_2013_Form
+                teams.Show()
+                form.Show()
+                CType(Member(form, "ToolStripComboBox_Teams_Filter"), ToolStripComboBox).SelectedIndex = 1
+                CType(Member(form, "ComboBox_Team_Style"), ComboBox).SelectedIndex = 0
+                CType(Member(form, "ComboBox_Methode_Team_Style"), ComboBox).SelectedIndex = 2
+                CType(Member(form, "NumericUpDown_Team_Style"), NumericUpDown).Value = 10
+                CType(Member(form, "BtnStats6"), Button).PerformClick()
+            End Using
+            Dim formation As DataRow = CType(Member(main, "Table_Formations_2013"), DataTable).Rows(0)
+            Assert.Equal({10, 10}, {CInt(formation("Player_Support_PT1")), CInt(formation("Compactness_PT1"))})
+            Dim record As New Formation13_OF With {.formationData = CType(Setting("Parametres_2013", "formation_OF2013").GetValue(Nothing), Byte()())(0)}
+            Assert.Equal({10, 10}, {record.Player_Support_PT1, record.Compactness_PT1})
         End Using
     End Sub
 

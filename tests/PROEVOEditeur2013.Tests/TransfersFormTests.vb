@@ -26,9 +26,9 @@ Public Class TransfersFormTests
     End Function
 
     Private Shared Function Loaded() As PROEVOEditeur2013.Main_2013_Form
-        Dim main = StartMain()
+        Dim main As New PROEVOEditeur2013.Main_2013_Form
+        main.Show()
         SetSetting("EDIT_MODE", "OF_MODE")
-        SetModuleValue("ModuleBase", "Calibri_FF", Drawing.FontFamily.GenericSansSerif)
         AddRow(Table(main, "Table_Nationalites_2013"), "ID", 0, "Index", 0, "Name_English", "Nowhere")
         For i As Integer = 0 To 8
             AddRow(Table(main, "Table_Players_2013"), "Index", i, "PlayerID", If(i = 0, 0, 10 + i), "Nom", If(i > 4, "[Added Player]", "Player " & i), "PositionEnregistree", "CF")
