@@ -16,6 +16,32 @@ Partial Public Class PES_DB_2013_Form
     End Sub
 
     ''' <summary>
+    ''' Reads the database from its CSV (Path_Konami_Players_DB), laid out as Export writes it: a
+    ''' line of column names, then one line a player. An empty field stays empty.
+    ''' </summary>
+    Private Sub ImportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ImportToolStripMenuItem.Click
+        Main_Form.Table_PES_Database_2013.Clear()
+        Dim Lignes() As String = IO.File.ReadAllLines(Path_Konami_Players_DB, System.Text.Encoding.UTF8)
+        Dim Colonnes() As String = Split(Lignes(0), ";")
+        For a As Integer = 1 To Lignes.Length - 1
+            Dim tabl() As String = Split(Lignes(a), ";")
+            Dim row As DataRow = Main_Form.Table_PES_Database_2013.NewRow()
+            For c As Integer = 0 To Colonnes.Length - 1
+                If tabl(c) <> "" Then row(Colonnes(c)) = tabl(c)
+            Next
+            Main_Form.Table_PES_Database_2013.Rows.Add(row)
+        Next
+        ToolStripStatusLabelNumberPlayers.Text = Main_Form.Table_PES_Database_2013.Rows.Count & " players"
+    End Sub
+
+    ''' <summary>
+    ''' Writes the database back to its CSV (Path_Konami_Players_DB), sorted by ID.
+    ''' </summary>
+    Private Sub ExportToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExportToolStripMenuItem.Click
+        Export_Datatable_To_CSV(Main_Form.Table_PES_Database_2013, "ID", Path_Konami_Players_DB, ";", System.Text.Encoding.UTF8)
+    End Sub
+
+    ''' <summary>
     ''' Merges the players of the loaded option file (Table_Players_2013) into the database and
     ''' writes its CSV, with the merge of the game this editor is for.
     ''' </summary>

@@ -42,21 +42,23 @@ Public Class GlobalPesDbImgTests
     End Sub
 
     <Fact>
-    Public Sub PesDatabase_MergesTheLoadedPlayersIntoItsRowsAndWritesTheCsv()
+    Public Sub PesDatabase_ImportsItsCsv_MergesTheLoadedPlayersIntoItsRows_AndExportsIt()
         Dim dbDir As String = Path.Combine(Application.StartupPath, "Ressources", "DB")
-        Directory.CreateDirectory(dbDir)
         Dim csv As String = Path.Combine(dbDir, "Konami_Players_DB_2013_2.00.csv")
+        Dim master As String = Path.Combine(TempFolder(), "Konami_Players_DB.csv")
+        Dim versions As String = String.Concat(Enumerable.Repeat(";False", 27))
+        File.WriteAllLines(master, {File.ReadAllLines(Path.Combine(dbDir, "Konami_Players_DB.csv"))(0), "0;100;Old name;;;0;0;0;;False;0;" & versions, "1;200;Other;;;0;0;0;;False;0;" & versions})
+        SetSetting("Path_Konami_Players_DB", master)
         Using main As New PROEVOEditeur2013.Main_2013_Form, t = Answering(DialogResult.No, Nothing)
             main.Show()
             AddRow(Member(main, "Table_Nationalites_2013"), "ID", 12, "Name_English", "France")
             AddRow(Member(main, "Table_Players_2013"), "PlayerID", 100, "Nom", "Zidane", "Nationalite", 12, "Age", 30, "Taille", 185,
                    "Poids", 80, "Positionenregistree", "AMF")
             Dim db = CType(Member(main, "Table_PES_Database_2013"), DataTable)
-            AddRow(db, "ID", 100, "Name", "Old name", "Update", "0")
-            AddRow(db, "ID", 200, "Name", "Other", "Update", "0")
 
             Using form As New PROEVOEditeur2013.PES_DB_2013_Form
                 form.Show()
+                CType(Member(form, "ImportToolStripMenuItem"), ToolStripMenuItem).PerformClick()
                 CType(Member(form, "CurrentPlayersListToolStripMenuItem"), ToolStripMenuItem).PerformClick()
                 Assert.Equal("Zidane", CType(Member(form, "ListPlayer"), ListView).Items(0).SubItems(1).Text)
 
@@ -64,6 +66,10 @@ Public Class GlobalPesDbImgTests
                 Assert.Equal({"Zidane", "France", "AMF", "1", "True"}, {"Name", "Nationality", "Position", "Update", "PES2013_2.00"}.Select(Function(c) db.Rows(0)(c).ToString()).ToArray())
                 Assert.Equal({"Other", "0", "False"}, {"Name", "Update", "PES2013_2.00"}.Select(Function(c) db.Rows(1)(c).ToString()).ToArray())
                 Assert.Contains("0;100;Zidane;;France;30;185;80;AMF;False;1;", File.ReadAllText(csv))
+
+                CType(Member(form, "ExportToolStripMenuItem"), ToolStripMenuItem).PerformClick()
+                Assert.Contains("1;200;Other;", File.ReadAllLines(master)(2))
+                Assert.StartsWith("0;100;Zidane;", File.ReadAllLines(master)(1))
             End Using
         End Using
         File.Delete(csv)
