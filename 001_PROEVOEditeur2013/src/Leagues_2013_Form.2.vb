@@ -36,8 +36,8 @@ Partial Public Class Leagues_2013_Form
                 ' Only the DB combo is filled here, so the DB list must hold at least one entry
                 ' before SelectedIndex is set to 0.
                 Charger_Combobox_Leagues_DB()
-                ComboBox_Teams_In_OF.SelectedIndex = 0
-                ComboBox_Leagues_OF.SelectedIndex = 0
+                ComboBox_Teams_In_DB.SelectedIndex = 0
+                ComboBox_Leagues_DB.SelectedIndex = 0
                 ToolStripStatusLabelNumberLeagues.Text = Main_Form.Table_Leagues_DB.Rows.Count & "Leagues available in DB"
 #End Region
 #Region "KITSERVER_MODE"
@@ -52,8 +52,8 @@ Partial Public Class Leagues_2013_Form
                 TabControl_Leagues.SelectTab(1)
                 GroupControl6.Text = "Teams available in DB"
                 Charger_Combobox_Leagues_DB()
-                ComboBox_Teams_In_OF.SelectedIndex = 0
-                ComboBox_Leagues_OF.SelectedIndex = 0
+                ComboBox_Teams_In_DB.SelectedIndex = 0
+                ComboBox_Leagues_DB.SelectedIndex = 0
                 ToolStripStatusLabelNumberLeagues.Text = Main_Form.Table_Leagues_DB.Rows.Count & "Leagues available in DB"
 #End Region
 #Region "OF_KITSERVER_MODE"

@@ -135,8 +135,8 @@ Public Class DatabaseModeTests
         Assert.Equal(2, Table(main, "Table_Teams_Manager_2013").Rows.Count)
     End Sub
 
-    <Fact>
-    Public Sub GameFolder_LoadsSavesAndLoadsAgainWithTheEdits()
+    ' A game folder whose img\ holds the database archives.
+    Private Shared Function Game_Folder() As String
         Dim path As String = Folder()
         Dim files = Database()
         Dim dt03 As New Dictionary(Of Integer, Byte()) From {{P("Chants_DB_2013"), files(P("Chants_DB_2013"))}, {P("Callnames_DB_ENG_2013"), files(P("Callnames_DB_ENG_2013"))}}
@@ -145,6 +145,12 @@ Public Class DatabaseModeTests
         For Each name As String In {"dt05_f", "dt06", "dt07", "dt0b", "dt0c"}
             Write_Archive(path & "img/" & name & ".img", 1, New Dictionary(Of Integer, Byte()))
         Next
+        Return path
+    End Function
+
+    <Fact>
+    Public Sub GameFolder_LoadsSavesAndLoadsAgainWithTheEdits()
+        Dim path As String = Game_Folder()
         Dim texts As New List(Of String)
         Using main As New PROEVOEditeur2013.Main_2013_Form, t = Answering(DialogResult.OK, texts)
             main.Show()
@@ -157,6 +163,19 @@ Public Class DatabaseModeTests
             Assert_Loaded(main, "Zinedine Zidane", "Olympique Lyonnais", "Francia", "Copa Mundial", 240)
         End Using
         Assert.Contains("Database Saved !", texts)
+        Directory.Delete(path, True)
+    End Sub
+
+    <Fact>
+    Public Sub GameFolder_LeaguesEditorOpensOnTheDatabaseLeagues()
+        Dim path As String = Game_Folder()
+        Using main As New PROEVOEditeur2013.Main_2013_Form, t = Answering(DialogResult.OK, Nothing)
+            main.Show()
+            main.Charger_DB_Base_Game(path)
+            CType(Member(main, "ToolStripButton_Leagues"), ToolStripButton).PerformClick()
+            Dim leagues = Assert.Single(main.MdiChildren.OfType(Of PROEVOEditeur2013.Leagues_2013_Form)())
+            Assert.Equal(0, CType(Member(leagues, "ComboBox_Leagues_DB"), ComboBox).SelectedIndex)
+        End Using
         Directory.Delete(path, True)
     End Sub
 

@@ -636,6 +636,7 @@ Partial Public Class Main_2013_Form
         ToolStripButtonBoots.Enabled = True
         ToolStripButtonKitserver.Enabled = True
         ToolStripButtonGlobalEdit.Enabled = True
+        ToolStripButton_FIFA.Enabled = True
 
     End Sub
 
