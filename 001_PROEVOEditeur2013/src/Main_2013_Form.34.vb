@@ -25,16 +25,17 @@ Partial Public Class Main_2013_Form
             Next
         End If
 
+        ' Selecting the profile loads it; one missing from the list is loaded by name, which reports it.
         If Load_Profile Then
-            Load_Profil(Selected_Profil_Name)
             ToolStripComboBox_Profiles.SelectedItem = Selected_Profil_Name
+            If ToolStripComboBox_Profiles.SelectedItem Is Nothing Then Load_Profil(Selected_Profil_Name)
         End If
 
         If Language_Editor = "French" Then
             french()
         End If
 
-        LireIDTeams_2013()
+        LireIDTeams(Table_ID_Teams_2013, Path_ID_Teams_cfg)
         Charger_Skills_2013()
         Charger_Abilities_2013()
         Charger_Positions_2013()

@@ -461,29 +461,6 @@ Module ModuleBase
 
     End Function
 
-    ''' <summary>
-    ''' Fills Table_ID_Teams_2013 from the teams list (Path_ID_Teams_cfg, laid out as
-    ''' Export_Teams_List writes it), as LireIDTeams_OF2_2012 does for 2012. The first line is
-    ''' skipped; Index counts the data lines from 0.
-    ''' </summary>
-    Sub LireIDTeams_2013()
-
-        Parametres_Generaux.Main_Form.Table_ID_Teams_2013.Clear()
-
-        Dim Lignes() As String = File.ReadAllLines(Path_ID_Teams_cfg, System.Text.Encoding.Default)
-        For a As Integer = 1 To Lignes.Length - 1
-            Dim tabl() As String = Split(Lignes(a), ";")
-            Dim row As DataRow = Parametres_Generaux.Main_Form.Table_ID_Teams_2013.NewRow()
-            row("Index") = a - 1
-            row("Index_Team") = tabl(0)
-            row("ID") = tabl(1)
-            row("Name") = tabl(2)
-            row("Real_Name") = tabl(3)
-            Parametres_Generaux.Main_Form.Table_ID_Teams_2013.Rows.Add(row)
-        Next
-
-    End Sub
-
     Function Find_Index_IDTeam(ByVal ID_Team As Integer) As String
 
         Dim result As String

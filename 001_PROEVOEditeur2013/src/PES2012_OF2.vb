@@ -1033,16 +1033,9 @@ Module PES2012_OF2
 
     End Function
     ''' <summary>
-    ''' Fills the ID list from a semicolon-separated text file. The first line is skipped, and each
-    ''' other line must have at least four fields or Split leaves too few and indexing throws.
+    ''' Fills the 2012 ID list from the list of the option file's DLC version.
     ''' </summary>
     Sub LireIDTeams_OF2_2012()
-
-        Main_Form.Table_ID_Teams_2012_OF2.Clear()
-
-        Dim MyS As StreamReader
-        Dim Linedata As String
-        Dim a As Integer
 
         ' Version "4.00" switches to the DLC 4 list. Any other version keeps the current path.
         Select Case Version_DLC_OF
@@ -1056,8 +1049,25 @@ Module PES2012_OF2
 
         End Select
 
+        LireIDTeams(Main_Form.Table_ID_Teams_2012_OF2, Path_ID_Teams_2012_cfg)
+
+    End Sub
+
+    ''' <summary>
+    ''' Fills an ID list (Table_ID_Teams_2012_OF2, Table_ID_Teams_2013) from a semicolon-separated
+    ''' text file, laid out as Export_Teams_List writes it. The first line is skipped, and each
+    ''' other line must have at least four fields or Split leaves too few and indexing throws.
+    ''' </summary>
+    Sub LireIDTeams(ByVal Table As DataTable, ByVal Path As String)
+
+        Table.Clear()
+
+        Dim MyS As StreamReader
+        Dim Linedata As String
+        Dim a As Integer
+
         ' Encoding.Default reads the file in the system's ANSI code page.
-        MyS = New System.IO.StreamReader(Path_ID_Teams_2012_cfg, System.Text.Encoding.Default)
+        MyS = New System.IO.StreamReader(Path, System.Text.Encoding.Default)
         a = 0
 
         While Not MyS.EndOfStream
@@ -1065,7 +1075,7 @@ Module PES2012_OF2
             Linedata = MyS.ReadLine()
             If a > 0 Then
 
-                row = Main_Form.Table_ID_Teams_2012_OF2.NewRow()
+                row = Table.NewRow()
                 Dim tabl = Split(Linedata, ";")
                 ' Index counts data lines from 0, so the first line after the header gets 0.
                 row("Index") = a - 1
@@ -1073,7 +1083,7 @@ Module PES2012_OF2
                 row("ID") = tabl(1)
                 row("Name") = tabl(2)
                 row("Real_Name") = tabl(3)
-                Main_Form.Table_ID_Teams_2012_OF2.Rows.Add(row)
+                Table.Rows.Add(row)
 
             End If
             a += 1
