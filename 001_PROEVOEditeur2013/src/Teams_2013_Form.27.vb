@@ -524,45 +524,24 @@ Partial Public Class Teams_2013_Form
     ''' formation: its row and its database record.
     ''' </summary>
     Public Sub Save_Tactics_Data_DB(ByVal SI4 As Integer)
-        Dim ID_Team As Integer = Main_Form.Table_Teams_2013.Rows(SI4).Item("ID")
-        If Find_Index_Formation(ID_Team) = "" Then Exit Sub
-        Dim index As Integer = Find_Index_Formation(ID_Team)
-        Save_Tactics_Table(index)
-        form13_DB.formationData = formation_OF2013(index)
-        With Main_Form.TableFormationTmp_2013.Rows(0)
-            form13_DB.Player_Support_PT1 = .Item("PlayerSupport")
-            form13_DB.Support_Range_PT1 = .Item("SupportRange")
-            form13_DB.Position_Switch_PT1 = .Item("PositionSwitch")
-            form13_DB.Attacking_Style_PT1 = .Item("AttackingStyle")
-            form13_DB.Pressing_PT1 = .Item("Pressing")
-            form13_DB.Defensive_Line_PT1 = .Item("DefensiveLine")
-            form13_DB.Compactness_PT1 = .Item("Compactness")
-        End With
-        Buffer.BlockCopy(formation_OF2013(index), 0, Formations_Data_OF2013, Data_DB_Formations_Lenght_2013 * index, Data_DB_Formations_Lenght_2013)
+        Save_Tactics_Data(SI4, form13_DB, Data_DB_Formations_Lenght_2013)
     End Sub
 
     ''' <summary>
     ''' Same as Save_Tactics_Data_DB for the option file's formation record.
     ''' </summary>
     Public Sub Save_Tactics_Data_OF(ByVal SI4 As Integer)
+        Save_Tactics_Data(SI4, form13_OF, Data_Formations_Lenght_2013)
+    End Sub
+
+    ''' <summary>
+    ''' Record is form13_DB or form13_OF, which name the seven values alike; Lenght is its record
+    ''' length in Formations_Data_OF2013.
+    ''' </summary>
+    Private Sub Save_Tactics_Data(ByVal SI4 As Integer, ByVal Record As Object, ByVal Lenght As Integer)
         Dim ID_Team As Integer = Main_Form.Table_Teams_2013.Rows(SI4).Item("ID")
         If Find_Index_Formation(ID_Team) = "" Then Exit Sub
         Dim index As Integer = Find_Index_Formation(ID_Team)
-        Save_Tactics_Table(index)
-        form13_OF.formationData = formation_OF2013(index)
-        With Main_Form.TableFormationTmp_2013.Rows(0)
-            form13_OF.Player_Support_PT1 = .Item("PlayerSupport")
-            form13_OF.Support_Range_PT1 = .Item("SupportRange")
-            form13_OF.Position_Switch_PT1 = .Item("PositionSwitch")
-            form13_OF.Attacking_Style_PT1 = .Item("AttackingStyle")
-            form13_OF.Pressing_PT1 = .Item("Pressing")
-            form13_OF.Defensive_Line_PT1 = .Item("DefensiveLine")
-            form13_OF.Compactness_PT1 = .Item("Compactness")
-        End With
-        Buffer.BlockCopy(formation_OF2013(index), 0, Formations_Data_OF2013, Data_Formations_Lenght_2013 * index, Data_Formations_Lenght_2013)
-    End Sub
-
-    Private Sub Save_Tactics_Table(ByVal index As Integer)
         With Main_Form.TableFormationTmp_2013.Rows(0)
             Main_Form.Table_Formations_2013.Rows(index)("Player_Support_PT1") = .Item("PlayerSupport")
             Main_Form.Table_Formations_2013.Rows(index)("Support_Range_PT1") = .Item("SupportRange")
@@ -571,7 +550,16 @@ Partial Public Class Teams_2013_Form
             Main_Form.Table_Formations_2013.Rows(index)("Pressing_PT1") = .Item("Pressing")
             Main_Form.Table_Formations_2013.Rows(index)("Defensive_Line_PT1") = .Item("DefensiveLine")
             Main_Form.Table_Formations_2013.Rows(index)("Compactness_PT1") = .Item("Compactness")
+            Record.formationData = formation_OF2013(index)
+            Record.Player_Support_PT1 = .Item("PlayerSupport")
+            Record.Support_Range_PT1 = .Item("SupportRange")
+            Record.Position_Switch_PT1 = .Item("PositionSwitch")
+            Record.Attacking_Style_PT1 = .Item("AttackingStyle")
+            Record.Pressing_PT1 = .Item("Pressing")
+            Record.Defensive_Line_PT1 = .Item("DefensiveLine")
+            Record.Compactness_PT1 = .Item("Compactness")
         End With
+        Buffer.BlockCopy(formation_OF2013(index), 0, Formations_Data_OF2013, Lenght * index, Lenght)
     End Sub
 #End Region
 
