@@ -3320,6 +3320,8 @@ Partial Class Players_2013_Form
         Me.ToolStripComboBox_Search_Mode.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.ToolStripTextRecherche.Name = "ToolStripTextRecherche"
         Me.ToolStripTextRecherche.Size = New System.Drawing.Size(110, 25)
+        ' Mono sizes a tool strip text box to its text: the box keeps its width as its least.
+        Me.ToolStripTextRecherche.TextBox.MinimumSize = New System.Drawing.Size(110, 0)
         Me.ToolStripButtonSearchExact.Name = "ToolStripButtonSearchExact"
         Me.ToolStripButtonSearchExact.Text = "Exact"
         Me.ToolStripButtonSearchExact.CheckOnClick = True

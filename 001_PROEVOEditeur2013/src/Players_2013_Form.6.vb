@@ -14,6 +14,9 @@ Partial Public Class Players_2013_Form
                 ' case-sensitive button is unchecked and the second Case matches when it is
                 ' checked. The first branch therefore ignores case and the second compares case
                 ' exactly.
+                ' A second search finds the main combo at 11 already, where setting it runs no handler:
+                ' the list of the last search is emptied here.
+                ToolStripListPlayer.Items.Clear()
                 Select Case ToolStripButtonCaseSensitive.Checked
 
                     Case Search_With_Separator = False
@@ -30,10 +33,8 @@ Partial Public Class Players_2013_Form
                         ' its previous contents, and the count label is still rewritten.
                         If ToolStripButtonSearchExact.Checked = True And ToolStripButtonSearchContains.Checked = False And ToolStripButtonSearchStartWith.Checked = False Then
 
-                            ' Switching the main combo to 11 runs the Case 11 branch of its
-                            ' handler, which empties the player list before matches are added. It
-                            ' also makes AfficherListPlayer later rebuild the list from
-                            ' tableSearch.
+                            ' Switching the main combo to 11 makes AfficherListPlayer later rebuild
+                            ' the list from tableSearch.
                             ToolStripComboBox1.SelectedIndex = 11
 
                             Dim total As Integer = vue_triee.Count

@@ -3,8 +3,8 @@ Imports System.Windows.Forms
 Imports Xunit
 
 ' The players editor on tables filled as the option-file readers fill them: picking a player shows
-' his row, accepting an edit writes it back, and a name search lists and shows the match. The
-' controls are Friend, hence the reflection.
+' his row, accepting an edit writes it back, and a name search lists and shows the match, a second
+' search its own match only. The controls are Friend, hence the reflection.
 Public Class PlayersFormTests
 
     Private Shared Function Member(ByVal owner As Object, ByVal name As String) As Object
@@ -81,6 +81,12 @@ Public Class PlayersFormTests
                 Assert.Equal(1, list.Items.Count)
                 Assert.Equal("Thierry Henry", nom.Text)
                 Assert.Equal(91D, attaque.Value)
+
+                ' A second search lists its own match only.
+                CType(Member(form, "ToolStripTextRecherche"), ToolStripTextBox).Text = "zid"
+                form.GetType().GetMethod("ToolStripTextRecherche_KeyUp", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(form, {Nothing, New KeyEventArgs(Keys.Enter)})
+                Assert.Equal({"Zidane"}, list.Items.Cast(Of String)())
+                Assert.Equal("Zidane", nom.Text)
             End Using
         End Using
     End Sub
