@@ -41,10 +41,11 @@ Partial Public Class Countries_2013_Form
                 Find.Table = Main_Form.Table_Nationalites_2013
                 Find.Sort = "ID"
 
-                ' Find returns the position in the view sorted by ID. The Index column of that row
-                ' gives the row number in Table_Nationalites_2013.
+                ' Find returns the position in the view sorted by ID (0 for the lowest ID), or -1
+                ' when no country has it. The Index column of that row gives the row number in
+                ' Table_Nationalites_2013.
                 Dim foundRows As Integer = Find.Find(Sel)
-                If foundRows > 0 Then
+                If foundRows >= 0 Then
                     Dim Index As String = Find(foundRows)("Index").ToString
                     Abrev = Main_Form.Table_Nationalites_2013.Rows(CInt(Index))("Name_Abrev")
                     Nrow("Abrev") = Abrev

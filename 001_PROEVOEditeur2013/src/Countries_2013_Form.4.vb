@@ -426,7 +426,87 @@ Partial Public Class Countries_2013_Form
 
     End Sub
 
+    ''' <summary>
+    ''' The designer's names of the groups, kept at Load: a groups file has one block a group.
+    ''' </summary>
+    Dim Group_Names() As Object
+
+    Private Sub Countries_2013_Form_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        Group_Names = ComboBox_Countries_Groups.Items.Cast(Of Object).ToArray
+        ToolStripButton_Refresh_Click(sender, e)
+    End Sub
+
+    ''' <summary>
+    ''' The name column of Table_Nationalites_2013 for Language_OF.
+    ''' </summary>
+    Private Function Name_Column() As String
+        Return If(Language_OF = "Unknown", "Name_Unk", "Name_" & Language_OF)
+    End Function
+
+    ''' <summary>
+    ''' The name boxes in the order of Nationalities_Names.
+    ''' </summary>
+    Private Function Name_Boxes() As TextBox()
+        Return {TextBox_ENG, TextBox_FRE, TextBox_GER, TextBox_ITA, TextBox_SPA, TextBox_JAP, TextBox_KOR, TextBox_CHI, TextBox_USA, TextBox_POL, _
+            TextBox_POR, TextBox_MEX, TextBox_RUS, TextBox_GRE, TextBox_SWE, TextBox_DUT, TextBox_BRA, TextBox_TUR, TextBox_UNK, TextBox_ARA}
+    End Function
+
+    ''' <summary>
+    ''' Lists the countries in Index order, so a list position is the Index the search selects, and
+    ''' one group a block of Block_Nationalities_Groups; a block past the designer's names is shown
+    ''' by its number.
+    ''' </summary>
     Private Sub ToolStripButton_Refresh_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripButton_Refresh.Click
+        vue_triee = New DataView(Main_Form.Table_Nationalites_2013)
+        vue_triee.Sort = "Index ASC"
+        ToolStripList_Countries.Items.Clear()
+        For i As Integer = 0 To vue_triee.Count - 1
+            ToolStripList_Countries.Items.Add(vue_triee(i)(Name_Column()).ToString)
+        Next
+        ToolStripStatusLabelNumberCountries.Text = ToolStripList_Countries.Items.Count & " countries found "
+        Tri_Nationalities("Index")
+
+        ComboBox_Countries_Groups.Items.Clear()
+        For i As Integer = 0 To Nb_Nationalities_Block - 1
+            ComboBox_Countries_Groups.Items.Add(If(i < Group_Names.Length, Group_Names(i), (i + 1) & " - ???"))
+        Next
+        If ToolStripList_Countries.Items.Count > 0 Then ToolStripList_Countries.SelectedIndex = 0
+        If ComboBox_Countries_Groups.Items.Count > 0 Then ComboBox_Countries_Groups.SelectedIndex = 0
+    End Sub
+
+    Private Sub ToolStripList_Countries_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles ToolStripList_Countries.SelectedIndexChanged
+        If ToolStripList_Countries.SelectedIndex < 0 Then Exit Sub
+        Dim row As DataRowView = vue_triee(ToolStripList_Countries.SelectedIndex)
+        Dim Boxes() As TextBox = Name_Boxes()
+        For n As Integer = 0 To Nationalities_Names.Length - 1
+            Boxes(n).Text = row(Nationalities_Names(n)).ToString
+        Next
+        TextAbrev.Text = row("Name_Abrev").ToString
+        TextBox_Index.Text = row("Index").ToString
+        TextBoxIDTeam.Text = row("ID").ToString
+        TextBox_PSD_Flag.Text = row("Flag_PSD").ToString
+        TextBox_PSD_Nationality.Text = row("Nationalite_PSD").ToString
+    End Sub
+
+    ''' <summary>
+    ''' Writes the boxes to the picked country's row (its Index and ID are read-only); Main's Save
+    ''' Database or Save Files writes the row to disk.
+    ''' </summary>
+    Private Sub Button_Save_Countries_Click(sender As System.Object, e As System.EventArgs) Handles Button_Save_Countries.Click
+        Dim index As Integer = ToolStripList_Countries.SelectedIndex
+        If index < 0 Then Exit Sub
+        Dim row As DataRow = vue_triee(index).Row
+        Dim Boxes() As TextBox = Name_Boxes()
+        For n As Integer = 0 To Nationalities_Names.Length - 1
+            row(Nationalities_Names(n)) = Boxes(n).Text
+        Next
+        row("Name_Abrev") = TextAbrev.Text
+        row("Flag_PSD") = TextBox_PSD_Flag.Text
+        row("Nationalite_PSD") = TextBox_PSD_Nationality.Text
+
+        ToolStripList_Countries.Items(index) = row(Name_Column()).ToString
+        Tri_Nationalities("Index")
+        If ComboBox_Countries_Groups.SelectedIndex >= 0 Then ComboBox_Nationalities_SelectedIndexChanged(sender, e)
     End Sub
 
 

@@ -136,7 +136,7 @@ Public Class DatabaseModeTests
     End Sub
 
     ' A game folder whose img\ holds the database archives.
-    Private Shared Function Game_Folder() As String
+    Friend Shared Function Game_Folder() As String
         Dim path As String = Folder()
         Dim files = Database()
         Dim dt03 As New Dictionary(Of Integer, Byte()) From {{P("Chants_DB_2013"), files(P("Chants_DB_2013"))}, {P("Callnames_DB_ENG_2013"), files(P("Callnames_DB_ENG_2013"))}}
