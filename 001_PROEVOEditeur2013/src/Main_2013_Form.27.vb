@@ -240,71 +240,81 @@ Partial Public Class Main_2013_Form
 
         End If
 
-        ' The extra-content files are only located here. Their paths are stored, but none of these
-        ' files is read or decompressed in this method.
+        ' The extra-content files are read into their Extra_DLC buffers, which Choose_Kitserver_Files
+        ' puts in place of the base ones for a DLC version. The CLB files are only located.
         If IO.Directory.Exists(Parametres_Generaux.Path_Kitserver_Extra_DLC_Folder) = True Then
             ' The log names the extra-content folder by its configured name, so the message
             ' follows that setting.
             Parametres_Generaux.MyLog.Write("Kitserver " & Parametres_2013.Extra_DLC_IMG_Name_2013 & " folder found", cLog.LEVEL._EVENT)
 
             ' Like the database searches, this takes the last file whose name ends with the
-            ' configured name. Nothing is loaded, so repeated matches only overwrite the path.
+            ' configured name.
             For Each Files In My.Computer.FileSystem.GetFiles(Parametres_Generaux.Path_Kitserver_Extra_DLC_Folder, FileIO.SearchOption.SearchTopLevelOnly, "*" & Parametres_2013.Extra_DLC_CL_Kits_DB_Filename_2013)
                 Parametres_Generaux.Path_Extra_DLC_CL_Kits_Data_DB = Files
-
+                BeforeDecompress(Files)
+                Parametres_2013.Extra_DLC_CL_Kits_DB_dt0f_Unz = New PESLib.Misc.Zlib().DeCompress(IO.File.ReadAllBytes(Files))
             Next
 
             For Each Files In My.Computer.FileSystem.GetFiles(Parametres_Generaux.Path_Kitserver_Extra_DLC_Folder, FileIO.SearchOption.SearchTopLevelOnly, "*" & Parametres_2013.Extra_DLC_Balls_DB_Filename_2013)
                 Parametres_Generaux.Path_Extra_DLC_Balls_Data_DB = Files
-
+                BeforeDecompress(Files)
+                Parametres_2013.Extra_DLC_Balls_dt0f_Unz = New PESLib.Misc.Zlib().DeCompress(IO.File.ReadAllBytes(Files))
             Next
 
 
             For Each Files In My.Computer.FileSystem.GetFiles(Parametres_Generaux.Path_Kitserver_Extra_DLC_Folder, FileIO.SearchOption.SearchTopLevelOnly, "*" & Parametres_2013.Extra_DLC_Players_DB_Filename_2013)
                 Parametres_Generaux.Path_Extra_DLC_Players_Data_DB = Files
-
+                BeforeDecompress(Files)
+                Parametres_2013.Extra_DLC_Players_DB_dt0f_Unz = New PESLib.Misc.Zlib().DeCompress(IO.File.ReadAllBytes(Files))
             Next
 
             For Each Files In My.Computer.FileSystem.GetFiles(Parametres_Generaux.Path_Kitserver_Extra_DLC_Folder, FileIO.SearchOption.SearchTopLevelOnly, "*" & Parametres_2013.Extra_DLC_Boots_DB_Filename_2013)
                 Parametres_Generaux.Path_Extra_DLC_Boots_Data_DB = Files
-
+                BeforeDecompress(Files)
+                Parametres_2013.Extra_DLC_Boots_dt0f_Unz = New PESLib.Misc.Zlib().DeCompress(IO.File.ReadAllBytes(Files))
             Next
 
             For Each Files In My.Computer.FileSystem.GetFiles(Parametres_Generaux.Path_Kitserver_Extra_DLC_Folder, FileIO.SearchOption.SearchTopLevelOnly, "*" & Parametres_2013.Extra_DLC_Formations_DB_Filename_2013)
                 Parametres_Generaux.Path_Extra_DLC_Formations_Data_DB = Files
-
+                BeforeDecompress(Files)
+                Parametres_2013.Extra_DLC_Formations_DB_dt0f_Unz = New PESLib.Misc.Zlib().DeCompress(IO.File.ReadAllBytes(Files))
             Next
 
             For Each Files In My.Computer.FileSystem.GetFiles(Parametres_Generaux.Path_Kitserver_Extra_DLC_Folder, FileIO.SearchOption.SearchTopLevelOnly, "*" & Parametres_2013.Extra_DLC_Teams_Names_DB_Filename_2013)
                 Parametres_Generaux.Path_Extra_DLC_TeamsNames_Data_DB = Files
-
+                BeforeDecompress(Files)
+                Parametres_2013.Extra_DLC_Teams_Names_DB_dt0f_Unz = New PESLib.Misc.Zlib().DeCompress(IO.File.ReadAllBytes(Files))
             Next
 
             For Each Files In My.Computer.FileSystem.GetFiles(Parametres_Generaux.Path_Kitserver_Extra_DLC_Folder, FileIO.SearchOption.SearchTopLevelOnly, "*" & Parametres_2013.Extra_DLC_Rosters_DB_Filename_2013)
                 Parametres_Generaux.Path_Extra_DLC_Rosters_Data_DB = Files
-
+                BeforeDecompress(Files)
+                Parametres_2013.Extra_DLC_Rosters_DB_dt0f_Unz = New PESLib.Misc.Zlib().DeCompress(IO.File.ReadAllBytes(Files))
             Next
 
             For Each Files In My.Computer.FileSystem.GetFiles(Parametres_Generaux.Path_Kitserver_Extra_DLC_Folder, FileIO.SearchOption.SearchTopLevelOnly, "*" & Parametres_2013.Extra_DLC_Teams_DB_Filename_2013)
                 Parametres_Generaux.Path_Extra_DLC_Teams_Data_DB = Files
-
+                BeforeDecompress(Files)
+                Parametres_2013.Extra_DLC_Teams_DB_dt0f_Unz = New PESLib.Misc.Zlib().DeCompress(IO.File.ReadAllBytes(Files))
             Next
 
             For Each Files In My.Computer.FileSystem.GetFiles(Parametres_Generaux.Path_Kitserver_Extra_DLC_Folder, FileIO.SearchOption.SearchTopLevelOnly, "*" & Parametres_2013.Extra_DLC_Leagues_DB_Filename_2013)
                 Parametres_Generaux.Path_Extra_DLC_Leagues_Data_DB = Files
-
+                BeforeDecompress(Files)
+                Parametres_2013.Extra_DLC_Leagues_DB_dt0f_Unz = New PESLib.Misc.Zlib().DeCompress(IO.File.ReadAllBytes(Files))
             Next
 
 
             For Each Files In My.Computer.FileSystem.GetFiles(Parametres_Generaux.Path_Kitserver_Extra_DLC_Folder, FileIO.SearchOption.SearchTopLevelOnly, "*" & Parametres_2013.Extra_DLC_Kits_DB_Filename_2013)
                 Parametres_Generaux.Path_Extra_DLC_Kits_Data_DB = Files
-
+                BeforeDecompress(Files)
+                Parametres_2013.Extra_DLC_Kits_DB_dt0f_Unz = New PESLib.Misc.Zlib().DeCompress(IO.File.ReadAllBytes(Files))
             Next
 
-            ' The extra-content flags file is located only. The main flags file is read into
-            ' memory, but this one is not.
+            ' The extra-content flags file is read as it is, like the main flags file.
             For Each Files In My.Computer.FileSystem.GetFiles(Parametres_Generaux.Path_Kitserver_Extra_DLC_Folder, FileIO.SearchOption.SearchTopLevelOnly, "*" & Parametres_2013.Extra_DLC_Flags_128_Filename_2013)
                 Parametres_Generaux.Path_Extra_DLC_Flags_128_File = Files
+                Parametres_2013.Extra_DLC_Flags_128_dt0f = IO.File.ReadAllBytes(Files)
             Next
 
             For Each Files In My.Computer.FileSystem.GetFiles(Parametres_Generaux.Path_Kitserver_Extra_DLC_Folder, FileIO.SearchOption.SearchTopLevelOnly, "*" & Parametres_2013.Extra_DLC_Players_CLB_DB_Filename_2013)
@@ -343,7 +353,8 @@ Partial Public Class Main_2013_Form
 
             For Each Files In My.Computer.FileSystem.GetFiles(Parametres_Generaux.Path_Kitserver_Extra_DLC_Folder, FileIO.SearchOption.SearchTopLevelOnly, "*" & Parametres_2013.Extra_DLC_Chants_DB_Filename_2013)
                 Parametres_Generaux.Path_Extra_DLC_Chants_Data_DB = Files
-
+                BeforeDecompress(Files)
+                Parametres_2013.Extra_DLC_Chants_dt0f_Unz = New PESLib.Misc.Zlib().DeCompress(IO.File.ReadAllBytes(Files))
             Next
 
             ' The extra-content boots preview is located only, like the main boots preview in the

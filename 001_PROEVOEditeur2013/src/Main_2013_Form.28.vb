@@ -76,10 +76,9 @@ Partial Public Class Main_2013_Form
                 ToolStripSplitButton_DLC_Version.Text = Version_DLC_OF
 
 
-                'Read Databases
-                Boots_2013_Form.Lire_Boots_DB()
-                Balls_2013_Form.Lire_Balls_DB()
-                Countries_2013_Form.Lire_Nationalite_DB()
+                'Read Databases: the DLC files in place of the base ones, as the OF + Kitserver load
+                'takes them; the other files once the teams are read.
+                Choose_Kitserver_Files()
                 Players_2013_Form.Read_data_players_DB()
                 Teams_2013_Form.Lire_Teamname_DB()
                 Teams_2013_Form.Lire_Formations_DB()
@@ -87,16 +86,8 @@ Partial Public Class Main_2013_Form
                 Teams_2013_Form.Lire_Kits_DB()
                 ' This runs after the player data and roster numbers have been read above.
                 Players_2013_Form.FindPlayerInTeamAndClub()
-                Teams_DB_Datas_2013.Load_Teams_DB_Datas()
-                Teams_2013_Form.Lire_DB_Teams_Manager()
-                Teams_2013_Form.Lire_DB_Teams_Banners()
-                Teams_2013_Form.Lire_Teams_Chants_DB()
                 Lire_Stadiums_DB()
-                Expand_Logos.Load_Logos128_Data_From_DB()
-                Players_2013_Form.Lire_Callnames_DB()
-                Leagues_2013_Form.Lire_Leagues_Data_DB()
-                Countries_2013_Form.Lire_Nationalities_Groups_DB()
-                Teams_2013_Form.Lire_CL_Kits_DB()
+                Load_Kitserver_Files()
 
 
                 Initialisation_Kitserver_After_DLC_1()
@@ -130,6 +121,7 @@ Partial Public Class Main_2013_Form
         ToolStripButtonKitserver.Enabled = True
         ToolStripButtonGlobalEdit.Enabled = True
         ToolStripButton_FIFA.Enabled = True
+        ShowTableOFOverviewToolStripMenuItem.Enabled = True
 
     End Sub
 End Class

@@ -98,6 +98,10 @@ Partial Public Class Main_2013_Form
                 ToolStripSplitButton_DLC_Version.Text = Parametres_Generaux.Version_DLC_OF
 
                 TestFiles_OF_and_Kitserver()
+                ' The readers of these tables only add rows, so a second load would double them.
+                Main_Form.Table_Formations_2013.Clear()
+                Main_Form.Table_Kits_2013.Clear()
+                Main_Form.Table_Rosters_2013.Clear()
                 My.Forms.Players_2013_Form.Read_data_players_OF()
 
                 My.Forms.Teams_2013_Form.Lire_Teamname_OF()
@@ -115,6 +119,7 @@ Partial Public Class Main_2013_Form
 
                 ' Kit files are read after all option file data, just before the tools are
                 ' unlocked.
+                Choose_Kitserver_Files()
                 Load_Kitserver_Files()
                 Initialisation_OF_and_Kitserver()
                 Parametres_Generaux.MyLog.Write("[PES 2013] OF and Kitserver Files loaded", cLog.LEVEL._NORMAL)
@@ -140,6 +145,7 @@ Partial Public Class Main_2013_Form
         ToolStripButtonStades.Enabled = True
         ToolStripButtonGlobalEdit.Enabled = True
         ToolStripButton_FIFA.Enabled = True
+        ShowTableOFOverviewToolStripMenuItem.Enabled = True
 
         OpenOF2_ToolStripMenuItem.Enabled = True
         ToolStripSplitButton_Game_Version.Enabled = True

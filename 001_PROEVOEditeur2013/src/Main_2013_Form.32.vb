@@ -24,7 +24,11 @@ Partial Public Class Main_2013_Form
     '  #############################################################
 
 
-    Private Sub Load_Kitserver_Files()
+    ''' <summary>
+    ''' Puts the data set that Version_DLC_OF names in the working buffers, before they are read:
+    ''' "0.00" keeps the base files, any other version puts the DLC (dt0f) files in their place.
+    ''' </summary>
+    Private Sub Choose_Kitserver_Files()
 
         ' ##########################    2012 OF Files 
 
@@ -61,6 +65,8 @@ Partial Public Class Main_2013_Form
 
                 ' ######### DT04 File (DLC) 
 
+                ' The players: OF + Kitserver mode reads them from the option file instead.
+                Parametres_2013.Players_DB_dt04_Unz = Parametres_2013.Extra_DLC_Players_DB_dt0f_Unz
                 Parametres_2013.CL_Kits_DB_dt04_Unz = Parametres_2013.Extra_DLC_CL_Kits_DB_dt0f_Unz
                 Parametres_2013.Balls_dt04_Unz = Parametres_2013.Extra_DLC_Balls_dt0f_Unz
                 Parametres_2013.Nationalities_DB_dt04_Unz = Parametres_2013.Nationalities_DB_dt04_Unz
@@ -103,6 +109,14 @@ Partial Public Class Main_2013_Form
                 End Select
 
         End Select
+
+    End Sub
+
+    ''' <summary>
+    ''' Reads the files that Choose_Kitserver_Files put in place; the editor of a file not found is
+    ''' turned off.
+    ''' </summary>
+    Private Sub Load_Kitserver_Files()
 
         ' ##########################
 
@@ -427,7 +441,7 @@ Partial Public Class Main_2013_Form
 
                 Case Else
 
-                    My.Computer.FileSystem.WriteAllBytes(Parametres_Generaux.Path_Balls_Data_DB, New PESLib.Misc.Zlib().Compress(Parametres_2013.Balls_dt04_Unz), False)
+                    My.Computer.FileSystem.WriteAllBytes(Parametres_Generaux.Path_Extra_DLC_Balls_Data_DB, New PESLib.Misc.Zlib().Compress(Parametres_2013.Balls_dt04_Unz), False)
                     MyLog.Write("DLC Balls File Save [OF + Kitserver Mode]", cLog.LEVEL._NORMAL)
 
             End Select

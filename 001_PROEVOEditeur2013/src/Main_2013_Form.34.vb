@@ -40,6 +40,12 @@ Partial Public Class Main_2013_Form
         Charger_Abilities_2013()
         Charger_Positions_2013()
 
+        ' The loads of the database and Kitserver modes, and the tools that work on a file the user
+        ' picks, need nothing loaded before them.
+        For Each Item As ToolStripMenuItem In {Database_Mode_ToolStripMenuItem, BaseGameToolStripMenuItem1, DLC100AndAfterToolStripMenuItem, DecryptFileToolStripMenuItem, EncryptFileToolStripMenuItem, ChecksumUtilityToolStripMenuItem, FaceScanConverterConvertPES2009ToPES2010ScanFaceToolStripMenuItem}
+            Item.Enabled = True
+        Next
+
         If Check_Updates Then
             auto_check_update()
         End If

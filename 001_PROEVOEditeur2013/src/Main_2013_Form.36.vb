@@ -83,6 +83,7 @@ Partial Public Class Main_2013_Form
         ToolStripButtonStades.Enabled = True
         ToolStripButtonGlobalEdit.Enabled = True
         ToolStripButton_FIFA.Enabled = True
+        ShowTableOFOverviewToolStripMenuItem.Enabled = True
 
         OpenOF2_ToolStripMenuItem.Enabled = True
         ChangeOFToVersionToolStripMenuItem.Enabled = True

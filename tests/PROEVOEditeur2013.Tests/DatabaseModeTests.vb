@@ -7,8 +7,9 @@ Imports PES2013Lib
 ' Database mode (the game's img\dt0x.img archives) and Kitserver mode (the same database files
 ' loose in a Kitserver folder) on files the test builds in the layout the loaders read, packed by
 ' PESLib's Compress: they load, an edit made in the tables is saved, and it is there when the files
-' are loaded again. Needs the test project to reference 001_PROEVOEditeur2013; modules and tables
-' are Friend, hence the reflection. The boxes the loaders and saves show are closed by a timer.
+' are loaded again. Each job starts from its menu item, with the folder of the profile. Needs the
+' test project to reference 001_PROEVOEditeur2013; modules and tables are Friend, hence the
+' reflection. The boxes the loaders and saves show are closed by a timer.
 Public Class DatabaseModeTests
     Inherits KeepsProgramState
 
@@ -21,8 +22,15 @@ Public Class DatabaseModeTests
         Return CType(Member(main, name), DataTable)
     End Function
 
-    Private Shared Sub Run(ByVal main As Form, ByVal method As String, ParamArray args() As Object)
-        main.GetType().GetMethod(method, Flags).Invoke(main, args)
+    ' The user's click on a menu item, reached through menus that are not greyed out.
+    Private Shared Sub Click(ByVal main As Form, ByVal item As String)
+        Dim menu As ToolStripItem = CType(Member(main, item), ToolStripItem)
+        Dim way As ToolStripItem = menu
+        Do Until way Is Nothing
+            Assert.True(way.Enabled, way.Text & " is greyed out")
+            way = way.OwnerItem
+        Loop
+        menu.PerformClick()
     End Sub
 
     ' A database file: the block count at 0, then from 8 one 12-byte entry per block (offset,
@@ -151,15 +159,18 @@ Public Class DatabaseModeTests
     <Fact>
     Public Sub GameFolder_LoadsSavesAndLoadsAgainWithTheEdits()
         Dim path As String = Game_Folder()
+        SetSetting("Path_PES", path)
         Dim texts As New List(Of String)
         Using main As New PROEVOEditeur2013.Main_2013_Form, t = Answering(DialogResult.OK, texts)
             main.Show()
-            main.Charger_DB_Base_Game(path)
+            Click(main, "OpenWithPresetFolderToolStripMenuItem1")
             Assert_Loaded(main, "Zidane", "Lyon", "France", "Predator", 231)
             Assert.Equal(3, CInt(Table(main, "Table_Teams_2013").Rows(0)("SlotFlag")))
+            Click(main, "ShowTableOFOverviewToolStripMenuItem")
+            Assert.Single(Application.OpenForms.OfType(Of PROEVOEditeur2013.Table_Overview)()).Close()
             Edit(main)
-            Run(main, "SaveDatabaseToolStripMenuItem_Click", main, EventArgs.Empty)
-            main.Charger_DB_Base_Game(path)
+            Click(main, "SaveDatabaseToolStripMenuItem")
+            Click(main, "OpenWithPresetFolderToolStripMenuItem1")
             Assert_Loaded(main, "Zinedine Zidane", "Olympique Lyonnais", "Francia", "Copa Mundial", 240)
         End Using
         Assert.Contains("Database Saved !", texts)
@@ -168,45 +179,65 @@ Public Class DatabaseModeTests
 
     <Fact>
     Public Sub GameFolder_LeaguesEditorOpensOnTheDatabaseLeagues()
-        Dim path As String = Game_Folder()
+        SetSetting("Path_PES", Game_Folder())
         Using main As New PROEVOEditeur2013.Main_2013_Form, t = Answering(DialogResult.OK, Nothing)
             main.Show()
-            main.Charger_DB_Base_Game(path)
-            CType(Member(main, "ToolStripButton_Leagues"), ToolStripButton).PerformClick()
+            Click(main, "OpenWithPresetFolderToolStripMenuItem1")
+            Click(main, "ToolStripButton_Leagues")
             Dim leagues = Assert.Single(main.MdiChildren.OfType(Of PROEVOEditeur2013.Leagues_2013_Form)())
             Assert.Equal(0, CType(Member(leagues, "ComboBox_Leagues_DB"), ComboBox).SelectedIndex)
         End Using
-        Directory.Delete(path, True)
+        Directory.Delete(CStr(Setting("Path_PES")), True)
     End Sub
 
-    <Fact>
-    Public Sub KitserverFolder_LoadsSavesAndLoadsAgainWithTheEdits()
+    ' The files that a DLC version takes from the DLC folder (dt0f.img) in place of the base ones.
+    Private Shared ReadOnly DLC_Files As String() = {"Players_DB_2013", "Teams_Names_DB_2013", "Formations_DB_2013", "Rosters_DB_2013", "Kits_DB_2013", "CL_Kits_DB_2013", "Teams_DB_2013", "Boots_DB_2013", "Balls_DB_2013", "Leagues_DB_2013", "Chants_DB_2013", "Flags_DB_2013"}
+
+    ' Kitserver Mode > Base Game ... (menus ...1) on the base files, DLC 1.00 and after ... (menus
+    ' ...2) for a DLC version, which reads and writes the DLC folder's copies: the base files stay as
+    ' they were, so the reload shows the edits only from there. Then Open Option File + Kitserver
+    ' Files twice, Save Files, and the next load shows what was saved.
+    <Theory>
+    <InlineData("1", "0.00")>
+    <InlineData("2", "1.00")>
+    Public Sub KitserverFolder_LoadsSavesAndLoadsAgainWithTheEdits(ByVal menu As String, ByVal dlc As String)
         Dim path As String = Folder()
-        For Each sub_folder As String In {"img/dt04.img", "img/dt03.img", "img/dt0c.img"}
+        For Each sub_folder As String In {"img/dt04.img", "img/dt03.img", "img/dt0c.img", "img/dt0f.img"}
             Directory.CreateDirectory(path & sub_folder)
         Next
         Dim files = Database()
-        For Each file In files
-            Dim folder As String = If(file.Key = P("Chants_DB_2013") Or file.Key = P("Callnames_DB_ENG_2013"), "img/dt03.img/", "img/dt04.img/")
-            Dim data As Byte() = If(file.Key = P("Flags_DB_2013"), file.Value, New PESLib.Misc.Zlib().Compress(file.Value))
-            IO.File.WriteAllBytes(path & folder & "unnamed_" & file.Key & ".bin", data)
+        ' Where a file of the set of a version is.
+        Dim place = Function(slot As String, version As String) If(version <> "0.00" AndAlso DLC_Files.Contains(slot), "img/dt0f.img/unnamed_" & P("Extra_DLC_" & slot), If(slot = "Chants_DB_2013" Or slot = "Callnames_DB_ENG_2013", "img/dt03.img/unnamed_", "img/dt04.img/unnamed_") & P(slot)) & ".bin"
+        For Each slot As String In DLC_Files.Concat({"Nationalities_DB_2013", "Nationalities_Groups_DB_2013", "Callnames_DB_ENG_2013"})
+            Dim data As Byte() = If(slot = "Flags_DB_2013", files(P(slot)), New PESLib.Misc.Zlib().Compress(files(P(slot))))
+            IO.File.WriteAllBytes(path & place(slot, "0.00"), data)
+            IO.File.WriteAllBytes(path & place(slot, dlc), data)
         Next
         File.Move(path & "pes2013.exe", path & "img/pes2013.exe")
         SetSetting("Path_Kitserver_Img", path & "img/")
-        SetSetting("Version_DLC_OF", "0.00")
+        SetSetting("Version_DLC_OF", dlc)
         Dim texts As New List(Of String)
         Using main As New PROEVOEditeur2013.Main_2013_Form, t = Answering(DialogResult.OK, texts)
             main.Show()
-            main.Charger_Kitserver_Base_Game(path & "img/")
+            Click(main, "OpenWithPresetKitserverFolderToolStripMenuItem" & menu)
             Assert_Loaded(main, "Zidane", "Lyon", "France", "Predator", 231)
             Edit(main)
-            Run(main, "SaveFilesToolStripMenuItem1_Click", main, EventArgs.Empty)
+            Click(main, "SaveFilesToolStripMenuItem" & menu)
             ' What was not edited is written back as it was read.
             For Each slot As String In {"CL_Kits_DB_2013", "Teams_DB_2013", "Formations_DB_2013", "Kits_DB_2013", "Rosters_DB_2013", "Leagues_DB_2013", "Nationalities_Groups_DB_2013"}
-                Assert.Equal(files(P(slot)), New PESLib.Misc.Zlib().DeCompress(File.ReadAllBytes(path & "img/dt04.img/unnamed_" & P(slot) & ".bin")))
+                Assert.Equal(files(P(slot)), New PESLib.Misc.Zlib().DeCompress(File.ReadAllBytes(path & place(slot, dlc))))
             Next
-            main.Charger_Kitserver_Base_Game(path & "img/")
+            Click(main, "OpenWithPresetKitserverFolderToolStripMenuItem" & menu)
             Assert_Loaded(main, "Zinedine Zidane", "Olympique Lyonnais", "Francia", "Copa Mundial", 240)
+
+            SetSetting("Path_OF", OptionFileJobsTests.Build_Option_File(TempFolder()))
+            Click(main, "OptionFileKitserverFilesToolStripMenuItem")
+            Click(main, "OptionFileKitserverFilesToolStripMenuItem")
+            Table(main, "Table_Players_2013").Rows(0)("Nom") = "Durand"
+            Table(main, "Table_Boots_2013").Rows(0)("Nom") = "Tiempo"
+            Click(main, "SaveFilesToolStripMenuItem")
+            Click(main, "OptionFileKitserverFilesToolStripMenuItem")
+            Assert.Equal({"Durand", "Tiempo"}, {Table(main, "Table_Players_2013").Rows(0)("Nom"), Table(main, "Table_Boots_2013").Rows(0)("Nom")})
         End Using
         Assert.Contains("Kitserver Files Save !", texts)
         Directory.Delete(path, True)
@@ -220,7 +251,8 @@ Public Class DatabaseModeTests
         Using main As New PROEVOEditeur2013.Main_2013_Form, t = Answering(DialogResult.OK, texts)
             main.Show()
             Table(main, "Table_Players_2013").Clear()
-            main.Charger_DB_Base_Game(path)
+            SetSetting("Path_PES", path)
+            Click(main, "OpenWithPresetFolderToolStripMenuItem1")
             Assert.Equal(0, Table(main, "Table_Players_2013").Rows.Count)
         End Using
         Assert.Contains("dt04.img is not found or doesn't exist", texts)

@@ -2,7 +2,7 @@ Imports System.Windows.Forms
 Imports Xunit
 
 ' The main window as the program starts it: its Load on a machine with no PEES.ini and no
-' profile, then a toolbar button that opens its editor inside it.
+' profile, then a toolbar button that opens its editor inside it and the Tools menu's windows.
 Public Class MainFormTests
     Inherits KeepsProgramState
 
@@ -23,6 +23,18 @@ Public Class MainFormTests
             Dim strip = main.Controls.OfType(Of ToolStrip)().First(Function(s) s.Items.ContainsKey("ToolStripButton_PES_DB"))
             strip.Items("ToolStripButton_PES_DB").PerformClick()
             Assert.Contains(main.MdiChildren, Function(f) TypeOf f Is PROEVOEditeur2013.PES_DB_2013_Form)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ToolsMenu_OpensTheChecksumUtilityAndTheFaceScanConverter()
+        Using main As New PROEVOEditeur2013.Main_2013_Form, t = Answering(DialogResult.Cancel, Nothing)
+            main.Show()
+            CType(Member(main, "ChecksumUtilityToolStripMenuItem"), ToolStripMenuItem).PerformClick()
+            Assert.Single(Application.OpenForms.OfType(Of PROEVOEditeur2013.Checksum_2013)()).Close()
+            CType(Member(main, "FaceScanConverterConvertPES2009ToPES2010ScanFaceToolStripMenuItem"), ToolStripMenuItem).PerformClick()
+            Dim forms As Object = Program.GetType("PROEVOEditeur2013.My.MyProject").GetProperty("Forms", Flags).GetValue(Nothing)
+            Assert.Equal(DialogResult.Cancel, CType(Member(forms, "Scan_Faces"), Form).DialogResult)
         End Using
     End Sub
 

@@ -5,8 +5,9 @@ Imports Xunit
 Imports PES2013Lib
 
 ' The main window's option-file jobs on an option file the test builds: open, a refused file,
-' save and reopen, version change, and compress/decompress through the Tools menu. Needs the test
-' project to reference 001_PROEVOEditeur2013; modules and controls are Friend, hence the reflection.
+' save and reopen, version change, and compress/decompress and encrypt/decrypt through the Tools
+' menu. Needs the test project to reference 001_PROEVOEditeur2013; modules and controls are Friend,
+' hence the reflection.
 Public Class OptionFileJobsTests
     Inherits KeepsProgramState
 
@@ -20,7 +21,7 @@ Public Class OptionFileJobsTests
 
     ' An option file with player 1 "Dupont" in the first player record, teams 1 "Olympique", 2, 3...
     ' in the team records and team 1 in the first roster record, encrypted as the game keeps it, and the cfg lists the load reads.
-    Private Shared Function Build_Option_File(ByVal folder As String) As String
+    Friend Shared Function Build_Option_File(ByVal folder As String) As String
         Dim src(P("OF_Lenght_2013") - 1) As Byte
         Dim player As New Player13 With {.playerData = New Byte(P("Data_Players_Lenght_2013") - 1) {}}
         player.PlayedID = 1
@@ -122,20 +123,24 @@ Public Class OptionFileJobsTests
     End Sub
 
     <Fact>
-    Public Sub CompressThenDecompress_GivesTheFileBack()
+    Public Sub CompressThenDecompress_AndEncryptThenDecrypt_GiveTheFileBack()
         Dim dir As String = TempFolder()
         Dim original As String = IO.Path.Combine(dir, "data.bin")
         Dim data As Byte() = Enumerable.Range(0, 5000).Select(Function(i) CByte(i Mod 7)).ToArray()
         File.WriteAllBytes(original, data)
         Using main As New PROEVOEditeur2013.Main_2013_Form
             main.Show()
-            Using Answering(DialogResult.OK, New List(Of String), original, IO.Path.Combine(dir, "data.zlib"), IO.Path.Combine(dir, "data.zlib"), IO.Path.Combine(dir, "back.bin"))
+            Using Answering(DialogResult.OK, New List(Of String), original, IO.Path.Combine(dir, "data.zlib"), IO.Path.Combine(dir, "data.zlib"), IO.Path.Combine(dir, "back.bin"), original)
                 CType(Member(main, "CompressFileToolStripMenuItem"), ToolStripMenuItem).PerformClick()
                 CType(Member(main, "DecompressFileToolStripMenuItem"), ToolStripMenuItem).PerformClick()
+                CType(Member(main, "EncryptFileToolStripMenuItem"), ToolStripMenuItem).PerformClick()
+                Assert.NotEqual(data, File.ReadAllBytes(original))
+                CType(Member(main, "DecryptFileToolStripMenuItem"), ToolStripMenuItem).PerformClick()
             End Using
         End Using
         Assert.True(File.ReadAllBytes(IO.Path.Combine(dir, "data.zlib")).Length < data.Length)
         Assert.Equal(data, File.ReadAllBytes(IO.Path.Combine(dir, "back.bin")))
+        Assert.Equal(data, File.ReadAllBytes(original))
     End Sub
 
     <Fact>

@@ -637,6 +637,7 @@ Partial Public Class Main_2013_Form
         ToolStripButtonKitserver.Enabled = True
         ToolStripButtonGlobalEdit.Enabled = True
         ToolStripButton_FIFA.Enabled = True
+        ShowTableOFOverviewToolStripMenuItem.Enabled = True
 
     End Sub
 
