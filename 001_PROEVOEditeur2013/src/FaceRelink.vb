@@ -115,8 +115,9 @@ Public Class FaceRelink
 
     ''' <summary>
     ''' Rebuilds the NomFace/IndexFace and NomHair/IndexHair columns of Table_Faces from the player
-    ''' links. Table_Faces needs at least NB_Faces_2013 + NB_ExtraFaces_2013 rows, or Rows(I)
-    ''' throws.
+    ''' links. The first call adds the NB_Faces_2013 + NB_ExtraFaces_2013 slot rows: Index I, the
+    ''' face and hair slot numbers of dt0c.img from First_Face/Hair_Slot_2013, then those of
+    ''' dt0f.img from First_ExtraFace/Hair_Slot_2013.
     ''' </summary>
     Public Sub Update_Faces_List()
 
@@ -139,6 +140,7 @@ Public Class FaceRelink
             Select Case I
 
                 Case 0 To NB_Faces_2013 - 1
+                    If Main_Form.Table_Faces.Rows.Count = I Then Main_Form.Table_Faces.Rows.Add(I + First_Face_Slot_2013, Nothing, Nothing, I + First_Hair_Slot_2013, Nothing, Nothing, "", I, Faces_IMG_2013)
 
                     'vue player lié à la face I
                     Dim Facejoueur As String = vueFaceList.Find(I + 1)
@@ -162,6 +164,7 @@ Public Class FaceRelink
                     End If
 
                 Case NB_Faces_2013 To NB_Faces_2013 + NB_ExtraFaces_2013 - 1
+                    If Main_Form.Table_Faces.Rows.Count = I Then Main_Form.Table_Faces.Rows.Add(J + First_ExtraFace_Slot_2013, Nothing, Nothing, J + First_ExtraHair_Slot_2013, Nothing, Nothing, "", I, Extra_Faces_IMG_2013)
 
                     'vue player lié à la face I
                     Dim Facejoueur As String = vueFaceList.Find(J + (NB_Faces_2013 + 1))

@@ -7,7 +7,7 @@ Partial Public Class Players_2013_Form
     End Sub
 
     Private Sub LockedPlayersManagerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LockedPlayersManagerToolStripMenuItem.Click
-        DB_Locked_Players_Manager_Form.ShowDialog()
+        Add_Players_Manager_2013.ShowDialog()
     End Sub
     ''' <summary>
     ''' The first team is the field of the lowest set bit in Sum. For example, Sum 6 = 2 + 4 picks

@@ -13,10 +13,6 @@ Public Class OtherFormsTests
     Public Sub FaceRelink_ShowsTheLinkedPlayerOnHisSlotAndLeavesTheOthersFree()
         Using main = StartMain()
             Dim faces = CType(Member(main, "Table_Faces"), DataTable)
-            Dim slots = CInt(ModuleValue("Parametres_2013", "NB_Faces_2013")) + CInt(ModuleValue("Parametres_2013", "NB_ExtraFaces_2013"))
-            For i As Integer = 0 To slots - 1
-                AddRow(faces, "Index", i, "SlotFace", i, "SlotHair", i)
-            Next
             Dim players = CType(Member(main, "Table_Players_2013"), DataTable)
             AddRow(players, "Index", 0, "Nom", "Zidane", "LinkingFace", True, "FaceSlot", 5, "LinkingHair", True, "HairSlot", 5)
             ' A slot number without the link flag holds no slot.
@@ -25,6 +21,8 @@ Public Class OtherFormsTests
             Using relink As New PROEVOEditeur2013.FaceRelink
                 relink.Update_Faces_List()
             End Using
+            ' FaceSlot 5 is the fifth slot of dt0c.img, numbered from First_Face_Slot_2013.
+            Assert.Equal(CInt(ModuleValue("Parametres_2013", "First_Face_Slot_2013")) + 4, faces.Rows(4)("SlotFace"))
             Assert.Equal("Zidane", faces.Rows(4)("NomFace"))
             Assert.Equal("0", faces.Rows(4)("IndexFace"))
             Assert.Equal("Zidane", faces.Rows(4)("NomHair"))
