@@ -149,6 +149,8 @@ Partial Public Class Add_Players_Manager_2013
     Private Sub Afficher_Players_OF()
         Me.ListView11.Items.Clear()
 
+        ' The list is laid out once, not once a player.
+        ListView11.BeginUpdate()
         Dim Item As ListViewItem
         For i As Integer = 0 To Main_Form.Table_Players_2013.Rows.Count - 1
             Item = New ListViewItem
@@ -157,6 +159,7 @@ Partial Public Class Add_Players_Manager_2013
             ListView11.Items.Add(Item)
 
         Next
+        ListView11.EndUpdate()
         LabelControl1.Text = "Nb Players: " & ListView11.Items.Count
     End Sub
 

@@ -96,14 +96,29 @@ Public Class OtherFormsTests
 
     <Fact>
     Public Sub AddPlayersManager_GivesTheFreeSlotsFollowingIdsFromTheFirstOne()
-        Using main = StartMain()
+        ' The manager reads the main window's tables both as Main_Form and as its default instance,
+        ' one window in the program.
+        Dim forms As Object = Program.GetType("PROEVOEditeur2013.My.MyProject").GetProperty("Forms", Flags).GetValue(Nothing)
+        Using main = CType(Member(forms, "Main_2013_Form"), Form)
+            SetSetting("Main_Form", main)
             Dim players = CType(Member(main, "Table_Players_2013"), DataTable)
             AddRow(players, "Index", 0, "PlayerID", 10UI, "Nom", "Zidane")
             AddRow(players, "Index", 1, "PlayerID", 4294967295UI, "Nom", " ")
             AddRow(players, "Index", 2, "PlayerID", 12UI, "Nom", "Henry")
             AddRow(players, "Index", 3, "PlayerID", 4294967295UI, "Nom", " ")
 
+            ' The DLC locked-players file: one block (offset 32, 8 bytes) of the IDs 10 and 12.
+            Dim locked(39) As Byte
+            For Each v In {({0, 1}), ({8, 32}), ({12, 8}), ({32, 10}), ({36, 12})}
+                BitConverter.GetBytes(v(1)).CopyTo(locked, v(0))
+            Next
+            SetModuleValue("Parametres_2013", "Extra_DLC_Locked_Players_DB_dt0f_Unz", locked)
+
             Using manager As New PROEVOEditeur2013.Add_Players_Manager_2013
+                ' Its Load names the blocks from the shipped cfg/PES2013_Locked_Players.cfg.
+                manager.Show()
+                Assert.Equal({"Block 0"}, CType(Member(manager, "ComboBox_Locked_Players"), ComboBox).Items.Cast(Of String)())
+                Assert.Equal("2", CType(Member(manager, "TextBoxNbPlayer_Max_DB"), TextBox).Text)
                 CType(Member(manager, "NUDMinID"), NumericUpDown).Value = 5001
                 CType(Member(manager, "NUDNbPlayerWanted"), NumericUpDown).Value = 2
                 manager.GetType().GetMethod("Generate_Players_OF", Flags).Invoke(manager, Nothing)
