@@ -56,10 +56,7 @@ Partial Public Class Main_2013_Form
         My.Forms.Leagues_2013_Form.Lire_Leagues_OF()
         My.Forms.Leagues_2013_Form.Lire_Leagues_Structure_OF()
 
-        ' The option file holds no countries, boots or callnames: their lists come from cfg.
-        Lire_Nationalite_OF()
-        Lire_Boots_OF()
-        Lire_Callnames_OF(Callnames_Country)
+        Lire_Listes_cfg_OF()
 
         Initialisation_OF()
         MyLog.Write("[PES 2013] OF loaded", cLog.LEVEL._NORMAL)
@@ -94,6 +91,16 @@ Partial Public Class Main_2013_Form
     End Sub
 
     ''' <summary>
+    ''' The option file holds no countries, boots, balls or callnames: their lists come from cfg.
+    ''' </summary>
+    Public Sub Lire_Listes_cfg_OF()
+        Lire_Nationalite_OF()
+        Lire_cfg_OF(Path_Boots_cfg, Main_Form.Table_Boots_2013, {"ID", "Nom", "Shot_Power", "Shot_Accuracy", "Acceleration", "Top_Speed", "Swerve", "Material", "Color", "Order", "Brand", "Location"})
+        Lire_cfg_OF(Path_Balls_cfg, Main_Form.Table_Balls_2013, {"Nom", "Visible"})
+        Lire_Callnames_OF(Callnames_Country)
+    End Sub
+
+    ''' <summary>
     ''' One line a country in Path_Nationalities_cfg, laid out as the 2012 file (ID, the 20 names,
     ''' PSD nationality and flag) with the abbreviation last.
     ''' </summary>
@@ -119,23 +126,23 @@ Partial Public Class Main_2013_Form
     End Sub
 
     ''' <summary>
-    ''' One line a boot in Path_Boots_cfg, its fields in the order Export_Boots_As_Txt writes them.
+    ''' One line a row of Table in the cfg file Path_cfg, its fields in the order of Columns: a boot
+    ''' as Export_Boots_As_Txt writes it, a ball as the name and visible flag the Leagues editor lists.
     ''' </summary>
-    Private Sub Lire_Boots_OF()
-        Dim Columns() As String = {"ID", "Nom", "Shot_Power", "Shot_Accuracy", "Acceleration", "Top_Speed", "Swerve", "Material", "Color", "Order", "Brand", "Location"}
-        Main_Form.Table_Boots_2013.Clear()
-        Dim Reader As New StreamReader(Path_Boots_cfg, System.Text.Encoding.Default)
+    Private Sub Lire_cfg_OF(ByVal Path_cfg As String, ByVal Table As DataTable, ByVal Columns() As String)
+        Table.Clear()
+        Dim Reader As New StreamReader(Path_cfg, System.Text.Encoding.Default)
         Do Until Reader.EndOfStream
             Dim items() As String = Split(Reader.ReadLine(), ";")
-            Dim row As DataRow = Main_Form.Table_Boots_2013.NewRow
-            row("Index") = Main_Form.Table_Boots_2013.Rows.Count
+            Dim row As DataRow = Table.NewRow
+            row("Index") = Table.Rows.Count
             For n As Integer = 0 To Columns.Length - 1
                 row(Columns(n)) = items(n)
             Next
-            Main_Form.Table_Boots_2013.Rows.Add(row)
+            Table.Rows.Add(row)
         Loop
         Reader.Close()
-        MyLog.Write("Read Boots from cfg", cLog.LEVEL._NORMAL)
+        MyLog.Write("Read " & Table.TableName & " from cfg", cLog.LEVEL._NORMAL)
     End Sub
 
     ''' <summary>

@@ -134,9 +134,9 @@ Partial Public Class Players_2013_Form
         ' 4294967295, the largest unsigned 32-bit value, and not as an ID.
         If ComboBoxCommentaire.SelectedIndex = ComboBoxCommentaire.Items.Count - 1 Then
             Main_Form.Table_Players_2013.Rows(SI).Item("Commentaire") = 4294967295
-        Else
-            ' Combo entry n must match row n of Table_Callnames_2013. With no entry selected,
-            ' Rows(-1) does not exist.
+        ElseIf ComboBoxCommentaire.SelectedIndex <> -1 Then
+            ' Combo entry n must match row n of Table_Callnames_2013. With no entry selected (a
+            ' callname ID that the list does not hold), the column keeps the value that was read.
             Main_Form.Table_Players_2013.Rows(SI).Item("Commentaire") = Main_Form.Table_Callnames_2013.Rows(ComboBoxCommentaire.SelectedIndex).Item("ID")
         End If
         Main_Form.Table_Players_2013.Rows(SI).Item("EspacementLettre") = NUDSpacing.Value

@@ -118,6 +118,33 @@ Public Class ModulesTests
     End Sub
 
     <Fact>
+    Public Sub Leagues_OptionFile_ShowsTheBallOfTheLeague_AndSavesTheEditedOne()
+        ' League 0 plays with ball 5, a ball of the list the program ships in cfg.
+        Dim src(CInt(ModuleValue("Parametres_2013", "OF_Lenght_2013")) - 1) As Byte
+        Dim league As New Leagues13_DB With {.LeagueData = New Byte(CInt(ModuleValue("Parametres_2013", "Data_Leagues_Lenght_2013")) - 1) {}}
+        league.Ball_Type = 5
+        Buffer.BlockCopy(league.LeagueData, 0, src, CInt(ModuleValue("Parametres_2013", "Offset_Leagues_OF_2013")), league.LeagueData.Length)
+        Load_Option_File._encrypt(src, src.Length)
+        Dim file As String = Path.Combine(TempFolder(), "EDIT.bin")
+        IO.File.WriteAllBytes(file, src)
+        Using main As New PROEVOEditeur2013.Main_2013_Form, t = Answering(DialogResult.OK, Nothing)
+            main.Show()
+            main.Charger_OF(file)
+            CType(Member(main, "ToolStripButton_Leagues"), ToolStripButton).PerformClick()
+            Dim form = Assert.Single(main.MdiChildren.OfType(Of PROEVOEditeur2013.Leagues_2013_Form)())
+            Dim balls As ComboBox = CType(Member(form, "ComboBox_Balls_Leagues"), ComboBox)
+            Assert.Equal(4, balls.SelectedIndex)
+            balls.SelectedIndex = 8
+            CType(Member(form, "Button_Accept_Leagues"), Button).PerformClick()
+            CType(Member(main, "SaveToolStripMenuItem"), ToolStripMenuItem).PerformClick()
+        End Using
+        src = IO.File.ReadAllBytes(file)
+        Load_Option_File._decrypt(src, src.Length)
+        Buffer.BlockCopy(src, CInt(ModuleValue("Parametres_2013", "Offset_Leagues_OF_2013")), league.LeagueData, 0, league.LeagueData.Length)
+        Assert.Equal(9, league.Ball_Type)
+    End Sub
+
+    <Fact>
     Public Sub LireColor_SplitsTheFiveBitFieldsRedGreenBlueAndScalesThemTo255()
         Assert.Equal(New Integer() {255, 0, 0}, CType(CallModule("Shared_Helpers", "LireColor", "32799"), Integer()))
         Assert.Equal(New Integer() {0, 255, 132}, CType(CallModule("Shared_Helpers", "LireColor", CStr((31 << 5) Or (16 << 10))), Integer()))

@@ -41,11 +41,14 @@ Public Class PlayersFormTests
         Using main As New PROEVOEditeur2013.Main_2013_Form
             main.Show()
             Dim players = CType(Member(main, "Table_Players_2013"), DataTable)
-            AddRow(CType(Member(main, "Table_Nationalites_2013"), DataTable), "ID", 1, "Name_English", "France")
-            AddRow(CType(Member(main, "Table_Boots_2013"), DataTable), "ID", 1, "Nom", "Boot")
+            ' The countries, boots and callnames are the lists of the cfg files the program ships;
+            ' Henry's nationality and callname are put in none by the test.
+            main.Lire_Listes_cfg_OF()
             AddPlayer(players, 0, "Zidane", 95)
             AddPlayer(players, 1, "Henry", 88)
             AddPlayer(players, 2, "Pires", 84)
+            players.Rows(1)("Nationalite") = 120
+            players.Rows(1)("Commentaire") = 5000
 
             Using form As New PROEVOEditeur2013.Players_2013_Form
                 form.Show()
@@ -65,6 +68,8 @@ Public Class PlayersFormTests
                 ' profile rebuilds the list and shows the player again from his row.
                 nom.Text = "Thierry Henry"
                 attaque.Value = 91
+                CType(Member(form, "NUDAge"), NumericUpDown).Value = 30
+                CType(Member(form, "CheckBox_CF"), CheckBox).Checked = True
                 For Each accept In {"BtnSave_Skills", "BtnSave_Basic_Infos"}
                     Dim button = CType(Member(form, accept), Button)
                     CType(Member(form, "TabControl1"), TabControl).SelectedTab = CType(button.Parent, TabPage)
@@ -72,6 +77,7 @@ Public Class PlayersFormTests
                 Next
                 Assert.Equal("Thierry Henry", players.Rows(1)("Nom"))
                 Assert.Equal(91, players.Rows(1)("Attaque"))
+                Assert.Equal({"30", "120", "5000", "True"}, {"Age", "Nationalite", "Commentaire", "CF"}.Select(Function(c) players.Rows(1)(c).ToString))
                 Assert.Equal("Zidane", players.Rows(0)("Nom"))
 
                 ' A name search (contains, any case) lists the match and shows it.

@@ -19,10 +19,17 @@ Public Class TeamsFormTests
         owner.GetType().GetMethod(method, Flags).Invoke(owner, Nothing)
     End Sub
 
-    ' src holds team 1 "Olympique" (captain 3) in the first team, formation and roster records.
+    ' src holds team 1 "Olympique" (captain 3) in the first team, formation and roster records, and
+    ' player 7 "Dupont" (nationality 120, in no list the test makes) in the second player record
+    ' and the first roster slot.
     Private Shared Sub Build_Option_File()
         Dim P = Function(n As String) CInt(Setting("Parametres_2013", n).GetValue(Nothing))
         Dim src(P("OF_Lenght_2013") - 1) As Byte
+        Dim player As New Player13 With {.playerData = New Byte(P("Data_Players_Lenght_2013") - 1) {}}
+        player.PlayedID = 7
+        player.PlayerName = "Dupont"
+        player.Nationality = 120
+        Buffer.BlockCopy(player.playerData, 0, src, P("Offset_OF_Players_2013") + player.playerData.Length, player.playerData.Length)
         Dim team As New Team13 With {.TeamByte = New Byte(P("Data_TeamNames_Lenght_2013") - 1) {}}
         team.TeamName = "Olympique"
         team.IDTeam = 1
@@ -33,14 +40,17 @@ Public Class TeamsFormTests
         Buffer.BlockCopy(formation.formationData, 0, src, P("Offset_OF_Formations_2013"), formation.formationData.Length)
         Dim roster As New Rosters_Numbers13 With {.Rosters_NumbersData = New Byte(P("Data_Rosters_Numbers_Lenght_2013") - 1) {}}
         roster.IDTeam = 1
+        roster.Rosters_NumbersData(P("Data_IDTeam_Rosters_Numbers_Lenght_2013")) = 7
         Buffer.BlockCopy(roster.Rosters_NumbersData, 0, src, P("Offset_OF_Rosters_Numbers_2013"), roster.Rosters_NumbersData.Length)
         Setting("ModuleBase", "src").SetValue(Nothing, src)
         Setting("Parametres_Generaux", "EDIT_MODE").SetValue(Nothing, "OF_MODE")
     End Sub
 
-    ' Reads the players and teams parts of src into the main window's tables, as opening the option
-    ' file does (the squad list reads the players' rows).
-    Private Shared Sub Read_Option_File(ByVal main As Form)
+    ' Reads the players and teams parts of src into the main window's tables, and the lists of the
+    ' cfg files the program ships, as opening the option file does (the squad list reads the
+    ' players' rows and their nationalities).
+    Private Shared Sub Read_Option_File(ByVal main As PROEVOEditeur2013.Main_2013_Form)
+        main.Lire_Listes_cfg_OF()
         For Each table As String In {"Table_Teams_2013", "Table_Formations_2013", "Table_Kits_2013", "Table_Rosters_2013"}
             CType(Member(main, table), DataTable).Clear()
         Next
@@ -66,6 +76,7 @@ Public Class TeamsFormTests
                 Assert.Equal("Olympique", list.Items(0).ToString)
                 Assert.Equal("Olympique", CType(Member(form, "TextBox_ENG"), TextBox).Text)
                 Assert.Equal(3, CType(Member(form, "ComboBoxCap"), ComboBox).SelectedIndex)
+                Assert.Contains("Dupont", CType(Member(form, "ListViewForm"), ListView).Items.Cast(Of ListViewItem)().Select(Function(i) i.SubItems(2).Text))
 
                 CType(Member(form, "TextBox_ENG"), TextBox).Text = "Olympique de Marseille"
                 CType(Member(form, "BtnSave_Basic_Infos"), Button).PerformClick()
