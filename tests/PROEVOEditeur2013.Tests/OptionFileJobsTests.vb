@@ -20,7 +20,8 @@ Public Class OptionFileJobsTests
     End Function
 
     ' An option file with player 1 "Dupont" in the first player record, teams 1 "Olympique", 2, 3...
-    ' in the team records and team 1 in the first roster record, encrypted as the game keeps it, and the cfg lists the load reads.
+    ' in the team records and team 1 in the first roster record, encrypted as the game keeps it, and
+    ' the callname list (which ships empty) naming him.
     Friend Shared Function Build_Option_File(ByVal folder As String) As String
         Dim src(P("OF_Lenght_2013") - 1) As Byte
         Dim player As New Player13 With {.playerData = New Byte(P("Data_Players_Lenght_2013") - 1) {}}
@@ -40,14 +41,8 @@ Public Class OptionFileJobsTests
         Dim path As String = IO.Path.Combine(folder, "EDIT.bin")
         File.WriteAllBytes(path, src)
 
-        Dim cfg = Sub(field As String, lines As IEnumerable(Of String))
-                      File.WriteAllLines(IO.Path.Combine(folder, field), lines)
-                      SetSetting(field, IO.Path.Combine(folder, field))
-                  End Sub
-        cfg("Path_Leagues_cfg", Enumerable.Range(0, P("NB_Leagues_OF_2013")).Select(Function(i) i & ";League " & i & ";Real " & i & ";0"))
-        cfg("Path_Nationalities_cfg", {"0;France" & String.Concat(Enumerable.Repeat(";x", 21)) & ";FRA"})
-        cfg("Path_Boots_cfg", {"0;Boot;1;1;1;1;1;M;C;0;B;0"})
-        cfg("Path_Callnames_English_cfg", {"7;Dupont"})
+        File.WriteAllLines(IO.Path.Combine(folder, "callnames.cfg"), {"7;Dupont"})
+        SetSetting("Path_Callnames_English_cfg", IO.Path.Combine(folder, "callnames.cfg"))
         SetSetting("Callnames_Country", "English")
         Return path
     End Function
