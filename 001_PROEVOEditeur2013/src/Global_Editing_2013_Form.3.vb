@@ -31,6 +31,11 @@ Partial Public Class Global_Editing_2013_Form
 
         Me.ComboBox30.SelectedIndex = 0
 
+        ' The team edits load and save a team through the Teams editor's loaders, also when that
+        ' editor was never opened: its default instance serves them, as it serves the readers.
+        If Teams_Form Is Nothing Then Teams_Form = My.Forms.Teams_2013_Form
+        If Main_Form.TableFormationTmp_2013.Rows.Count = 0 Then Remplir_Tables_Formations()
+
     End Sub
 
     ''' <summary>

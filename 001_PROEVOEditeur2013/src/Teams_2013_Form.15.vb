@@ -507,9 +507,9 @@ Partial Public Class Teams_2013_Form
                     LviJ.UseItemStyleForSubItems = False
                     'Création de l'icone du pays fiche du joueur
 
-                    If Index_Dans_DataViewOrder > 0 Then
-                        ' Index_Dans_DataViewOrder is a row number in Table_Players_2013, taken
-                        ' from the sorted formation view.
+                    ' Player ID 0 marks an empty slot. Index_Dans_DataViewOrder is a row number in
+                    ' Table_Players_2013, taken from the sorted formation view.
+                    If dvOrder(Line)("IDJoueur") > 0 Then
                         Dim Valeur_Nationalite As Integer = Main_Form.Table_Players_2013.Rows(Index_Dans_DataViewOrder)("Nationalite")
                         ' A nationality absent from Table_Nationalites_2013 gives -1 here, and the
                         ' next line throws.

@@ -80,8 +80,8 @@ Partial Public Class Transfers_2013_Form
             ' subitem below.
             List_Team1.UseItemStyleForSubItems = False
 
-            ' Index 0 marks an empty slot. It gets no flag and two blank subitems.
-            If IDPlayer_ > 0 Then
+            ' Player ID 0 marks an empty slot. It gets no flag and two blank subitems.
+            If CInt(Main_Form.TableFormationTmp1_2013.Rows(Index).Item("IDJoueur")) > 0 Then
 
                 Dim IndexNationality As Integer = CInt(Main_Form.Table_Players_2013.Rows(IDPlayer_).Item("Nationalite"))
                 Dim find_index_Nat As Integer = DV_Nationality.Find(IndexNationality)
@@ -113,7 +113,7 @@ Partial Public Class Transfers_2013_Form
             Else
                 List_Team1.SubItems.Add("")
                 List_Team1.SubItems.Add("")
-            End If     'IDplayer>0    
+            End If     'IDJoueur>0
 
             ListView1.Items.Add(List_Team1)
 

@@ -420,19 +420,19 @@ Partial Public Class Transfers_2013_Form
                 Dim ID_Last_String As String
                 ID_Last_String = ID_End
 
-                ' This is an inclusive Order_Base range. Each Order_Base value from ID_Start to
-                ' ID_End must occur exactly once in the table for the loop below to reach every
-                ' row it expects.
+                ' This is an inclusive Order_Base range. As in Tri_Teams_1, an empty range (no base
+                ' teams in the teams list) shows all the teams.
                 vue_triee_Teams_2.RowFilter = "Order_Base >=  '" + ID_First_String + "' and Order_Base <=  '" + ID_Last_String + "' "
+                If vue_triee_Teams_2.Count = 0 Then vue_triee_Teams_2.RowFilter = ""
                 Dim Number_Of_Teams As Integer
                 Dim Index As Integer
                 Dim ID As Integer
 
                 Number_Of_Teams = vue_triee_Teams_2.Count
 
-                ' For ID_Start = 20 and ID_End = 23, the loop reads view rows 0 to 3, which are
-                ' the teams with Order_Base 20 to 23 in that order.
-                For Index = ID_Start To ID_End
+                ' For ID_Start = 20 and four teams in the view, the loop reads view rows 0 to 3,
+                ' in Order_Base order.
+                For Index = ID_Start To ID_Start + Number_Of_Teams - 1
                     ' The Index column, not Order_Base, selects the table row and supplies the
                     ' number shown in the placeholder.
                     ID = vue_triee_Teams_2(Index - ID_Start)("Index")

@@ -13,11 +13,12 @@ Partial Public Class Transfers_2013_Form
     ''' <summary>
     ''' Fills ComboLST2 with the teams of Table_Teams_2013_OF2 whose key lies in ID_Start..ID_End,
     ''' both ends included, one item per team in ascending key order. The key is Index in DB_MODE
-    ''' and KITSERVER_MODE, and Order_Base in the two OF modes. The range must hold exactly one row
-    ''' per key value, because the loop reads ID_End - ID_Start + 1 view positions. A missing value
-    ''' makes that read run past the end of the filtered view and throw. A duplicate shifts the last
-    ''' teams of the range out of the list. With ID_Start greater than ID_End the loop body never
-    ''' runs and the list stays cleared.
+    ''' and KITSERVER_MODE, and Order_Base in the two OF modes. In DB_MODE and KITSERVER_MODE the
+    ''' range must hold exactly one row per key value, because the loop reads ID_End - ID_Start + 1
+    ''' view positions. A missing value makes that read run past the end of the filtered view and
+    ''' throw. A duplicate shifts the last teams of the range out of the list. The OF modes read the
+    ''' teams the view holds, and all the teams when it holds none. With ID_Start greater than
+    ''' ID_End the list stays cleared.
     ''' </summary>
     Sub Tri_Teams_2_OF2_2013(ByVal ID_Start As Integer, ByVal ID_End As Integer)
 
@@ -359,8 +360,6 @@ Partial Public Class Transfers_2013_Form
 
                 Dim ID As Integer
                 vue_triee_Teams_2 = New DataView(Parametres_Generaux.Main_Form.Table_Teams_2013_OF2)
-                ' Order_Base must hold each value of the range exactly once, just as Index must in
-                ' the other branches. Otherwise the positional read below throws or shifts teams.
                 vue_triee_Teams_2.Sort = "Order_Base Asc"
                 Dim ID_Start_STRING As String = CStr(ID_Start)
                 Dim ID_END_STRING As String = CStr(ID_End)
@@ -368,11 +367,14 @@ Partial Public Class Transfers_2013_Form
                 ' Inclusive on both ends, as in the Index filter. With ID_Start 0 and ID_End 3,
                 ' Order_Base 0 to 3 are kept, four teams.
                 vue_triee_Teams_2.RowFilter = "Order_Base >=  '" & ID_Start_STRING & "' and Order_Base <=  '" & ID_END_STRING & "' "
+                ' As in Tri_Teams_1, an empty range (no base teams in the teams list) shows all the
+                ' teams.
+                If vue_triee_Teams_2.Count = 0 Then vue_triee_Teams_2.RowFilter = ""
 
                 Dim Total_count As Integer
                 Total_count = vue_triee_Teams_2.Count
 
-                For I = ID_Start To ID_End
+                For I = ID_Start To ID_Start + Total_count - 1
 
                     ' The name and the placeholder still come from Index, not Order_Base. The team
                     ' at Order_Base 10 may have any Index, and Rows(ID) looks it up by that Index

@@ -77,8 +77,8 @@ Partial Public Class Transfers_2013_Form
             Dim LItem2 As New ListViewItem
             ' Without this, the per-subitem colours and fonts below are ignored.
             LItem2.UseItemStyleForSubItems = False
-            ' An ID of 0 marks an empty slot, which gets no flag and blank text.
-            If IDJoueur > 0 Then
+            ' A player ID of 0 marks an empty slot, which gets no flag and blank text.
+            If CInt(Main_Form.TableFormationTmp2_2013.Rows(I)("IDJoueur")) > 0 Then
 
 
                 Index_Country = CInt(Main_Form.Table_Players_2013.Rows(IDJoueur)("Nationalite"))

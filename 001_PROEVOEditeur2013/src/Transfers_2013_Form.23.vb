@@ -131,9 +131,9 @@ Partial Public Class Transfers_2013_Form
 
             lv.UseItemStyleForSubItems = False
 
-            ' Index 0 is shown as an empty slot with no flag. Row 0 must still exist, because its
-            ' position is read above.
-            If IndexPlayer > 0 Then
+            ' Player ID 0 is shown as an empty slot with no flag. Row IndexPlayer must still exist,
+            ' because its position is read above.
+            If CInt(Main_Form.TableFormationTmp_OF2_2013.Rows(i)("IDJoueur")) > 0 Then
 
                 Dim Nat As Integer
                 Dim Nationality As Integer

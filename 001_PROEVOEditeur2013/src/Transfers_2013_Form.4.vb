@@ -234,9 +234,9 @@ Partial Public Class Transfers_2013_Form
         If (Index >= 0) Then
             ' Reads exactly 32 slot rows, so the loaded table must hold at least 32 rows.
             For j = 0 To 31
-                team_joueurs_index = CInt(TableFormationListPlayer_2013_Bis.Rows(j)("Index"))
+                team_joueurs_index = CInt(TableFormationListPlayer_2013_Bis.Rows(j)("IDJoueur"))
 
-                ' Slots whose Index is 0 or less are not shown. Afficher_ListPlayer gets the slot
+                ' Slots whose player ID is 0 are not shown. Afficher_ListPlayer gets the slot
                 ' number j, not a running count.
                 If team_joueurs_index > 0 Then
                     Afficher_ListPlayer(j)

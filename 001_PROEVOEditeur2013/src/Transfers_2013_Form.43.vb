@@ -65,7 +65,7 @@ Partial Public Class Transfers_2013_Form
                 ListPlayers_OF2013.Items.Clear()
                 ChargerTeamdansTableFormationListPlayer_OF2_2013(Selection)
                 For j As Integer = 0 To 31
-                    If CInt(Main_Form.TableFormationListPlayer_2013_OF2.Rows(j)("Index")) > 0 Then
+                    If CInt(Main_Form.TableFormationListPlayer_2013_OF2.Rows(j)("IDJoueur")) > 0 Then
                         Afficher_ListPlayer_OF2013(j)
                     End If
                 Next

@@ -398,15 +398,17 @@ Partial Public Class Transfers_2013_Form
                 start = ID_Start
                 ending = ID_End
 
-                ' Keeps rows whose Order_Base lies between the two bounds, both ends included. The
-                ' loop below needs one row for every Order_Base value in that range.
+                ' Keeps rows whose Order_Base lies between the two bounds, both ends included.
                 vue_triee_Teams_1.RowFilter = "Order_Base >=  '" & start & "' and Order_Base <=  '" & ending & "' "
+                ' A teams list without the base teams numbers every team after them, so a range of
+                ' base teams is empty: the list then shows all the teams.
+                If vue_triee_Teams_1.Count = 0 Then vue_triee_Teams_1.RowFilter = ""
 
                 nombre_valeurs_DB = vue_triee_Teams_1.Count
 
-                ' Same position mapping as above: i - ID_Start is a position in the view sorted by
-                ' Order_Base. For example, ID_Start = 5 and ID_End = 7 read positions 0, 1, 2.
-                For i = ID_Start To ID_End Step 1
+                ' i - ID_Start is a position in the view sorted by Order_Base, one for each team it
+                ' holds. For example, ID_Start = 5 with three teams reads positions 0, 1, 2.
+                For i = ID_Start To ID_Start + nombre_valeurs_DB - 1 Step 1
                     ' The view here is sorted and filtered on Order_Base, but the name is still
                     ' fetched by Index as a position in Table_Teams_2013.Rows. The list follows
                     ' base order while each name comes from the row whose position equals its

@@ -86,13 +86,24 @@ Public Class TeamsFormTests
     End Sub
 
     <Fact>
-    Public Sub GlobalEditing_TeamStyle_SetsTheTacticsOfTheTeamsFormationRecord()
+    Public Sub OpenedOptionFile_TheTeamListsThePlayerOfTheFirstRecordWithHisNumber()
+        Using main As New PROEVOEditeur2013.Main_2013_Form
+            main.Show()
+            main.Charger_OF(TransfersFormTests.Option_File())
+            CType(Member(main, "ToolStripButton_Teams"), ToolStripButton).PerformClick()
+            Dim form = Assert.Single(main.MdiChildren.OfType(Of PROEVOEditeur2013.Teams_2013_Form)())
+            Dim first = CType(Member(form, "ListViewForm"), ListView).Items(0)
+            Assert.Equal({"Dupont", "9"}, {first.SubItems(2).Text, first.SubItems(3).Text})
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub GlobalEditing_TeamStyle_WithTheTeamsEditorNeverOpened_SetsTheTacticsThatComeBackFromTheSavedFile()
         Using main As New PROEVOEditeur2013.Main_2013_Form, t = Answering(DialogResult.OK, Nothing)
             main.Show()
             Build_Option_File()
             Read_Option_File(main)
-            Using teams As New PROEVOEditeur2013.Teams_2013_Form, form As New PROEVOEditeur2013.Global_Editing_2013_Form
-                teams.Show()
+            Using form As New PROEVOEditeur2013.Global_Editing_2013_Form
                 form.Show()
                 CType(Member(form, "ToolStripComboBox_Teams_Filter"), ToolStripComboBox).SelectedIndex = 1
                 CType(Member(form, "ComboBox_Team_Style"), ComboBox).SelectedIndex = 0
@@ -100,10 +111,14 @@ Public Class TeamsFormTests
                 CType(Member(form, "NumericUpDown_Team_Style"), NumericUpDown).Value = 10
                 CType(Member(form, "BtnStats6"), Button).PerformClick()
             End Using
+            ' Written into src by the save and read back by the formations reader.
+            Run(main, "Save_Formations_OF")
+            CType(Member(main, "Table_Formations_2013"), DataTable).Clear()
+            Using reader As New PROEVOEditeur2013.Teams_2013_Form
+                reader.Lire_Formations_OF()
+            End Using
             Dim formation As DataRow = CType(Member(main, "Table_Formations_2013"), DataTable).Rows(0)
             Assert.Equal({10, 10}, {CInt(formation("Player_Support_PT1")), CInt(formation("Compactness_PT1"))})
-            Dim record As New Formation13_OF With {.formationData = CType(Setting("Parametres_2013", "formation_OF2013").GetValue(Nothing), Byte()())(0)}
-            Assert.Equal({10, 10}, {record.Player_Support_PT1, record.Compactness_PT1})
         End Using
     End Sub
 
