@@ -157,7 +157,8 @@ Partial Public Class Teams_2013_Form
                     LviJ.UseItemStyleForSubItems = False
                     'Création de l'icone du pays fiche du joueur
 
-                    If Id_Dans_TableTmp > 0 Then
+                    ' Player ID 0 marks an empty slot; Id_Dans_TableTmp is a row of Table_Players_2013.
+                    If Main_Form.TableFormationTmp_2013.Rows(Line)("IDJoueur") > 0 Then
                         Dim Valeur_Nationalite As Integer = Main_Form.Table_Players_2013.Rows(Id_Dans_TableTmp)("Nationalite")
                         ' Find looks up the view's sort key and returns -1 when no row matches.
                         ' Item(-1) then throws, so every player's Nationalite must have a row in
@@ -330,7 +331,8 @@ Partial Public Class Teams_2013_Form
                     LviJ.UseItemStyleForSubItems = False
                     'Création de l'icone du pays fiche du joueur
 
-                    If Id_Dans_TableTmp > 0 Then
+                    ' Player ID 0 marks an empty slot; Id_Dans_TableTmp is a row of Table_Players_2013.
+                    If Main_Form.TableFormationTmp_2013.Rows(Line)("IDJoueur") > 0 Then
                         Dim Valeur_Nationalite As Integer = Main_Form.Table_Players_2013.Rows(Id_Dans_TableTmp)("Nationalite")
                         ' Same precondition as in DB_MODE. A nationality missing from
                         ' Table_Nationalites_2013 makes Find return -1, and the next line throws.

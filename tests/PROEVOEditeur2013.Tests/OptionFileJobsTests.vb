@@ -20,8 +20,8 @@ Public Class OptionFileJobsTests
     End Function
 
     ' An option file with player 1 "Dupont" in the first player record, teams 1 "Olympique", 2, 3...
-    ' in the team records and team 1 in the first roster record, encrypted as the game keeps it, and
-    ' the callname list (which ships empty) naming him.
+    ' in the team records and team 1 in the first roster record with Dupont in slot 0, number 9,
+    ' encrypted as the game keeps it, and the callname list (which ships empty) naming him.
     Friend Shared Function Build_Option_File(ByVal folder As String) As String
         Dim src(P("OF_Lenght_2013") - 1) As Byte
         Dim player As New Player13 With {.playerData = New Byte(P("Data_Players_Lenght_2013") - 1) {}}
@@ -36,6 +36,8 @@ Public Class OptionFileJobsTests
         Next
         Dim roster As New Rosters_Numbers13 With {.Rosters_NumbersData = New Byte(P("Data_Rosters_Numbers_Lenght_2013") - 1) {}}
         roster.IDTeam = 1
+        ' Player 1 in slot 0 (IDs from byte 4), number 9 (numbers from byte 132).
+        roster.Rosters_NumbersData(4) = 1 : roster.Rosters_NumbersData(132) = 9
         Buffer.BlockCopy(roster.Rosters_NumbersData, 0, src, P("Offset_OF_Rosters_Numbers_2013"), roster.Rosters_NumbersData.Length)
         Load_Option_File._encrypt(src, src.Length)
         Dim path As String = IO.Path.Combine(folder, "EDIT.bin")

@@ -100,7 +100,7 @@ Public Class TeamsFormTests
     Public Sub OpenedOptionFile_TheTeamListsThePlayerOfTheFirstRecordWithHisNumber()
         Using main As New PROEVOEditeur2013.Main_2013_Form
             main.Show()
-            main.Charger_OF(TransfersFormTests.Option_File())
+            main.Charger_OF(OptionFileJobsTests.Build_Option_File(TempFolder()))
             CType(Member(main, "ToolStripButton_Teams"), ToolStripButton).PerformClick()
             Dim form = Assert.Single(main.MdiChildren.OfType(Of PROEVOEditeur2013.Teams_2013_Form)())
             Dim first = CType(Member(form, "ListViewForm"), ListView).Items(0)

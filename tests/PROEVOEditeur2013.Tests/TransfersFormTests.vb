@@ -79,35 +79,11 @@ Public Class TransfersFormTests
         End Using
     End Sub
 
-    ''' <summary>An option file encrypted as the game keeps it: player 1 "Dupont" in the first player
-    ''' record, teams 1 "Olympique", 2, 3... and team 1's roster with player 1 in slot 0, number 9.
-    ''' Opened with the program's shipped cfg lists (the teams list holds no base teams).</summary>
-    Friend Shared Function Option_File() As String
-        Dim P = Function(n As String) CInt(ModuleValue("Parametres_2013", n))
-        Dim src(P("OF_Lenght_2013") - 1) As Byte
-        Dim player As New PES2013Lib.Player13 With {.playerData = New Byte(P("Data_Players_Lenght_2013") - 1) {}}
-        player.PlayedID = 1
-        player.PlayerName = "Dupont"
-        Buffer.BlockCopy(player.playerData, 0, src, P("Offset_OF_Players_2013"), player.playerData.Length)
-        For i As Integer = 0 To P("NB_Max_Teams_OF_2013") - 1
-            Dim team As New PES2013Lib.Team13 With {.TeamByte = New Byte(P("Data_TeamNames_Lenght_2013") - 1) {}}
-            team.TeamName = If(i = 0, "Olympique", "Team " & i)
-            team.IDTeam = i + 1
-            Buffer.BlockCopy(team.teamData, 0, src, P("Offset_OF_TeamsNames_2013") + i * team.teamData.Length, team.teamData.Length)
-        Next
-        Dim roster As Integer = P("Offset_OF_Rosters_Numbers_2013")
-        src(roster) = 1 : src(roster + 4) = 1 : src(roster + 4 + 128) = 9
-        PES2013Lib.Load_Option_File._encrypt(src, src.Length)
-        Dim path As String = IO.Path.Combine(TempFolder(), "EDIT.bin")
-        IO.File.WriteAllBytes(path, src)
-        Return path
-    End Function
-
     <Fact>
     Public Sub OpenedOptionFile_ListsItsTeams_AndThePlayerOfTheFirstRecordWithHisNumber()
         Using main As New PROEVOEditeur2013.Main_2013_Form
             main.Show()
-            main.Charger_OF(Option_File())
+            main.Charger_OF(OptionFileJobsTests.Build_Option_File(TempFolder()))
             CType(Member(main, "ToolStripButtonTransfert"), ToolStripButton).PerformClick()
             Dim form = Assert.Single(main.MdiChildren.OfType(Of PROEVOEditeur2013.Transfers_2013_Form)())
             Assert.Equal(CInt(ModuleValue("Parametres_2013", "NB_Max_Teams_OF_2013")), CType(Member(form, "ComboLST1"), ComboBox).Items.Count)
