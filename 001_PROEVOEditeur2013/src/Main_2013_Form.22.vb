@@ -521,7 +521,7 @@ Partial Public Class Main_2013_Form
     Private Sub OpenSelectFolderToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenSelectFolderToolStripMenuItem1.Click
 
         FolderBrowserDialog1.Description = "Select the root folder of " & Original_Game_Version
-        FolderBrowserDialog1.RootFolder = System.Environment.SpecialFolder.ProgramFiles
+        If System.Environment.GetFolderPath(System.Environment.SpecialFolder.ProgramFiles) <> "" Then FolderBrowserDialog1.RootFolder = System.Environment.SpecialFolder.ProgramFiles
         If FolderBrowserDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
             Return
         Else

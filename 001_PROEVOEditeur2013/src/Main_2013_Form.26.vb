@@ -121,8 +121,8 @@ Partial Public Class Main_2013_Form
 
 
         FolderBrowserDialog1.Description = "Select the Kitserver IMG folder"
-        ' Browsing is limited to the Program Files tree.
-        FolderBrowserDialog1.RootFolder = Environment.SpecialFolder.ProgramFiles
+        ' Browsing is limited to the Program Files tree, where it has a path (not under Mono).
+        If Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles) <> "" Then FolderBrowserDialog1.RootFolder = Environment.SpecialFolder.ProgramFiles
 
         If FolderBrowserDialog1.ShowDialog() = DialogResult.Cancel Then Exit Sub
 

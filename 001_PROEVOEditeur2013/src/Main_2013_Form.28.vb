@@ -17,8 +17,8 @@ Partial Public Class Main_2013_Form
     Private Sub OpenSelectKitserverFolderToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenSelectKitserverFolderToolStripMenuItem2.Click
         FolderBrowserDialog1.Description = "Select the Kitserver IMG folder"
         ' RootFolder limits the browse tree to Program Files and below, so a folder outside it
-        ' cannot be picked here.
-        FolderBrowserDialog1.RootFolder = System.Environment.SpecialFolder.ProgramFiles
+        ' cannot be picked here; where Program Files has no path (Mono) the default root stays.
+        If System.Environment.GetFolderPath(System.Environment.SpecialFolder.ProgramFiles) <> "" Then FolderBrowserDialog1.RootFolder = System.Environment.SpecialFolder.ProgramFiles
         ' Only Cancel stops here; any other result goes on to load the chosen folder.
         If FolderBrowserDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
             Exit Sub

@@ -259,4 +259,21 @@ Public Class DatabaseModeTests
         Directory.Delete(path, True)
     End Sub
 
+    ' The four Select-folder items show their folder dialog under Mono too, where Program Files
+    ' has no path; Cancel leaves the program as it was.
+    <Theory>
+    <InlineData("OpenSelectFolderToolStripMenuItem")>
+    <InlineData("OpenSelectFolderToolStripMenuItem1")>
+    <InlineData("OpenSelectKitserverFolderToolStripMenuItem1")>
+    <InlineData("OpenSelectKitserverFolderToolStripMenuItem2")>
+    Public Sub SelectFolder_ShowsItsDialogAndCancelLoadsNothing(ByVal item As String)
+        Using main As New PROEVOEditeur2013.Main_2013_Form, t = Answering(DialogResult.Cancel, Nothing)
+            main.Show()
+            Dim status As ToolStripItem = CType(Member(main, "ToolStripStatusLabel_Infos"), ToolStripItem)
+            Dim before As String = status.Text
+            Click(main, item)
+            Assert.Equal(before, status.Text)
+        End Using
+    End Sub
+
 End Class

@@ -358,7 +358,7 @@ Partial Public Class Main_2013_Form
 
     Private Sub OpenSelectFolderToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OpenSelectFolderToolStripMenuItem.Click
         FolderBrowserDialog1.Description = "Select the root folder of " & Original_Game_Version
-        FolderBrowserDialog1.RootFolder = Environment.SpecialFolder.ProgramFiles
+        If Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles) <> "" Then FolderBrowserDialog1.RootFolder = Environment.SpecialFolder.ProgramFiles
 
         If FolderBrowserDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then
 
