@@ -56,7 +56,7 @@ Public Class Expand_Logos
     End Sub
 
     Private Shared Function Arrondi_16(ByVal Valeur As Integer) As Integer
-        Return (Valeur + 15) \ 16 * 16
+        Return ((Valeur + 15) \ 16) * 16
     End Function
 
     ''' <summary>
