@@ -426,7 +426,7 @@ Partial Public Class Leagues_2013_Form
         If e.KeyCode = Keys.Enter Then
             Dim index As Integer = ToolStripListLeagues.SelectedIndex
             If index >= 0 Then
-                ToolStripListLeagues.Items(index).Text = TextBox_Name.Text
+                ToolStripListLeagues.Items(index) = TextBox_Name.Text
                 TextBox_Name_2.Text = TextBox_Name.Text
             End If
         End If

@@ -233,8 +233,8 @@ Partial Public Class Players_2013_Form
                 Main_Form.Table_Players_2013.Rows(Recordtoimport - 1)("S24") = theArray(95) ' S24
 
 
-                Main_Form.Table_Players_2013.Rows(Recordtoimport - 1)("S23") = theArray(96) ' S23
-                Main_Form.Table_Players_2013.Rows(Recordtoimport - 1)("S24") = theArray(97) ' S24
+                Main_Form.Table_Players_2013.Rows(Recordtoimport - 1)("S25") = theArray(96) ' S25
+                Main_Form.Table_Players_2013.Rows(Recordtoimport - 1)("S26") = theArray(97) ' S26
 
                 Main_Form.Table_Players_2013.Rows(Recordtoimport - 1)("MouvDribble") = theArray(98) ' MouvDribble
                 Main_Form.Table_Players_2013.Rows(Recordtoimport - 1)("CoupFranc") = theArray(99) ' CoupFranc

@@ -118,7 +118,7 @@ Public Class ModulesTests
     End Sub
 
     <Fact>
-    Public Sub Leagues_OptionFile_ShowsTheBallOfTheLeague_AndSavesTheEditedOne()
+    Public Sub Leagues_OptionFile_ShowsTheBallOfTheLeague_AndSavesTheEditedBallAndName()
         ' League 0 plays with ball 5, a ball of the list the program ships in cfg.
         Dim src(CInt(ModuleValue("Parametres_2013", "OF_Lenght_2013")) - 1) As Byte
         Dim league As New Leagues13_DB With {.LeagueData = New Byte(CInt(ModuleValue("Parametres_2013", "Data_Leagues_Lenght_2013")) - 1) {}}
@@ -135,6 +135,11 @@ Public Class ModulesTests
             Dim balls As ComboBox = CType(Member(form, "ComboBox_Balls_Leagues"), ComboBox)
             Assert.Equal(4, balls.SelectedIndex)
             balls.SelectedIndex = 8
+            ' Enter in the name box renames the listed league and fills Name 2.
+            CType(Member(form, "TextBox_Name"), TextBox).Text = "Ligue 1"
+            form.GetType().GetMethod("TextBox_Name_KeyUp", Flags).Invoke(form, {Nothing, New KeyEventArgs(Keys.Enter)})
+            Assert.Equal("Ligue 1", CType(Member(form, "ToolStripListLeagues"), ToolStripComboBox).Items(0))
+            Assert.Equal("Ligue 1", CType(Member(form, "TextBox_Name_2"), TextBox).Text)
             CType(Member(form, "Button_Accept_Leagues"), Button).PerformClick()
             CType(Member(main, "SaveToolStripMenuItem"), ToolStripMenuItem).PerformClick()
         End Using
@@ -142,6 +147,7 @@ Public Class ModulesTests
         Load_Option_File._decrypt(src, src.Length)
         Buffer.BlockCopy(src, CInt(ModuleValue("Parametres_2013", "Offset_Leagues_OF_2013")), league.LeagueData, 0, league.LeagueData.Length)
         Assert.Equal(9, league.Ball_Type)
+        Assert.Equal("Ligue 1", league.League_Name)
     End Sub
 
     <Fact>

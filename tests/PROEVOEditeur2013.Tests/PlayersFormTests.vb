@@ -93,6 +93,21 @@ Public Class PlayersFormTests
                 form.GetType().GetMethod("ToolStripTextRecherche_KeyUp", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(form, {Nothing, New KeyEventArgs(Keys.Enter)})
                 Assert.Equal({"Zidane"}, list.Items.Cast(Of String)())
                 Assert.Equal("Zidane", nom.Text)
+
+                ' An export as CSV, then an import of it with Zidane's S26 set, keeps his S23-S25
+                ' and sets his S26.
+                players.Rows(0)("S23") = True
+                Dim csv As String = IO.Path.Combine(TempFolder(), "players.csv")
+                Using Answering(DialogResult.OK, Nothing, csv)
+                    CType(Member(form, "ExportAllPlayersInCsvToolStripMenuItem"), ToolStripMenuItem).PerformClick()
+                    Dim lines As String() = IO.File.ReadAllLines(csv)
+                    Dim fields As String() = lines(1).Split(";"c)
+                    fields(97) = "True"
+                    lines(1) = String.Join(";", fields)
+                    IO.File.WriteAllLines(csv, lines)
+                    CType(Member(form, "ImportAllPlayersFromcsvFileAutomaticallyReplaceAllItemscolumnsFromcsvFileToolStripMenuItem1"), ToolStripMenuItem).PerformClick()
+                End Using
+                Assert.Equal({True, False, False, True}, {"S23", "S24", "S25", "S26"}.Select(Function(c) CBool(players.Rows(0)(c))))
             End Using
         End Using
     End Sub
