@@ -45,6 +45,7 @@ Partial Public Class Main_2013_Form
         For Each Item As ToolStripMenuItem In {Database_Mode_ToolStripMenuItem, BaseGameToolStripMenuItem1, DLC100AndAfterToolStripMenuItem, DecryptFileToolStripMenuItem, EncryptFileToolStripMenuItem, ChecksumUtilityToolStripMenuItem, FaceScanConverterConvertPES2009ToPES2010ScanFaceToolStripMenuItem}
             Item.Enabled = True
         Next
+        ToolStripButton_IMG_Explorer.Enabled = True
 
         If Check_Updates Then
             auto_check_update()

@@ -89,24 +89,25 @@ Public Class GlobalPesDbImgTests
         img.Position = &H40 : w.Write(zlib)
         Dim file As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".img")
         IO.File.WriteAllBytes(file, img.ToArray())
-        Directory.CreateDirectory(Path.Combine(Application.StartupPath, "tmp", "tmp2"))
         Try
             Using main As New PROEVOEditeur2013.Main_2013_Form, t = Answering(DialogResult.No, Nothing, file)
                 main.Show()
-                Using form As New PROEVOEditeur2013.IMG_Explorer_2013_Form
-                    form.Show()
-                    CType(Member(form, "ToolStripButton_Open"), ToolStripButton).PerformClick()
-                    Dim list = CType(Member(form, "ListViewIMG"), ListView)
-                    Assert.Equal({"unnamed_0.unk", "unnamed_1.bin"}, list.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToArray())
+                ' Mono's PerformClick clicks a disabled button too.
+                Dim button = CType(Member(main, "ToolStripButton_IMG_Explorer"), ToolStripButton)
+                Assert.True(button.Enabled)
+                button.PerformClick()
+                Dim form = main.MdiChildren.OfType(Of PROEVOEditeur2013.IMG_Explorer_2013_Form).Single()
+                CType(Member(form, "ToolStripButton_Open"), ToolStripButton).PerformClick()
+                Dim list = CType(Member(form, "ListViewIMG"), ListView)
+                Assert.Equal({"unnamed_0.unk", "unnamed_1.bin"}, list.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToArray())
 
-                    CType(Member(form, "ToolStripButton1"), ToolStripButton).Checked = True
-                    Dim search = CType(Member(form, "TextEdit_Search_Slot"), TextBox)
-                    search.Text = "1"
-                    GetType(Control).GetMethod("OnKeyUp", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(search, {New KeyEventArgs(Keys.D1)})
-                    Assert.True(list.Items(1).Selected)
-                    Dim shown = CType(Member(form, "HexBox1"), Be.Windows.Forms.HexBox).ByteProvider
-                    Assert.Equal(data, Enumerable.Range(0, CInt(shown.Length)).Select(Function(i) shown.ReadByte(i)).ToArray())
-                End Using
+                CType(Member(form, "ToolStripButton1"), ToolStripButton).Checked = True
+                Dim search = CType(Member(form, "TextEdit_Search_Slot"), TextBox)
+                search.Text = "1"
+                GetType(Control).GetMethod("OnKeyUp", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(search, {New KeyEventArgs(Keys.D1)})
+                Assert.True(list.Items(1).Selected)
+                Dim shown = CType(Member(form, "HexBox1"), Be.Windows.Forms.HexBox).ByteProvider
+                Assert.Equal(data, Enumerable.Range(0, CInt(shown.Length)).Select(Function(i) shown.ReadByte(i)).ToArray())
             End Using
         Finally
             IO.File.Delete(file)
