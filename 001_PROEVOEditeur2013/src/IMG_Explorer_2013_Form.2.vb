@@ -24,9 +24,6 @@ Partial Public Class IMG_Explorer_2013_Form
         ' Binding the shared table here lets the table view show rows loaded later.
         Show_Tables.DataGridView1.DataSource = Main_Form.Table_Open_IMG_File
 
-        ' A picked slot is written to tmp\tmp2\hexa.tmp under the startup path.
-        Directory.CreateDirectory(Application.StartupPath & "\tmp\tmp2")
-
 
     End Sub
 
@@ -717,7 +714,8 @@ Partial Public Class IMG_Explorer_2013_Form
 
 
                     ' Every file-backed type shares this one temp file, which is overwritten on
-                    ' each selection, in the tmp\tmp2 folder that the form's Load makes.
+                    ' each selection. The tmp\tmp2 folder under the startup path must already
+                    ' exist.
                     Dim file_aix As String = Application.StartupPath & "\tmp\tmp2\hexa.tmp"
                     My.Computer.FileSystem.WriteAllBytes(file_aix, Src, False)
 

@@ -89,6 +89,8 @@ Public Class GlobalPesDbImgTests
         img.Position = &H40 : w.Write(zlib)
         Dim file As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".img")
         IO.File.WriteAllBytes(file, img.ToArray())
+        ' The tmp\tmp2 folder ships beside the exe.
+        Directory.CreateDirectory(Path.Combine(Application.StartupPath, "tmp", "tmp2"))
         Try
             Using main As New PROEVOEditeur2013.Main_2013_Form, t = Answering(DialogResult.No, Nothing, file)
                 main.Show()
