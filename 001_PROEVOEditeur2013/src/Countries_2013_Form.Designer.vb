@@ -2454,6 +2454,7 @@ Partial Class Countries_2013_Form
         Me.ToolStripTextRecherche.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
         Me.ToolStripTextRecherche.Name = "ToolStripTextRecherche"
         Me.ToolStripTextRecherche.Size = New System.Drawing.Size(130, 30)
+        Me.ToolStripTextRecherche.TextBox.MinimumSize = New System.Drawing.Size(130, 0)
         Me.ToolStripTextRecherche.TextBoxTextAlign = System.Windows.Forms.HorizontalAlignment.Center
         '
         'ToolStripButtonCaseSensitive

@@ -1397,6 +1397,7 @@ Partial Class Teams_2013_Form
         Me.ToolStripButtonSearchContains.ToolTipText = "Search ""Contains"""
         Me.ToolStripButtonSearchContains.Name = "ToolStripButtonSearchContains"
         Me.ToolStripTextRecherche.Size = New System.Drawing.Size(130, 25)
+        Me.ToolStripTextRecherche.TextBox.MinimumSize = New System.Drawing.Size(130, 0)
         Me.ToolStripTextRecherche.Name = "ToolStripTextRecherche"
         Me.ToolStripButtonCaseSensitive.CheckOnClick = True
         Me.ToolStripButtonCaseSensitive.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text

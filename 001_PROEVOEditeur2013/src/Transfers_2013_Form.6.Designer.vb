@@ -532,6 +532,7 @@ Partial Class Transfers_2013_Form
         Me.ToolStripButtonSearchContains.Text = "Contains"
         Me.ToolStripButtonSearchContains.Name = "ToolStripButtonSearchContains"
         Me.ToolStripTextRecherche.Size = New System.Drawing.Size(150, 25)
+        Me.ToolStripTextRecherche.TextBox.MinimumSize = New System.Drawing.Size(150, 0)
         Me.ToolStripTextRecherche.Name = "ToolStripTextRecherche"
         Me.ToolStripButtonCaseSensitive.CheckOnClick = True
         Me.ToolStripButtonCaseSensitive.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text

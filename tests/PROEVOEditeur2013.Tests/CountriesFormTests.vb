@@ -22,6 +22,7 @@ Public Class CountriesFormTests
             Dim form = Countries(main)
             Dim list = CType(Member(form, "ToolStripList_Countries"), ToolStripComboBox)
             Dim english = CType(Member(form, "TextBox_ENG"), TextBox)
+            Assert.True(CType(Member(form, "ToolStripTextRecherche"), ToolStripTextBox).Width > 0)
             Assert.Equal({"France", "Italy"}, list.Items.Cast(Of String))
             Assert.Equal({"France", "Italy"}, CType(Member(form, "ListView5"), ListView).Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(2).Text))
             list.SelectedIndex = 1

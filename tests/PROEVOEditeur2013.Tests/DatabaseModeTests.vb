@@ -186,6 +186,7 @@ Public Class DatabaseModeTests
             Click(main, "ToolStripButton_Leagues")
             Dim leagues = Assert.Single(main.MdiChildren.OfType(Of PROEVOEditeur2013.Leagues_2013_Form)())
             Assert.Equal(0, CType(Member(leagues, "ComboBox_Leagues_DB"), ComboBox).SelectedIndex)
+            Assert.True(CType(Member(leagues, "ToolStripTextRecherche"), ToolStripTextBox).Width > 0)
         End Using
         Directory.Delete(CStr(Setting("Path_PES")), True)
     End Sub

@@ -103,6 +103,7 @@ Public Class TeamsFormTests
             main.Charger_OF(OptionFileJobsTests.Build_Option_File(TempFolder()))
             CType(Member(main, "ToolStripButton_Teams"), ToolStripButton).PerformClick()
             Dim form = Assert.Single(main.MdiChildren.OfType(Of PROEVOEditeur2013.Teams_2013_Form)())
+            Assert.True(CType(Member(form, "ToolStripTextRecherche"), ToolStripTextBox).Width > 0)
             Dim first = CType(Member(form, "ListViewForm"), ListView).Items(0)
             Assert.Equal({"Dupont", "9"}, {first.SubItems(2).Text, first.SubItems(3).Text})
         End Using

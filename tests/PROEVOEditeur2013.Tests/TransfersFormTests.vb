@@ -86,6 +86,7 @@ Public Class TransfersFormTests
             main.Charger_OF(OptionFileJobsTests.Build_Option_File(TempFolder()))
             CType(Member(main, "ToolStripButtonTransfert"), ToolStripButton).PerformClick()
             Dim form = Assert.Single(main.MdiChildren.OfType(Of PROEVOEditeur2013.Transfers_2013_Form)())
+            Assert.True(CType(Member(form, "ToolStripTextRecherche"), ToolStripTextBox).Width > 0)
             Assert.Equal(CInt(ModuleValue("Parametres_2013", "NB_Max_Teams_OF_2013")), CType(Member(form, "ComboLST1"), ComboBox).Items.Count)
             Dim first = CType(Member(form, "ListView1"), ListView).Items(0)
             Assert.Equal({"Dupont", "9"}, {first.SubItems(2).Text, first.SubItems(3).Text})
