@@ -3,7 +3,8 @@ Imports System.Text
 ''' <summary>
 ''' Reads the 128x128 logos file (Flags_128_dt04) into Table_Logos_128 and Block_Logos_128, and
 ''' grows it to the count in NUD_Nb_Logos, each new logo a copy of the first one. The file is
-''' rebuilt from the table by Main's Save_Logos128_Data_From_DB when the files are saved.
+''' rebuilt from the table by Main's Save_Logos128_Data_From_DB when logos are added and when the
+''' files are saved.
 ''' </summary>
 Public Class Expand_Logos
 
@@ -109,6 +110,8 @@ Public Class Expand_Logos
 
         NB_Teams_Logos_128_2013 = Nb_Logos_Wanted
         Add_Teams_Manager_2013.Update_Table_Logos_2013()
+        Main_Form.Save_Logos128_Data_From_DB()
+        If Teams_Form IsNot Nothing AndAlso Not Teams_Form.IsDisposed Then Teams_Form.Charger_ComboBox_Logos()
     End Sub
 
     Private Sub Button_Add_Logos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Add_Logos.Click

@@ -24,14 +24,24 @@ Partial Public Class Teams_2013_Form
         For i As Integer = 0 To Main_Form.Table_Stadiums_2013.Rows.Count - 1
             ComboBox_Stadiums.Items.Add(Main_Form.Table_Stadiums_2013.Rows(i)("Nom"))
         Next
-        ComboBoxLogo.Items.Clear()
-        For i As Integer = 0 To Main_Form.Table_Logos_2013.Rows.Count - 1
-            ComboBoxLogo.Items.Add(Main_Form.Table_Logos_2013.Rows(i)("ID") & " | " & Main_Form.Table_Logos_2013.Rows(i)("Name"))
-        Next
+        Charger_ComboBox_Logos()
         ComboBox_Country.Items.Clear()
         For i As Integer = 0 To Main_Form.Table_Nationalites_2013.Rows.Count - 1
             ComboBox_Country.Items.Add(Main_Form.Table_Nationalites_2013.Rows(i)("ID") & " | " & Main_Form.Table_Nationalites_2013.Rows(i)("Name_English"))
         Next
+    End Sub
+
+    ''' <summary>
+    ''' Fills the Logo list from Table_Logos_2013, keeping the logo shown; the Expand Logos wizard
+    ''' calls it again when logos are added.
+    ''' </summary>
+    Friend Sub Charger_ComboBox_Logos()
+        Dim Logo As Integer = ComboBoxLogo.SelectedIndex
+        ComboBoxLogo.Items.Clear()
+        For i As Integer = 0 To Main_Form.Table_Logos_2013.Rows.Count - 1
+            ComboBoxLogo.Items.Add(Main_Form.Table_Logos_2013.Rows(i)("ID") & " | " & Main_Form.Table_Logos_2013.Rows(i)("Name"))
+        Next
+        If Logo < ComboBoxLogo.Items.Count Then ComboBoxLogo.SelectedIndex = Logo
     End Sub
 #End Region
 

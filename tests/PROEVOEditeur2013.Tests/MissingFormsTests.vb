@@ -191,8 +191,9 @@ Public Class MissingFormsTests
     End Sub
 
     <Fact>
-    Public Sub Logos128_ReadNamesAndBlocks_EmblemNamesGiveTheLogoIds_AddedLogosAreSavedWhereTheirEntriesPoint()
-        Using main = StartMain(), expand As New PROEVOEditeur2013.Expand_Logos, manager As New PROEVOEditeur2013.Add_Teams_Manager_2013
+    Public Sub Logos128_ReadNamesAndBlocks_EmblemNamesGiveTheLogoIds_AddedLogosReadBackUnsaved_AndTheOpenTeamsEditorListsThem()
+        Using main = StartMain(), expand As New PROEVOEditeur2013.Expand_Logos, manager As New PROEVOEditeur2013.Add_Teams_Manager_2013, teams As New PROEVOEditeur2013.Teams_2013_Form
+            main.Show()
             ' Two logos, offsets counting from 16: the first empty, the second 4 bytes at 40 named
             ' emblem_8080_0123 at 48.
             Dim flags(16 + 48 + 17 - 1) As Byte
@@ -211,9 +212,11 @@ Public Class MissingFormsTests
             Assert.Equal(1, logos.Rows.Count)
             Assert.Equal(123, logos.Rows(0)("ID"))
             Assert.Equal(1S, logos.Rows(0)("Slot"))
+            teams.Show()
 
             ' 2 -> 3 through the button: the copy of logo 1 and every texture and name placed again
-            ' on 16-byte boundaries after the 3 entries, and the saved file read back.
+            ' on 16-byte boundaries after the 3 entries; the file read back before any save, and the
+            ' Logo list of the open Teams editor.
             Using t = Answering(DialogResult.OK, Nothing)
                 expand.Show()
                 CType(Member(expand, "NUD_Nb_Logos"), NumericUpDown).Value = 3
@@ -222,9 +225,10 @@ Public Class MissingFormsTests
             Dim table = CType(Member(main, "Table_Logos_128"), DataTable)
             Assert.Equal({0UI, 48UI, 64UI}, table.Rows.Cast(Of DataRow).Select(Function(r) CUInt(r("Offset"))))
             Assert.Equal({80UI, 112UI}, {CUInt(table.Rows(1)("Offset_Text")), CUInt(table.Rows(2)("Offset_Text"))})
-            main.Save_Logos128_Data_From_DB()
+            Assert.Equal({"123 | emblem_8080_0123", "124 | emblem_8080_0124"}, CType(Member(teams, "ComboBoxLogo"), ComboBox).Items.Cast(Of Object).Select(Function(i) i.ToString))
             expand.Load_Logos128_Data_From_DB()
             Assert.Equal({"", "emblem_8080_0123", "emblem_8080_0124"}, table.Rows.Cast(Of DataRow).Select(Function(r) r("Text").ToString))
+            Assert.Equal(New Byte() {9, 0, 0, 0}, blocs(1))
             Assert.Equal(New Byte() {9, 0, 0, 0}, blocs(2))
         End Using
     End Sub
