@@ -171,6 +171,7 @@ Partial Public Class Add_Players_Manager_2013
         lecteur = New System.IO.StreamReader(Path_Locked_Players_cfg, System.Text.Encoding.Default)
         ' Reads exactly one line per block, so each combo index is the block index used by the
         ' other handlers.
+        Try
         For i As Integer = 0 To Nb_Blocks_Locked - 1
 
             'Lecture de la ligne
@@ -180,8 +181,10 @@ Partial Public Class Add_Players_Manager_2013
             ComboBox_Locked_Players.Items.Add(ligne)
 
         Next
-        'Fermeture du flux
-        lecteur.Close()
+        Finally
+            'Fermeture du flux
+            lecteur.Close()
+        End Try
 
 
     End Sub
@@ -223,10 +226,11 @@ Partial Public Class Add_Players_Manager_2013
             Dim ListItem1 As New ListViewItem
 
             ' Entry x is the 4-byte value at byte x*4 of the selected block.
-            Sel_ID_Player = CInt(BitConverter.ToUInt32(Block_Locked_Players(index_block), 0 + x * 4))
+            Sel_ID_Player = BitConverter.ToInt32(Block_Locked_Players(index_block), 0 + x * 4)
             row("ID") = Sel_ID_Player
             If Sel_ID_Player >= 0 Then
                 index_player = CInt(View.Find(Sel_ID_Player))
+                Player_Name = ""
 
                 If index_player >= 0 Then
                     ' Find gives a position in the sorted view, not in the table, so the row's
@@ -238,7 +242,8 @@ Partial Public Class Add_Players_Manager_2013
                 End If
 
             Else
-                row("Name") = "------------"
+                Player_Name = "------------"
+                row("Name") = Player_Name
 
             End If
 
@@ -476,6 +481,7 @@ Partial Public Class Add_Players_Manager_2013
 
 
     Private Sub RemoveSelectedTeamToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveSelectedTeamToolStripMenuItem.Click
+        If ListView5.SelectedIndices.Count = 0 Then Exit Sub
         Dim Maxi_Players_Locked As Integer = ListView5.Items.Count
         Dim dragIndex As Integer = ListView5.SelectedIndices(0)
 
@@ -519,6 +525,7 @@ Partial Public Class Add_Players_Manager_2013
     End Sub
 
     Private Sub DeleteSelectedTeamToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteSelectedTeamToolStripMenuItem.Click
+        If ListView5.SelectedIndices.Count = 0 Then Exit Sub
 
         Dim Maxi_Players_Locked As Integer = ListView5.Items.Count
         Dim View As New DataView(tableBlockTmp)
