@@ -49,9 +49,9 @@ Partial Public Class Add_Players_Manager_2013
                 Me.ListView5.Items(k).SubItems(0).Text = 0
                 Me.ListView5.Items(k).SubItems(1).Text = "-----------"
             Next
-            Dim idx = ComboBox_Locked_Players.SelectedIndex
+            Dim idx = g
             Dim ancienneTaille As Integer = CInt(Main_Form.Table_Locked_Players.Rows(idx).Item("Lenght"))
-            Dim nouvelleTaille As Integer = rowCount * 4
+            Dim nouvelleTaille As Integer = If(idx = ComboBox_Locked_Players.SelectedIndex, rowCount * 4, ancienneTaille)
             Dim difference As Integer = nouvelleTaille - ancienneTaille
             Main_Form.Table_Locked_Players.Rows(idx).Item("Lenght") = nouvelleTaille
             For z = idx + 1 To Parametres_2013.Nb_Blocks_Locked - 1
@@ -59,7 +59,7 @@ Partial Public Class Add_Players_Manager_2013
             Next
             'Reconstruit le Block de Locked_Players
             ReDim Block_Locked_Players(idx)(0 To nouvelleTaille - 1)
-            For unlock As Integer = 0 To tableBlockTmp.Rows.Count - 1
+            For unlock As Integer = 0 To Math.Min(tableBlockTmp.Rows.Count, nouvelleTaille \ 4) - 1
                 Buffer.BlockCopy(BitConverter.GetBytes(tableBlockTmp.Rows(unlock).Item("ID")), 0, Block_Locked_Players(idx), unlock * 4, 4)
             Next
         Next
