@@ -140,6 +140,7 @@ Partial Public Class Boots_2013_Form
     Public Sub Afficher_Boots_Datas()
         Button_Accept_Boots.Enabled = False
         ToolStripListBoots.Items.Clear()
+        vue_triee = New DataView(Parametres_Generaux.Main_Form.Table_Boots_2013)
         For i As Integer = 0 To Parametres_Generaux.Main_Form.Table_Boots_2013.Rows.Count - 1
             ToolStripListBoots.Items.Add(Parametres_Generaux.Main_Form.Table_Boots_2013.Rows(i).Item("Nom"))
         Next
@@ -154,7 +155,7 @@ Partial Public Class Boots_2013_Form
         View.Table = Parametres_Generaux.Main_Form.Table_Boots_2013
         View.Sort = "Order ASC"
 
-        Dim index As Integer = ToolStripListBoots.SelectedIndex
+        Dim index As Integer = Parametres_Generaux.Main_Form.Table_Boots_2013.Rows.IndexOf(vue_triee.Item(ToolStripListBoots.SelectedIndex).Row)
 
         TextBox_Boots_ID.Text = Parametres_Generaux.Main_Form.Table_Boots_2013.Rows(index).Item("ID").ToString
         TextBox_Boots_Name.Text = Parametres_Generaux.Main_Form.Table_Boots_2013.Rows(index).Item("Nom").ToString
@@ -310,7 +311,7 @@ Partial Public Class Boots_2013_Form
     Private Sub Button_Accept_Boots_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Accept_Boots.Click
         If ToolStripListBoots.SelectedIndex >= 0 Then
 
-            Dim index As Integer = ToolStripListBoots.SelectedIndex
+            Dim index As Integer = Parametres_Generaux.Main_Form.Table_Boots_2013.Rows.IndexOf(vue_triee.Item(ToolStripListBoots.SelectedIndex).Row)
 
             Parametres_Generaux.Main_Form.Table_Boots_2013.Rows(index).Item("ID") = TextBox_Boots_ID.Text
             Parametres_Generaux.Main_Form.Table_Boots_2013.Rows(index).Item("Nom") = TextBox_Boots_Name.Text
@@ -422,13 +423,18 @@ Partial Public Class Boots_2013_Form
         ' A zero size marks an empty slot, and nothing is read or decoded for it.
         If Taille = 0 Then
             PictureBox_Boots_Texture.BackgroundImage = Nothing
+            PictureBox_Boots_Texture.Image = Nothing
+            Stream_dt0c.Close()
             Exit Sub
         End If
 
         ReDim FileTmp(CInt(Taille - 1))
-        Stream_dt0c.Seek(Offset, SeekOrigin.Begin)
-        Stream_dt0c.Read(FileTmp, 0, CInt(Taille))
-        Stream_dt0c.Close()
+        Try
+            Stream_dt0c.Seek(Offset, SeekOrigin.Begin)
+            Stream_dt0c.Read(FileTmp, 0, CInt(Taille))
+        Finally
+            Stream_dt0c.Close()
+        End Try
         Boots_bin_Unz = New Misc.Zlib().DeCompress(FileTmp)
 
         Dim Subfile_Count As Integer
@@ -460,11 +466,12 @@ Partial Public Class Boots_2013_Form
     ''' </summary>
     Public Sub Lire_Boots_Texture_Kitserver(ByVal Slot As Integer)
 
+        Path_Boots_Texture = String.Empty
         If Directory.Exists(Path_Kitserver_Graphics_Folder) = True Then
             Dim myFile As String
             ' A file name must end in "_<slot>.bin". Slot 12 matches "x_12.bin" but not
             ' "x_112.bin". If several files match, the last one listed wins. If none match,
-            ' Path_Boots_Texture keeps its previous value.
+            ' Path_Boots_Texture is left empty and the texture is cleared.
             For Each foundFile As String In My.Computer.FileSystem.GetFiles(Path_Kitserver_Graphics_Folder, FileIO.SearchOption.SearchTopLevelOnly, "*_" & Slot & ".bin")
                 myFile = foundFile
                 Path_Boots_Texture = myFile
@@ -487,12 +494,15 @@ Partial Public Class Boots_2013_Form
             If Taille = 0 Then
 
                 PictureBox_Boots_Texture.BackgroundImage = Nothing
+                PictureBox_Boots_Texture.Image = Nothing
                 Exit Sub
             End If
             ReDim Boots_Subfile(CInt(Taille - 1))
             Buffer.BlockCopy(Boots_bin_Unz, Subfile_base_Offset, Boots_Subfile, 0, CInt(Taille))
             PictureBox_Boots_Texture.Image = System.Drawing.Image.FromStream(Traitement_Images.Decode_Image(Boots_Subfile))
 
+        Else
+            PictureBox_Boots_Texture.Image = Nothing
         End If
     End Sub
 
@@ -502,6 +512,7 @@ Partial Public Class Boots_2013_Form
     ''' </summary>
     Public Sub Lire_Boots_Texture_Kitserver_DLC(ByVal Slot As Integer)
 
+        Path_Boots_Texture = String.Empty
         If Directory.Exists(Path_Kitserver_Extra_DLC_Folder) = True Then
             Dim myFile As String
             ' Same matching rule as the graphics folder, applied to the DLC folder. Slot here is
@@ -526,12 +537,15 @@ Partial Public Class Boots_2013_Form
             If Taille = 0 Then
 
                 PictureBox_Boots_Texture.BackgroundImage = Nothing
+                PictureBox_Boots_Texture.Image = Nothing
                 Exit Sub
             End If
             ReDim Boots_Subfile(CInt(Taille - 1))
             Buffer.BlockCopy(Boots_bin_Unz, Subfile_base_Offset, Boots_Subfile, 0, CInt(Taille))
             PictureBox_Boots_Texture.Image = System.Drawing.Image.FromStream(Traitement_Images.Decode_Image(Boots_Subfile))
 
+        Else
+            PictureBox_Boots_Texture.Image = Nothing
         End If
     End Sub
 
