@@ -22,14 +22,18 @@ Partial Public Class Boots_2013_Form
         ' A zero size marks an empty slot, so the picture is cleared and nothing is read.
         If Size = 0 Then
             PictureBox_Boots_Preview.BackgroundImage = Nothing
+            Stream_dt0c.Close()
             Exit Sub
         End If
 
         ' VB array bounds are inclusive, so an upper bound of Size - 1 gives exactly Size bytes.
         ReDim FileTmp(Size - 1L)
-        Stream_dt0c.Seek(Offset, IO.SeekOrigin.Begin)
-        Stream_dt0c.Read(FileTmp, 0, Size)
-        Stream_dt0c.Close()
+        Try
+            Stream_dt0c.Seek(Offset, IO.SeekOrigin.Begin)
+            Stream_dt0c.Read(FileTmp, 0, Size)
+        Finally
+            Stream_dt0c.Close()
+        End Try
 
         Boots_bin_Unz = New PESLib.Misc.Zlib().DeCompress(FileTmp)
 
@@ -54,7 +58,7 @@ Partial Public Class Boots_2013_Form
         ReDim Boots_Subfile(ImageSubSize - 1L)
         Buffer.BlockCopy(Boots_bin_Unz, ImageSubOffset, Boots_Subfile, 0, ImageSubSize)
 
-        PictureBox_Boots_Preview.Image = Image.FromStream(Decode_Image(Boots_Subfile))
+        PictureBox_Boots_Preview.BackgroundImage = Image.FromStream(Decode_Image(Boots_Subfile))
 
     End Sub
     ''' <summary>
@@ -66,7 +70,9 @@ Partial Public Class Boots_2013_Form
         Dim path As String
 
         ' If several files match, the loop keeps the last one returned. If none match, or the
-        ' folder is missing, Path_Boots_Preview keeps whatever an earlier call stored.
+        ' folder is missing, Path_Boots_Preview stays empty, nothing is read and the preview is
+        ' cleared.
+        Path_Boots_Preview = String.Empty
         If IO.Directory.Exists(Path_Kitserver_Graphics_Folder) Then
             For Each path In My.Computer.FileSystem.GetFiles(Path_Kitserver_Graphics_Folder, FileIO.SearchOption.SearchTopLevelOnly, "*_" & Slot & ".bin")
                 Path_Boots_Preview = path
@@ -96,6 +102,8 @@ Partial Public Class Boots_2013_Form
 
             PictureBox_Boots_Preview.BackgroundImage = Image.FromStream(Decode_Image(Boots_Subfile2))
 
+        Else
+            PictureBox_Boots_Preview.BackgroundImage = Nothing
         End If
 
     End Sub
@@ -106,6 +114,7 @@ Partial Public Class Boots_2013_Form
 
         Dim path As String
 
+        Path_Boots_Preview = String.Empty
         If IO.Directory.Exists(Path_Kitserver_Extra_DLC_Folder) Then
             For Each path In My.Computer.FileSystem.GetFiles(Path_Kitserver_Extra_DLC_Folder, FileIO.SearchOption.SearchTopLevelOnly, "*_" & Slot & ".bin")
                 Path_Boots_Preview = path
@@ -135,6 +144,8 @@ Partial Public Class Boots_2013_Form
 
             PictureBox_Boots_Preview.BackgroundImage = Image.FromStream(Decode_Image(Boots_Subfile2))
 
+        Else
+            PictureBox_Boots_Preview.BackgroundImage = Nothing
         End If
 
     End Sub
@@ -152,13 +163,17 @@ Partial Public Class Boots_2013_Form
 
         If Size = 0 Then
             PictureBox_Boots_Preview.BackgroundImage = Nothing
+            Stream_dt0f.Close()
             Exit Sub
         End If
 
         ReDim FileTmp(Size - 1L)
-        Stream_dt0f.Seek(Offset, IO.SeekOrigin.Begin)
-        Stream_dt0f.Read(FileTmp, 0, Size)
-        Stream_dt0f.Close()
+        Try
+            Stream_dt0f.Seek(Offset, IO.SeekOrigin.Begin)
+            Stream_dt0f.Read(FileTmp, 0, Size)
+        Finally
+            Stream_dt0f.Close()
+        End Try
 
         Extra_DLC_Boots_Preview_Unz = New PESLib.Misc.Zlib().DeCompress(FileTmp)
 
@@ -178,7 +193,7 @@ Partial Public Class Boots_2013_Form
         ReDim Boots_Subfile(ImageSubSize - 1L)
         Buffer.BlockCopy(Extra_DLC_Boots_Preview_Unz, ImageSubOffset, Boots_Subfile, 0, ImageSubSize)
 
-        PictureBox_Boots_Preview.Image = Image.FromStream(Decode_Image(Boots_Subfile))
+        PictureBox_Boots_Preview.BackgroundImage = Image.FromStream(Decode_Image(Boots_Subfile))
 
     End Sub
 #End Region
@@ -199,6 +214,7 @@ Partial Public Class Boots_2013_Form
 
         If Size = 0 Then
             PictureBox_Boots_Brand.Image = Nothing
+            Stream_dt0c.Close()
             Exit Sub
         End If
 
@@ -217,10 +233,12 @@ Partial Public Class Boots_2013_Form
         ImageSubOffset = BitConverter.ToUInt32(Boots_bin_Unz, 8)
         ImageSubSize = BitConverter.ToUInt32(Boots_bin_Unz, 12)
 
-        ' With a zero size the upper bound is 0, so the buffer is one byte long and BlockCopy
-        ' copies nothing into it.
+        ' With a zero size the upper bound is 0, so the buffer is one byte long; the logo is
+        ' cleared and nothing is decoded.
         If ImageSubSize = 0 Then
             ReDim Boots_Subfile(ImageSubSize)
+            PictureBox_Boots_Brand.Image = Nothing
+            Exit Sub
         Else
             ReDim Boots_Subfile(ImageSubSize - 1L)
         End If
@@ -237,6 +255,7 @@ Partial Public Class Boots_2013_Form
 
         Dim path As String
 
+        Path_Boots_Brand = String.Empty
         If IO.Directory.Exists(Path_Kitserver_Graphics_Folder) Then
             For Each path In My.Computer.FileSystem.GetFiles(Path_Kitserver_Graphics_Folder, FileIO.SearchOption.SearchTopLevelOnly, "*_" & Slot & ".bin")
                 Path_Boots_Brand = path
@@ -257,7 +276,7 @@ Partial Public Class Boots_2013_Form
             ImageSubSize = BitConverter.ToUInt32(Boots_Brand_Unz, 12)
 
             If ImageSubSize = 0 Then
-                PictureBox_Boots_Brand.BackgroundImage = Nothing
+                PictureBox_Boots_Brand.Image = Nothing
                 Exit Sub
             End If
 
@@ -266,6 +285,8 @@ Partial Public Class Boots_2013_Form
 
             PictureBox_Boots_Brand.Image = Image.FromStream(Decode_Image(Boots_Subfile))
 
+        Else
+            PictureBox_Boots_Brand.Image = Nothing
         End If
 
     End Sub
@@ -277,6 +298,7 @@ Partial Public Class Boots_2013_Form
 
         Dim path As String
 
+        Path_Boots_Brand = String.Empty
         If IO.Directory.Exists(Path_Kitserver_Extra_DLC_Folder) Then
             For Each path In My.Computer.FileSystem.GetFiles(Path_Kitserver_Extra_DLC_Folder, FileIO.SearchOption.SearchTopLevelOnly, "*_" & Slot & ".bin")
                 Path_Boots_Brand = path
@@ -297,7 +319,7 @@ Partial Public Class Boots_2013_Form
             ImageSubSize = BitConverter.ToUInt32(Boots_Brand_Unz, 12)
 
             If ImageSubSize = 0 Then
-                PictureBox_Boots_Brand.BackgroundImage = Nothing
+                PictureBox_Boots_Brand.Image = Nothing
                 Exit Sub
             End If
 
@@ -306,6 +328,8 @@ Partial Public Class Boots_2013_Form
 
             PictureBox_Boots_Brand.Image = Image.FromStream(Decode_Image(Boots_Subfile))
 
+        Else
+            PictureBox_Boots_Brand.Image = Nothing
         End If
 
     End Sub
@@ -327,6 +351,7 @@ Partial Public Class Boots_2013_Form
 
         If Size = 0 Then
             PictureBox_Boots_3D_Preview.BackgroundImage = Nothing
+            Stream_dt0c.Close()
             Exit Sub
         End If
 
@@ -347,6 +372,8 @@ Partial Public Class Boots_2013_Form
 
         If ImageSubSize = 0 Then
             ReDim Boots_Subfile(ImageSubSize)
+            PictureBox_Boots_3D_Preview.BackgroundImage = Nothing
+            Exit Sub
         Else
             ReDim Boots_Subfile(ImageSubSize - 1L)
         End If
@@ -362,6 +389,7 @@ Partial Public Class Boots_2013_Form
 
         Dim path As String
 
+        Path_Boots_3DModel = String.Empty
         If IO.Directory.Exists(Path_Kitserver_Graphics_Folder) Then
             For Each path In My.Computer.FileSystem.GetFiles(Path_Kitserver_Graphics_Folder, FileIO.SearchOption.SearchTopLevelOnly, "*_" & Slot & ".bin")
                 Path_Boots_3DModel = path
@@ -391,6 +419,8 @@ Partial Public Class Boots_2013_Form
 
             PictureBox_Boots_3D_Preview.BackgroundImage = Image.FromStream(Decode_Image(Boots_Subfile))
 
+        Else
+            PictureBox_Boots_3D_Preview.BackgroundImage = Nothing
         End If
 
     End Sub
@@ -401,6 +431,7 @@ Partial Public Class Boots_2013_Form
 
         Dim path As String
 
+        Path_Boots_3DModel = String.Empty
         If IO.Directory.Exists(Path_Kitserver_Extra_DLC_Folder) Then
             For Each path In My.Computer.FileSystem.GetFiles(Path_Kitserver_Extra_DLC_Folder, FileIO.SearchOption.SearchTopLevelOnly, "*_" & Slot & ".bin")
                 Path_Boots_3DModel = path
@@ -430,6 +461,8 @@ Partial Public Class Boots_2013_Form
 
             PictureBox_Boots_3D_Preview.BackgroundImage = Image.FromStream(Decode_Image(Boots_Subfile))
 
+        Else
+            PictureBox_Boots_3D_Preview.BackgroundImage = Nothing
         End If
 
     End Sub
@@ -487,6 +520,8 @@ Partial Public Class Boots_2013_Form
                 ' First_Extra_DLC_Boots_Texture_Slot_2013 itself.
                 For Each path In My.Computer.FileSystem.GetFiles(Path_Kitserver_Img & Extra_DLC_IMG_Name_2013, FileIO.SearchOption.SearchTopLevelOnly, "*" & First_Extra_DLC_Boots_Texture_Slot_2013 + Index - NB_Boots_Base & ".bin")
 
+                    If Not Ends_With_Number(path, First_Extra_DLC_Boots_Texture_Slot_2013 + Index - NB_Boots_Base) Then Continue For
+
                     Boots_bin_Unz = New PESLib.Misc.Zlib().DeCompress(IO.File.ReadAllBytes(path))
 
                     Dim Offset As Integer
@@ -512,6 +547,16 @@ Partial Public Class Boots_2013_Form
         End Select
 
     End Sub
+
+    Private Function Ends_With_Number(ByVal File_Path As String, ByVal Number As Long) As Boolean
+        Dim File_Name As String = IO.Path.GetFileNameWithoutExtension(File_Path)
+        Dim Start As Integer = File_Name.Length
+        While Start > 0 AndAlso Char.IsDigit(File_Name(Start - 1))
+            Start -= 1
+        End While
+        Dim Value As Long
+        Return Long.TryParse(File_Name.Substring(Start), Value) AndAlso Value = Number
+    End Function
 
     Private Sub ExportBootsListAstxtFileToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ExportBootsListAstxtFileToolStripMenuItem.Click
         Export_Boots_As_Txt()
