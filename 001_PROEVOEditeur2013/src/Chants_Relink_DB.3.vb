@@ -37,6 +37,7 @@ Partial Public Class Chants_Relink_DB
         ' An empty table leaves every slot listed with an empty team column.
         For i = 0 To Main_Form.Table_Chants_2013.Rows.Count - 1
             ID_Team = Main_Form.Table_Chants_2013.Rows(i).Item("ID_Team")
+            Teamname1 = ""
             ' An empty result skips the Teamname1 lookup for this row.
             If Find_Index_Team(ID_Team) <> "" Then
                 idx_team = Find_Index_Team(ID_Team)
