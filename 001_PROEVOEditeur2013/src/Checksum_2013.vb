@@ -35,10 +35,12 @@ Public Class Checksum_2013
 
     Private Sub Button_Save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_Save.Click
 
+        If source Is Nothing Then Return
+
         ModuleBase.Get_Version_File(source) = CStr(ComboBox1.SelectedItem)
 
-        ' Assigning an array copies only the reference, so target and source are the same buffer.
-        Dim target As Byte() = source
+        ' Clone copies the buffer, so source stays decrypted for later saves.
+        Dim target As Byte() = CType(source.Clone(), Byte())
         Load_Option_File._encrypt(target, target.Length)
         My.Computer.FileSystem.WriteAllBytes(filename, target, False)
         System.Windows.Forms.MessageBox.Show("File Saved !", "PEES Info", MessageBoxButtons.OK, MessageBoxIcon.Information)
