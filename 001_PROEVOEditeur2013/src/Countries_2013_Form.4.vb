@@ -197,7 +197,7 @@ Partial Public Class Countries_2013_Form
 
     ''' <summary>
     ''' Mode 0 searches all as the text changes, while modes 1 (ID) and 2 (country) search on Enter.
-    ''' Modes 1 and 2 disable the four toggle buttons, and mode 0 does not enable them again.
+    ''' Modes 1 and 2 disable the four toggle buttons, and mode 0 enables them again.
     ''' </summary>
     Private Sub ToolStripComboBox_Search_Mode_SelectedIndexChanged(sender As System.Object, e As System.EventArgs) Handles ToolStripComboBox_Search_Mode.SelectedIndexChanged
 
@@ -206,6 +206,10 @@ Partial Public Class Countries_2013_Form
         Select Case ToolStripComboBox_Search_Mode.SelectedIndex
             Case 0
                 ''Search All
+                ToolStripButtonCaseSensitive.Enabled = True
+                ToolStripButtonSearchContains.Enabled = True
+                ToolStripButtonSearchStartWith.Enabled = True
+                ToolStripButtonSearchExact.Enabled = True
 
 
             Case 1
@@ -345,10 +349,16 @@ Partial Public Class Countries_2013_Form
 
 
                         Case 1 ''Contains
-                            Index_To_Show = vue_triee.Find(ChosenName)
+                            For i = 0 To nb - 1
 
-                            ToolStripList_Countries.SelectedIndex = Index_To_Show
-                            FindEntry = True
+                                ValueToFind = vue_triee.Item(i).Item("ID")
+                                Index_To_Show = vue_triee.Item(i).Item("Index")
+                                If ValueToFind.Contains(ChosenName) Then
+                                    ToolStripList_Countries.SelectedIndex = Index_To_Show
+                                    FindEntry = True
+                                End If
+
+                            Next
 
                     End Select
 
@@ -372,14 +382,15 @@ Partial Public Class Countries_2013_Form
                     Select Case ToolStripComboBox1.SelectedIndex
 
                         Case 0 ''Exact
-                            ' Find returns a row position in vue_triee, not its "Index" column, so
-                            ' the entry shown is right only while the view's order matches the
-                            ' list order. A name not found gives -1, which clears the list
-                            ' selection.
+                            ' Find returns a row position in vue_triee, so the list entry is taken
+                            ' from that row's "Index" column. A name not found gives -1 and no
+                            ' match.
                             Index_To_Show = vue_triee.Find(ChosenName)
 
-                            ToolStripList_Countries.SelectedIndex = Index_To_Show
-                            FindEntry = True
+                            If Index_To_Show <> -1 Then
+                                ToolStripList_Countries.SelectedIndex = vue_triee.Item(Index_To_Show).Item("Index")
+                                FindEntry = True
+                            End If
 
 
                         Case 1 ''Contains
