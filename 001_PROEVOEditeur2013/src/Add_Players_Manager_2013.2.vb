@@ -98,14 +98,13 @@ Partial Public Class Add_Players_Manager_2013
         'tries. Seulement nous voulons connaitre le dernier index.
 
         DATA_OF_Query.Table = Main_2013_Form.Table_Players_2013
-        DATA_OF_Query.Sort = "Index ASC"
+        DATA_OF_Query.Sort = "PlayerID ASC"
         ' 4294967295 is UInt32.MaxValue and marks an empty slot. Zero IDs and names of a single
         ' space are left out as well.
         DATA_OF_Query.RowFilter = "PlayerID <> 4294967295 and PlayerID >0 and Nom <> ' '"
 
-        ' The query is sorted by Index and not by PlayerID, so this takes the ID of the
-        ' highest-indexed filled slot, not the largest ID. It throws when no row passes the
-        ' filter.
+        ' The query is sorted by PlayerID, so this takes the largest ID of the filled slots. It
+        ' throws when no row passes the filter.
         Last_Player_Index = CInt(DATA_OF_Query.Item(DATA_OF_Query.Count - 1).Item("PlayerID"))
 
         '-->We should the starting position

@@ -81,12 +81,12 @@ Public Class DB_Add_Players
 
 
         Table_Players_View = New DataView(Parametres_Generaux.Main_Form.Table_Players_2013)
-        Table_Players_View.Sort = "Index ASC"
+        Table_Players_View.Sort = "PlayerID ASC"
         Table_Players_View.RowFilter = "PlayerID <> 4294967295 and PlayerID >0 and Nom <> ' '"
 
 
-        ' The view is sorted by Index, so this is the ID of the last valid row in table order, not
-        ' necessarily the largest ID. At least one such row must exist, since Count - 1 is used as
+        ' The view is sorted by PlayerID, so this is the largest ID among the valid rows. At least
+        ' one such row must exist, since Count - 1 is used as
         ' a position.
         Parametres_2011.Last_Player_Index = Table_Players_View(Table_Players_View.Count - 1)("PlayerID")
         NUDMinID.Minimum = Parametres_2011.Last_Player_Index + 1
