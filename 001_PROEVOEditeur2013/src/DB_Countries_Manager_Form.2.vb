@@ -6,6 +6,13 @@ Partial Public Class DB_Countries_Manager_Form
 
     Private Sub DB_Countries_Manager_Form_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
+        ' AndAlso skips the file check when auto-load is off. A missing file skips the load, and
+        ' Save is not enabled here.
+        If AutoLoad_Nationalities_Data_DB AndAlso ExistFile(Path_Nationalities_Data_DB) Then
+            Load_Nationalities_Data_DB(Path_Nationalities_Data_DB)
+            ToolStripButton_Save.Enabled = True
+        End If
+
         ' Only DB_MODE fills the nationality grid and combo when the form opens. The other modes
         ' leave them as the designer built them.
         Select Case EDIT_MODE
@@ -19,13 +26,6 @@ Partial Public Class DB_Countries_Manager_Form
 
             Case Else
         End Select
-
-        ' AndAlso skips the file check when auto-load is off. A missing file skips the load, and
-        ' Save is not enabled here.
-        If AutoLoad_Nationalities_Data_DB AndAlso ExistFile(Path_Nationalities_Data_DB) Then
-            Load_Nationalities_Data_DB(Path_Nationalities_Data_DB)
-            ToolStripButton_Save.Enabled = True
-        End If
 
         ' The official country list is filled whatever the mode and whether or not a file was
         ' loaded. It comes from Main_Form's table, not from the opened file.
