@@ -22,6 +22,7 @@ Partial Public Class DB_Countries_Manager_Form
         Dim reader_test As StreamReader = New StreamReader(Path_Nationalities_Groups_cfg, Encoding.Default)
         ' One cfg line is read per block, so this must run after Load_Nationalities_Data_DB has
         ' set the count, and combo index i names block i.
+        Try
         For i As Integer = 0 To Nb_Nationalities_Block - 1
             Nationalities_name = reader_test.ReadLine
             ComboBox_Nationalities.Items.Add(Nationalities_name)
@@ -31,7 +32,9 @@ Partial Public Class DB_Countries_Manager_Form
                     ComboBox_Nationalities.Items.Add("???")
             End Select
         Next
-        reader_test.Close()
+        Finally
+            reader_test.Close()
+        End Try
 
         ' Setting index 0 raises SelectedIndexChanged, which builds the list for block 0 from
         ' Table_Nationalities_DB; on an empty combo this throws.
@@ -136,11 +139,12 @@ Partial Public Class DB_Countries_Manager_Form
 
             'if id = 0 dont look up the name
             If TeamID <> 0 Then
+                Name_Tmp = ""
                 Dim b As New DataView
                 b.Table = Parametres_Generaux.Main_Form.Table_Nationalites_2013
                 b.Sort = "ID"
                 Dim p3 As Integer = b.Find(TeamID)
-                If p3 > 0 Then
+                If p3 >= 0 Then
                     Dim r As String = b(p3)("Name_English").ToString
                     Name_Tmp = r
                 End If
@@ -249,8 +253,9 @@ Partial Public Class DB_Countries_Manager_Form
 
             ' The target is the row DragOver selected. The ID and name come from the last
             ' ListView11 selection, not from the dragged item. With nothing selected in this list,
-            ' Item(0) throws.
-            Dim Dropposition As Integer = ListView5.SelectedIndices.Item(0)
+            ' the drop appends at the end.
+            If ListView5.SelectedIndices.Count = 0 Then ctrlPress = 2
+            Dim Dropposition As Integer = If(ListView5.SelectedIndices.Count > 0, ListView5.SelectedIndices.Item(0), 0)
 
 
             Select Case ctrlPress
@@ -423,6 +428,7 @@ Partial Public Class DB_Countries_Manager_Form
 
     'Remove selected Team
     Private Sub RemoveSelectedTeamToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RemoveSelectedTeamToolStripMenuItem.Click
+        If ListView5.SelectedIndices.Count = 0 Then Exit Sub
         Dim x_nbr As Integer = NUD_Nb_Nationalities.Value
         Dim Tmptable As New DataView(tableBlockTmp)
         Dim presence As Integer = Tmptable.Count
@@ -461,6 +467,7 @@ Partial Public Class DB_Countries_Manager_Form
 
     'Delete selected Team (==0) and content
     Private Sub DeleteSelectedTeamToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DeleteSelectedTeamToolStripMenuItem.Click
+        If ListView5.SelectedIndices.Count = 0 Then Exit Sub
         Dim x_nbr As Integer = NUD_Nb_Nationalities.Value
         Dim Tmptable As New DataView(tableBlockTmp)
 
@@ -524,11 +531,11 @@ Partial Public Class DB_Countries_Manager_Form
 
                 Dim DropPosition As Integer = ListView5.SelectedIndices.Item(0)
                 Dim DropPosition2 As Integer = ListView5.SelectedIndices.Item(0)
-                ' Only tableBlockTmp and the list change here; the byte block takes the new ID
-                ' when a later drop, remove or delete rebuilds it from these rows. The name stays
+                ' tableBlockTmp, the list and the byte block take the new ID here. The name stays
                 ' that of the row being edited.
                 tableBlockTmp.Rows.Item(ListView5.SelectedIndices.Item(0)).Item("ID") = TextBox1.Text
                 tableBlockTmp.Rows.Item(ListView5.SelectedIndices.Item(0)).Item("Name") = Teamname2
+                Buffer.BlockCopy(BitConverter.GetBytes(tableBlockTmp.Rows(DropPosition).Item("ID")), 0, Block_Nationalities_Manager(ComboBox_Nationalities.SelectedIndex), DropPosition * 2, 2)
 
                 Dim rrow As Integer = tableBlockTmp.Rows.Count
                 ListView5.Items.Clear()
@@ -541,9 +548,12 @@ Partial Public Class DB_Countries_Manager_Form
 
             End If
 
-        Catch ex As Exception
-            ' Any failure lands here, including text that cannot become an Int16 ID.
+        Catch ex As ArgumentOutOfRangeException
+            ' A missing selection lands here; other failures, such as text that cannot become an
+            ' Int16 ID, show their own message.
             MsgBox("Select a row before !")
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
 
 
