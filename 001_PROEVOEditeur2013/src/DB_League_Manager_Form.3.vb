@@ -109,7 +109,7 @@ Partial Public Class DB_League_Manager_Form
         vue_triee_Teams_1.Sort = "Index ASC"
 
         For cpt As Integer = 0 To vue_triee_Teams_1.Count - 1
-            n = cpt
+            n = Parametres_Generaux.Main_Form.Table_Teams_2013.Rows.IndexOf(vue_triee_Teams_1(cpt).Row)
             enregistrement = New ListViewItem
             enregistrement.Text = CStr(Parametres_Generaux.Main_Form.Table_Teams_2013.Rows(n).Item("ID"))
 
