@@ -99,6 +99,7 @@ Partial Public Class DB_League_Manager_Form
         ComboBox_League.Items.Clear()
 
         Dim SR As New StreamReader(Path_Leagues_Manager_cfg, System.Text.Encoding.Default)
+        Try
 
 
         For i = 0 To Nb_Leagues - 1
@@ -117,7 +118,9 @@ Partial Public Class DB_League_Manager_Form
 
         Next i
 
-        SR.Close()
+        Finally
+            SR.Close()
+        End Try
 
         ' This needs at least one league. With an empty list, setting index 0 throws.
         ComboBox_League.SelectedIndex = 0

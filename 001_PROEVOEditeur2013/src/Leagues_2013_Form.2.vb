@@ -136,6 +136,7 @@ Partial Public Class Leagues_2013_Form
         ComboBox_Leagues_DB.Items.Clear()
         Dim lig As String
         Dim My_Stream As StreamReader = New StreamReader(Path_Leagues_Manager_cfg, Encoding.Default)
+        Try
         For id As Integer = 0 To Nb_Leagues - 1
             Select Case id
                 Case 0 To NB_Leagues_DB_2013 - 1
@@ -145,7 +146,9 @@ Partial Public Class Leagues_2013_Form
                     ComboBox_Leagues_DB.Items.Add("???")
             End Select
         Next id
-        My_Stream.Close()
+        Finally
+            My_Stream.Close()
+        End Try
     End Sub
 #End Region
 
