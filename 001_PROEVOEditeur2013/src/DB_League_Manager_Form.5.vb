@@ -44,12 +44,13 @@ Partial Public Class DB_League_Manager_Form
 
             ' ID 0 marks an empty slot and is shown as a dashed name instead of being looked up.
             If PlayerID <> 0 Then
+                NameOfTeam = ""
 
                 Dim ID As New DataView
                 ID.Table = Main_Form.Table_Teams_2013
                 ID.Sort = "ID"
                 Dim Position As Integer = ID.Find(PlayerID)
-                If Position > 0 Then
+                If Position >= 0 Then
                     ' The "Index" value is the row number in Table_Teams_2013 that holds the
                     ' names.
                     Comparer = ID.Item(Position)("Index").ToString
