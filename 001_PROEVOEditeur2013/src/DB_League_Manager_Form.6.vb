@@ -119,6 +119,7 @@ Partial Public Class DB_League_Manager_Form
 
             ' An ID of 0 marks an empty slot, which is shown as dashes.
             If ID_Team <> 0 Then
+                Team_Name = ""
 
                 'Recherche IDTeam (EN) à partir de ID:
                 Dim Vue As New DataView
@@ -128,7 +129,7 @@ Partial Public Class DB_League_Manager_Form
                 ' Find needs the view to be sorted on the column being searched.
                 Vue.Sort = "ID"
                 SelectedIndex = Vue.Find(ID_Team)
-                If SelectedIndex > 0 Then
+                If SelectedIndex >= 0 Then
 
                     ID_TeamEN_STR = Vue(SelectedIndex).Item("IDTeam").ToString
 
@@ -247,7 +248,6 @@ Partial Public Class DB_League_Manager_Form
                 Case "Unknown"
                     Row("Name") = Main_Form.Table_Teams_2013.Rows(ID_Team).Item("TeamName_Unk")
             End Select
-            Row("Name") = Team_Name
 
             tableBlockTmp.Rows.Add(Row)
 
