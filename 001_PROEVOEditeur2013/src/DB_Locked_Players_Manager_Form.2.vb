@@ -12,9 +12,11 @@ Partial Public Class DB_Locked_Players_Manager_Form
         'Chargement des editeurs si le chemin du fichier a été chargé au lancement du programme.
         If AutoLoad_Locked_Players_Data_DB Then
             If ExistFile(Path_Locked_Players_Data_DB) Then
-                ' On this startup path only Load_Locked_Players_Data is called. The Open handlers
-                ' also call Afficher_Locked_Players and Charger_Combobox_Locked.
+                ' As in the Open handlers, the load is followed by Afficher_Locked_Players and
+                ' Charger_Combobox_Locked.
                 Load_Locked_Players_Data(Path_Locked_Players_Data_DB)
+                Afficher_Locked_Players()
+                Charger_Combobox_Locked()
 
                 ' Saving is enabled only once a file has been loaded, so a save always has a path
                 ' to write to.
