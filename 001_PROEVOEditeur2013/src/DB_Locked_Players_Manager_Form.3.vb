@@ -16,11 +16,12 @@ Partial Public Class DB_Locked_Players_Manager_Form
                 ListView5.Items(j).SubItems(1).Text = "-----------"
             Next
 
-            Dim index As Integer = ComboBox_Locked_Players.SelectedIndex
-            ' A block must be selected here; otherwise the index is -1.
+            Dim index As Integer = i
+            ' Each locked block is handled in turn; only the selected one is shown in tableBlockTmp.
             Dim OldLenght As Integer = Table_Locked_Players.Rows(index).Item("Lenght")
 
-            Dim NewLenght As Integer = Nb_Joueur_ds_ContratsViews * 4
+            Dim isShown As Boolean = (index = ComboBox_Locked_Players.SelectedIndex)
+            Dim NewLenght As Integer = If(isShown, Nb_Joueur_ds_ContratsViews * 4, OldLenght)
 
             ' The size change moves every later block, e.g. 120 old bytes and 100 new gives -20 to
             ' each following offset.
@@ -34,7 +35,7 @@ Partial Public Class DB_Locked_Players_Manager_Form
             ' below; 25 players give 100 bytes.
             ReDim Block_Locked_Players(index)(NewLenght - 1)
 
-            For j = 0 To tableBlockTmp.Rows.Count - 1
+            For j = 0 To If(isShown, tableBlockTmp.Rows.Count, 0) - 1
                 ' Each ID is written as 4 bytes at j*4, in the same row order as the table.
                 Buffer.BlockCopy(BitConverter.GetBytes(tableBlockTmp.Rows(j).Item("ID")), 0, Block_Locked_Players(index), j * 4, 4)
             Next
