@@ -51,11 +51,14 @@ Partial Public Class DB_Locked_Players_Manager_Form
         Dim TM As String
         Dim LecteurT As StreamReader
         LecteurT = New StreamReader(Path_Locked_Players_cfg, System.Text.Encoding.Default)
+        Try
         For i As Integer = 0 To Nb_Blocks_Locked - 1
             TM = LecteurT.ReadLine
             ComboBox_Locked_Players.Items.Add(TM)
         Next
-        LecteurT.Close()
+        Finally
+            LecteurT.Close()
+        End Try
         ComboBox_Locked_Players.SelectedIndex = 0
     End Sub
 
@@ -129,22 +132,23 @@ Partial Public Class DB_Locked_Players_Manager_Form
             Dim newItem As New ListViewItem
             Dim Player_ID As Integer = BitConverter.ToInt32(Block_Locked_Players(v), 0 + k * 4)
             Nrow("ID") = Player_ID
+            Player_Name = ""
             If Player_ID = 0 Then
-                Name = "------------"
-                Nrow("Name") = Name
+                Player_Name = "------------"
+                Nrow("Name") = Player_Name
             Else
                 dview.Sort = "PlayerID"
                 Dim ligne = dview.Find(Player_ID)
                 If ligne >= 0 Then
-                    Name = Main_Form.Table_Players_2012_OF2.Rows(dview(ligne)("Index").ToString())("Nom")
-                    Nrow("Name") = Name
+                    Player_Name = Main_Form.Table_Players_2012_OF2.Rows(dview(ligne)("Index").ToString())("Nom")
                 End If
+                Nrow("Name") = Player_Name
             End If
             tableBlockTmp.Rows.Add(Nrow)
 
             newItem.Text = Player_ID
 
-            newItem.SubItems.Add(Name)
+            newItem.SubItems.Add(Player_Name)
 
             ListView5.Items.Add(newItem)
             ToolStripProgressBar1.PerformStep()
@@ -347,6 +351,7 @@ Partial Public Class DB_Locked_Players_Manager_Form
         Dim dview2 As New System.Data.DataView(tableBlockTmp)
         Dim nb_lig As Integer = dview2.Count
 
+        If ListView5.SelectedIndices.Count = 0 Then Return
         tableBlockTmp.Rows.RemoveAt(ListView5.SelectedIndices(0))
 
         ListView5.Items.RemoveAt(ListView5.SelectedIndices(0))
@@ -379,6 +384,7 @@ Partial Public Class DB_Locked_Players_Manager_Form
         Dim dview2 As New System.Data.DataView(tableBlockTmp)
         Dim nb_lig As Integer = dview2.Count
 
+        If ListView5.SelectedIndices.Count = 0 Then Return
         tableBlockTmp.Rows(ListView5.SelectedIndices(0))("ID") = 0
         tableBlockTmp.Rows(ListView5.SelectedIndices(0))("Name") = "-----------"
 
