@@ -55,6 +55,7 @@ Public Class Expand_Banners
         ' CheckedChanged fires only on a real change. If the box was already checked, its label
         ' keeps the previous file name.
         CheckBox2.Checked = True
+        Button_Add_Banners.Enabled = True
 
     End Sub
     ''' <summary>
@@ -81,7 +82,7 @@ Public Class Expand_Banners
 
         Dim utf8 As New UTF8Encoding()
 
-        Lenght_Texte_Final = BitConverter.ToUInt32(src_Boots_Preview, 28) - BitConverter.ToUInt32(src_Banners_Preview, 16)
+        Lenght_Texte_Final = BitConverter.ToUInt32(src_Banners_Preview, 28) - BitConverter.ToUInt32(src_Banners_Preview, 16)
 
         For i As Integer = 0 To Nb_Banners_Preview - 1
 
@@ -178,8 +179,8 @@ Public Class Expand_Banners
                 Nrow.Item("Lenght") = Lenght
                 Nrow.Item("Offset_Text") = Unk1
 
-                ReDim Block_Banners_Preview(i)(Lenght - 1)
-                Buffer.BlockCopy(src_Banners_Preview, TextLen, Block_Banners_Preview(i), 0, Lenght)
+                ReDim Block_Banners_Preview(a)(Lenght - 1)
+                Buffer.BlockCopy(src_Banners_Preview, TextLen, Block_Banners_Preview(a), 0, Lenght)
 
                 Table_Banners_Preview.Rows.Add(Nrow)
 
@@ -197,8 +198,8 @@ Public Class Expand_Banners
                     Nrow.Item("Lenght") = Lenght
                     Nrow.Item("Offset_Text") = Unk1
 
-                    ReDim Block_Banners_Preview(i)(Lenght - 1)
-                    Buffer.BlockCopy(src_Banners_Preview, TextLen, Block_Banners_Preview(i), 0, Lenght)
+                    ReDim Block_Banners_Preview(a)(Lenght - 1)
+                    Buffer.BlockCopy(src_Banners_Preview, TextLen, Block_Banners_Preview(a), 0, Lenght)
 
                     Table_Banners_Preview.Rows.Add(Nrow)
 
@@ -212,6 +213,7 @@ Public Class Expand_Banners
 
         ' From here on, Nb_Banners is the number of rows kept, not the marker count.
         Nb_Banners = a
+        If NUD_Nb_Banners.Minimum > Nb_Banners Then NUD_Nb_Banners.Minimum = Nb_Banners
         NUD_Nb_Banners.Value = Nb_Banners
 
     End Sub
@@ -245,6 +247,8 @@ Public Class Expand_Banners
         Dim OBJ_Lenght, i As Integer
         Dim Extra_Banners_First_Offset As Integer
         Dim tmp_array2 As Byte()
+
+        If BackgroundWorker1.IsBusy Then Exit Sub
 
         Nb_Banners_Wanted = CInt(NUD_Nb_Banners.Value)
 
