@@ -205,14 +205,23 @@ Public Class Expand_Boots
         Offset_DB_04_Boots_2012 = Boots_Data_DB_Offset(0)
         Nb_Boots_Avant = (Boots_Data_DB_Lenght(0) / Data_Boots_Lenght)
         ' The buffer grows by one record per added boot, e.g. 31 to 35 adds 4 records. The copies
-        ' are written straight after block 0's existing records, so other data stays intact only
-        ' when block 0 ends the buffer.
-        Array.Resize(src_Boots, src_Boots.Length + (Data_Boots_Lenght * (Nb_Boots - Nb_Boots_Avant)))
+        ' are inserted straight after block 0's existing records and the bytes after them move up.
+        Dim Insert_Pos As Integer = CInt(Offset_DB_04_Boots_2012) + CInt(Boots_Data_DB_Lenght(0))
+        Dim Added_Lenght As Integer = Data_Boots_Lenght * (Nb_Boots - Nb_Boots_Avant)
+        Dim Old_Boots() As Byte = src_Boots
+        src_Boots = New Byte(Old_Boots.Length + Added_Lenght - 1) {}
+        Buffer.BlockCopy(Old_Boots, 0, src_Boots, 0, Insert_Pos)
+        Buffer.BlockCopy(Old_Boots, Insert_Pos, src_Boots, Insert_Pos + Added_Lenght, Old_Boots.Length - Insert_Pos)
+        For i = 1 To Nb_Blocks_Boots - 1
+            If CLng(Boots_Data_DB_Offset(i)) >= Insert_Pos Then
+                Buffer.BlockCopy(BitConverter.GetBytes(CUInt(CLng(Boots_Data_DB_Offset(i)) + Added_Lenght)), 0, src_Boots, 8 + i * 12, 4)
+            End If
+        Next
         For ii = 0 To (Nb_Boots - Nb_Boots_Avant - 1)
             ' Every new slot is a copy of the first record from the last load.
             Buffer.BlockCopy(boots_OF2012(0), 0, src_Boots, Offset_DB_04_Boots_2012 + (Data_Boots_Lenght * (Nb_Boots_Avant + ii)), Data_Boots_Lenght)
         Next
-        ' Byte 12 is block 0's length field (12 + 0*12); no other block's offset is changed. When
+        ' Byte 12 is block 0's length field (12 + 0*12); later blocks' offsets were moved above. When
         ' the value equals the current count nothing is added and the file is rewritten as is.
         Buffer.BlockCopy(BitConverter.GetBytes((Boots_Data_DB_Lenght(0) + Data_Boots_Lenght * (Nb_Boots - Nb_Boots_Avant))), 0, src_Boots, 12, 4)
         File.WriteAllBytes(Path_Boots_Data_DB, New Zlib().Compress(src_Boots))
@@ -323,7 +332,7 @@ Public Class Expand_Boots
                     Expand_Boots_DB(NUD_Nb_Boots.Value)
                     Refresh_Boots()
                     MessageBox.Show("Boots Datas File expanded and saved !", "PEES Info", MessageBoxButtons.OK, MessageBoxIcon.Information)
-                ElseIf CheckBox_Add_Boots_Datas.Checked And CheckBox_Add_Boots_Preview.Checked Then
+                ElseIf Not CheckBox_Add_Boots_Datas.Checked And CheckBox_Add_Boots_Preview.Checked Then
                     Expand_Nb_Boots_Preview()
                     Refresh_Boots()
                     MessageBox.Show("Boots Preview File expanded and saved !", "PEES Info", MessageBoxButtons.OK, MessageBoxIcon.Information)
