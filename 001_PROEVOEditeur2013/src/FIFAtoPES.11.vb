@@ -237,9 +237,8 @@ Partial Public Class FIFAtoPES
             MessageBox.Show("FM09DB9.0.2.mdb file is missing !" & vbCrLf & "You have to download it on evo-web forum !", "File missing !", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
         End If
-        ' The old rows and list items are cleared before loading. If the query below fails, the
-        ' view is built on this emptied table.
-        DataSet1.Tables(0).Clear()
+        ' The list items are cleared before loading. The old rows are cleared only once the query
+        ' below has succeeded, so a failed reload keeps them.
         ListView1.Items.Clear()
         Dim i As Integer
         Try
@@ -249,7 +248,9 @@ Partial Public Class FIFAtoPES
             Dialog1.Show()
             ' DataSet1 is replaced by the returned set, not filled in place. The view and grid
             ' below must therefore be rebuilt from the new object.
-            DataSet1 = GenererDataSet902(("select * from FM09DB"))
+            Dim Donnees As DataSet = GenererDataSet902(("select * from FM09DB"))
+            DataSet1.Tables(0).Clear()
+            DataSet1 = Donnees
 
 
         Catch ex As Exception

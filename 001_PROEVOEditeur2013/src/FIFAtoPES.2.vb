@@ -22,7 +22,7 @@ Partial Public Class FIFAtoPES
         ' The worker reloads DataSet1 from the Players table while the reader below fills
         ' ListView1 straight from the file. The sorted views read DataSet1, so they only show the
         ' full set after RunWorkerCompleted.
-        BackgroundWorker1.RunWorkerAsync()
+        If Not BackgroundWorker1.IsBusy Then BackgroundWorker1.RunWorkerAsync()
 
         ListView1.Items.Clear()
 
@@ -54,7 +54,7 @@ Partial Public Class FIFAtoPES
         Catch ex As Exception
 
             MessageBox.Show(ex.Message)
-
+            Exit Sub
 
         End Try
 
@@ -92,20 +92,12 @@ Partial Public Class FIFAtoPES
     End Sub
 
     Private Sub BackgroundWorker1_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
-        ' Old rows are cleared before the reload, so a second load does not stack a copy of every
-        ' player onto the table.
-        DataSet1.Tables(0).Clear()
         Try
-            DataSet1 = GenererDataSet903("select * from Players")
+            e.Result = GenererDataSet903("select * from Players")
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Erreur...")
         End Try
 
-
-        ' This view and the grid are bound to the freshly loaded table. Every listing method also
-        ' rebuilds its view from DataSet1.Tables(0) so it sees the latest load.
-        vuetriee = New DataView(DataSet1.Tables(0))
-        Show_Tables.DataGridView1.DataSource = DataSet1.Tables(0)
     End Sub
 
     Private Sub BackgroundWorker1_ProgressChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs) Handles BackgroundWorker1.ProgressChanged
@@ -113,6 +105,18 @@ Partial Public Class FIFAtoPES
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
+
+        If e.Result IsNot Nothing Then
+            ' Old rows are cleared before the new table replaces them, so a second load does not
+            ' stack a copy of every player onto the table.
+            DataSet1.Tables(0).Clear()
+            DataSet1 = e.Result
+
+            ' This view and the grid are bound to the freshly loaded table. Every listing method also
+            ' rebuilds its view from DataSet1.Tables(0) so it sees the latest load.
+            vuetriee = New DataView(DataSet1.Tables(0))
+            Show_Tables.DataGridView1.DataSource = DataSet1.Tables(0)
+        End If
 
         Dialog1.Label1.Text = "Done !"
         Dialog1.OK_Button.Visible = True
@@ -296,8 +300,9 @@ Partial Public Class FIFAtoPES
         Dim Count3 As Integer = vuetriee3.Count
 
         For i2 As Integer = 0 To Count3 - 1
-            ' Sorting puts equal values next to each other. A value is added only when it differs
-            ' from the row before, so each value appears once.
+            ' Sorting puts equal values next to each other. A value is added for the first row or
+            ' when it differs from the row before, so each value appears once.
+            If i2 = 0 Then ComboSelec.Items.Add(vuetriee3(i2)("Nationality").ToString)
             If i2 > 0 Then
                 If vuetriee3(i2)("Nationality").ToString <> vuetriee3(i2 - 1)("Nationality").ToString Then
                     ComboSelec.Items.Add(vuetriee3(i2)("Nationality").ToString)
@@ -319,6 +324,7 @@ Partial Public Class FIFAtoPES
         Dim Count3 As Integer = vuetriee2.Count
 
         For i2 As Integer = 0 To Count3 - 1
+            If i2 = 0 Then ComboSelec.Items.Add(vuetriee2(i2)("Club").ToString)
             If i2 > 0 Then
                 If vuetriee2(i2)("Club").ToString <> vuetriee2(i2 - 1)("Club").ToString Then
                     ComboSelec.Items.Add(vuetriee2(i2)("Club").ToString)
