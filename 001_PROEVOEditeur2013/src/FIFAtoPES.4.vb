@@ -504,7 +504,7 @@ Partial Public Class FIFAtoPES
             Case "GK"
                 Poste_Joueur = 0
                 Me.ComboCotePref.Enabled = False
-            Case "SWP"
+            Case "SWP", "CWP"
                 Poste_Joueur = 2
                 Me.ComboCotePref.Enabled = False
             Case "CB"
