@@ -36,7 +36,7 @@ Partial Public Class FIFAtoPES
         NUDVitMax.Value = Math.Round(51 + CInt(TextBoxPace.Text) * 2 + SI(MOYENNE(NumArray5), 14.49, 2, 0) + SI(MOYENNE(NumArray5), 15.49, 2, 0) + SI(MOYENNE(NumArray5), 16.49, 2, 0) + SI(MOYENNE(NumArray5), 17.49, 2, 0), 0)
         Dim NumArray6() As Integer = {CInt(TextBoxAcceleration.Text)}
         NUDAccel.Value = Math.Round(51 + CInt(TextBoxAcceleration.Text) * 2 + SI(MOYENNE(NumArray6), 14.49, 2, 0) + SI(MOYENNE(NumArray6), 15.49, 2, 0) + SI(MOYENNE(NumArray6), 16.49, 2, 0) + SI(MOYENNE(NumArray6), 17.49, 2, 0), 0)
-        Dim NumArray7() As Integer = {CInt(TextBoxAnticipation.Text)}
+        Dim NumArray7() As Integer = {CInt(TextBoxAnticipation.Text), CInt(TextBoxDecisions.Text)}
         ' Math.Round with zero digits sends a half to the even integer. Anticipation 11 and
         ' Decisions 10 give 51 + 16.5 + 5 = 72.5, and if the SI terms add nothing, the field gets
         ' 72.
