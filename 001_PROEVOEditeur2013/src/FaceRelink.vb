@@ -3,7 +3,7 @@ Imports System.Windows
 ''' <summary>
 ''' Dialog that links the player selected in the players form to face and hair slots and imports or
 ''' renames face files. SI is the Table_Players_2013 row index that the link buttons and
-''' double-click write to. It is set only in Load, and only when a player is selected there.
+''' double-click write to. It is set only in Load, and is -1 when no player is selected there.
 ''' </summary>
 Public Class FaceRelink
     Dim SI As Integer
@@ -12,6 +12,7 @@ Public Class FaceRelink
     Private Sub FaceRelink_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Me.Text = "PEES 2013 | Faces/Hairs Relink " & Faces_Relink_Version
+        SI = -1
 
         Update_Faces_List()
         AfficherAllListFace()
@@ -40,9 +41,11 @@ Public Class FaceRelink
                         ' AfficherAllListFace has just filled the list with every slot, in
                         ' Table_Faces order.
                         face = Main_Form.Table_Players_2013.Rows(SI).Item("FaceSlot") - 1
-                        ListViewFaces.Focus()
-                        ListViewFaces.Items(face).Selected = True
-                        ListViewFaces.TopItem = ListViewFaces.Items(face)
+                        If face >= 0 AndAlso face < ListViewFaces.Items.Count Then
+                            ListViewFaces.Focus()
+                            ListViewFaces.Items(face).Selected = True
+                            ListViewFaces.TopItem = ListViewFaces.Items(face)
+                        End If
                     End If
                 End If
 
@@ -55,9 +58,11 @@ Public Class FaceRelink
                     If Main_Form.Table_Players_2013.Rows(SI).Item("LinkingFace") = True Then
                         Dim face As Integer
                         face = Main_Form.Table_Players_2013.Rows(SI).Item("FaceSlot") - 1
-                        ListViewFaces.Focus()
-                        ListViewFaces.Items(face).Selected = True
-                        ListViewFaces.TopItem = ListViewFaces.Items(face)
+                        If face >= 0 AndAlso face < ListViewFaces.Items.Count Then
+                            ListViewFaces.Focus()
+                            ListViewFaces.Items(face).Selected = True
+                            ListViewFaces.TopItem = ListViewFaces.Items(face)
+                        End If
                     End If
 
                 End If
@@ -71,9 +76,11 @@ Public Class FaceRelink
                     If Main_Form.Table_Players_2013.Rows(SI).Item("LinkingFace") = True Then
                         Dim face As Integer
                         face = Main_Form.Table_Players_2013.Rows(SI).Item("FaceSlot") - 1
-                        ListViewFaces.Focus()
-                        ListViewFaces.Items(face).Selected = True
-                        ListViewFaces.TopItem = ListViewFaces.Items(face)
+                        If face >= 0 AndAlso face < ListViewFaces.Items.Count Then
+                            ListViewFaces.Focus()
+                            ListViewFaces.Items(face).Selected = True
+                            ListViewFaces.TopItem = ListViewFaces.Items(face)
+                        End If
                     End If
                 End If
 
@@ -86,9 +93,11 @@ Public Class FaceRelink
                     If Main_Form.Table_Players_2013.Rows(SI).Item("LinkingFace") = True Then
                         Dim face As Integer
                         face = Main_Form.Table_Players_2013.Rows(SI).Item("FaceSlot") - 1
-                        ListViewFaces.Focus()
-                        ListViewFaces.Items(face).Selected = True
-                        ListViewFaces.TopItem = ListViewFaces.Items(face)
+                        If face >= 0 AndAlso face < ListViewFaces.Items.Count Then
+                            ListViewFaces.Focus()
+                            ListViewFaces.Items(face).Selected = True
+                            ListViewFaces.TopItem = ListViewFaces.Items(face)
+                        End If
                     End If
 
                 End If
@@ -102,9 +111,11 @@ Public Class FaceRelink
                     If Main_Form.Table_Players_2013.Rows(SI).Item("LinkingFace") = True Then
                         Dim face As Integer
                         face = Main_Form.Table_Players_2013.Rows(SI).Item("FaceSlot") - 1
-                        ListViewFaces.Focus()
-                        ListViewFaces.Items(face).Selected = True
-                        ListViewFaces.TopItem = ListViewFaces.Items(face)
+                        If face >= 0 AndAlso face < ListViewFaces.Items.Count Then
+                            ListViewFaces.Focus()
+                            ListViewFaces.Items(face).Selected = True
+                            ListViewFaces.TopItem = ListViewFaces.Items(face)
+                        End If
                     End If
                 End If
 
@@ -321,6 +332,7 @@ Public Class FaceRelink
     ''' including SelectedIndices(0) with nothing selected, only shows "Select a slot before !".
     ''' </summary>
     Private Sub ButtonUseFaceAndHair_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonUseFaceAndHair.Click
+        If SI < 0 Then Exit Sub
 
         Try
             Dim Indice As Integer
@@ -382,12 +394,13 @@ Public Class FaceRelink
             Players_Form.ComboBoxSpecialFace.SelectedIndex = Id_Face
             Players_Form.ComboBoxSpecialHair.SelectedIndex = Id_Face
 
-            ' Table_Faces is refreshed, but the list is only patched at item Indice and not
-            ' rebuilt, so the scroll position and selection are kept.
+            ' Table_Faces is refreshed, but the full list is only patched at item Indice and not
+            ' rebuilt, so the scroll position and selection are kept. A free-slot list is rebuilt.
             Update_Faces_List()
 
             ListViewFaces.Items(Indice).SubItems(2).Text = GroupControl1.Text
             ListViewFaces.Items(Indice).SubItems(4).Text = GroupControl1.Text
+            RebuildFilteredList()
 
             FreeFaceSlot()
             FreeHairSlot()
@@ -402,6 +415,7 @@ Public Class FaceRelink
     ''' with no selected item throws from SelectedIndices(0).
     ''' </summary>
     Private Sub ListViewFaces_DoubleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListViewFaces.DoubleClick
+        If SI < 0 Then Exit Sub
 
         Dim Indice As Integer
         Dim Indice2 As Integer
@@ -461,6 +475,7 @@ Public Class FaceRelink
 
         ListViewFaces.Items(Indice).SubItems(2).Text = GroupControl1.Text
         ListViewFaces.Items(Indice).SubItems(4).Text = GroupControl1.Text
+        RebuildFilteredList()
 
         FreeFaceSlot()
         FreeHairSlot()
@@ -484,6 +499,15 @@ Public Class FaceRelink
 
     End Sub
 
+    Private Sub RebuildFilteredList()
+        ' A free-slot view drops a slot once it is linked, so the list is rebuilt to stay aligned.
+        If vueFaceTriee.RowFilter = "NomFace = '-'" Then
+            AfficherFreeSlotFace()
+        ElseIf vueFaceTriee.RowFilter = "NomHair = '-'" Then
+            AfficherFreeSlotHair()
+        End If
+    End Sub
+
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         Me.DialogResult = Forms.DialogResult.OK
         Me.Close()
@@ -499,6 +523,7 @@ Public Class FaceRelink
     ''' were.
     ''' </summary>
     Private Sub ButtonUseFaceOnly_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonUseFaceOnly.Click
+        If SI < 0 Then Exit Sub
 
         Try
             Dim Indice As Integer
@@ -551,6 +576,7 @@ Public Class FaceRelink
             Update_Faces_List()
 
             ListViewFaces.Items(Indice).SubItems(2).Text = GroupControl1.Text
+            RebuildFilteredList()
 
 
             FreeFaceSlot()
@@ -751,6 +777,7 @@ Public Class FaceRelink
     ''' player's face. An existing file of the same name is overwritten.
     ''' </summary>
     Private Sub BtnImportFace_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnImportFace.Click
+        If SI < 0 Then Exit Sub
 
         OpenFileDialog1.Title = "Choose your face file "
         OpenFileDialog1.FileName = "face_unnamed_xxxx.bin"
@@ -816,18 +843,18 @@ Public Class FaceRelink
 
                 End Select
 
-                ' The link is stored before the copy, so if the copy fails the player stays linked
-                ' and the slot message is shown.
-                Main_Form.Table_Players_2013.Rows(I).Item("LinkingFace") = True
-                Main_Form.Table_Players_2013.Rows(I).Item("FaceSlot") = Id_Face + 1
-                Main_Form.Table_Players_2013.Rows(I).Item("FaceMode") = "Special"
-
                 ' Path_Kitserver_Img must end with a path separator. "+" binds tighter than "&",
                 ' so the slot is added first: with Id_Face 5 and a first slot of 100 the name ends
                 ' in "_105.bin", not "_5100.bin".
                 My.Computer.FileSystem.CopyFile( _
                                            ImportPath, _
                                            Path_Kitserver_Img & "dt0c.img\face_" & PlayerName & "_" & Id_Face + First_Face_Slot_2013 & ".bin", True)
+
+                ' The link is stored after the copy, so if the copy fails the player is not linked
+                ' and the slot message is shown.
+                Main_Form.Table_Players_2013.Rows(I).Item("LinkingFace") = True
+                Main_Form.Table_Players_2013.Rows(I).Item("FaceSlot") = Id_Face + 1
+                Main_Form.Table_Players_2013.Rows(I).Item("FaceMode") = "Special"
                 Players_Form.ComboBoxSpecialFace.Enabled = True
 
 
@@ -839,6 +866,7 @@ Public Class FaceRelink
 
 
                 ListViewFaces.Items(Indice).SubItems(2).Text = GroupControl1.Text
+                RebuildFilteredList()
 
 
                 FreeFaceSlot()
@@ -856,6 +884,7 @@ Public Class FaceRelink
     ''' file name. The file also goes into the dt0c.img folder.
     ''' </summary>
     Private Sub ButtonImportHair_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonImportHair.Click
+        If SI < 0 Then Exit Sub
 
         OpenFileDialog1.Title = "Choose your hair file "
         OpenFileDialog1.FileName = "hair_unnamed_xxxx.bin"
@@ -922,13 +951,13 @@ Public Class FaceRelink
 
                 End Select
 
-                Main_Form.Table_Players_2013.Rows(I).Item("LinkingHair") = True
-                Main_Form.Table_Players_2013.Rows(I).Item("Hairslot") = Id_Hair + 1
-                Main_Form.Table_Players_2013.Rows(I).Item("HairMode") = "Special"
-
                 My.Computer.FileSystem.CopyFile( _
                                            ImportPath, _
                                            Path_Kitserver_Img & "dt0c.img\hair_" & PlayerName & "_" & Id_Hair + First_Hair_Slot_2013 & ".bin", True)
+
+                Main_Form.Table_Players_2013.Rows(I).Item("LinkingHair") = True
+                Main_Form.Table_Players_2013.Rows(I).Item("Hairslot") = Id_Hair + 1
+                Main_Form.Table_Players_2013.Rows(I).Item("HairMode") = "Special"
                 Players_Form.ComboBoxSpecialHair.Enabled = True
 
                 Players_Form.ComboBoxSpecialHair.SelectedIndex = Id_Hair
@@ -937,6 +966,7 @@ Public Class FaceRelink
 
 
                 ListViewFaces.Items(Indice).SubItems(4).Text = GroupControl1.Text
+                RebuildFilteredList()
 
 
                 ' Only the hair count can change here, so only that count is refreshed.
