@@ -79,15 +79,15 @@ Partial Public Class Global_Editing_2013_Form
                         ' team's ID_Start. Select Case takes the first matching case, so if ranges
                         ' ever overlap, the earlier one wins.
                         Select Case LocalIDTeam
-                            Case 0 To Parametres_2012.Last_National_Team_2012 'Nations
+                            Case 0 To Parametres_2013.Last_National_Team_2013 'Nations
                                 tableStats.RowFilter = "SelNat = " & FirstSelNat & " And Age >= " & MinAge & " And Age <= " & MaxAge & " "
-                            Case Parametres_2012.First_Classic_2012 To Parametres_2012.Last_Classic_2012 'Classics
+                            Case Parametres_2013.First_Classic_2013 To Parametres_2013.Last_Classic_2013 'Classics
 
                                 tableStats.RowFilter = "Classic = " & FirstSelNat & " And Age >= " & MinAge & " And Age <= " & MaxAge & " "
                             ' Clubs and extra clubs both match on the Team column.
-                            Case Parametres_2012.First_Club_2012 To Parametres_2012.Last_Club_2012 'Clubs
+                            Case Parametres_2013.First_Club_2013 To Parametres_2013.Last_Club_2013 'Clubs
                                 tableStats.RowFilter = "Team = " & FirstSelNat & " And Age >= " & MinAge & " And Age <= " & MaxAge & " "
-                            Case Parametres_2012.First_Extra_Club_2012 To Parametres_2012.Last_Extra_Club_2012 'Extra Clubs
+                            Case Parametres_2013.First_Extra_Club_2013 To Parametres_2013.Last_Extra_Club_2013 'Extra Clubs
                                 tableStats.RowFilter = "Team = " & FirstSelNat & " And Age >= " & MinAge & " And Age <= " & MaxAge & " "
                             ' Any ID outside the listed ranges is treated as a special team and
                             ' matched on Other.
