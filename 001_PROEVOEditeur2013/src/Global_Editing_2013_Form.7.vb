@@ -24,7 +24,7 @@ Partial Public Class Global_Editing_2013_Form
                         tableStats(i)(Ability) = 1
                     End If
                     ToolStripProgressBar1.Maximum = Nombre - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Value = i
                 Next
             Case 1
                 Dim Nombre As Integer = tableStats.Count()
@@ -36,7 +36,7 @@ Partial Public Class Global_Editing_2013_Form
                         tableStats(i)(Ability) = 99
                     End If
                     ToolStripProgressBar1.Maximum = Nombre - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Value = i
                 Next
             Case 2
                 Dim Nombre As Integer = tableStats.Count()
@@ -44,7 +44,7 @@ Partial Public Class Global_Editing_2013_Form
                     ' No clamp here; every row gets exactly the spinner value.
                     tableStats(i)(Ability) = NUDStats.Value
                     ToolStripProgressBar1.Maximum = Nombre - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Value = i
                 Next
             Case 3
                 Dim Nombre As Integer = tableStats.Count()
@@ -57,7 +57,7 @@ Partial Public Class Global_Editing_2013_Form
                         tableStats(i)(Ability) = 1
                     End If
                     ToolStripProgressBar1.Maximum = Nombre - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Value = i
                 Next
             Case 4
                 Dim Nombre As Integer = tableStats.Count()
@@ -69,7 +69,7 @@ Partial Public Class Global_Editing_2013_Form
                         tableStats(i)(Ability) = 99
                     End If
                     ToolStripProgressBar1.Maximum = Nombre - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Value = i
                 Next
             Case 5
                 Dim Nombre As Integer = tableStats.Count()
@@ -81,7 +81,7 @@ Partial Public Class Global_Editing_2013_Form
                         tableStats(i)(Ability) = NUDStats.Value
                     End If
                     ToolStripProgressBar1.Maximum = Nombre - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Value = i
                 Next
             Case 6
                 Dim Nombre As Integer = tableStats.Count()
@@ -92,7 +92,7 @@ Partial Public Class Global_Editing_2013_Form
                         tableStats(i)(Ability) = NUDStats.Value
                     End If
                     ToolStripProgressBar1.Maximum = Nombre - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Value = i
                 Next
             Case 7
                 Dim Nombre As Integer = tableStats.Count()
@@ -112,7 +112,7 @@ Partial Public Class Global_Editing_2013_Form
                         End If
                     End If
                     ToolStripProgressBar1.Maximum = Nombre - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Value = i
                 Next
         End Select
     End Sub
@@ -148,7 +148,7 @@ Partial Public Class Global_Editing_2013_Form
                         tableStats(i)("FrPiedFaible") = 1
                     End If
                     ToolStripProgressBar1.Maximum = Nombre - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Value = i
                 Next
             Case 1
                 Dim Nombre As Integer = tableStats.Count()
@@ -170,7 +170,7 @@ Partial Public Class Global_Editing_2013_Form
                         tableStats(i)("FrPiedFaible") = 8
                     End If
                     ToolStripProgressBar1.Maximum = Nombre - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Value = i
                 Next
             Case 2
                 Dim Nombre As Integer = tableStats.Count()
@@ -179,7 +179,7 @@ Partial Public Class Global_Editing_2013_Form
                     tableStats(i)("PrPiedFaible") = NUDStats.Value
                     tableStats(i)("FrPiedFaible") = NUDStats.Value
                     ToolStripProgressBar1.Maximum = Nombre - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Value = i
                 Next
             Case 3
                 Dim Nombre As Integer = tableStats.Count()
@@ -201,7 +201,7 @@ Partial Public Class Global_Editing_2013_Form
                         tableStats(i)("FrPiedFaible") = 1
                     End If
                     ToolStripProgressBar1.Maximum = Nombre - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Value = i
                 Next
             Case 4
                 Dim Nombre As Integer = tableStats.Count()
@@ -223,7 +223,7 @@ Partial Public Class Global_Editing_2013_Form
                         tableStats(i)("FrPiedFaible") = 8
                     End If
                     ToolStripProgressBar1.Maximum = Nombre - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Value = i
                 Next
             Case 5
                 Dim Nombre As Integer = tableStats.Count()
@@ -241,7 +241,7 @@ Partial Public Class Global_Editing_2013_Form
                         tableStats(i)("FrPiedFaible") = (NUDStats.Value)
                     End If
                     ToolStripProgressBar1.Maximum = Nombre - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Value = i
                 Next
             Case 6
                 Dim Nombre As Integer = tableStats.Count()
@@ -259,7 +259,7 @@ Partial Public Class Global_Editing_2013_Form
                         tableStats(i)("FrPiedFaible") = (NUDStats.Value)
                     End If
                     ToolStripProgressBar1.Maximum = Nombre - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Value = i
                 Next
         End Select
     End Sub
@@ -279,7 +279,7 @@ Partial Public Class Global_Editing_2013_Form
                         tableStats(i)(Ability) = 1
                     End If
                     ToolStripProgressBar1.Maximum = Nombre - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Value = i
                 Next
             Case 1
                 Dim Nombre As Integer = tableStats.Count()
@@ -291,14 +291,14 @@ Partial Public Class Global_Editing_2013_Form
                         tableStats(i)(Ability) = 8
                     End If
                     ToolStripProgressBar1.Maximum = Nombre - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Value = i
                 Next
             Case 2
                 Dim Nombre As Integer = tableStats.Count()
                 For i As Integer = 0 To Nombre - 1
                     tableStats(i)(Ability) = NUDStats.Value
                     ToolStripProgressBar1.Maximum = Nombre - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Value = i
                 Next
             Case 3
                 Dim Nombre As Integer = tableStats.Count()
@@ -309,7 +309,7 @@ Partial Public Class Global_Editing_2013_Form
                         tableStats(i)(Ability) = 1
                     End If
                     ToolStripProgressBar1.Maximum = Nombre - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Value = i
                 Next
             Case 4
                 Dim Nombre As Integer = tableStats.Count()
@@ -321,7 +321,7 @@ Partial Public Class Global_Editing_2013_Form
                         tableStats(i)(Ability) = 8
                     End If
                     ToolStripProgressBar1.Maximum = Nombre - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Value = i
                 Next
             Case 5
                 Dim Nombre As Integer = tableStats.Count()
@@ -331,7 +331,7 @@ Partial Public Class Global_Editing_2013_Form
                         tableStats(i)(Ability) = NUDStats.Value
                     End If
                     ToolStripProgressBar1.Maximum = Nombre - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Value = i
                 Next
             Case 6
                 Dim Nombre As Integer = tableStats.Count()
@@ -341,7 +341,7 @@ Partial Public Class Global_Editing_2013_Form
                         tableStats(i)(Ability) = NUDStats.Value
                     End If
                     ToolStripProgressBar1.Maximum = Nombre - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Value = i
                 Next
             Case 7
                 Dim Nombre As Integer = tableStats.Count()
@@ -358,7 +358,7 @@ Partial Public Class Global_Editing_2013_Form
                         End If
                     End If
                     ToolStripProgressBar1.Maximum = Nombre - 1
-                    ToolStripProgressBar1.Increment(i)
+                    ToolStripProgressBar1.Value = i
                 Next
         End Select
     End Sub
