@@ -110,7 +110,7 @@ Partial Public Class Global_Editing_2013_Form
                     End If
             End Select
             Me.ToolStripProgressBar1.Maximum = tableStats.Count - 1
-            Me.ToolStripProgressBar1.Increment(I)
+            Me.ToolStripProgressBar1.Increment(1)
         Next
         MessageBox.Show("Done !", "PEES Info", MessageBoxButtons.OK, MessageBoxIcon.Information)
         Me.DataGridView10.DataSource = tableStats

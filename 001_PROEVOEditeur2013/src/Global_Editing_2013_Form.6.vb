@@ -120,10 +120,8 @@ Partial Public Class Global_Editing_2013_Form
                     ' runs once a row exists. Moving this line above the loop would pass -1 when
                     ' the table is empty.
                     Me.ToolStripProgressBar1.Maximum = (MaximumProgress - 1)
-                    ' Increment adds Rang, not 1, to the bar's Value, and ProgressBar holds the
-                    ' result at Maximum. After rows 0 to 3 the bar has been given 0 + 1 + 2 + 3 =
-                    ' 6.
-                    Me.ToolStripProgressBar1.Increment(Rang)
+                    ' Increment adds 1 per row, and ProgressBar holds the result at Maximum.
+                    Me.ToolStripProgressBar1.Increment(1)
                 Next
             ' Case 1 adds NUDStats.Value to every rating and caps the result at 99, so 95 + 10 =
             ' 105 is stored as 99. There is no lower check in this case.
@@ -208,7 +206,7 @@ Partial Public Class Global_Editing_2013_Form
                     If tableStats.Item(Rang).Item("TechniqueGardien") > 99 Then tableStats.Item(Rang).Item("TechniqueGardien") = 99
                     If tableStats.Item(Rang).Item("Jeud'equipe") > 99 Then tableStats.Item(Rang).Item("Jeud'equipe") = 99
                     Me.ToolStripProgressBar1.Maximum = (MaximumProgress - 1)
-                    Me.ToolStripProgressBar1.Increment(Rang)
+                    Me.ToolStripProgressBar1.Increment(1)
                 Next
             ' Case 2 writes NUDStats.Value into all 23 ratings of every row without reading them
             ' first. There is no 1 or 99 check, so the stored value is whatever NUDStats allows.
@@ -243,7 +241,7 @@ Partial Public Class Global_Editing_2013_Form
                     ' all 23 ratings of a row are written.
                     tableStats.Item(Rang).Item("Jeud'equipe") = Me.NUDStats.Value
                     Me.ToolStripProgressBar1.Maximum = (MaximumProgress - 1)
-                    Me.ToolStripProgressBar1.Increment(Rang)
+                    Me.ToolStripProgressBar1.Increment(1)
                 Next
             ' Case 3 lowers each rating by NUDStats.Value percent of its own value, so 75 at 10
             ' percent gives 75 - 7.5 = 67.5. The arithmetic is Decimal, so the fraction is kept
@@ -328,7 +326,7 @@ Partial Public Class Global_Editing_2013_Form
                     If tableStats.Item(Rang).Item("TechniqueGardien") < 1 Then tableStats.Item(Rang).Item("TechniqueGardien") = 1
                     If tableStats.Item(Rang).Item("Jeud'equipe") < 1 Then tableStats.Item(Rang).Item("Jeud'equipe") = 1
                     Me.ToolStripProgressBar1.Maximum = (MaximumProgress - 1)
-                    Me.ToolStripProgressBar1.Increment(Rang)
+                    Me.ToolStripProgressBar1.Increment(1)
                 Next
             ' Case 4 raises each rating by NUDStats.Value percent of its own value, so higher
             ' ratings gain more. At 10 percent, 50 becomes 55 and 90 becomes 99.
@@ -410,7 +408,7 @@ Partial Public Class Global_Editing_2013_Form
                     If tableStats.Item(Rang).Item("TechniqueGardien") > 99 Then tableStats.Item(Rang).Item("TechniqueGardien") = 99
                     If tableStats.Item(Rang).Item("Jeud'equipe") > 99 Then tableStats.Item(Rang).Item("Jeud'equipe") = 99
                     Me.ToolStripProgressBar1.Maximum = (MaximumProgress - 1)
-                    Me.ToolStripProgressBar1.Increment(Rang)
+                    Me.ToolStripProgressBar1.Increment(1)
                 Next
             ' Case 5 caps every rating at NUDStats.Value. With 70, a rating of 85 becomes 70 and a
             ' rating of 60 stays 60. This case has no floor and never raises a rating.
@@ -467,7 +465,7 @@ Partial Public Class Global_Editing_2013_Form
                     ' After this line every rating of the row is at most NUDStats.Value.
                     If tableStats.Item(Rang).Item("Jeud'equipe") > (Me.NUDStats.Value) Then tableStats.Item(Rang).Item("Jeud'equipe") = Me.NUDStats.Value
                     Me.ToolStripProgressBar1.Maximum = (MaximumProgress - 1)
-                    Me.ToolStripProgressBar1.Increment(Rang)
+                    Me.ToolStripProgressBar1.Increment(1)
                 Next
             ' Case 6 floors every rating at NUDStats.Value. With 40, a rating of 25 becomes 40 and
             ' a rating of 60 stays 60. This case has no cap and never lowers a rating.
@@ -524,7 +522,7 @@ Partial Public Class Global_Editing_2013_Form
                     ' After this line every rating of the row is at least NUDStats.Value.
                     If tableStats.Item(Rang).Item("Jeud'equipe") < (Me.NUDStats.Value) Then tableStats.Item(Rang).Item("Jeud'equipe") = Me.NUDStats.Value
                     Me.ToolStripProgressBar1.Maximum = (MaximumProgress - 1)
-                    Me.ToolStripProgressBar1.Increment(Rang)
+                    Me.ToolStripProgressBar1.Increment(1)
                 Next
             ' Case 7 changes only ratings that lie inside Min_Range to Max_Range, with both ends
             ' included. It pulls those ratings into Min_Value to Max_Value and leaves ratings
@@ -688,7 +686,7 @@ Partial Public Class Global_Editing_2013_Form
                     ' As in the other cases, Maximum is set inside the loop so that an empty table
                     ' never sets it to -1.
                     Me.ToolStripProgressBar1.Maximum = (MaximumProgress - 1)
-                    Me.ToolStripProgressBar1.Increment(Rang)
+                    Me.ToolStripProgressBar1.Increment(1)
 
                 Next
         End Select

@@ -31,10 +31,10 @@ Partial Public Class Global_Editing_2013_Form
                     ' works on the kept value. For example, 2 - 3 = -1 is raised to 1.
                     If (tableStats(ii).Item("Agressivite") < 1) Then tableStats(ii).Item("Agressivite") = 1
                     If (tableStats(ii).Item("Acceleration") < 1) Then tableStats(ii).Item("Acceleration") = 1
-                    ' Increment adds ii rather than 1, and the bar stops at Maximum. With 10 rows,
-                    ' Maximum is 9, and the steps 0+1+2+3+4 already reach 9 by the fifth row.
+                    ' Increment adds 1 per row, and the bar stops at Maximum. With 10 rows,
+                    ' Maximum is 9, so the bar fills as the last rows are reached.
                     ToolStripProgressBar1.Maximum = Countmax - 1
-                    ToolStripProgressBar1.Increment(ii)
+                    ToolStripProgressBar1.Increment(1)
                 Next
 
             Case 1 'Addition
@@ -49,7 +49,7 @@ Partial Public Class Global_Editing_2013_Form
                     If (tableStats(ii).Item("Agressivite") > 3) Then tableStats(ii).Item("Agressivite") = 3
                     If (tableStats(ii).Item("Acceleration") > 3) Then tableStats(ii).Item("Acceleration") = 3
                     ToolStripProgressBar1.Maximum = Countmax - 1
-                    ToolStripProgressBar1.Increment(ii)
+                    ToolStripProgressBar1.Increment(1)
                 Next
 
             Case 2 'Definir la valeur
@@ -61,7 +61,7 @@ Partial Public Class Global_Editing_2013_Form
                     tableStats(ii).Item("Agressivite") = NUDStats.Value
                     tableStats(ii).Item("Acceleration") = NUDStats.Value
                     ToolStripProgressBar1.Maximum = Countmax - 1
-                    ToolStripProgressBar1.Increment(ii)
+                    ToolStripProgressBar1.Increment(1)
                 Next
 
             Case 3 'Soustraction de X%
@@ -76,7 +76,7 @@ Partial Public Class Global_Editing_2013_Form
                     If (tableStats(ii).Item("Agressivite") < 1) Then tableStats(ii).Item("Agressivite") = 1
                     If (tableStats(ii).Item("Acceleration") < 1) Then tableStats(ii).Item("Acceleration") = 1
                     ToolStripProgressBar1.Maximum = Countmax - 1
-                    ToolStripProgressBar1.Increment(ii)
+                    ToolStripProgressBar1.Increment(1)
                 Next
             Case 4 'Addition de X%
                 Dim Countmax As Integer = tableStats.Count()
@@ -90,7 +90,7 @@ Partial Public Class Global_Editing_2013_Form
                     If (tableStats(ii).Item("Agressivite") > 3) Then tableStats(ii).Item("Agressivite") = 3
                     If (tableStats(ii).Item("Acceleration") > 3) Then tableStats(ii).Item("Acceleration") = 3
                     ToolStripProgressBar1.Maximum = Countmax - 1
-                    ToolStripProgressBar1.Increment(ii)
+                    ToolStripProgressBar1.Increment(1)
                 Next
 
             Case 5 'Maximum possible
@@ -103,7 +103,7 @@ Partial Public Class Global_Editing_2013_Form
                     If (tableStats(ii).Item("Agressivite") > NUDStats.Value) Then tableStats(ii).Item("Agressivite") = NUDStats.Value
                     If (tableStats(ii).Item("Acceleration") > NUDStats.Value) Then tableStats(ii).Item("Acceleration") = NUDStats.Value
                     ToolStripProgressBar1.Maximum = Countmax - 1
-                    ToolStripProgressBar1.Increment(ii)
+                    ToolStripProgressBar1.Increment(1)
                 Next
 
             Case 6 'Minimum possible
@@ -116,7 +116,7 @@ Partial Public Class Global_Editing_2013_Form
                     If (tableStats(ii).Item("Agressivite") < NUDStats.Value) Then tableStats(ii).Item("Agressivite") = NUDStats.Value
                     If (tableStats(ii).Item("Acceleration") < NUDStats.Value) Then tableStats(ii).Item("Acceleration") = NUDStats.Value
                     ToolStripProgressBar1.Maximum = Countmax - 1
-                    ToolStripProgressBar1.Increment(ii)
+                    ToolStripProgressBar1.Increment(1)
                 Next
         End Select
     End Sub
@@ -136,7 +136,7 @@ Partial Public Class Global_Editing_2013_Form
                     ' For example, 1 - 2 = -1 is raised back to 1.
                     If (tableStats(ii).Item(Ability) < 1) Then tableStats(ii).Item(Ability) = 1
                     ToolStripProgressBar1.Maximum = Countmax - 1
-                    ToolStripProgressBar1.Increment(ii)
+                    ToolStripProgressBar1.Increment(1)
                 Next
             Case 1 'Addition
                 Dim Countmax As Integer = tableStats.Count()
@@ -145,14 +145,14 @@ Partial Public Class Global_Editing_2013_Form
                     tableStats(ii).Item(Ability) = SendStats + NUDStats.Value
                     If (tableStats(ii).Item(Ability) > 3) Then tableStats(ii).Item(Ability) = 3
                     ToolStripProgressBar1.Maximum = Countmax - 1
-                    ToolStripProgressBar1.Increment(ii)
+                    ToolStripProgressBar1.Increment(1)
                 Next
             Case 2 'Definir la valeur
                 Dim Countmax As Integer = tableStats.Count()
                 For ii As Integer = 0 To Countmax - 1
                     tableStats(ii).Item(Ability) = NUDStats.Value
                     ToolStripProgressBar1.Maximum = Countmax - 1
-                    ToolStripProgressBar1.Increment(ii)
+                    ToolStripProgressBar1.Increment(1)
                 Next
             Case 3 'Soustraction de X%
                 Dim Countmax As Integer = tableStats.Count()
@@ -162,7 +162,7 @@ Partial Public Class Global_Editing_2013_Form
                     tableStats(ii).Item(Ability) = SendStats - ((SendStats * NUDStats.Value) / 100)
                     If (tableStats(ii).Item(Ability) < 1) Then tableStats(ii).Item(Ability) = 1
                     ToolStripProgressBar1.Maximum = Countmax - 1
-                    ToolStripProgressBar1.Increment(ii)
+                    ToolStripProgressBar1.Increment(1)
                 Next
             Case 4 'Addition de X%
                 Dim Countmax As Integer = tableStats.Count()
@@ -171,7 +171,7 @@ Partial Public Class Global_Editing_2013_Form
                     tableStats(ii).Item(Ability) = SendStats + ((SendStats * NUDStats.Value) / 100)
                     If (tableStats(ii).Item(Ability) > 3) Then tableStats(ii).Item(Ability) = 3
                     ToolStripProgressBar1.Maximum = Countmax - 1
-                    ToolStripProgressBar1.Increment(ii)
+                    ToolStripProgressBar1.Increment(1)
                 Next
             Case 5 'Maximum possible
                 Dim Countmax As Integer = tableStats.Count()
@@ -179,7 +179,7 @@ Partial Public Class Global_Editing_2013_Form
                     Dim SendStats As Integer = tableStats(ii).Item(Ability)
                     If (tableStats(ii).Item(Ability) > NUDStats.Value) Then tableStats(ii).Item(Ability) = NUDStats.Value
                     ToolStripProgressBar1.Maximum = Countmax - 1
-                    ToolStripProgressBar1.Increment(ii)
+                    ToolStripProgressBar1.Increment(1)
                 Next
             Case 6 'Minimum possible
                 Dim Countmax As Integer = tableStats.Count()
@@ -187,7 +187,7 @@ Partial Public Class Global_Editing_2013_Form
                     Dim SendStats As Integer = tableStats(ii).Item(Ability)
                     If (tableStats(ii).Item(Ability) < NUDStats.Value) Then tableStats(ii).Item(Ability) = NUDStats.Value
                     ToolStripProgressBar1.Maximum = Countmax - 1
-                    ToolStripProgressBar1.Increment(ii)
+                    ToolStripProgressBar1.Increment(1)
                 Next
         End Select
     End Sub
@@ -197,6 +197,9 @@ Partial Public Class Global_Editing_2013_Form
     ''' the limit on the amount control and on both upper-bound controls.
     ''' </summary>
     Private Sub CBoxStats_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CBoxStats.SelectedIndexChanged
+        NUDStats.Minimum = 0
+        Me.NumericUpDown_Min_Range.Minimum = 0
+        Me.NumericUpDown_Min_Value.Minimum = 0
         Select Case CBoxStats.SelectedIndex
             Case 0 'Global
                 NUDStats.Maximum = 99
@@ -436,7 +439,7 @@ Partial Public Class Global_Editing_2013_Form
                             ' For example, 20 - 10 = 10 is raised to 15.
                             If (tableStats(ii).Item("Age") < 15) Then tableStats(ii).Item("Age") = 15
                             ToolStripProgressBar1.Maximum = Countmax - 1
-                            ToolStripProgressBar1.Increment(ii)
+                            ToolStripProgressBar1.Increment(1)
                         Next
                         ' Binding the view again makes the grid show the edited ages.
                         DataGridView10.DataSource = tableStats
@@ -449,7 +452,7 @@ Partial Public Class Global_Editing_2013_Form
                             ' For example, 40 + 10 = 50 is brought down to 45.
                             If (tableStats(ii).Item("Age") > 45) Then tableStats(ii).Item("Age") = 45
                             ToolStripProgressBar1.Maximum = Countmax - 1
-                            ToolStripProgressBar1.Increment(ii)
+                            ToolStripProgressBar1.Increment(1)
                         Next
                         DataGridView10.DataSource = tableStats
 
@@ -460,7 +463,7 @@ Partial Public Class Global_Editing_2013_Form
                             ' was selected.
                             tableStats(ii).Item("Age") = NUDStats.Value
                             ToolStripProgressBar1.Maximum = Countmax - 1
-                            ToolStripProgressBar1.Increment(ii)
+                            ToolStripProgressBar1.Increment(1)
                         Next
                         DataGridView10.DataSource = tableStats
 
@@ -473,7 +476,7 @@ Partial Public Class Global_Editing_2013_Form
                             tableStats(ii).Item("Age") = SendAge - ((SendAge * NUDStats.Value) / 100)
                             If (tableStats(ii).Item("Age") < 15) Then tableStats(ii).Item("Age") = 15
                             ToolStripProgressBar1.Maximum = Countmax - 1
-                            ToolStripProgressBar1.Increment(ii)
+                            ToolStripProgressBar1.Increment(1)
                         Next
                         DataGridView10.DataSource = tableStats
 
@@ -486,7 +489,7 @@ Partial Public Class Global_Editing_2013_Form
                             tableStats(ii).Item("Age") = SendAge + ((SendAge * NUDStats.Value) / 100)
                             If (tableStats(ii).Item("Age") > 45) Then tableStats(ii).Item("Age") = 45
                             ToolStripProgressBar1.Maximum = Countmax - 1
-                            ToolStripProgressBar1.Increment(ii)
+                            ToolStripProgressBar1.Increment(1)
                         Next
                         DataGridView10.DataSource = tableStats
 
@@ -497,7 +500,7 @@ Partial Public Class Global_Editing_2013_Form
                             ' Acts as a ceiling: only ages above NUDStats are lowered to it.
                             If (tableStats(ii).Item("Age") > NUDStats.Value) Then tableStats(ii).Item("Age") = NUDStats.Value
                             ToolStripProgressBar1.Maximum = Countmax - 1
-                            ToolStripProgressBar1.Increment(ii)
+                            ToolStripProgressBar1.Increment(1)
                         Next
                         DataGridView10.DataSource = tableStats
 
@@ -508,7 +511,7 @@ Partial Public Class Global_Editing_2013_Form
                             ' Acts as a floor: only ages below NUDStats are raised to it.
                             If (tableStats(ii).Item("Age") < NUDStats.Value) Then tableStats(ii).Item("Age") = NUDStats.Value
                             ToolStripProgressBar1.Maximum = Countmax - 1
-                            ToolStripProgressBar1.Increment(ii)
+                            ToolStripProgressBar1.Increment(1)
                         Next
                         DataGridView10.DataSource = tableStats
                 End Select
@@ -545,7 +548,7 @@ Partial Public Class Global_Editing_2013_Form
             ' Each row gets the same value whatever it held before.
             tableStats(ii).Item(Card) = CheckBoxSpecAbility.Checked
             ToolStripProgressBar1.Maximum = tableau_length - 1
-            ToolStripProgressBar1.Increment(ii)
+            ToolStripProgressBar1.Increment(1)
         Next
     End Sub
 
