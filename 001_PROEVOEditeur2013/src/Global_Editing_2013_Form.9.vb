@@ -71,7 +71,7 @@ Partial Public Class Global_Editing_2013_Form
                     tableStats.Item(I).Item("S26") = CheckBoxSpecAbility.Checked
                     ' Maximum is the last row index, e.g. 500 rows give 499.
                     Me.ToolStripProgressBar1.Maximum = nb - 1
-                    Me.ToolStripProgressBar1.Increment(I)
+                    Me.ToolStripProgressBar1.Value = I
                 Next
 
             Case 1
