@@ -104,11 +104,13 @@ Partial Public Class IMG_Explorer_2013_Form
 
         ' Ouverture du fichier img en lecture 
         Dim reader As New BinaryReader(inputStream)
+        Try
 
 
         ' The shared table is emptied before reading, and the grid in Show_Tables is rebound to it
         ' once reading ends.
         Main_Form.Table_Open_IMG_File.Clear()
+        NB_Subfile = 0
 
         Dim type As String
 
@@ -180,7 +182,7 @@ Partial Public Class IMG_Explorer_2013_Form
 
                         Dim src2() As Byte = reader.ReadBytes(_Taille)
 
-                        If (_Taille = 0) Then
+                        If (src2.Length < 8) Then
 
 
                             type_file_explorer = "-"
@@ -188,7 +190,7 @@ Partial Public Class IMG_Explorer_2013_Form
                             subfile = "unnamed_" & i & ".bin"
                             row.Item("Nom") = subfile
 
-                        Else ' Si le Subfile a une taille différent de 0 octets
+                        Else ' Si le Subfile a une taille d'au moins 8 octets
 
                             Dim dst() As Byte = New Byte(0 To 2) {}
 
@@ -407,9 +409,9 @@ Partial Public Class IMG_Explorer_2013_Form
 
                         Dim src2() As Byte = reader.ReadBytes(_Taille)
 
-                        ' Entries shorter than 3 bytes are not probed for a signature; they are
+                        ' Entries shorter than 8 bytes are not probed for a signature; they are
                         ' listed with type "-".
-                        If ((src2.Length = 0) Or (src2.Length < 3)) Then
+                        If ((src2.Length = 0) Or (src2.Length < 8)) Then
 
 
                             type_file_explorer = "-"
@@ -615,8 +617,10 @@ Partial Public Class IMG_Explorer_2013_Form
         End If
 
 
+        Finally
         inputStream.Close()
         reader.Close()
+        End Try
 
         Info_IMG()
 
@@ -673,6 +677,7 @@ Partial Public Class IMG_Explorer_2013_Form
 
             inputStream.Seek(_start, SeekOrigin.Begin)
             inputStream.Read(Src, 0, _length)
+            inputStream.Close()
 
             SubFile_Niveau_0 = Src
 
@@ -818,8 +823,10 @@ Partial Public Class IMG_Explorer_2013_Form
     Private Sub hexa_editor(ByVal filename As String)
 
         ' The second argument opens the file read-only.
+        Dim previous As IDisposable = TryCast(HexBox1.ByteProvider, IDisposable)
         Dim P As New Be.Windows.Forms.DynamicFileByteProvider(filename, True)
         HexBox1.ByteProvider = P
+        If previous IsNot Nothing Then previous.Dispose()
 
     End Sub
 
@@ -834,8 +841,7 @@ Partial Public Class IMG_Explorer_2013_Form
 
             Case False
 
-                Dim P As New Be.Windows.Forms.DynamicFileByteProvider(filename, True)
-                HexBox1.ByteProvider = P
+                hexa_editor(filename)
 
             Case True
 
@@ -848,8 +854,7 @@ Partial Public Class IMG_Explorer_2013_Form
 
                         File.WriteAllBytes(filename, New PESLib.Misc.Zlib().DeCompress(File.ReadAllBytes(filename)))
 
-                        Dim P As New Be.Windows.Forms.DynamicFileByteProvider(filename, True)
-                        HexBox1.ByteProvider = P
+                        hexa_editor(filename)
 
                     Case "Zlib High Compressed File"
 
@@ -857,8 +862,7 @@ Partial Public Class IMG_Explorer_2013_Form
                         ' replacing the compressed copy written before.
                         mZlib.UncompressFile(SubFile_Niveau_0, filename)
 
-                        Dim P As New Be.Windows.Forms.DynamicFileByteProvider(filename, True)
-                        HexBox1.ByteProvider = P
+                        hexa_editor(filename)
 
 
                 End Select
