@@ -41,7 +41,7 @@ Partial Public Class IMG_Explorer_2013_Form
                     row.Item("Taille") = size_file
                     Select Case size_file
                         Case Is <> 0
-                            file_offset_tmp = BitConverter.ToUInt32(source, &H18 + i * &HC) '| Lecture de l'offset de la description du fichier
+                            file_offset_tmp = BitConverter.ToUInt32(source, &H20 + i * &HC) '| Lecture de l'offset de la description du fichier
                             '/////////////////Lecture de la description du fichier
                             Select Case file_offset_tmp
                                 Case Is <> 0
@@ -65,7 +65,7 @@ Partial Public Class IMG_Explorer_2013_Form
                                         Loenght_unit_tmp = (BitConverter.ToUInt32(source, &H20 + (i + 1) * &HC) + &H10) - FileOffset '| Lenght=próchain offset temporaire de la description - offset de la description
                                         Select Case Loenght_unit_tmp
                                             Case Is < 0
-                                                Lenght = 0
+                                                Lenght = source.Length - FileOffset
                                                 row.Item("LenghtOtherInfo") = Lenght '| Lenght of the Other_info user
                                             Case Else
                                                 Lenght = Loenght_unit_tmp
@@ -83,7 +83,7 @@ Partial Public Class IMG_Explorer_2013_Form
                                                         End If
                                                         InputStream2.Seek(offset, IO.SeekOrigin.Begin) '| Se positionner
                                                         InputStream2.Read(FileTmp, 0, CInt(Math.Min(size_file, source.Length))) '| Lecture et copie du contenu du fichier
-                                                        If converter.GetString(FileTmp, 3, 5) = "WESYS" Then
+                                                        If FileTmp.Length >= 8 AndAlso converter.GetString(FileTmp, 3, 5) = "WESYS" Then
                                                             Select Case FileTmp(2)
                                                                 Case 0
                                                                     other_info = converter.GetString(source, FileOffset, Lenght).Split(Chr(0))(0)
@@ -134,7 +134,7 @@ Partial Public Class IMG_Explorer_2013_Form
                                                                     row.Item("Type") = type_subfile_Niveau_1
                                                                     Item_img_subfile_type = 5
                                                                 Case ".pso"
-                                                                    type_subfile_Niveau_1 = "Compiled Vertex Shader File"
+                                                                    type_subfile_Niveau_1 = "Compiled Pixel Shader File"
                                                                     row.Item("Type") = type_subfile_Niveau_1
                                                                     Item_img_subfile_type = 5
                                                             End Select
@@ -268,7 +268,7 @@ Partial Public Class IMG_Explorer_2013_Form
                     row.Item("Taille") = size_file
                     Select Case size_file
                         Case Is <> 0
-                            file_offset_tmp = BitConverter.ToUInt32(source, &H18 + i * &HC) '| Lecture de l'offset de la description du fichier
+                            file_offset_tmp = BitConverter.ToUInt32(source, &H20 + i * &HC) '| Lecture de l'offset de la description du fichier
                             '/////////////////Lecture de la description du fichier
                             Select Case file_offset_tmp
                                 Case Is <> 0
@@ -302,8 +302,7 @@ Partial Public Class IMG_Explorer_2013_Form
                                                     End If
                                                     InputStream2.Seek(offset, IO.SeekOrigin.Begin) '| Se positionner
                                                     InputStream2.Read(FileTmp, 0, CInt(Math.Min(size_file, source.Length))) '| Lecture et copie du contenu du fichier
-                                                    If size_file <= 5 Then Exit Select
-                                                    If converter.GetString(FileTmp, 3, 5) = "WESYS" Then
+                                                    If FileTmp.Length >= 8 AndAlso converter.GetString(FileTmp, 3, 5) = "WESYS" Then
                                                         Select Case FileTmp(2)
                                                             Case 0
                                                                 other_info = converter.GetString(source, FileOffset, Lenght).Split(Chr(0))(0)
@@ -354,7 +353,7 @@ Partial Public Class IMG_Explorer_2013_Form
                                                                 row.Item("Type") = type_subfile_Niveau_1
                                                                 Item_img_subfile_type = 5
                                                             Case ".pso"
-                                                                type_subfile_Niveau_1 = "Compiled Vertex Shader File"
+                                                                type_subfile_Niveau_1 = "Compiled Pixel Shader File"
                                                                 row.Item("Type") = type_subfile_Niveau_1
                                                                 Item_img_subfile_type = 5
                                                         End Select
