@@ -181,6 +181,7 @@ Public Class KitsRelink
         Dim nm2 As String = ""
         For i = 0 To main_form.Table_CL_Kits_2013.Rows.Count - 1
             z = main_form.Table_CL_Kits_2013.Rows(i).Item("ID")
+            nm2 = "[CL] - " & z
             If Not (Find_Index_Team(z) = "") Then
                 Dim x As Integer = Find_Index_Team(z)
                 nm2 = "[CL] - " & main_form.Table_Teams_2013.Rows(x).Item("Teamname1")
@@ -239,6 +240,7 @@ Public Class KitsRelink
         Dim nm2 As String = ""
         For i = 0 To main_form.Table_CL_Kits_2013.Rows.Count - 1
             z = main_form.Table_CL_Kits_2013.Rows(i).Item("ID")
+            nm2 = "[CL] - " & z
             If Not (Find_Index_Team(z) = "") Then
                 Dim x As Integer = Find_Index_Team(z)
                 nm2 = "[CL] - " & main_form.Table_Teams_2013.Rows(x).Item("Teamname1")
@@ -408,8 +410,8 @@ Public Class KitsRelink
                             ' FIN SELECTION
                             IDKit = ListView1.SelectedIndices(0)
                             TextBox2.Text = Me.ListView1.Items(IDKit).SubItems(1).Text
-                            If Not (Find_Index_CL_Kits(SI) = "") Then
-                                Dim j As Integer = Find_Index_CL_Kits(SI)
+                            If Not (Find_Index_CL_Kits(main_form.Table_Teams_2013.Rows(SI).Item("ID")) = "") Then
+                                Dim j As Integer = Find_Index_CL_Kits(main_form.Table_Teams_2013.Rows(SI).Item("ID"))
                                 main_form.Table_Cl_Kits_2013.Rows(j).Item("ActivPlHome") = 0
                                 main_form.Table_Cl_Kits_2013.Rows(j).Item("PlHomeLoc") = IDKit
                             Else
@@ -503,7 +505,7 @@ Public Class KitsRelink
                             AfficherAllListKits2()
                             AfficherAllListKits()
                             AfficherAllListKits3()
-                            FreeKitsSlot()
+                            FreeKitsSlot2()
                         Catch ex As Exception
                             MessageBox.Show("Select a Kit Slot in the left lists !", "PEES Info", MessageBoxButtons.OK, MessageBoxIcon.Information)
                         End Try
@@ -514,8 +516,8 @@ Public Class KitsRelink
                             ' FIN SELECTION
                             IDKit = ListView2.SelectedIndices(0)
                             TextBox2.Text = Me.ListView2.Items(IDKit).SubItems(1).Text
-                            If Not (Find_Index_CL_Kits(SI) = "") Then
-                                Dim j As Integer = Find_Index_CL_Kits(SI)
+                            If Not (Find_Index_CL_Kits(main_form.Table_Teams_2013.Rows(SI).Item("ID")) = "") Then
+                                Dim j As Integer = Find_Index_CL_Kits(main_form.Table_Teams_2013.Rows(SI).Item("ID"))
                                 main_form.Table_Cl_Kits_2013.Rows(j).Item("ActivPlHome") = 1
                                 main_form.Table_Cl_Kits_2013.Rows(j).Item("PlHomeLoc") = IDKit
                             Else
@@ -524,7 +526,7 @@ Public Class KitsRelink
                             AfficherAllListKits2()
                             AfficherAllListKits()
                             AfficherAllListKits3()
-                            FreeKitsSlot()
+                            FreeKitsSlot2()
                         Catch ex As Exception
                             MessageBox.Show("Select a Kit Slot in the left lists and a Team in the right list !", "PEES Info", MessageBoxButtons.OK, MessageBoxIcon.Information)
                         End Try
@@ -596,6 +598,7 @@ Public Class KitsRelink
     Private Sub Button_UseSlot_dt0f_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button_UseSlot_dt0f.Click
         Select Case CheckBox_Use_Kits_Map.Checked
             Case False
+                Try
                 Dim id As Integer = main_form.Table_Teams_2013.Rows(Current_Team_Index).Item("ID")
                 If Not (Find_Index_Team(id) = "") Then
                     Dim j As Integer = Find_Index_Team(id)
@@ -608,12 +611,16 @@ Public Class KitsRelink
                     main_form.Table_Teams_2013.Rows(j).Item("PlHomeLoc") = IDKit
                     main_form.Table_Teams_2013.Rows(j).Item("ActivPlAway") = 1
                     main_form.Table_Teams_2013.Rows(j).Item("PlAwayLoc") = IDKit
-                    Teams_Form.ComboBox_kit_loc.SelectedIndex = IDKit
+                    Teams_Form.ComboBox_kit_loc.Text = "N/A"
+                    Teams_Form.ComboBox_dt0f_LOC.SelectedIndex = IDKit
                     AfficherAllListKits2()
                     AfficherAllListKits()
                     AfficherAllListKits3()
                     FreeKitsSlot2()
                 End If
+                Catch ex As Exception
+                    MessageBox.Show("Select a Kit Slot in the left lists !", "PEES Info", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                End Try
             Case True
                 Try
                     ' debut selection
