@@ -31,6 +31,14 @@ Namespace FreeImageAPI
     ''' <summary>Handle of a bitmap held by the native library.</summary>
     Public Structure FIBITMAP
         Friend Handle As IntPtr
+
+        Public Shared Operator =(a As FIBITMAP, b As FIBITMAP) As Boolean
+            Return a.Handle = b.Handle
+        End Operator
+
+        Public Shared Operator <>(a As FIBITMAP, b As FIBITMAP) As Boolean
+            Return a.Handle <> b.Handle
+        End Operator
     End Structure
 
     <StructLayout(LayoutKind.Sequential)>
@@ -161,6 +169,8 @@ Namespace FreeImageAPI
 
     ''' <summary>A bitmap object over a FIBITMAP.</summary>
     Public Class FreeImageBitmap
+        Implements IDisposable
+
         Private _dib As FIBITMAP
 
         Private Sub New(dib As FIBITMAP)
@@ -209,6 +219,12 @@ Namespace FreeImageAPI
             _dib = converted
             Return True
         End Function
+
+        ''' <summary>Frees the native bitmap.</summary>
+        Public Sub Dispose() Implements IDisposable.Dispose
+            FreeImage.Unload(_dib)
+            _dib = New FIBITMAP
+        End Sub
     End Class
 
 End Namespace

@@ -16,6 +16,7 @@ Partial Public Class Leagues_2013_Form
         Dim FVI As FileVersionInfo = FileVersionInfo.GetVersionInfo(Parametres_Generaux.Path_PES_EXE)
         ' FileShare.ReadWrite lets the file open even while another handle has it open.
         Stream_exe = New IO.FileStream(Parametres_Generaux.Path_PES_EXE, IO.FileMode.Open, IO.FileAccess.ReadWrite, IO.FileShare.ReadWrite)
+        Parametres_2013.Offset_Leagues_Flags_2013 = 0
 
 
 
@@ -50,6 +51,10 @@ Partial Public Class Leagues_2013_Form
         End Select
 
 
+        If Parametres_2013.Offset_Leagues_Flags_2013 = 0 Then
+            Stream_exe.Close()
+            Exit Sub
+        End If
         Stream_exe.Seek(Parametres_2013.Offset_Leagues_Flags_2013, IO.SeekOrigin.Begin)
         ' Writes exactly 28 bytes, one flag byte per league, so Leagues_Flags_EXE must hold at
         ' least 28 entries.
@@ -112,6 +117,7 @@ Partial Public Class Leagues_2013_Form
             Dim Bitmap As New FIBITMAP
             Bitmap = FreeImage.LoadFromStream(Stream_League_Emblem, FREE_IMAGE_LOAD_FLAGS.DEFAULT, FREE_IMAGE_FORMAT.FIF_PNG)
             FreeImage.Save(FREE_IMAGE_FORMAT.FIF_PNG, Bitmap, SFD.FileName, FREE_IMAGE_SAVE_FLAGS.PNG_Z_DEFAULT_COMPRESSION)
+            FreeImage.Unload(Bitmap)
 
         End If
     End Sub
@@ -161,6 +167,10 @@ Partial Public Class Leagues_2013_Form
             FreeImage.SetTransparent(dst_8, True)
             FreeImage.Save(FREE_IMAGE_FORMAT.FIF_PNG, dst_8, SFD.FileName, FREE_IMAGE_SAVE_FLAGS.PNG_Z_DEFAULT_COMPRESSION)
             FreeImage.Unload(dst_8)
+            If dst_1 <> dst_8 Then FreeImage.Unload(dst_1)
+            If src_24 <> src Then FreeImage.Unload(src_24)
+            FreeImage.Unload(src)
+            FIB.Dispose()
 
         End If
     End Sub
@@ -181,6 +191,8 @@ Partial Public Class Leagues_2013_Form
             dst = FreeImage.ConvertTo32Bits(bitmap)
 
             FreeImage.Save(FREE_IMAGE_FORMAT.FIF_PNG, dst, SFD.FileName, FREE_IMAGE_SAVE_FLAGS.DEFAULT)
+            FreeImage.Unload(dst)
+            FreeImage.Unload(bitmap)
 
         End If
     End Sub
