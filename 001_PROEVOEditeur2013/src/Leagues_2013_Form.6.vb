@@ -44,7 +44,10 @@ Partial Public Class Leagues_2013_Form
 
                 Dim rowIndex As Int32 = dv.Find(ID)
 
-                If rowIndex > 0 Then
+                Abrev = ""
+                Teamname = ""
+
+                If rowIndex >= 0 Then
                     ' The matched row's "Index" value gives the row position in Table_Teams_2013,
                     ' and the names are read from that row.
                     Dim Resultat As String = dv(rowIndex)("Index").ToString

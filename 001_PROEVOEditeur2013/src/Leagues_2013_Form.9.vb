@@ -63,7 +63,9 @@ Partial Public Class Leagues_2013_Form
             If ID <> 0 Then
 
                 Index = dviewkits.Find(ID)
-                If Index > 0 Then
+                Abrev = ""
+                Teamname = ""
+                If Index >= 0 Then
 
                     ' The matched view row's "Index" column is the row number in Table_Teams_2013
                     ' where the abbreviation and names are read.
