@@ -21,9 +21,9 @@ Public Class ML
             Return nom
         End Get
         Set(ByVal value As String)
-            ' Clears bytes 0 through &H9C inclusive. The length of value is not checked, so
+            ' Clears bytes 0 through &H9B inclusive. The length of value is not checked, so
             ' callers keep it to 78 characters.
-            For i As Integer = 0 To &H9C
+            For i As Integer = 0 To &H9B
                 DataLM(i) = 0
             Next
             Encoding.Unicode.GetBytes(value, 0, value.Length, DataLM, 0)
