@@ -235,9 +235,9 @@ Partial Public Class ML_Editor
                 TextBox218.Text = "---"
                 TextBox217.Text = "---"
 
-                ComboBox72.SelectedIndex = kits09LM.GKHomeLocation
-                TextBox216.Text = kits09LM.GKHomeLocation * 4 + 135
-                TextBox215.Text = kits09LM.GKHomeLocation * 4 + 647
+                ComboBox72.SelectedIndex = kits09LM.GKAwayLocation
+                TextBox216.Text = kits09LM.GKAwayLocation * 4 + 135
+                TextBox215.Text = kits09LM.GKAwayLocation * 4 + 647
 
             Case 255
 
@@ -280,9 +280,9 @@ Partial Public Class ML_Editor
                 TextBox222.Text = "---"
                 TextBox221.Text = "---"
 
-                ComboBoxPLH_cv0f.SelectedIndex = kits09LM.GKHomeLocation
-                TextBox220.Text = kits09LM.GKHomeLocation * 4 + 136
-                TextBox219.Text = kits09LM.GKHomeLocation * 4 + 648
+                ComboBoxPLH_cv0f.SelectedIndex = kits09LM.PlHomeLocation
+                TextBox220.Text = kits09LM.PlHomeLocation * 4 + 136
+                TextBox219.Text = kits09LM.PlHomeLocation * 4 + 648
 
 
             Case 255
@@ -324,9 +324,9 @@ Partial Public Class ML_Editor
                 TextBox214.Text = "---"
                 TextBox213.Text = "---"
 
-                ComboBox63.SelectedIndex = kits09LM.GKHomeLocation
-                TextBox198.Text = kits09LM.GKHomeLocation * 4 + 137
-                TextBox197.Text = kits09LM.GKHomeLocation * 4 + 649
+                ComboBox63.SelectedIndex = kits09LM.PlAwayLocation
+                TextBox198.Text = kits09LM.PlAwayLocation * 4 + 137
+                TextBox197.Text = kits09LM.PlAwayLocation * 4 + 649
 
 
             Case 255
