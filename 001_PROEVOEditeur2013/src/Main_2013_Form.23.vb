@@ -680,7 +680,7 @@ Partial Public Class Main_2013_Form
             ' after the data.
             Array.Resize(File, TailleBase_dt03)
 
-        ElseIf File.Length >= TailleMaxBase_dt03 Then
+        ElseIf File.Length > TailleMaxBase_dt03 Then
             MessageBox.Show("File too long !", "PEES info", MessageBoxButtons.OK, MessageBoxIcon.Error)
             ' Nothing has been written to the archive when this exit is taken.
             Exit Sub

@@ -43,9 +43,9 @@ Partial Public Class Main_2013_Form
         If Balls_Compressed_Data.Length < Balls_Size Then
             ' ReDim Preserve keeps the existing bytes and fills the new tail with zero bytes.
             ReDim Preserve Balls_Compressed_Data(Balls_Size - 1)
-        ElseIf Balls_Compressed_Data.Length >= Balls_Max_Size Then
-            ' The limit excludes TailleMax itself. With a TailleMax of 2000, 1999 bytes are
-            ' written, while 2000 bytes stop the save. A length between Taille and TailleMax - 1
+        ElseIf Balls_Compressed_Data.Length > Balls_Max_Size Then
+            ' The limit includes TailleMax itself. With a TailleMax of 2000, 2000 bytes are
+            ' written, while 2001 bytes stop the save. A length between Taille and TailleMax
             ' is written unpadded and its entry's size becomes its length.
             MessageBox.Show("File too long !", "PEES info", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
@@ -67,7 +67,7 @@ Partial Public Class Main_2013_Form
 
         If Nationalities_Compressed_Data.Length < Nationalities_Size Then
             ReDim Preserve Nationalities_Compressed_Data(Nationalities_Size - 1)
-        ElseIf Nationalities_Compressed_Data.Length >= Nationalities_Max_Size Then
+        ElseIf Nationalities_Compressed_Data.Length > Nationalities_Max_Size Then
             MessageBox.Show("File too long !", "PEES info", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End If
@@ -83,7 +83,7 @@ Partial Public Class Main_2013_Form
         Dim Nationalities_Groups_Max_Size As Integer = table_dt04.Rows(Nationalities_Groups_DB_2013)("TailleMax")
         If Nationalities_Groups_Compressed_Data.Length < Nationalities_Groups_Size Then
             ReDim Preserve Nationalities_Groups_Compressed_Data(Nationalities_Groups_Size - 1)
-        ElseIf Nationalities_Groups_Compressed_Data.Length >= Nationalities_Groups_Max_Size Then
+        ElseIf Nationalities_Groups_Compressed_Data.Length > Nationalities_Groups_Max_Size Then
             MessageBox.Show("File too long !", "PEES info", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End If
@@ -99,7 +99,7 @@ Partial Public Class Main_2013_Form
         Dim Players_Max_Size As Integer = table_dt04.Rows(Players_DB_2013)("TailleMax")
         If Players_Compressed_Data.Length < Players_Size Then
             ReDim Preserve Players_Compressed_Data(Players_Size - 1)
-        ElseIf Players_Compressed_Data.Length >= Players_Max_Size Then
+        ElseIf Players_Compressed_Data.Length > Players_Max_Size Then
             MessageBox.Show("File too long !", "PEES info", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End If
@@ -115,7 +115,7 @@ Partial Public Class Main_2013_Form
         Dim Boots_Max_Size As Integer = table_dt04.Rows(Boots_DB_2013)("TailleMax")
         If Boots_Compressed_Data.Length < Boots_Size Then
             ReDim Preserve Boots_Compressed_Data(Boots_Size - 1)
-        ElseIf Boots_Compressed_Data.Length >= Boots_Max_Size Then
+        ElseIf Boots_Compressed_Data.Length > Boots_Max_Size Then
             MessageBox.Show("File too long !", "PEES info", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End If
@@ -131,7 +131,7 @@ Partial Public Class Main_2013_Form
         Dim Formations_Max_Size As Integer = table_dt04.Rows(Formations_DB_2013)("TailleMax")
         If Formations_Compressed_Data.Length < Formations_Size Then
             ReDim Preserve Formations_Compressed_Data(Formations_Size - 1)
-        ElseIf Formations_Compressed_Data.Length >= Formations_Max_Size Then
+        ElseIf Formations_Compressed_Data.Length > Formations_Max_Size Then
             MessageBox.Show("File too long !", "PEES info", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End If
@@ -149,7 +149,7 @@ Partial Public Class Main_2013_Form
         Dim Teams_Names_Max_Size As Integer = table_dt04.Rows(Teams_Names_DB_2013)("TailleMax")
         If Teams_Names_Compressed_Data.Length < Teams_Names_Size Then
             ReDim Preserve Teams_Names_Compressed_Data(Teams_Names_Size - 1)
-        ElseIf Teams_Names_Compressed_Data.Length >= Teams_Names_Max_Size Then
+        ElseIf Teams_Names_Compressed_Data.Length > Teams_Names_Max_Size Then
             MessageBox.Show("File too long !", "PEES info", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End If
@@ -165,7 +165,7 @@ Partial Public Class Main_2013_Form
         Dim Rosters_Max_Size As Integer = table_dt04.Rows(Rosters_DB_2013)("TailleMax")
         If Rosters_Compressed_Data.Length < Rosters_Size Then
             ReDim Preserve Rosters_Compressed_Data(Rosters_Size - 1)
-        ElseIf Rosters_Compressed_Data.Length >= Rosters_Max_Size Then
+        ElseIf Rosters_Compressed_Data.Length > Rosters_Max_Size Then
             MessageBox.Show("File too long !", "PEES info", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End If
@@ -184,7 +184,7 @@ Partial Public Class Main_2013_Form
         Dim Teams_Max_Size As Integer = table_dt04.Rows(Teams_DB_2013)("TailleMax")
         If Teams_Compressed_Data.Length < Teams_Size Then
             ReDim Preserve Teams_Compressed_Data(Teams_Size - 1)
-        ElseIf Teams_Compressed_Data.Length >= Teams_Max_Size Then
+        ElseIf Teams_Compressed_Data.Length > Teams_Max_Size Then
             MessageBox.Show("File too long !", "PEES info", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End If
@@ -201,7 +201,7 @@ Partial Public Class Main_2013_Form
         Dim Leagues_Max_Size As Integer = table_dt04.Rows(Leagues_DB_2013)("TailleMax")
         If Leagues_Compressed_Data.Length < Leagues_Size Then
             ReDim Preserve Leagues_Compressed_Data(Leagues_Size - 1)
-        ElseIf Leagues_Compressed_Data.Length >= Leagues_Max_Size Then
+        ElseIf Leagues_Compressed_Data.Length > Leagues_Max_Size Then
             MessageBox.Show("File too long !", "PEES info", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End If
@@ -217,7 +217,7 @@ Partial Public Class Main_2013_Form
         Dim Kits_Max_Size As Integer = table_dt04.Rows(Kits_DB_2013)("TailleMax")
         If Kits_Compressed_Data.Length < Kits_Size Then
             ReDim Preserve Kits_Compressed_Data(Kits_Size - 1)
-        ElseIf Kits_Compressed_Data.Length >= Kits_Max_Size Then
+        ElseIf Kits_Compressed_Data.Length > Kits_Max_Size Then
             MessageBox.Show("File too long !", "PEES info", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End If

@@ -401,7 +401,7 @@ Partial Public Class Main_2013_Form
     ''' <summary>
     ''' Packs Data and writes it in entry Index of an archive opened on Stream, whose entries Table
     ''' holds (a Read_ method filled it), as Save_dt04_Base_Game does: a shorter block is filled with
-    ''' zero bytes up to the entry's size, one that reaches the next entry is refused. A longer one
+    ''' zero bytes up to the entry's size, one that runs into the next entry is refused. A longer one
     ''' that fits gets its new size in the entry (UInt32 at 12 + Index * 8), so it is read whole.
     ''' </summary>
     Private Function Save_Subfile(ByVal Stream As FileStream, ByVal Table As DataTable, ByVal Index As Integer, ByVal Data() As Byte) As Boolean
@@ -410,7 +410,7 @@ Partial Public Class Main_2013_Form
         Dim Taille As Integer = CInt(Table.Rows(Index)("Taille"))
         If Packed.Length < Taille Then
             ReDim Preserve Packed(Taille - 1)
-        ElseIf Packed.Length >= CInt(Table.Rows(Index)("TailleMax")) Then
+        ElseIf Packed.Length > CInt(Table.Rows(Index)("TailleMax")) Then
             MessageBox.Show("File too long !", "PEES info", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return False
         End If
