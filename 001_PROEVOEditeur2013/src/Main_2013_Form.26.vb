@@ -181,6 +181,7 @@ Partial Public Class Main_2013_Form
         ElseIf Test_Kitserver_Path_exits = _exists Then
 
             SplashScreenManager1.ShowWaitForm()
+            Try
 
             '------------------------------------------------------------------
             'Teste tous les fichiers avant de les lire
@@ -245,7 +246,9 @@ Partial Public Class Main_2013_Form
             Initialisation_Kitserver_Base_Game()
 
             MyLog.Write("[PES 2013] Kitserver Files from Game Base loaded", cLog.LEVEL._NORMAL)
+            Finally
             SplashScreenManager1.CloseWaitForm()
+            End Try
             ToolStripStatusLabel_Infos.Text = "[PES 2013] Kitserver Mode loaded !"
 
         End If

@@ -57,6 +57,7 @@ Partial Public Class Main_2013_Form
             Case myResult
 
                 SplashScreenManager1.ShowWaitForm()
+                Try
 
                 TestFiles()
 
@@ -92,8 +93,11 @@ Partial Public Class Main_2013_Form
 
                 Initialisation_Kitserver_After_DLC_1()
                 MyLog.Write("[PES 2013] Kitserver Files from Game Base loaded", cLog.LEVEL._NORMAL)
-                ' The wait form shown above is closed only here, after every read has finished.
+                ' The wait form shown above is closed here, after every read has finished or one
+                ' has thrown.
+                Finally
                 SplashScreenManager1.CloseWaitForm()
+                End Try
                 ToolStripStatusLabel_Infos.Text = "[PES 2013] Kitserver Mode loaded !"
 
         End Select
