@@ -85,6 +85,8 @@ Partial Public Class Main_2013_Form
                 ' all data is read.
                 SplashScreenManager1.ShowWaitForm()
 
+                Dim Previous_Edit_Mode = Parametres_Generaux.EDIT_MODE
+                Try
                 ' This mode is set only after a successful load.
                 Parametres_Generaux.EDIT_MODE = "OF_KITSERVER_MODE"
                 Parametres_Generaux.MyLog.Write("OF and Kitserver Mode", cLog.LEVEL._EVENT)
@@ -124,7 +126,12 @@ Partial Public Class Main_2013_Form
                 Initialisation_OF_and_Kitserver()
                 Parametres_Generaux.MyLog.Write("[PES 2013] OF and Kitserver Files loaded", cLog.LEVEL._NORMAL)
 
-                SplashScreenManager1.CloseWaitForm()
+                Catch
+                    Parametres_Generaux.EDIT_MODE = Previous_Edit_Mode
+                    Throw
+                Finally
+                    SplashScreenManager1.CloseWaitForm()
+                End Try
 
                 ToolStripStatusLabel_Infos.Text = "[PES 2013] OF + Kitserver Mode loaded !"
         End Select
