@@ -349,6 +349,7 @@ Partial Public Class Main_2013_Form
         ' WaitForExit keeps the tool runs and the write strictly in sequence, so the file is never
         ' written while decrypt.exe still has it.
         dec.WaitForExit()
+        dec.Dispose()
 
         ' The in-memory copy replaces the whole option file (append is False) between the two tool
         ' runs. The encrypt run below then works on these bytes.
@@ -362,6 +363,7 @@ Partial Public Class Main_2013_Form
         enc.StartInfo.FileName = path_decrypt & "decrypt.exe"
         enc.Start()
         enc.WaitForExit()
+        enc.Dispose()
 
         ' ##########################  Encrypt / Decrypt OF Files 
 
