@@ -87,9 +87,8 @@ Partial Public Class Options
         If ComboBoxProfilesBackup.SelectedItem = "" Then
             MsgBox("Add a profile before !")
         Else
-            ' Only these six boxes count here. A backup with only some other box ticked still gets
-            ' this message.
-            If CheckBoxbackup_OF.Checked = False And CheckBox_backup_un4.Checked = False And CheckBox_backup_un10.Checked = False And CheckBox_backup_un11.Checked = False And CheckBoxMapFaces.Checked = False And CheckBoxMapStadiums.Checked = False Then
+            ' Every file box counts here. The message shows only when no box is ticked.
+            If CheckBoxbackup_OF.Checked = False And CheckBox_backup_un1.Checked = False And CheckBox3.Checked = False And CheckBox_backup_un4.Checked = False And CheckBox_backup_un6.Checked = False And CheckBox_backup_un7.Checked = False And CheckBox_backup_un9.Checked = False And CheckBox_backup_un10.Checked = False And CheckBox_backup_un11.Checked = False And CheckBox_backup_un12.Checked = False And CheckBox_backup_un13.Checked = False And CheckBoxMapFaces.Checked = False And CheckBoxMapBoots.Checked = False And CheckBoxMapBalls.Checked = False And CheckBoxMapStadiums.Checked = False And CheckBoxMapUni.Checked = False Then
                 MsgBox("Select a file to save before !")
             Else
                 Dim Save_Name As String
@@ -130,9 +129,9 @@ Partial Public Class Options
                 If CheckBoxMapUni.Checked Then My.Computer.FileSystem.CopyFile(Path_Kitserver & "GDB\Uni\map.txt", Save_Folder & "\Uni\map.txt", True)
 
 
-                ' Encoding.ASCII writes every non-ASCII character as '?', and that includes
-                ' characters in the recorded paths that the restore reads back.
-                Dim StreamW As StreamWriter = New StreamWriter(Save_Folder & "\SaveInfo.txt", False, Encoding.ASCII)
+                ' Encoding.Default writes the recorded paths in the system code page, which the
+                ' restore reads back.
+                Dim StreamW As StreamWriter = New StreamWriter(Save_Folder & "\SaveInfo.txt", False, Encoding.Default)
                 StreamW.WriteLine("[INFO]")
                 StreamW.WriteLine("# " & My.Application.Info.Title.ToString)
                 StreamW.WriteLine("# " & My.Application.Info.Version.ToString)
@@ -177,10 +176,9 @@ Partial Public Class Options
     Private Sub Load_Backups(profil As String)
         If Directory.Exists(Path_PES & PEES_Backup_Name) Then
             ListViewBackup.Items.Clear()
-            ' The pattern matches every folder whose name begins with the profile name, so folders
-            ' of other profiles that share that prefix are listed too. A folder without
-            ' SaveInfo.txt still gets a row, filled with whatever LireINI returns.
-            For Each i In My.Computer.FileSystem.GetDirectories(Path_PES & PEES_Backup_Name, FileIO.SearchOption.SearchTopLevelOnly, profil & "*")
+            ' The pattern matches only folders named after the profile followed by the backup
+            ' date. A folder without SaveInfo.txt still gets a row, filled with whatever LireINI returns.
+            For Each i In My.Computer.FileSystem.GetDirectories(Path_PES & PEES_Backup_Name, FileIO.SearchOption.SearchTopLevelOnly, profil & "_??-??-???? *")
                 Dim item As New ListViewItem
                 item.Text = LireINI("INFO", "SaveName", i & "\SaveInfo.txt")
                 item.SubItems.Add(LireINI("INFO", "Profile", i & "\SaveInfo.txt"))
@@ -282,11 +280,20 @@ Partial Public Class Options
                         End If
 
                     Next
+                    ' A map file goes back where the backup took it from, as the _Map keys hold
+                    ' the map paths chosen in this session, empty when none was chosen.
+                    For Each Map_Kind As String In {"Faces", "Boots", "Balls", "Stadiums", "Uni"}
+                        If FileName = "map.txt" AndAlso ListViewBackupContent.Items(i).SubItems(1).Text = PEES_Backup_Name & Map_Kind Then
+                            My.Computer.FileSystem.CopyFile(Save_Folder & "\" & Map_Kind & "\map.txt", Path_Kitserver & "GDB\" & Map_Kind & "\map.txt", True)
+                        End If
+                    Next
                 End If
             Next
             MsgBox("Backup restored !")
-        Catch
+        Catch ex As ArgumentOutOfRangeException
             MsgBox("Select a backup before !")
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
@@ -299,8 +306,10 @@ Partial Public Class Options
             My.Computer.FileSystem.DeleteDirectory(Save_Folder, FileIO.DeleteDirectoryOption.DeleteAllContents)
             ListViewBackup.Items.Clear()
             ListViewBackupContent.Items.Clear()
-        Catch
+        Catch ex As ArgumentOutOfRangeException
             MsgBox("Select a backup before !")
+        Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
