@@ -26,7 +26,7 @@ Partial Public Class Options
 
         Afficher_Parametres()
 
-        If Parametres_Generaux.Selected_Profil_Name <> "" Or Parametres_Generaux.Selected_Profil_Name <> " " Then
+        If Parametres_Generaux.Selected_Profil_Name <> "" And Parametres_Generaux.Selected_Profil_Name <> " " Then
 
             ' Profile names in the list are file names without the .ini extension, so the stored
             ' name must have that same form. If no entry matches, the ListBox ends up with no
