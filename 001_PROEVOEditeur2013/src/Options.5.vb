@@ -211,7 +211,8 @@ Partial Public Class Options
                 Dim Result As Integer = 0
                 ' The paths below are built by plain concatenation, so installdir must end with a
                 ' backslash; "C:\Games\PES\" gives "C:\Games\PES\kitserver\".
-                Dim Pes_Path As String = key.GetValue("installdir").ToString
+                Dim Pes_Path As String = Convert.ToString(key.GetValue("installdir"))
+                key.Close()
 
                 If Pes_Path <> "" Then
 
@@ -262,10 +263,12 @@ Partial Public Class Options
 
         TestFiles()
 
-        ' When all three main paths are empty, one combined message is shown. Otherwise only the
-        ' first missing field, in this order, is reported.
+        ' When all three main paths are empty, one combined message is shown and nothing is saved.
+        ' Otherwise only the first missing field, in this order, is reported, and the profile is
+        ' still saved.
         If TextBoxPathOF1.Text = "" And TextBoxKitserver.Text = "" And TextBox_PES_Folder.Text = "" Then
             MessageBox.Show("Select your Option File then Kitserver and " & Parametres_Generaux.Original_Game_Version & " folder before !", "PEES Info", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            Exit Sub
 
         ElseIf TextBoxPathOF1.Text = "" Then
             MessageBox.Show("Option File is not choosen !", "PEES Info", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
