@@ -131,11 +131,10 @@ Partial Public Class Options
         FolderDialog.Description = "Select the extra DLC img folder in Kitserver - " & Extra_DLC_IMG_Name
         ' The browser opens at the folder currently shown in TextBoxKitserverIMG.
         FolderDialog.SelectedPath = TextBoxKitserverIMG.Text
-        FolderDialog.ShowDialog()
+        If FolderDialog.ShowDialog() = Windows.Forms.DialogResult.Cancel Then Exit Sub
 
-        ' This line runs whatever the dialog returned. If the user cancels, SelectedPath still
-        ' holds the starting folder from TextBoxKitserverIMG, and that folder is stored and
-        ' checked.
+        ' This line runs only after OK. On Cancel the handler exits above, so the stored folder
+        ' keeps its previous value and TestFiles is not run.
         Path_Kitserver_Extra_DLC_Folder = FolderDialog.SelectedPath
 
         TestFiles()
