@@ -10,9 +10,9 @@ Module PES2008_OF2
     ''' only when the file size matches OF2008_Lenght exactly.
     ''' </summary>
     Public Sub Charger_OF2008(ByVal filename As String)
-        src_OF2008 = File.ReadAllBytes(filename)
+        Dim bytes As Byte() = File.ReadAllBytes(filename)
 
-        Dim OFSize As String = src_OF2008.Length
+        Dim OFSize As String = bytes.Length
         ' Any size other than OF2008_Lenght (1223404 bytes) stops the load here, before any table
         ' is touched.
         If OFSize <> OF2008_Lenght Then
@@ -20,11 +20,12 @@ Module PES2008_OF2
             MessageBox.Show("WRONG FILE" & Chr(10) & "The file is corrupted or open [PC] " & Original_OF_Name_2008, "PEES Info", MessageBoxButtons.OK, MessageBoxIcon.Error)
             MsgBox("The file should have : " & OF2008_Lenght & " octets")
 
-            ' src_OF2008 already holds the rejected file at this point. The player and team tables
-            ' keep whatever the last successful load put in them.
+            ' src_OF2008 still holds the last file that passed. The player and team tables keep
+            ' whatever that load put in them.
             Exit Sub
         End If
 
+        src_OF2008 = bytes
         Read_data_players_OF2008()
         Read_data_Teams_OF2008()
     End Sub
@@ -217,16 +218,15 @@ Module PES2008_OF2
             Buffer.BlockCopy(src_OF2008, Offset_OF_TeamsNames_2008 + (Data_TeamNames_Lenght_2008 * x), nations_OF2008(x), 0, Data_TeamNames_Lenght_2008)
             row = Main_Form.Table_Teams_2008.NewRow
 
-            ' Names are fixed 29-byte (&H1D) fields. GetString does not stop at a zero byte, so
-            ' padding NULs stay in the string. A multi-byte character cut at the field end decodes
-            ' as U+FFFD.
-            str = enc.GetString(nations_OF2008(x), 0, &H1D)
+            ' Names are fixed 29-byte (&H1D) fields, cut at the first NUL so the padding does not
+            ' reach the cell. A multi-byte character cut at the field end decodes as U+FFFD.
+            str = enc.GetString(nations_OF2008(x), 0, &H1D).Split(Chr(0))(0)
             row("TeamName1") = str
             ' The second name sits at offset &H46 (70) and is also 29 bytes.
-            str = enc.GetString(nations_OF2008(x), &H46, &H1D)
+            str = enc.GetString(nations_OF2008(x), &H46, &H1D).Split(Chr(0))(0)
             row("TeamName2") = str
             ' The abbreviation is the 3 bytes at &H8C (140).
-            str = enc.GetString(nations_OF2008(x), &H8C, 3)
+            str = enc.GetString(nations_OF2008(x), &H8C, 3).Split(Chr(0))(0)
             row("TeamAbrev") = str
             ' The stadium value is the last 4 bytes of the record (&H90 to &H93). It is read in
             ' machine byte order, which is little-endian on x86 and x64 Windows.

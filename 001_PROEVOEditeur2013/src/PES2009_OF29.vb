@@ -6,11 +6,11 @@ Module PES2009_OF29
 
     Public Sub Charger_OF2009(ByVal filename As String)
 
-        ' The whole file is read before the size check. On rejection, src_OF2009 therefore already
-        ' holds the rejected bytes, and the tables keep their earlier rows.
-        src_OF2009 = File.ReadAllBytes(filename)
+        ' The whole file is read before the size check. On rejection, src_OF2009 keeps its earlier
+        ' bytes, and the tables keep their earlier rows.
+        Dim bytes As Byte() = File.ReadAllBytes(filename)
 
-        Dim value As String = src_OF2009.Length
+        Dim value As String = bytes.Length
 
         ' The length is held as a String here, so this comparison converts it back to a number.
         ' The check is numeric, not textual.
@@ -25,6 +25,7 @@ Module PES2009_OF29
 
         ' Runs only after the size check passes, so every fixed offset used by the readers lies
         ' inside the buffer.
+        src_OF2009 = bytes
         Read_data_players_OF2009()
 
     End Sub
@@ -204,11 +205,11 @@ Module PES2009_OF29
 
             row = Main_Form.Table_Teams_2009.NewRow
 
-            ' Same offsets as Team08's name fields. Unlike Team08's getters, these strings are not
-            ' cut at the first NUL, so the cells keep the zero padding as NUL characters.
-            row("TeamName1") = utf.GetString(nations_OF2009(K), &H0, &H1D)
-            row("TeamName2") = utf.GetString(nations_OF2009(K), &H46, &H1D)
-            row("TeamAbrev") = utf.GetString(nations_OF2009(K), &H8C, &H3)
+            ' Same offsets as Team08's name fields. Like Team08's getters, these strings are
+            ' cut at the first NUL, so the cells do not keep the zero padding.
+            row("TeamName1") = utf.GetString(nations_OF2009(K), &H0, &H1D).Split(Chr(0))(0)
+            row("TeamName2") = utf.GetString(nations_OF2009(K), &H46, &H1D).Split(Chr(0))(0)
+            row("TeamAbrev") = utf.GetString(nations_OF2009(K), &H8C, &H3).Split(Chr(0))(0)
 
             row("Stadium") = BitConverter.ToInt32(nations_OF2009(K), &H90)
 

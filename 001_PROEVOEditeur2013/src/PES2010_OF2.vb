@@ -10,9 +10,9 @@ Module PES2010_OF2
     Public Sub Charger_OF2010(filename As String)
 
         ' Reads the whole file in one pass. Nothing is parsed until the size check passes.
-        src_OF2010 = File.ReadAllBytes(filename)
+        Dim bytes As Byte() = File.ReadAllBytes(filename)
 
-        Dim s As String = CStr(src_OF2010.Length)
+        Dim s As String = CStr(bytes.Length)
 
         ' With Option Strict off, VB compares this string with the integer as a number. The file
         ' must be exactly OF2010_Lenght bytes. Any other size logs an error, shows two messages
@@ -24,6 +24,7 @@ Module PES2010_OF2
 
         ' The size check guarantees every player read is in range, because the last record ends at
         ' byte 1795616.
+        src_OF2010 = bytes
         Read_data_players_OF2010()
 
     End Sub

@@ -20,10 +20,10 @@ Module PES2011_OF2
     ''' loaded before FindPlayerInTeamAndClub_OF2011 links them.
     ''' </summary>
     Sub Charger_OF2011(ByVal filename As String)
-        ' The bytes are stored before the size check. On a mismatch, src_OF2011 holds the rejected
-        ' file while the tables and Path_OF2011 still reflect the previous load.
-        src_OF2011 = System.IO.File.ReadAllBytes(filename)
-        Dim taille As String = src_OF2011.Length
+        ' The bytes are stored only after the size check. On a mismatch, src_OF2011, the tables
+        ' and Path_OF2011 still reflect the previous load.
+        Dim bytes As Byte() = System.IO.File.ReadAllBytes(filename)
+        Dim taille As String = bytes.Length
         If taille <> OF_Lenght_2011 Then
 
             MyLog.Write("Wrong file loaded", cLog.LEVEL._ERROR)
@@ -31,6 +31,7 @@ Module PES2011_OF2
             MsgBox("The file should have : " & OF_Lenght_2011 & " octets")
             Exit Sub
         End If
+        src_OF2011 = bytes
         ' Formation tables are filled before any section of the file is read.
         Remplir_Tables_Formations_OF2011()
         Read_data_players_OF2011()
