@@ -56,7 +56,7 @@ Module PES2012_OF2
             ' alone.
             If Transfers_Form_Load = True Then
 
-                Transfers_Form.ComboBox_Show_OF2_ListTeam2.Items.Add("[PES 2012] OF2")
+                If Not Transfers_Form.ComboBox_Show_OF2_ListTeam2.Items.Contains("[PES 2012] OF2") Then Transfers_Form.ComboBox_Show_OF2_ListTeam2.Items.Add("[PES 2012] OF2")
                 Transfers_Form.Label_Path_OF2013.Text = Path_OF2012
                 Transfers_Form.TextBox_Version_OF2013.Text = Get_DLC_Version_OF2013(src_OF2012)
 
@@ -368,6 +368,8 @@ Module PES2012_OF2
     ''' </summary>
     Sub Lire_Rosters_Numbers_OF2_2012()
 
+        Main_Form.Table_Rosters_2012_OF2.Clear()
+
         Rosters_Numbers_Data_OF2_2012 = New Byte((NB_Max_Teams_OF_2012 * Data_Rosters_Numbers_Lenght_2012) - 1) {}
         Buffer.BlockCopy(src_OF2012, Offset_OF_Rosters_Numbers_2012, Rosters_Numbers_Data_OF2_2012, 0, NB_Max_Teams_OF_2012 * Data_Rosters_Numbers_Lenght_2012)
         For i As Integer = 0 To NB_Max_Teams_OF_2012 - 1
@@ -668,6 +670,8 @@ Module PES2012_OF2
     ''' </summary>
     Sub Lire_Kits_OF2_2012()
 
+        Main_Form.Table_Kits_2012_OF2.Clear()
+
         Kits_Data_OF2_2012 = New Byte((NB_Max_Teams_OF_2012 * Data_Kits_Lenght_2012) - 1) {}
         Buffer.BlockCopy(src_OF2012, Offset_OF_Kits_2012, Kits_Data_OF2_2012, 0, NB_Max_Teams_OF_2012 * Data_Kits_Lenght_2012)
         For i As Integer = 0 To NB_Max_Teams_OF_2012 - 1
@@ -786,6 +790,8 @@ Module PES2012_OF2
     ''' </summary>
     Sub Lire_Formations_OF2_2012()
 
+        Main_Form.Table_Formations_2012_OF2.Clear()
+
         Formations_Data_OF2_2012 = New Byte((NB_Max_Teams_OF_2012 * Data_Formations_Lenght_2012) - 1) {}
         Buffer.BlockCopy(src_OF2012, Offset_OF_Formations_2012, Formations_Data_OF2_2012, 0, NB_Max_Teams_OF_2012 * Data_Formations_Lenght_2012)
         For i As Integer = 0 To NB_Max_Teams_OF_2012 - 1
@@ -863,6 +869,7 @@ Module PES2012_OF2
                 index_Selection = CInt(Find_Index_Rosters_OF2_2012(Index_Team_OF2))
 
                 If Find_Index_IDTeam2_OF2_2012(CInt(Main_Form.Table_Teams_2012_OF2.Rows(i)("ID"))) = "" Then
+                    index_Select = -1
                 Else
 
                     index_Select = CInt(Find_Index_IDTeam2_OF2_2012(CInt(Main_Form.Table_Teams_2012_OF2.Rows(i)("ID"))))
@@ -1038,7 +1045,7 @@ Module PES2012_OF2
     Sub LireIDTeams_OF2_2012()
 
         ' Version "4.00" switches to the DLC 4 list. Any other version keeps the current path.
-        Select Case Version_DLC_OF
+        Select Case Version_DLC_OF_2012
 
             Case "4.00"
                 Path_ID_Teams_2012_cfg = Path_ID_Teams_DLC_4_2012_cfg
