@@ -101,9 +101,9 @@ Module PES2013_OF2
             ' Transfers
             '=====================================================================================================================
             If Transfers_Form_Load Then
-                ' The Transfers form is updated only if it is already loaded. Each successful load
-                ' adds another list entry, and nothing here removes an earlier one.
-                Transfers_Form.ComboBox_Show_OF2_ListTeam2.Items.Add("[PES 2013] OF2")
+                ' The Transfers form is updated only if it is already loaded. The list entry is
+                ' added once, however many times the file is loaded.
+                If Not Transfers_Form.ComboBox_Show_OF2_ListTeam2.Items.Contains("[PES 2013] OF2") Then Transfers_Form.ComboBox_Show_OF2_ListTeam2.Items.Add("[PES 2013] OF2")
                 Transfers_Form.Label_Path_OF2013.Text = Path_OF2013
                 Transfers_Form.TextBox_Version_OF2013.Text = Get_DLC_Version_OF2013(src_OF2013)
                 Transfers_Form.Panel1.Enabled = True
@@ -427,6 +427,8 @@ Module PES2013_OF2
         'lecture des roasters et numeros
         '=====================================================================================================================
 
+
+        Main_Form.Table_Rosters_2013_OF2.Clear()
 
         ReDim Rosters_Numbers_Data_OF2_2013((NB_Max_Teams_OF_2013 * Data_Rosters_Numbers_Lenght_2013) - 1)
         System.Buffer.BlockCopy(src_OF2013, Offset_OF_Rosters_Numbers_2013, Rosters_Numbers_Data_OF2_2013, 0, NB_Max_Teams_OF_2013 * Data_Rosters_Numbers_Lenght_2013)
@@ -834,6 +836,8 @@ Module PES2013_OF2
         ' Lecture des kits
         '=====================================================================================================================
 
+        Main_Form.Table_Kits_2013_OF2.Clear()
+
         ReDim Kits_Data_OF2_2013((NB_Max_Teams_OF_2013 * Data_Kits_Lenght_2013) - 1)
         System.Buffer.BlockCopy(src_OF2013, Offset_OF_Kits_2013, Kits_Data_OF2_2013, 0, NB_Max_Teams_OF_2013 * Data_Kits_Lenght_2013)
 
@@ -1020,6 +1024,8 @@ Module PES2013_OF2
         '=====================================================================================================================
         ' Lecture des formations
         '=====================================================================================================================
+
+        Main_Form.Table_Formations_2013_OF2.Clear()
 
         ReDim Formations_Data_OF2_2013((NB_Max_Teams_OF_2013 * Data_Formations_Lenght_2013) - 1)
         System.Buffer.BlockCopy(src_OF2013, Offset_OF_Formations_2013, Formations_Data_OF2_2013, 0, NB_Max_Teams_OF_2013 * Data_Formations_Lenght_2013)
@@ -1331,8 +1337,9 @@ Module PES2013_OF2
     ''' equal to the row position 0 to 31.
     ''' </summary>
     Sub Remplir_Tables_Formations_OF2013()
-        ' These four tables are cleared first, so each holds exactly the 32 rows added below.
+        ' These tables are cleared first, so each holds exactly the 32 rows added below.
         Main_Form.TableFormationTMPImport_OF2_2013.Clear()
+        Main_Form.TableShowOF2.Clear()
         Main_Form.TableFormationListPlayer_2013_OF2.Clear() 'Réinitialisation
         Main_Form.TableFormationTmpOF1_2013.Clear()
         Main_Form.TableFormationTmp_OF2_2013.Clear()
