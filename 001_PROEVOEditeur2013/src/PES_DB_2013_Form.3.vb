@@ -54,18 +54,26 @@ Partial Public Class PES_DB_2013_Form
                         ' Codes above 4096 have 4096 removed before the lookup, so 4100 is looked
                         ' up as 4. A code of exactly 4096 is looked up unchanged.
                         If Main_Form.Table_Players_2013.Rows(j)("Nationalite") > 4096 Then
-                            ' The reduced code must exist in the nationality table. Find returns
-                            ' -1 when it does not.
+                            ' The reduced code may be missing from the nationality table. Find returns
+                            ' -1 when it is, and the row then keeps its current nationality.
                             IndexNat1 = DV_Nat.Find(Main_Form.Table_Players_2013.Rows(j)("Nationalite") - 4096)
                             ' The English nationality name is stored, not the numeric code.
-                            Nat = DV_Nat(IndexNat1)("Name_English")
+                            If IndexNat1 >= 0 Then
+                                Nat = DV_Nat(IndexNat1)("Name_English")
+                            Else
+                                Nat = Nothing
+                            End If
                         Else
                             IndexNat2 = DV_Nat.Find(Main_Form.Table_Players_2013.Rows(j)("Nationalite"))
-                            Nat = DV_Nat(IndexNat2)("Name_English")
+                            If IndexNat2 >= 0 Then
+                                Nat = DV_Nat(IndexNat2)("Name_English")
+                            Else
+                                Nat = Nothing
+                            End If
                         End If
 
-                        ' Nat is assigned on both paths above before it is written here.
-                        Main_Form.Table_PES_Database_2013.Rows(i)("Nationality") = Nat
+                        ' Nat is Nothing only when the code is missing from the table.
+                        If Nat IsNot Nothing Then Main_Form.Table_PES_Database_2013.Rows(i)("Nationality") = Nat
                         Main_Form.Table_PES_Database_2013.Rows(i)("Age") = Main_Form.Table_Players_2013.Rows(j)("Age")
                         ' Taille, Poids and Positionenregistree supply Height, Weight and
                         ' Position.
@@ -137,13 +145,21 @@ Partial Public Class PES_DB_2013_Form
                         ' The same 4096 offset rule as for IDs below 65535.
                         If Main_Form.Table_Players_2013.Rows(j)("Nationalite") > 4096 Then
                             IndexNat1 = DV_Nat.Find(Main_Form.Table_Players_2013.Rows(j)("Nationalite") - 4096)
-                            Nat = DV_Nat(IndexNat1)("Name_English")
+                            If IndexNat1 >= 0 Then
+                                Nat = DV_Nat(IndexNat1)("Name_English")
+                            Else
+                                Nat = Nothing
+                            End If
                         Else
                             IndexNat2 = DV_Nat.Find(Main_Form.Table_Players_2013.Rows(j)("Nationalite"))
-                            Nat = DV_Nat(IndexNat2)("Name_English")
+                            If IndexNat2 >= 0 Then
+                                Nat = DV_Nat(IndexNat2)("Name_English")
+                            Else
+                                Nat = Nothing
+                            End If
                         End If
 
-                        Main_Form.Table_PES_Database_2013.Rows(i)("Nationality") = Nat
+                        If Nat IsNot Nothing Then Main_Form.Table_PES_Database_2013.Rows(i)("Nationality") = Nat
                         Main_Form.Table_PES_Database_2013.Rows(i)("Age") = Main_Form.Table_Players_2013.Rows(j)("Age")
                         Main_Form.Table_PES_Database_2013.Rows(i)("Height") = Main_Form.Table_Players_2013.Rows(j)("Taille")
                         Main_Form.Table_PES_Database_2013.Rows(i)("Weight") = Main_Form.Table_Players_2013.Rows(j)("Poids")
