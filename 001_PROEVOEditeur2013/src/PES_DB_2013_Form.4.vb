@@ -46,17 +46,16 @@ Partial Public Class PES_DB_2013_Form
                         ' 4100 and 4 give the same name. A code of exactly 4096 is not reduced and
                         ' is looked up as 4096.
                         If Main_Form.Table_Players_2013.Rows(Ligne_Players).Item("Nationalite") > 4096 Then
-                            ' Find returns -1 when no nationality has that ID, and reading item -1
-                            ' from the view then throws, which stops the merge partway, before the
-                            ' export.
+                            ' Find returns -1 when no nationality has that ID; the row then keeps
+                            ' its current nationality.
                             Index_Nationalite_IDTEAM = View_Nationalities.Find(Main_Form.Table_Players_2013.Rows(Ligne_Players).Item("Nationalite") - 4096)
-                            Nom_Nationalite = View_Nationalities.Item(Index_Nationalite_IDTEAM).Item("Name_English")
+                            If Index_Nationalite_IDTEAM >= 0 Then Nom_Nationalite = View_Nationalities.Item(Index_Nationalite_IDTEAM).Item("Name_English") Else Nom_Nationalite = Nothing
                         Else
                             Index_Nationalite_IDTEAM2 = View_Nationalities.Find(Main_Form.Table_Players_2013.Rows(Ligne_Players).Item("Nationalite"))
-                            Nom_Nationalite = View_Nationalities.Item(Index_Nationalite_IDTEAM2).Item("Name_English")
+                            If Index_Nationalite_IDTEAM2 >= 0 Then Nom_Nationalite = View_Nationalities.Item(Index_Nationalite_IDTEAM2).Item("Name_English") Else Nom_Nationalite = Nothing
                         End If
 
-                        Main_Form.Table_PES_Database_2013.Rows(Ligne_DB).Item("Nationality") = Nom_Nationalite
+                        If Nom_Nationalite IsNot Nothing Then Main_Form.Table_PES_Database_2013.Rows(Ligne_DB).Item("Nationality") = Nom_Nationalite
                         Main_Form.Table_PES_Database_2013.Rows(Ligne_DB).Item("Age") = Main_Form.Table_Players_2013.Rows(Ligne_Players).Item("Age")
                         Main_Form.Table_PES_Database_2013.Rows(Ligne_DB).Item("Height") = Main_Form.Table_Players_2013.Rows(Ligne_Players).Item("Taille")
                         Main_Form.Table_PES_Database_2013.Rows(Ligne_DB).Item("Weight") = Main_Form.Table_Players_2013.Rows(Ligne_Players).Item("Poids")
@@ -100,12 +99,12 @@ Partial Public Class PES_DB_2013_Form
                         Main_Form.Table_PES_Database_2013.Rows(Ligne_DB).Item("Name") = Main_Form.Table_Players_2013.Rows(Ligne_Players).Item("Nom")
                         If Main_Form.Table_Players_2013.Rows(Ligne_Players).Item("Nationalite") > 4096 Then
                             Index_Nationalite_IDTEAM = View_Nationalities.Find(Main_Form.Table_Players_2013.Rows(Ligne_Players).Item("Nationalite") - 4096)
-                            Nom_Nationalite = View_Nationalities.Item(Index_Nationalite_IDTEAM).Item("Name_English")
+                            If Index_Nationalite_IDTEAM >= 0 Then Nom_Nationalite = View_Nationalities.Item(Index_Nationalite_IDTEAM).Item("Name_English") Else Nom_Nationalite = Nothing
                         Else
                             Index_Nationalite_IDTEAM2 = View_Nationalities.Find(Main_Form.Table_Players_2013.Rows(Ligne_Players).Item("Nationalite"))
-                            Nom_Nationalite = View_Nationalities.Item(Index_Nationalite_IDTEAM2).Item("Name_English")
+                            If Index_Nationalite_IDTEAM2 >= 0 Then Nom_Nationalite = View_Nationalities.Item(Index_Nationalite_IDTEAM2).Item("Name_English") Else Nom_Nationalite = Nothing
                         End If
-                        Main_Form.Table_PES_Database_2013.Rows(Ligne_DB).Item("Nationality") = Nom_Nationalite
+                        If Nom_Nationalite IsNot Nothing Then Main_Form.Table_PES_Database_2013.Rows(Ligne_DB).Item("Nationality") = Nom_Nationalite
                         Main_Form.Table_PES_Database_2013.Rows(Ligne_DB).Item("Age") = Main_Form.Table_Players_2013.Rows(Ligne_Players).Item("Age")
                         Main_Form.Table_PES_Database_2013.Rows(Ligne_DB).Item("Height") = Main_Form.Table_Players_2013.Rows(Ligne_Players).Item("Taille")
                         Main_Form.Table_PES_Database_2013.Rows(Ligne_DB).Item("Weight") = Main_Form.Table_Players_2013.Rows(Ligne_Players).Item("Poids")
