@@ -45,16 +45,16 @@ Partial Public Class PES_DB_2013_Form
                         ' Codes above 4096 are reduced by 4096 before the lookup, so 4100 is
                         ' looked up as 4. A code of exactly 4096 is looked up unchanged.
                         If Main_Form.Table_Players_2011.Rows(j).Item("Nationalite") > 4096 Then
-                            ' Find returns -1 for a code missing from the nations table, and
-                            ' reading item -1 of the view then throws. This stops the whole merge
-                            ' partway through, and no CSV is written.
+                            ' Find returns -1 for a code missing from the nations table. Such a
+                            ' player keeps the Nationality already in the 2013 row, and the merge
+                            ' carries on.
                             index = View_Nations.Find(Main_Form.Table_Players_2011.Rows(j).Item("Nationalite") - 4096)
-                            Nationality = View_Nations.Item(index).Item("Name_English")
+                            If index >= 0 Then Nationality = View_Nations.Item(index).Item("Name_English")
                         Else
                             index = View_Nations.Find(Main_Form.Table_Players_2011.Rows(j).Item("Nationalite"))
-                            Nationality = View_Nations.Item(index).Item("Name_English")
+                            If index >= 0 Then Nationality = View_Nations.Item(index).Item("Name_English")
                         End If
-                        Main_Form.Table_PES_Database_2013.Rows(i).Item("Nationality") = Nationality
+                        If index >= 0 Then Main_Form.Table_PES_Database_2013.Rows(i).Item("Nationality") = Nationality
                         Main_Form.Table_PES_Database_2013.Rows(i).Item("Age") = Main_Form.Table_Players_2011.Rows(j).Item("Age")
                         Main_Form.Table_PES_Database_2013.Rows(i).Item("Height") = Main_Form.Table_Players_2011.Rows(j).Item("Taille")
                         Main_Form.Table_PES_Database_2013.Rows(i).Item("Weight") = Main_Form.Table_Players_2011.Rows(j).Item("Poids")
@@ -100,12 +100,12 @@ Partial Public Class PES_DB_2013_Form
                         ' must stay in step with that branch.
                         If Main_Form.Table_Players_2011.Rows(j).Item("Nationalite") > 4096 Then
                             index = View_Nations.Find(Main_Form.Table_Players_2011.Rows(j).Item("Nationalite") - 4096)
-                            Nationality = View_Nations.Item(index).Item("Name_English")
+                            If index >= 0 Then Nationality = View_Nations.Item(index).Item("Name_English")
                         Else
                             index = View_Nations.Find(Main_Form.Table_Players_2011.Rows(j).Item("Nationalite"))
-                            Nationality = View_Nations.Item(index).Item("Name_English")
+                            If index >= 0 Then Nationality = View_Nations.Item(index).Item("Name_English")
                         End If
-                        Main_Form.Table_PES_Database_2013.Rows(i).Item("Nationality") = Nationality
+                        If index >= 0 Then Main_Form.Table_PES_Database_2013.Rows(i).Item("Nationality") = Nationality
                         Main_Form.Table_PES_Database_2013.Rows(i).Item("Age") = Main_Form.Table_Players_2011.Rows(j).Item("Age")
                         Main_Form.Table_PES_Database_2013.Rows(i).Item("Height") = Main_Form.Table_Players_2011.Rows(j).Item("Taille")
                         Main_Form.Table_PES_Database_2013.Rows(i).Item("Weight") = Main_Form.Table_Players_2011.Rows(j).Item("Poids")
