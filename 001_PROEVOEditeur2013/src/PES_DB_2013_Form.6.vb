@@ -48,16 +48,16 @@ Partial Public Class PES_DB_2013_Form
                         ' lookup, so 4100 looks up ID 4. A code of exactly 4096 is looked up
                         ' unchanged.
                         If Main_Form.Table_Players_2010.Rows(a)("Nationalite") > 4096 Then
-                            ' Find returns -1 when no nationality has this ID, and the indexer on
-                            ' the next line then throws, which stops the merge before the export.
+                            ' Find returns -1 when no nationality has this ID. The row then keeps
+                            ' its current Nationality, and the merge carries on.
                             Index_PES = View_Nationality.Find(Main_Form.Table_Players_2010.Rows(a)("Nationalite") - 4096)
-                            Nationality = View_Nationality(Index_PES)("Name_English")
+                            If Index_PES >= 0 Then Nationality = View_Nationality(Index_PES)("Name_English")
                         Else
                             Index_PES = View_Nationality.Find(Main_Form.Table_Players_2010.Rows(a)("Nationalite"))
-                            Nationality = View_Nationality(Index_PES)("Name_English")
+                            If Index_PES >= 0 Then Nationality = View_Nationality(Index_PES)("Name_English")
                         End If
 
-                        Main_Form.Table_PES_Database_2013.Rows(b)("Nationality") = Nationality
+                        If Index_PES >= 0 Then Main_Form.Table_PES_Database_2013.Rows(b)("Nationality") = Nationality
                         Main_Form.Table_PES_Database_2013.Rows(b)("Age") = Main_Form.Table_Players_2010.Rows(a)("Age")
                         Main_Form.Table_PES_Database_2013.Rows(b)("Height") = Main_Form.Table_Players_2010.Rows(a)("Taille")
                         Main_Form.Table_PES_Database_2013.Rows(b)("Weight") = Main_Form.Table_Players_2010.Rows(a)("Poids")
@@ -85,20 +85,20 @@ Partial Public Class PES_DB_2013_Form
                         Main_Form.Table_PES_Database_2013.Rows(b)("PES2010_1.4") = Main_Form.Table_PES_Database_2013.Rows(b)("PES2010_1.4")
                         Main_Form.Table_PES_Database_2013.Rows(b)("PES2010_1.5") = Main_Form.Table_PES_Database_2013.Rows(b)("PES2010_1.5")
                         Main_Form.Table_PES_Database_2013.Rows(b)("PES2010_1.6") = Main_Form.Table_PES_Database_2013.Rows(b)("PES2010_1.6")
-                        Main_Form.Table_PES_Database_2013.Rows(b)("PES2010_1.7") = Main_Form.Table_PES_Database_2013.Rows(b)("PES2010_1.7")
+                        Main_Form.Table_PES_Database_2013.Rows(b)("PES2010_1.7") = True
 
                     Else
                         Main_Form.Table_PES_Database_2013.Rows(b)("Name") = Main_Form.Table_Players_2010.Rows(a)("Nom")
 
                         If Main_Form.Table_Players_2010.Rows(a)("Nationalite") > 4096 Then
                             Index_PES = View_Nationality.Find(Main_Form.Table_Players_2010.Rows(a)("Nationalite") - 4096)
-                            Nationality = View_Nationality(Index_PES)("Name_English")
+                            If Index_PES >= 0 Then Nationality = View_Nationality(Index_PES)("Name_English")
                         Else
                             Index_PES = View_Nationality.Find(Main_Form.Table_Players_2010.Rows(a)("Nationalite"))
-                            Nationality = View_Nationality(Index_PES)("Name_English")
+                            If Index_PES >= 0 Then Nationality = View_Nationality(Index_PES)("Name_English")
                         End If
 
-                        Main_Form.Table_PES_Database_2013.Rows(b)("Nationality") = Nationality
+                        If Index_PES >= 0 Then Main_Form.Table_PES_Database_2013.Rows(b)("Nationality") = Nationality
                         Main_Form.Table_PES_Database_2013.Rows(b)("Age") = Main_Form.Table_Players_2010.Rows(a)("Age")
                         Main_Form.Table_PES_Database_2013.Rows(b)("Height") = Main_Form.Table_Players_2010.Rows(a)("Taille")
                         Main_Form.Table_PES_Database_2013.Rows(b)("Weight") = Main_Form.Table_Players_2010.Rows(a)("Poids")
@@ -124,7 +124,7 @@ Partial Public Class PES_DB_2013_Form
                         Main_Form.Table_PES_Database_2013.Rows(b)("PES2010_1.4") = Main_Form.Table_PES_Database_2013.Rows(b)("PES2010_1.4")
                         Main_Form.Table_PES_Database_2013.Rows(b)("PES2010_1.5") = Main_Form.Table_PES_Database_2013.Rows(b)("PES2010_1.5")
                         Main_Form.Table_PES_Database_2013.Rows(b)("PES2010_1.6") = Main_Form.Table_PES_Database_2013.Rows(b)("PES2010_1.6")
-                        Main_Form.Table_PES_Database_2013.Rows(b)("PES2010_1.7") = Main_Form.Table_PES_Database_2013.Rows(b)("PES2010_1.7")
+                        Main_Form.Table_PES_Database_2013.Rows(b)("PES2010_1.7") = True
 
                     End If
                 End If
@@ -182,16 +182,16 @@ Partial Public Class PES_DB_2013_Form
                         ' lookup, so 4100 looks up ID 4. A code of exactly 4096 is looked up
                         ' unchanged.
                         If Main_Form.Table_Players_2009.Rows(a)("Nationalite") > 4096 Then
-                            ' Find returns -1 when no nationality has this ID, and the indexer on
-                            ' the next line then throws, which stops the merge before the export.
+                            ' Find returns -1 when no nationality has this ID. The row then keeps
+                            ' its current Nationality, and the merge carries on.
                             Index_PES = View_Nationality.Find(Main_Form.Table_Players_2009.Rows(a)("Nationalite") - 4096)
-                            Nationality = View_Nationality(Index_PES)("Name_English")
+                            If Index_PES >= 0 Then Nationality = View_Nationality(Index_PES)("Name_English")
                         Else
                             Index_PES = View_Nationality.Find(Main_Form.Table_Players_2009.Rows(a)("Nationalite"))
-                            Nationality = View_Nationality(Index_PES)("Name_English")
+                            If Index_PES >= 0 Then Nationality = View_Nationality(Index_PES)("Name_English")
                         End If
 
-                        Main_Form.Table_PES_Database_2013.Rows(b)("Nationality") = Nationality
+                        If Index_PES >= 0 Then Main_Form.Table_PES_Database_2013.Rows(b)("Nationality") = Nationality
                         Main_Form.Table_PES_Database_2013.Rows(b)("Age") = Main_Form.Table_Players_2009.Rows(a)("Age")
                         Main_Form.Table_PES_Database_2013.Rows(b)("Height") = Main_Form.Table_Players_2009.Rows(a)("Taille")
                         Main_Form.Table_PES_Database_2013.Rows(b)("Weight") = Main_Form.Table_Players_2009.Rows(a)("Poids")
@@ -219,13 +219,13 @@ Partial Public Class PES_DB_2013_Form
 
                         If Main_Form.Table_Players_2009.Rows(a)("Nationalite") > 4096 Then
                             Index_PES = View_Nationality.Find(Main_Form.Table_Players_2009.Rows(a)("Nationalite") - 4096)
-                            Nationality = View_Nationality(Index_PES)("Name_English")
+                            If Index_PES >= 0 Then Nationality = View_Nationality(Index_PES)("Name_English")
                         Else
                             Index_PES = View_Nationality.Find(Main_Form.Table_Players_2009.Rows(a)("Nationalite"))
-                            Nationality = View_Nationality(Index_PES)("Name_English")
+                            If Index_PES >= 0 Then Nationality = View_Nationality(Index_PES)("Name_English")
                         End If
 
-                        Main_Form.Table_PES_Database_2013.Rows(b)("Nationality") = Nationality
+                        If Index_PES >= 0 Then Main_Form.Table_PES_Database_2013.Rows(b)("Nationality") = Nationality
                         Main_Form.Table_PES_Database_2013.Rows(b)("Age") = Main_Form.Table_Players_2009.Rows(a)("Age")
                         Main_Form.Table_PES_Database_2013.Rows(b)("Height") = Main_Form.Table_Players_2009.Rows(a)("Taille")
                         Main_Form.Table_PES_Database_2013.Rows(b)("Weight") = Main_Form.Table_Players_2009.Rows(a)("Poids")
