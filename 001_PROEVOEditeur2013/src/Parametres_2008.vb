@@ -18,7 +18,7 @@ Module Parametres_2008
     Public Game_exe_name_2008 As String
     Public Path_OF2008 As String
 
-    Public Original_Game_Version_2008 As String = "PES2012"
+    Public Original_Game_Version_2008 As String = "PES2008"
     Public PES_Key_Registry_2008 As String = "SOFTWARE\KONAMI\PES2008"
     Public PEES_Backup_Name_2008 As String = "PEES2008_Backups\"
     ''' <summary>
@@ -48,9 +48,9 @@ Module Parametres_2008
     ''' </summary>
     Public Offset_OF_Rosters_2008 As Integer = Offset_OF_Rosters_Numbers_2008 + 4
     ''' <summary>
-    ''' &amp;HE0044 + &amp;H80 + 4 = &amp;HE00C8.
+    ''' &amp;HE0044 + &amp;H80 = &amp;HE00C4, right after the 128-byte roster.
     ''' </summary>
-    Public Offset_OF_Numbers_2008 As Integer = Offset_OF_Rosters_2008 + &H80 + 4
+    Public Offset_OF_Numbers_2008 As Integer = Offset_OF_Rosters_2008 + &H80
     Public Offset_OF_Kits_2008 As Integer = &HE8CE0
     Public Offset_OF_Formations_2008 As Integer = &H1044E0
     Public Offset_OF_TeamsNames_2008 As Integer = &H11F290
