@@ -63,7 +63,7 @@ Module Parametres_2009
     ''' identifier (Data_IDTeam_Rosters_Numbers_Lenght_2009).
     ''' </summary>
     Public Offset_OF_Rosters_2009 As Integer = Offset_OF_Rosters_Numbers_2009 + 4
-    Public Offset_OF_Numbers_2009 As Integer = Offset_OF_Rosters_2009 + 128 + 4
+    Public Offset_OF_Numbers_2009 As Integer = Offset_OF_Rosters_2009 + 128
     Public Offset_OF_Kits_2009 As Integer = 1861216
     Public Offset_OF_Formations_2009 As Integer = 2016416
     Public Offset_OF_TeamsNames_2009 As Integer = 2774816
