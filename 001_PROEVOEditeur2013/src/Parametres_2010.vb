@@ -58,9 +58,9 @@ Module Parametres_2010
     ''' </summary>
     Public Offset_OF_Rosters_2010 As Integer = Offset_OF_Rosters_Numbers_2010 + 4
     ''' <summary>
-    ''' Numbers start 132 bytes after the roster: the 128-byte roster plus 4 more bytes.
+    ''' Numbers start right after the 128-byte roster.
     ''' </summary>
-    Public Offset_OF_Numbers_2010 As Integer = Offset_OF_Rosters_2010 + 128 + 4
+    Public Offset_OF_Numbers_2010 As Integer = Offset_OF_Rosters_2010 + 128
     Public Offset_OF_Kits_2010 As Integer = 1861216
     Public Offset_OF_Formations_2010 As Integer = 2016416
     Public Offset_OF_TeamsNames_2010 As Integer = 2774816
