@@ -83,9 +83,9 @@ Module Parametres_2011
     ''' </summary>
     Public Offset_OF_Rosters_2011 As Integer = Offset_OF_Rosters_Numbers_2011 + 4
     ''' <summary>
-    ''' Evaluates to 2316900 + 128 + 4 = 2317032.
+    ''' Evaluates to 2316900 + 128 = 2317028.
     ''' </summary>
-    Public Offset_OF_Numbers_2011 As Integer = Offset_OF_Rosters_2011 + 128 + 4
+    Public Offset_OF_Numbers_2011 As Integer = Offset_OF_Rosters_2011 + 128
     ''' <summary>
     ''' 2398896 + 500 × 420 = 2608896, the formation start.
     ''' </summary>
@@ -604,6 +604,8 @@ Module Parametres_2011
     Public Sub Remplir_Tables_Formations_OF2011()
 
         Main_Form.TableFormationTMPImport_OF2_2011.Clear()
+        Main_Form.TableFormationTmp_OF2_2011.Clear()
+        Main_Form.TableShowOF2.Clear()
 
         ' After these clears, row i of TableFormationListPlayer_2011 and of
         ' TableFormationTmpOF1_2011 has IDLigne i.
@@ -747,7 +749,7 @@ Module Parametres_2011
 
         Next
 
-        For i As Integer = 0 To 31
+        For i As Integer = Main_Form.TableFormationTMPImport_OF2_2011.Rows.Count To 31
 
             Arow = Main_Form.TableFormationTMPImport_OF2_2011.NewRow()
             Arow("Nom") = ""
