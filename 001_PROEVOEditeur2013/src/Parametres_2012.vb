@@ -86,9 +86,9 @@ Module Parametres_2012
     ''' changing the player count or record size moves every block that follows.
     ''' </summary>
     Public Offset_OF_Rosters_Numbers_2012 As Integer = 2773288
-    Public Offset_OF_Rosters_2012 As Integer = Offset_OF_Rosters_Numbers_2011 + 4
+    Public Offset_OF_Rosters_2012 As Integer = Offset_OF_Rosters_Numbers_2012 + 4
 
-    Public Offset_OF_Numbers_2012 As Integer = Offset_OF_Rosters_2011 + 128 + 4
+    Public Offset_OF_Numbers_2012 As Integer = Offset_OF_Rosters_Numbers_2012 + 128 + 4
     ''' <summary>
     ''' Follows the roster-and-numbers block for all 500 team slots: 2773288 + 500 × 164 = 2855288.
     ''' </summary>
@@ -174,7 +174,7 @@ Module Parametres_2012
     Public stadiumsDB_OF2012(100)() As Byte
     Public boots_OF2012(100)() As Byte
     Public balls_OF2012(100)() As Byte
-    Public nationalities_OF2012(NB_Nationalities_DB_2012 - 1)() As Byte
+    Public nationalities_OF2012(252 - 1)() As Byte
     Public callnames_OF2012(5000)() As Byte
     Public Team_Stadium_Name_OF2012(NB_Max_Teams_OF_2012 - 1)() As Byte
 
@@ -492,12 +492,13 @@ Module Parametres_2012
 
 
     ''' <summary>
-    ''' Builds blank formation tables of 32 rows each, with IDLigne running from 0 to 31. The four
+    ''' Builds blank formation tables of 32 rows each, with IDLigne running from 0 to 31. The five
     ''' tables cleared at the top start empty on every call, because rows are only added after
     ''' Clear.
     ''' </summary>
     Public Sub Remplir_Tables_Formations_OF2012()
         Main_Form.TableFormationTmpImport_OF2_2012.Clear()
+        Main_Form.TableShowOF2.Clear()
         Main_Form.TableFormationListPlayer_2012_OF2.Clear()
         Main_Form.TableFormationTmpOF1_2012.Clear()
         Main_Form.TableFormationTmp_OF2_2012.Clear()
@@ -621,7 +622,7 @@ Module Parametres_2012
             Main_Form.TableFormationTmp_OF2_2012.Rows.Add(Arow)
         Next
         For i As Integer = 0 To 31
-            Arow = Main_Form.TableFormationTmpImport_OF2_2012.NewRow()
+            Arow = Main_Form.TableFormationTmpImport_OF2_2012.Rows(i)
             Arow("Nom") = ""
             Arow("N°") = 0
             Arow("IDJoueur") = 0
@@ -662,7 +663,6 @@ Module Parametres_2012
             Arow("JoueurMontantAttaque3") = 255
             Arow("RelinkID") = 0
             Arow("ActivCL") = 0
-            Main_Form.TableFormationTmpImport_OF2_2012.Rows.Add(Arow)
         Next
         For i As Integer = 0 To 31
             Arow = Main_Form.TableFormationTmpOF1_2012.NewRow()
