@@ -45,8 +45,8 @@ Module Parametres_2013
     ''' and 3685968 + 78720 = 3764688, which is Offset_OF_Kits_2013.
     ''' </summary>
     Public Offset_OF_Rosters_Numbers_2013 As Integer = 3685968
-    Public Offset_OF_Rosters_2013 As Integer = Offset_OF_Rosters_Numbers_2011 + 4
-    Public Offset_OF_Numbers_2013 As Integer = Offset_OF_Rosters_2011 + 128 + 4
+    Public Offset_OF_Rosters_2013 As Integer = Offset_OF_Rosters_Numbers_2013 + 4
+    Public Offset_OF_Numbers_2013 As Integer = Offset_OF_Rosters_Numbers_2013 + 128 + 4
     ''' <summary>
     ''' 480 kit records of 316 bytes take 151680 bytes, and 3764688 + 151680 = 3916368, which is
     ''' Offset_OF_Formations_2013.
