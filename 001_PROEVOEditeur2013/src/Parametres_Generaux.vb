@@ -227,7 +227,7 @@ Module Parametres_Generaux
             ElseIf ExistFile(Path_Profils_Folder & filename & ".ini") = True Then
                 ' Assignments run in order inside one Try. If any read or conversion throws, the
                 ' fields before it already hold the new profile's values and every field after it
-                ' keeps its previous value, so a failure can leave a mix of two profiles.
+                ' keeps its previous value, until the Catch below clears them all.
                 Profil_Name = LireINI4("Profil", "Profil_Name", Path_Profils_Folder & filename & ".ini")
                 Path_OF = LireINI4("Profil", "Path_OF", Path_Profils_Folder & filename & ".ini")
                 ' AutoLoad flags are Boolean, so the stored text must convert to Boolean. Text
@@ -337,9 +337,14 @@ Module Parametres_Generaux
                 AutoLoad_Extra_DLC_Boots_Preview_File = LireINI4("Profil", "AutoLoad_Extra_DLC_Boots_Preview_File", Path_Profils_Folder & filename & ".ini")
             End If
         Catch ex As Exception
-            ' Only the message is logged, and the user is not told. The profile is then partly
-            ' loaded, as described above.
+            ' The fields are cleared as for a missing profile, so no mix of two profiles remains,
+            ' and the user is told.
+            Clear_Values_Profile()
             MyLog.Write(ex.Message, cLog.LEVEL._ERROR)
+            MessageBox.Show(Path_Profils_Folder & filename & ".ini : " & ex.Message,
+                            "PEES info",
+                            MessageBoxButtons.OK,
+                            MessageBoxIcon.Error)
         End Try
     End Sub
     ''' <summary>
@@ -573,6 +578,7 @@ Module Parametres_Generaux
         Path_Kitserver = ""
         Path_Kitserver_Img = ""
         Path_PES_EXE = ""
+        AutoLoad_PES_EXE = False
         Path_Settings_EXE = ""
         Path_DLC_Folder = ""
         Path_Boots_Preview_File = ""
