@@ -77,8 +77,12 @@ Public Class PlayerBAL_Now
             For i = 96 To 111
                 playerDataBAL(i) = 0
             Next
-            ' Only 16 bytes here; a longer encoding overwrites CallName2 at byte 112.
-            System.Text.Encoding.UTF8.GetBytes(Value, 0, Value.Length, playerDataBAL, 96)
+            ' Only 16 bytes here; a longer encoding is cut to the whole characters that fit.
+            Dim ShirtName__1 As Integer = Value.Length
+            Do While System.Text.Encoding.UTF8.GetByteCount(Value.Substring(0, ShirtName__1)) > 16
+                ShirtName__1 -= 1
+            Loop
+            System.Text.Encoding.UTF8.GetBytes(Value, 0, ShirtName__1, playerDataBAL, 96)
         End Set
     End Property
 
@@ -106,10 +110,10 @@ Public Class PlayerBAL_Now
         End Get
         Set(ByVal Value As Integer)
             ' The setter acts only on -1 and 0. -1 turns a zero byte into 8, and 0 takes 8 off a
-            ' nonzero byte. Any other value changes nothing.
+            ' byte of 8 or more. Any other value changes nothing.
             If (value = -1 And playerDataBAL(115) <= 0) Then
                 playerDataBAL(115) = playerDataBAL(115) + 8
-            ElseIf (value = 0 And playerDataBAL(115) > 0) Then
+            ElseIf (value = 0 And playerDataBAL(115) >= 8) Then
                 playerDataBAL(115) = playerDataBAL(115) - 8
             End If
         End Set
@@ -323,10 +327,9 @@ Public Class PlayerBAL_Now
             Return Reputation__5
         End Get
         Set(ByVal Value As Integer)
-            ' Writes the whole byte, which also overwrites Cruyff_Turn2 (bit 5) and FlipFlap2
-            ' (bits 6-7). Set the reputation before those flags, or read them first and set them
-            ' again afterwards.
-            playerDataBAL(149) = Value
+            ' Swaps only bits 0-2, so Cruyff_Turn2 (bit 5) and FlipFlap2 (bits 6-7) stay. A
+            ' value outside 0-7 carries into the bits above.
+            playerDataBAL(149) = playerDataBAL(149) - playerDataBAL(149) Mod 8 + Value
         End Set
     End Property
 
@@ -1159,9 +1162,11 @@ Public Class PlayerBAL_Now
             ElseIf FavouredSide__2 = 0 And Value = "Left" Then
                 playerDataBAL(145) = playerDataBAL(145) - FavouredSide__5 * 64 + 64
             ElseIf Value = "Both" Then
-                ' "Both" writes code 2 whatever the foot is. A string not handled by the branches
-                ' above leaves the byte unchanged.
+                ' "Both" writes code 2 whatever the foot is, and "Nothing" code 3. A string not
+                ' handled by the branches above leaves the byte unchanged.
                 playerDataBAL(145) = playerDataBAL(145) - FavouredSide__5 * 64 + 128
+            ElseIf Value = "Nothing" Then
+                playerDataBAL(145) = playerDataBAL(145) - FavouredSide__5 * 64 + 192
             ElseIf FavouredSide__2 > 1 And Value = "Both" AndAlso FavouredSide__4 = Value Then
                 If playerDataBAL(145) > 128 Then
                     playerDataBAL(145) = playerDataBAL(145) - 128
@@ -1730,7 +1735,7 @@ Public Class PlayerBAL_Now
             End If
         End Get
         Set(ByVal value As Boolean)
-            If value = True And playerDataBAL(148) < 71 Then
+            If value = True And playerDataBAL(148) <= 71 Then
                 playerDataBAL(148) = playerDataBAL(148) + 128
             ElseIf value = False And playerDataBAL(148) > 71 Then
                 playerDataBAL(148) = playerDataBAL(148) - 128
@@ -1927,15 +1932,13 @@ Public Class PlayerBAL_Now
             C01_Att2__8 = C01_Att2__5 \ 4
             Dim C01_Att2__9 As Integer = 0
             C01_Att2__9 = C01_Att2__6 \ 2
-            ' Reads True if any of bits 0-2 is set, so B153_022 and B153_012 also make this True.
-            ' The setter changes bit 2 only, so clearing it still reads True while either of those
-            ' bits is set.
+            ' Reads bit 2 only; B153_022 and B153_012 in bits 0-1 do not affect it.
             If C01_Att2__8 > 0 Then
                 Return True
             ElseIf C01_Att2__9 > 0 Then
-                Return True
+                Return False
             ElseIf C01_Att2__7 > 0 Then
-                Return True
+                Return False
             Else : Return False
             End If
         End Get
@@ -2797,7 +2800,7 @@ Public Class PlayerBAL_Now
             Dim FlipFlap__1 As Integer = 0
             ' Tests byte 149 \ 64, so any value from 64 up reads True, including one with only bit
             ' 7 set. Bits 0-2 are Reputation2, bit 5 is Cruyff_Turn2, and the Reputation2 setter
-            ' rewrites this byte whole.
+            ' changes only bits 0-2.
             FlipFlap__1 = playerDataBAL(149) \ 64
             If FlipFlap__1 > 0 Then
                 Return True
@@ -2806,7 +2809,7 @@ Public Class PlayerBAL_Now
         End Get
         Set(ByVal Value As Boolean)
             Dim FlipFlap__1 As Integer = 0
-            FlipFlap__1 = playerDataBAL(149) \ 64
+            FlipFlap__1 = (playerDataBAL(149) \ 64) Mod 2
             If Value And FlipFlap__1 < 1 Then
                 playerDataBAL(149) = playerDataBAL(149) + 1 * 64
             ElseIf Not Value And FlipFlap__1 > 0 Then
@@ -3245,83 +3248,83 @@ Public Class PlayerBAL_Now
 
             ' The Special offsets move byte 163 into the 81-88 band when both face and hair are
             ' linked, and into 17-24 when only the face is, keeping the position within the band:
-            ' 35 + 80 - 32 = 83. HasLinkedFace2 and HasLinkedHair2 are worked out from the bytes
-            ' as they are before this write. Byte 215 is reset to 0.
+            ' 35 + 80 - 32 = 83. The links are taken from HasLinkedFace3 and HasLinkedHair3, as
+            ' last assigned through HasLinkedFace2 and HasLinkedHair2. Byte 215 is reset to 0.
             If Value = "Special" Then
                 If (IsException >= 1 And IsException <= 8) And (IsException2 >= 0 And IsException2 <= 31) Then
-                    If HasLinkedFace2 = True And HasLinkedHair2 = True Then
+                    If HasLinkedFace3 = True And HasLinkedHair3 = True Then
                         playerDataBAL(163) += 80
                         playerDataBAL(215) = 0
-                    ElseIf HasLinkedFace2 = True And HasLinkedHair2 = False Then
+                    ElseIf HasLinkedFace3 = True And HasLinkedHair3 = False Then
                         playerDataBAL(163) += 16
                         playerDataBAL(215) = 0
                     End If
                 ElseIf (IsException >= 1 And IsException <= 8) And (IsException2 >= 96 And IsException2 <= 127) Then
-                    If HasLinkedFace2 = True And HasLinkedHair2 = True Then
+                    If HasLinkedFace3 = True And HasLinkedHair3 = True Then
                         playerDataBAL(163) += 80
                         playerDataBAL(215) = 0
-                    ElseIf HasLinkedFace2 = True And HasLinkedHair2 = False Then
+                    ElseIf HasLinkedFace3 = True And HasLinkedHair3 = False Then
                         playerDataBAL(163) += 16
                         playerDataBAL(215) = 0
                     End If
                 ElseIf (IsException >= 129 And IsException <= 144) And (IsException2 >= 0 And IsException2 <= 31) Then
-                    If HasLinkedFace2 = True And HasLinkedHair2 = True Then
+                    If HasLinkedFace3 = True And HasLinkedHair3 = True Then
                         playerDataBAL(163) += 80
                         playerDataBAL(215) = 0
-                    ElseIf HasLinkedFace2 = True And HasLinkedHair2 = False Then
+                    ElseIf HasLinkedFace3 = True And HasLinkedHair3 = False Then
                         playerDataBAL(163) += 16
                         playerDataBAL(215) = 0
                     End If
                 ElseIf (IsException >= 129 And IsException <= 144) And (IsException2 >= 96 And IsException2 <= 127) Then
-                    If HasLinkedFace2 = True And HasLinkedHair2 = True Then
+                    If HasLinkedFace3 = True And HasLinkedHair3 = True Then
                         playerDataBAL(163) += 80
                         playerDataBAL(215) = 0
-                    ElseIf HasLinkedFace2 = True And HasLinkedHair2 = False Then
+                    ElseIf HasLinkedFace3 = True And HasLinkedHair3 = False Then
                         playerDataBAL(163) += 16
                         playerDataBAL(215) = 0
                     End If
                 ElseIf (IsException2 = 128) Then
-                    If HasLinkedFace2 = True And HasLinkedHair2 = True Then
+                    If HasLinkedFace3 = True And HasLinkedHair3 = True Then
                         playerDataBAL(163) += 80
                         playerDataBAL(215) = 0
-                    ElseIf HasLinkedFace2 = True And HasLinkedHair2 = False Then
+                    ElseIf HasLinkedFace3 = True And HasLinkedHair3 = False Then
                         playerDataBAL(163) += 16
                         playerDataBAL(215) = 0
                     End If
 
 
                 ElseIf (IsException >= 33 And IsException <= 40) And (IsException2 >= 0 And IsException2 <= 31) Then
-                    If HasLinkedFace2 = True And HasLinkedHair2 = True Then
+                    If HasLinkedFace3 = True And HasLinkedHair3 = True Then
                         playerDataBAL(163) = playerDataBAL(163) + 80 - 32
                         playerDataBAL(215) = 0
-                    ElseIf HasLinkedFace2 = True And HasLinkedHair2 = False Then
+                    ElseIf HasLinkedFace3 = True And HasLinkedHair3 = False Then
                         playerDataBAL(163) = playerDataBAL(163) + 16 - 32
                         playerDataBAL(215) = 0
                     End If
                 ElseIf (IsException >= 161 And IsException <= 168) And (IsException2 >= 0 And IsException2 <= 31) Then
-                    If HasLinkedFace2 = True And HasLinkedHair2 = True Then
-                        playerDataBAL(163) = playerDataBAL(163) + 80 - 160
+                    If HasLinkedFace3 = True And HasLinkedHair3 = True Then
+                        playerDataBAL(163) = playerDataBAL(163) + 80 - 32
                         playerDataBAL(215) = 0
-                    ElseIf HasLinkedFace2 = True And HasLinkedHair2 = False Then
-                        playerDataBAL(163) = playerDataBAL(163) + 16 - 160
+                    ElseIf HasLinkedFace3 = True And HasLinkedHair3 = False Then
+                        playerDataBAL(163) = playerDataBAL(163) + 16 - 32
                         playerDataBAL(215) = 0
                     End If
 
 
                 ElseIf (IsException >= 97 And IsException <= 104) And (IsException2 >= 0 And IsException2 <= 31) Then
-                    If HasLinkedFace2 = True And HasLinkedHair2 = True Then
+                    If HasLinkedFace3 = True And HasLinkedHair3 = True Then
                         playerDataBAL(163) = playerDataBAL(163) + 80 - 96
                         playerDataBAL(215) = 0
-                    ElseIf HasLinkedFace2 = True And HasLinkedHair2 = False Then
+                    ElseIf HasLinkedFace3 = True And HasLinkedHair3 = False Then
                         playerDataBAL(163) = playerDataBAL(163) + 16 - 96
                         playerDataBAL(215) = 0
                     End If
                 ElseIf (IsException >= 225 And IsException <= 232) And (IsException2 >= 0 And IsException2 <= 31) Then
-                    If HasLinkedFace2 = True And HasLinkedHair2 = True Then
-                        playerDataBAL(163) = playerDataBAL(163) + 80 - 224
+                    If HasLinkedFace3 = True And HasLinkedHair3 = True Then
+                        playerDataBAL(163) = playerDataBAL(163) + 80 - 96
                         playerDataBAL(215) = 0
-                    ElseIf HasLinkedFace2 = True And HasLinkedHair2 = False Then
-                        playerDataBAL(163) = playerDataBAL(163) + 16 - 224
+                    ElseIf HasLinkedFace3 = True And HasLinkedHair3 = False Then
+                        playerDataBAL(163) = playerDataBAL(163) + 16 - 96
                         playerDataBAL(215) = 0
                     End If
                 End If
@@ -3367,8 +3370,8 @@ Public Class PlayerBAL_Now
                 ' Scan moves byte 163 to 33-40 when only the face is linked and to 97-104
                 ' otherwise, and resets byte 215 to 0: 20 + 32 - 16 = 36. From the bands at 145
                 ' and up the result lands below 128, which leaves Tape2 clear. The first test here
-                ' accepts any byte 215 from 0 to 127.
-                If (IsException >= 1 And IsException <= 8) And (IsException2 >= 0 And IsException2 <= 127) Then
+                ' takes bands 1-8 and 129-136 and accepts any byte 215 from 0 to 127.
+                If ((IsException >= 1 And IsException <= 8) Or (IsException >= 129 And IsException <= 136)) And (IsException2 >= 0 And IsException2 <= 127) Then
                     If HasLinkedFace2 = True And HasLinkedHair2 = False Then
                         playerDataBAL(163) += 32
                         playerDataBAL(215) = 0
@@ -3514,7 +3517,7 @@ Public Class PlayerBAL_Now
                 Case 2
                     Return (playerDataBAL(204) + 512) \ 32
                 Case 3
-                    Return (playerDataBAL(204) + 769) \ 32
+                    Return (playerDataBAL(204) + 768) \ 32
                 Case Else
             End Select
             Return Nothing
@@ -3560,6 +3563,17 @@ Public Class PlayerBAL_Now
                             playerDataBAL(204) = playerDataBAL(204) - (Boot2__1 * 32 + 768) + Value * 32
                     End Select
                 Case 2
+                    Select Case Value
+                        Case 0, 1, 2, 3, 4, 5, 6, 7
+                            playerDataBAL(204) = playerDataBAL(204) - Boot2__1 * 32 + Value * 32
+                        Case 8, 9, 10, 11, 12, 13, 14, 15
+                            playerDataBAL(204) = playerDataBAL(204) - (Boot2__1 * 32 + 256) + Value * 32
+                        Case 16, 17, 18, 19, 20, 21, 22, 23
+                            playerDataBAL(204) = playerDataBAL(204) - (Boot2__1 * 32 + 512) + Value * 32
+                        Case 24, 25, 26, 27, 28, 29, 30, 31
+                            playerDataBAL(204) = playerDataBAL(204) - (Boot2__1 * 32 + 768) + Value * 32
+                    End Select
+                Case 3
                     Select Case Value
                         Case 0, 1, 2, 3, 4, 5, 6, 7
                             playerDataBAL(204) = playerDataBAL(204) - Boot2__1 * 32 + Value * 32
