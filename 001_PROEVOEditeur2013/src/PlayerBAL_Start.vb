@@ -75,7 +75,7 @@ Public Class PlayerBAL_Start
         End Set
     End Property
     ''' <summary>
-    ''' 16-byte UTF-8 field at bytes 96-111; the same length rule applies.
+    ''' 16-byte UTF-8 field at bytes 96-111.
     ''' </summary>
     Public Property ShirtName() As String
         Get
@@ -86,8 +86,12 @@ Public Class PlayerBAL_Start
             For i = 96 To 111
                 playerDataBALStart(i) = 0
             Next
-            ' The encoded text must fit in 16 bytes or it runs into CallName at 112.
-            Text.Encoding.UTF8.GetBytes(value, 0, value.Length, playerDataBALStart, 96)
+            ' A longer encoding is cut to the whole characters that fit in the 16 bytes.
+            Dim length As Integer = value.Length
+            Do While Text.Encoding.UTF8.GetByteCount(value.Substring(0, length)) > 16
+                length -= 1
+            Loop
+            Text.Encoding.UTF8.GetBytes(value, 0, length, playerDataBALStart, 96)
         End Set
     End Property
 
@@ -121,7 +125,7 @@ Public Class PlayerBAL_Start
         Set(ByVal value As Integer)
             If value = -1 And playerDataBALStart(115) <= 0 Then
                 playerDataBALStart(115) += 8
-            ElseIf value = 0 And playerDataBALStart(115) > 0 Then
+            ElseIf value = 0 And (playerDataBALStart(115) \ 8) Mod 2 = 1 Then
                 playerDataBALStart(115) -= 8
             End If
         End Set
@@ -312,7 +316,7 @@ Public Class PlayerBAL_Start
             Return ((playerDataBALStart(149) Mod 128) Mod 64) Mod 32 Mod 16 Mod 8
         End Get
         Set(value As Integer)
-            playerDataBALStart(149) = value
+            playerDataBALStart(149) = playerDataBALStart(149) - (playerDataBALStart(149) Mod 8) + value
         End Set
     End Property
 
@@ -1247,9 +1251,11 @@ Public Class PlayerBAL_Start
             ElseIf leftOrRight = 0 And value = "Left" Then
                 playerDataBALStart(145) = playerDataBALStart(145) - (sideValue * 64) + 64
             ElseIf value = "Both" Then
-                ' Both writes code 2 whatever the foot is. Nothing, or any other string, leaves
-                ' the byte as it was.
+                ' Both writes code 2 whatever the foot is, and Nothing writes code 3. Any other
+                ' string leaves the byte as it was.
                 playerDataBALStart(145) = playerDataBALStart(145) - (sideValue * 64) + 128
+            ElseIf value = "Nothing" Then
+                playerDataBALStart(145) = playerDataBALStart(145) - (sideValue * 64) + 192
             ElseIf leftOrRight > 1 And value = "Both" Then
                 If (side1 = value) Then
                     If playerDataBALStart(145) > 128 Then
@@ -1880,7 +1886,7 @@ Public Class PlayerBAL_Start
             End If
         End Get
         Set(value As Boolean)
-            If value And playerDataBALStart(148) < 71 Then
+            If value And playerDataBALStart(148) <= 71 Then
                 playerDataBALStart(148) += 128
             ElseIf Not value And playerDataBALStart(148) > 71 Then
                 playerDataBALStart(148) -= 128
@@ -2062,8 +2068,8 @@ Public Class PlayerBAL_Start
     End Property
 
     ''' <summary>
-    ''' The getter is True when any of bits 0 to 2 of byte 153 is set (temp5 \ 4, temp6 \ 2, temp7).
-    ''' The setter adds or removes only bit 2. Bits 0 and 1 are also read by B153_01 and B153_02.
+    ''' Bit 2 of byte 153 (temp5 \ 4); the getter and the setter read and change only that bit.
+    ''' Bits 0 and 1 are B153_01 and B153_02.
     ''' </summary>
     Public Property C01_Att() As Boolean
         Get
@@ -2081,9 +2087,9 @@ Public Class PlayerBAL_Start
             If tmp2 > 0 Then
                 Return True
             ElseIf tmp3 > 0 Then
-                Return True
+                Return False
             ElseIf temp7 > 0 Then
-                Return True
+                Return False
             Else
                 Return False
             End If
@@ -2106,7 +2112,7 @@ Public Class PlayerBAL_Start
     End Property
 
     ''' <summary>
-    ''' Bit 1 of byte 153, also counted by the C01_Att getter.
+    ''' Bit 1 of byte 153.
     ''' </summary>
     Public Property B153_02() As Boolean
         Get
@@ -2144,7 +2150,7 @@ Public Class PlayerBAL_Start
     End Property
 
     ''' <summary>
-    ''' Bit 0 of byte 153, also counted by the C01_Att getter.
+    ''' Bit 0 of byte 153.
     ''' </summary>
     Public Property B153_01() As Boolean
         Get
@@ -2926,7 +2932,7 @@ Public Class PlayerBAL_Start
             End If
         End Get
         Set(value As Boolean)
-            Dim tmp As Integer = playerDataBALStart(149) \ 64
+            Dim tmp As Integer = (playerDataBALStart(149) \ 64) Mod 2
             If value And tmp < 1 Then
                 playerDataBALStart(149) += 64
             ElseIf Not value And tmp > 0 Then
@@ -3355,10 +3361,10 @@ Public Class PlayerBAL_Start
                     End If
                 ElseIf (temp1 >= 161 And temp1 <= 168 And temp2 >= 0 And temp2 < 32) Then
                     If (HasLinkedFace2 And HasLinkedHair2) Then
-                        playerDataBALStart(163) += (80 - 160)
+                        playerDataBALStart(163) += (80 - 32)
                         playerDataBALStart(215) = 0
                     ElseIf (HasLinkedFace2 And HasLinkedHair2 = False) Then
-                        playerDataBALStart(163) += (16 - 160)
+                        playerDataBALStart(163) += (16 - 32)
                         playerDataBALStart(215) = 0
                     End If
                 ElseIf (temp1 >= 97 And temp1 <= 104 And temp2 >= 0 And temp2 < 32) Then
@@ -3371,10 +3377,10 @@ Public Class PlayerBAL_Start
                     End If
                 ElseIf (temp1 >= 225 And temp1 <= 232 And temp2 >= 0 And temp2 < 32) Then
                     If (HasLinkedFace2 And HasLinkedHair2) Then
-                        playerDataBALStart(163) += (80 - 224)
+                        playerDataBALStart(163) += (80 - 96)
                         playerDataBALStart(215) = 0
                     ElseIf (HasLinkedFace2 And HasLinkedHair2 = False) Then
-                        playerDataBALStart(163) += (16 - 224)
+                        playerDataBALStart(163) += (16 - 96)
                         playerDataBALStart(215) = 0
                     End If
                 End If
@@ -3420,6 +3426,14 @@ Public Class PlayerBAL_Start
                 ' 96 for every other flag combination. Example: byte 163 = 3 with no linked face
                 ' becomes 99.
                 If (temp1 >= 1 And temp1 <= 8 And temp2 >= 0 And temp2 < 128) Then
+                    If (HasLinkedFace2 And (HasLinkedHair2 = False)) Then
+                        playerDataBALStart(163) += 32
+                        playerDataBALStart(215) = 0
+                    Else
+                        playerDataBALStart(163) += 96
+                        playerDataBALStart(215) = 0
+                    End If
+                ElseIf (temp1 >= 129 And temp1 <= 136 And temp2 >= 0 And temp2 < 128) Then
                     If (HasLinkedFace2 And (HasLinkedHair2 = False)) Then
                         playerDataBALStart(163) += 32
                         playerDataBALStart(215) = 0
@@ -3615,6 +3629,17 @@ Public Class PlayerBAL_Start
                         playerDataBALStart(204) = (playerDataBALStart(204) - ((tmp1 * 32) + 768)) + (value * 32)
                 End Select
             Case 2
+                Select Case value
+                    Case 0, 1, 2, 3, 4, 5, 6, 7
+                        playerDataBALStart(204) = (playerDataBALStart(204) - (tmp1 * 32)) + (value * 32)
+                    Case 8, 9, 10, 11, 12, 13, 14, 15
+                        playerDataBALStart(204) = (playerDataBALStart(204) - ((tmp1 * 32) + 256)) + (value * 32)
+                    Case 16, 17, 18, 19, 20, 21, 22, 23
+                        playerDataBALStart(204) = (playerDataBALStart(204) - ((tmp1 * 32) + 512)) + (value * 32)
+                    Case 24, 25, 26, 27, 28, 29, 30, 31
+                        playerDataBALStart(204) = (playerDataBALStart(204) - ((tmp1 * 32) + 768)) + (value * 32)
+                End Select
+            Case 3
                 Select Case value
                     Case 0, 1, 2, 3, 4, 5, 6, 7
                         playerDataBALStart(204) = (playerDataBALStart(204) - (tmp1 * 32)) + (value * 32)
