@@ -71,10 +71,16 @@ Partial Public Class Players_2013_Form
             End Select
 
             If index >= 0 Then
-                ' CInt throws on text that is not a number or does not fit in an Integer, and the
+                ' Text that is not a number or does not fit in an Integer is rejected, and the
                 ' row is left unchanged. Reading the value back shows it normalised, so "007"
                 ' becomes 7.
-                Main_Form.Table_Players_2013.Rows(index).Item("PlayerID") = CInt(TextBoxID.Text)
+                Try
+                    Main_Form.Table_Players_2013.Rows(index).Item("PlayerID") = CInt(TextBoxID.Text)
+                Catch ex As InvalidCastException
+                    Return
+                Catch ex As OverflowException
+                    Return
+                End Try
                 TextBoxID.Text = Main_Form.Table_Players_2013.Rows(index).Item("PlayerID")
                 ' Unchecking runs CheckedChanged, which locks the text box again after a
                 ' successful edit.
@@ -113,6 +119,7 @@ Partial Public Class Players_2013_Form
         ' 99999 is the not-found value from Find_Slot_Logo, and the default flag is shown for it.
         If Find_Slot_Logo(ID_Logo) = 99999 Then
             Panel_Team1.BackgroundImage = My.Resources.flag128
+            Slot_Logo = 99999
         Else
             Slot_Logo = Find_Slot_Logo(ID_Logo)
         End If
@@ -185,6 +192,7 @@ Partial Public Class Players_2013_Form
 
         If Find_Slot_Logo(ID_Logo) = 99999 Then
             Panel_Team2.BackgroundImage = My.Resources.flag128
+            Slot_Logo = 99999
         Else
             Slot_Logo = Find_Slot_Logo(ID_Logo)
         End If
@@ -246,6 +254,7 @@ Partial Public Class Players_2013_Form
 
         If Find_Slot_Logo(ID_Logo) = 99999 Then
             Panel_Team3.BackgroundImage = My.Resources.flag128
+            Slot_Logo = 99999
         Else
             Slot_Logo = Find_Slot_Logo(ID_Logo)
         End If
@@ -547,6 +556,16 @@ Partial Public Class Players_2013_Form
                 Case 10
                     If Selection_ListPlayer >= 0 Then
                         index = tableDuplicate2.Rows(Selection_ListPlayer).Item("Index")
+                        Select Case ComboBoxSpecialFace.SelectedIndex
+                            Case 0
+                                Main_Form.Table_Players_2013.Rows(index).Item("LinkingFace") = False
+                            Case Else
+                                Main_Form.Table_Players_2013.Rows(index).Item("LinkingFace") = True
+                        End Select
+                    End If
+                Case 11
+                    If Selection_ListPlayer >= 0 Then
+                        index = tableSearch.Rows(Selection_ListPlayer).Item("Index")
                         Select Case ComboBoxSpecialFace.SelectedIndex
                             Case 0
                                 Main_Form.Table_Players_2013.Rows(index).Item("LinkingFace") = False
