@@ -22,8 +22,8 @@ Partial Public Class Players_2013_Form
             Dim Index As Integer
             ' The list row is mapped to a Table_Players_2013 row through whichever table backs the
             ' current list mode. Modes 0, 1, 2, 4 to 8 and 12 use vue_triee, 3 uses
-            ' TableFormationListPlayer_2013, 9 uses tableDuplicate and 10 uses tableDuplicate2.
-            ' Any other mode writes nothing.
+            ' TableFormationListPlayer_2013, 9 uses tableDuplicate, 10 uses tableDuplicate2 and 11
+            ' uses tableSearch. Any other mode writes nothing.
             Select Case ToolStripComboBox1.SelectedIndex
                 Case (0), (1), (2), (4), (5), (6), (7), (8), (12)
                     Index = ToolStripListPlayer.SelectedIndex
@@ -61,6 +61,16 @@ Partial Public Class Players_2013_Form
                     Index = ToolStripListPlayer.SelectedIndex
                     If Index < 0 Then GoTo Affichage
                     Index = CInt(tableDuplicate2.Rows(Index).Item("Index"))
+                    Select Case ComboBoxSpecialHair.SelectedIndex
+                        Case (0)
+                            Main_Form.Table_Players_2013.Rows(Index).Item("LinkingHair") = False
+                        Case Else
+                            Main_Form.Table_Players_2013.Rows(Index).Item("LinkingHair") = True
+                    End Select
+                Case (11)
+                    Index = ToolStripListPlayer.SelectedIndex
+                    If Index < 0 Then GoTo Affichage
+                    Index = CInt(tableSearch.Rows(Index).Item("Index"))
                     Select Case ComboBoxSpecialHair.SelectedIndex
                         Case (0)
                             Main_Form.Table_Players_2013.Rows(Index).Item("LinkingHair") = False
@@ -122,6 +132,7 @@ Affichage:
         File_Size = CLng(table_dt0c.Rows(Index).Item("Taille"))
 
         If File_Size = 0 Then
+            Stream_dt0c.Close()
             PictureBox_Face_Preview.BackgroundImage = Nothing
             Exit Sub
         End If
@@ -146,6 +157,8 @@ Affichage:
         If UncompressedFileLen = 0 Then
             ' With a length of 0, the array gets one element and nothing is copied into it.
             ReDim Face_Subfile(UncompressedFileLen)
+            PictureBox_Face_Preview.BackgroundImage = Nothing
+            Exit Sub
         Else
             ReDim Face_Subfile(UncompressedFileLen - 1)
         End If
@@ -182,6 +195,7 @@ Affichage:
         File_Size = CLng(table_dt0c.Rows(Index).Item("Taille"))
 
         If File_Size = 0 Then
+            Stream_dt0c.Close()
             PictureBox_Hairs_Preview.BackgroundImage = Nothing
             Exit Sub
         End If
@@ -202,6 +216,8 @@ Affichage:
 
         If UncompressedFileLen = 0 Then
             ReDim Hair_Subfile(UncompressedFileLen)
+            PictureBox_Hairs_Preview.BackgroundImage = Nothing
+            Exit Sub
         Else
             ReDim Hair_Subfile(UncompressedFileLen - 1)
         End If
@@ -256,7 +272,7 @@ Affichage:
             End If
             ReDim Face_Subfile(file_Size - 1)
             Buffer.BlockCopy(Face_bin_Unz, PositionDataOffset, Face_Subfile, 0, file_Size)
-            PictureBox_Face_Preview.Image = Image.FromStream(Decode_Image(Face_Subfile))
+            PictureBox_Face_Preview.BackgroundImage = Image.FromStream(Decode_Image(Face_Subfile))
 
         End If
 
