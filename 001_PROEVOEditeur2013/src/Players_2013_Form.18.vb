@@ -113,6 +113,7 @@ Partial Public Class Players_2013_Form
 
 		' A size of zero marks an empty slot. The preview is cleared and nothing is read.
 		If imageSize = 0 Then
+			Stream_dt0c.Close()
 			PictureBoxBoots.BackgroundImage = Nothing
 			Exit Sub
 		End If
@@ -138,6 +139,7 @@ Partial Public Class Players_2013_Form
 
 		' A zero-size entry counts as an empty picture.
 		If Subfile_Size = 0 Then
+			PictureBoxBoots.Image = Nothing
 			PictureBoxBoots.BackgroundImage = Nothing
 			Exit Sub
 		End If
@@ -164,6 +166,7 @@ Partial Public Class Players_2013_Form
 		Subfile_Size = BitConverter.ToUInt32(Boots_bin_Unz, 12 + (Index_Image * 12)) 'DEV
 
 		If Subfile_Size = 0 Then
+			PictureBoxBoots.Image = Nothing
 			PictureBoxBoots.BackgroundImage = Nothing
 			Exit Sub
 		End If
@@ -188,6 +191,7 @@ Partial Public Class Players_2013_Form
 		imageSize = table_dt0f.Rows(Slot)("Taille")
 
 		If imageSize = 0 Then
+			Stream_dt0f.Close()
 			PictureBoxBoots.BackgroundImage = Nothing
 			Exit Sub
 		End If
@@ -211,6 +215,7 @@ Partial Public Class Players_2013_Form
 		Subfile_Size = BitConverter.ToUInt32(Extra_DLC_Boots_Preview_Unz, 12 + (Index_Image * 12)) 'DEV
 
 		If Subfile_Size = 0 Then
+			PictureBoxBoots.Image = Nothing
 			PictureBoxBoots.BackgroundImage = Nothing
 			Exit Sub
 		End If
@@ -234,6 +239,7 @@ Partial Public Class Players_2013_Form
 		Subfile_Size = BitConverter.ToUInt32(Extra_DLC_Boots_Preview_Unz, 12 + (Index_Image * 12)) 'DEV
 
 		If Subfile_Size = 0 Then
+			PictureBoxBoots.Image = Nothing
 			PictureBoxBoots.BackgroundImage = Nothing
 			Exit Sub
 		End If
