@@ -41,10 +41,12 @@ Partial Public Class Players_2013_Form
         Dim Player_Name As String = ""
         Dim No_Player As Integer
 
+        If Error_Code < 0 Then Exit Sub
+
         ' The selected list row is only a position in whichever table fills the player list. The
         ' matching table's "Index" column turns it into the record number used for both
-        ' Table_Players_2013 and the byte arrays. With no row selected, or a list type outside
-        ' these cases, No_Player stays 0.
+        ' Table_Players_2013 and the byte arrays. With a list type outside these cases, No_Player
+        ' stays 0.
         Select Case type_liste
             Case 0, 1, 2, 4, 5, 6, 7, 8, 12
                 If Error_Code >= 0 Then
@@ -106,6 +108,8 @@ Partial Public Class Players_2013_Form
         Dim Error_Code As Integer = ToolStripListPlayer.SelectedIndex
         Dim No_Player As Integer
 
+        If Error_Code < 0 Then Exit Sub
+
         OpenFileDialog1.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
         OpenFileDialog1.Title = "Import Player file .player13 or .PES13_Player"
         OpenFileDialog1.FileName = ""
@@ -144,7 +148,11 @@ Partial Public Class Players_2013_Form
         Dim b() As Byte = IO.File.ReadAllBytes(File_Name)
         ' The first 4 bytes of the file and of the player's slot are skipped, so the slot keeps
         ' its own first 4 bytes. Example: with record length L and player 7, bytes 4 to L-1 of the
-        ' file land at 7*L+4 onward. A file shorter than L bytes makes BlockCopy throw.
+        ' file land at 7*L+4 onward. A file shorter than L bytes is not imported.
+        If b.Length < Data_Players_Lenght_2013 Then
+            MessageBox.Show("The file is too short to be a player file.", "PEES Info", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Exit Sub
+        End If
         Buffer.BlockCopy(b, 4, Players_Data_OF2013, 4 + (Data_Players_Lenght_2013 * No_Player), Data_Players_Lenght_2013 - 4)
 
         'reload Player datas
@@ -163,6 +171,8 @@ Partial Public Class Players_2013_Form
         Dim Selected_Team As Integer = ToolStripComboSelec.SelectedIndex
         Dim Error_Code As Integer = ToolStripListPlayer.SelectedIndex
         Dim No_Player As Integer
+
+        If Error_Code < 0 Then Exit Sub
 
         OpenFileDialog1.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
         OpenFileDialog1.Title = "Import Player file .player12 or .PES12_Player"
@@ -198,6 +208,10 @@ Partial Public Class Players_2013_Form
         Dim b() As Byte = IO.File.ReadAllBytes(File_Name)
         ' The older format is handed whole to LireDataPlayer_2012 rather than block-copied, unlike
         ' the .player13 import.
+        If b.Length < Data_Players_Lenght_2012 Then
+            MessageBox.Show("The file is too short to be a player file.", "PEES Info", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Exit Sub
+        End If
         LireDataPlayer_2012(b, No_Player)
         AfficherListPlayer()
 
