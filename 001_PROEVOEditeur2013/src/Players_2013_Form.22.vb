@@ -8,6 +8,9 @@ Partial Public Class Players_2013_Form
         Dim index_player As Integer
         Dim selected_index = ToolStripComboSelec.SelectedIndex
         index = ToolStripListPlayer.SelectedIndex
+        If index < 0 Then
+            Return
+        End If
         OpenFileDialog1.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
         OpenFileDialog1.Title = "Import Player file .player11 or .PES11_Player"
         OpenFileDialog1.FileName = ""
@@ -21,7 +24,7 @@ Partial Public Class Players_2013_Form
         ' The list row position maps to the player's "Index" column, which is what gets
         ' overwritten. Modes 3, 9, 10 and 11 fill the list from their own tables, while every
         ' other mode reads the sorted view, so the source must match the mode. If no row is
-        ' selected (index -1), index_player keeps its default of 0.
+        ' selected (index -1), the handler has already returned before the dialog.
         Select Case index_aff
 
             Case 0
