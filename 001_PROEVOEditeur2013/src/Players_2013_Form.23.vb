@@ -117,12 +117,14 @@ Partial Public Class Players_2013_Form
 
         Main_Form.Table_Players_2013.Rows(index).Item("DMF") = pl11.DMF
         Main_Form.Table_Players_2013.Rows(index).Item("CMF") = pl11.CMF
-        ' SMF writes the same LMF and RMF columns as the WB block above and runs after it. The
-        ' values set here are the ones that remain in the row.
+        ' SMF writes the same LMF and RMF columns as the WB block above and runs after it. When
+        ' SMF is False and WB is True, the values the WB block set are kept.
         Select Case pl11.SMF
             Case False
-                Main_Form.Table_Players_2013.Rows(index).Item("LMF") = False
-                Main_Form.Table_Players_2013.Rows(index).Item("RMF") = False
+                If Not pl11.WB Then
+                    Main_Form.Table_Players_2013.Rows(index).Item("LMF") = False
+                    Main_Form.Table_Players_2013.Rows(index).Item("RMF") = False
+                End If
             Case True
                 Select Case pl11.FavouredSide
                     Case "Left"
