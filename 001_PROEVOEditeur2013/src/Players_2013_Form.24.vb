@@ -20,7 +20,8 @@ Partial Public Class Players_2013_Form
         filePath = OpenFileDialog1.FileName
         ' The list row is turned into a player slot through the "Index" column of whichever table
         ' fills the list in this mode. If no row is selected, or the mode is outside 0 to 12,
-        ' combo stays 0 and the file is loaded into slot 0.
+        ' nothing is loaded.
+        If i < 0 Then Exit Sub
         Select Case combolist
             Case 0, 1, 2, 4, 5, 6, 7, 8, 12
                 If i >= 0 Then
@@ -42,6 +43,8 @@ Partial Public Class Players_2013_Form
                 If i >= 0 Then
                     combo = CInt(tableSearch.Rows(i).Item("Index"))
                 End If
+            Case Else
+                Exit Sub
         End Select
         Dim MyBytesarrayp() As Byte = IO.File.ReadAllBytes(filePath)
         LireDataPlayer_2010(MyBytesarrayp, combo)
