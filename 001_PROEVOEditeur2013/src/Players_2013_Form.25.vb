@@ -215,10 +215,10 @@ Partial Public Class Players_2013_Form
         Main_Form.Table_Players_2013.Rows(index)("CMF") = pl10.CMF
 
         ' This block runs after the WB block and writes LMF and RMF again in each case it matches,
-        ' so its values are the ones kept. With SMF False, both flags end up False whatever the WB
-        ' block wrote above. Moving this block above the WB block would change which of the two
-        ' old flags decides.
-        Select Case pl10.SMF
+        ' so its values are the ones kept. It matches on SMF or WB, so both flags end up False
+        ' only when SMF and WB are both False. Moving this block above the WB block would change
+        ' which of the two old flags decides.
+        Select Case pl10.SMF Or pl10.WB
             Case False
                 Main_Form.Table_Players_2013.Rows(index)("LMF") = False
                 Main_Form.Table_Players_2013.Rows(index)("RMF") = False
