@@ -103,6 +103,7 @@ Partial Public Class Players_2013_Form
         Dim Index_Select, Index_Player As Integer
         Dim select_tab As Integer = ToolStripComboSelec.SelectedIndex
         Index_Player = ToolStripListPlayer.SelectedIndex
+        If Index_Player < 0 Then Exit Sub
         Select Case Index_Page
             Case 0, 1, 2, 4, 5, 6, 7, 8, 12
                 If Index_Player >= 0 Then
