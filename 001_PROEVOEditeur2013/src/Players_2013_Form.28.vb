@@ -13,7 +13,7 @@ Partial Public Class Players_2013_Form
         Dim dv_recherche As New DataView(Main_Form.Table_Players_2013) ' la recherche sera dans cette dataview
         ' Sorting by name decides which of several free slots ends up as row 0 and gets picked.
         dv_recherche.Sort = "Nom ASC" ' on trie par ordre alphabetique
-        dv_recherche.RowFilter = "PlayerID <> 4294967295 and PlayerID >0 and Nom = ' ' or Nom = '[Added Player]'" ' on ajoute un filtre qui est le champ dans lequel on cherche et le nom de notre joueur
+        dv_recherche.RowFilter = "PlayerID <> 4294967295 and PlayerID >0 and (Nom = ' ' or Nom = '[Added Player]')" ' on ajoute un filtre qui est le champ dans lequel on cherche et le nom de notre joueur
         Dim NumRows As Integer = dv_recherche.Count
         ' No matching row means every slot holds a real player, so nothing is selected.
         If NumRows = 0 Then

@@ -519,10 +519,9 @@ Partial Public Class Players_2013_Form
         Dim vue_triee As DataView
         vue_triee = New DataView(Main_Form.Table_Players_2013)
         vue_triee.Sort = "Nom ASC"
-        ' And binds tighter than Or, so this reads (PlayerID <> 4294967295 and PlayerID > 0 and
-        ' Nom = ' ') or Nom = '[Added Player]'. A row named '[Added Player]' is counted whatever
-        ' its PlayerID. Only Count is read, so the sort has no effect on the result.
-        vue_triee.RowFilter = "PlayerID <> 4294967295 and PlayerID >0 and Nom = ' ' or Nom = '[Added Player]'"
+        ' A row named ' ' or '[Added Player]' is counted when its PlayerID is above 0 and not
+        ' 4294967295. Only Count is read, so the sort has no effect on the result.
+        vue_triee.RowFilter = "PlayerID <> 4294967295 and PlayerID >0 and (Nom = ' ' or Nom = '[Added Player]')"
         NBFreePlayers = vue_triee.Count
         Me.ToolStripStatusLabelFreePlayers.Text = CStr(NBFreePlayers) & " Free Players"
     End Sub
@@ -534,7 +533,7 @@ Partial Public Class Players_2013_Form
         Dim vue_triee As DataView
         vue_triee = New DataView(Main_Form.Table_Players_2013)
         ' Only rows whose PlayerID is exactly 4294967295 are counted. The free-player count
-        ' excludes this value, except for rows named '[Added Player]'.
+        ' excludes this value.
         vue_triee.RowFilter = "PlayerID = 4294967295"
         NBEditedPlayers = vue_triee.Count
         Me.ToolStripStatusLabel_Edited_Players.Text = CStr(NBEditedPlayers) & " Edited Players"

@@ -119,9 +119,8 @@ Partial Public Class Transfers_2013_Form
 
 			vue_triee_Sans_Choisir = New DataView(Main_Form.Table_Players_2013)
 			vue_triee_Sans_Choisir.Sort = "Nom ASC"
-			' And binds tighter than Or in a DataView filter, so any row named '[Added Player]'
-			' passes whatever its PlayerID; the ID limits apply only to rows named ' '.
-			vue_triee_Sans_Choisir.RowFilter = "PlayerID <> 4294967295 and PlayerID >0 and Nom = ' ' or Nom = '[Added Player]'"
+			' The ID limits apply to rows named '[Added Player]' as to rows named ' '.
+			vue_triee_Sans_Choisir.RowFilter = "PlayerID <> 4294967295 and PlayerID >0 and (Nom = ' ' or Nom = '[Added Player]')"
 			Sans_Equipe = vue_triee_Sans_Choisir.Count
 
 			For i = 0 To 31

@@ -27,7 +27,7 @@ Partial Public Class Transfers_2013_Form
 
         Dim view_Joueurs_2013_Libres As New DataView(Main_Form.Table_Players_2013)
         view_Joueurs_2013_Libres.Sort = "Nom ASC"
-        view_Joueurs_2013_Libres.RowFilter = "PlayerID <> 4294967295 and PlayerID >0 and Nom = ' ' or Nom = '[Added Player]'"
+        view_Joueurs_2013_Libres.RowFilter = "PlayerID <> 4294967295 and PlayerID >0 and (Nom = ' ' or Nom = '[Added Player]')"
 
         Num_Free_Players_2013 = view_Joueurs_2013_Libres.Count
 
@@ -77,7 +77,7 @@ Partial Public Class Transfers_2013_Form
 
         Dim view_Joueurs_2013_Libres As New DataView(Main_Form.Table_Players_2013)
         view_Joueurs_2013_Libres.Sort = "Nom ASC"
-        view_Joueurs_2013_Libres.RowFilter = "PlayerID <> 4294967295 and PlayerID >0 and Nom = ' ' or Nom = '[Added Player]'"
+        view_Joueurs_2013_Libres.RowFilter = "PlayerID <> 4294967295 and PlayerID >0 and (Nom = ' ' or Nom = '[Added Player]')"
 
         Num_Free_Players_2013 = view_Joueurs_2013_Libres.Count
 

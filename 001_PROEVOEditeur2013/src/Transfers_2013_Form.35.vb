@@ -20,9 +20,9 @@ Partial Public Class Transfers_2013_Form
         Dim IndexJoueur As Integer
 
         dv.Sort = "Nom ASC"
-        ' AND binds tighter than OR, so rows named '[Added Player]' match whatever their PlayerID
-        ' is. The PlayerID checks apply only to rows whose name is a single space.
-        dv.RowFilter = "PlayerID <> 4294967295 and PlayerID >0 and Nom = ' ' or Nom = '[Added Player]'"
+        ' The PlayerID checks apply to rows named '[Added Player]' as to rows whose name is a
+        ' single space.
+        dv.RowFilter = "PlayerID <> 4294967295 and PlayerID >0 and (Nom = ' ' or Nom = '[Added Player]')"
 
         decompte = dv.Count
         ' If no free slot matches, Item(0) throws IndexOutOfRangeException, so at least one free
@@ -106,7 +106,7 @@ Partial Public Class Transfers_2013_Form
         ' This must stay the same filter and sort as in
         ' Nouveau_Joueur_In_TableFormationTmpOF1_2013, because the keep loop below hands out free
         ' slots in this view's order.
-        dv_Player_Free.RowFilter = "PlayerID <> 4294967295 and PlayerID >0 and Nom = ' ' or Nom = '[Added Player]'"
+        dv_Player_Free.RowFilter = "PlayerID <> 4294967295 and PlayerID >0 and (Nom = ' ' or Nom = '[Added Player]')"
         Dim CountFreeEditedPlayer As Integer = dv_Player_Free.Count
         ReplacedPlayers.Label6.Text = "You have " & CountFreeEditedPlayer & " Free Edited Players !"
 

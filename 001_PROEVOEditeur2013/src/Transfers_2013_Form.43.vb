@@ -264,7 +264,7 @@ Partial Public Class Transfers_2013_Form
                     If IDJoueur = 0 Then
                         ' The OF2 player goes into the first free edited player, as in a team import.
                         Joueurs.Sort = "Nom ASC"
-                        Joueurs.RowFilter = "PlayerID <> 4294967295 and PlayerID >0 and Nom = ' ' or Nom = '[Added Player]'"
+                        Joueurs.RowFilter = "PlayerID <> 4294967295 and PlayerID >0 and (Nom = ' ' or Nom = '[Added Player]')"
                         If Joueurs.Count = 0 Then
                             MessageBox.Show("You don't have enought free players to make this operation !", "PEES Info", MessageBoxButtons.OK, MessageBoxIcon.Information)
                             Exit Sub
