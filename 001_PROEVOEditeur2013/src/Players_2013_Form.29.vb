@@ -16,13 +16,13 @@ Partial Public Class Players_2013_Form
 
         Dim indexCombo As Integer = ToolStripComboBox1.SelectedIndex
         Dim indexCombo2 As Integer = ToolStripComboSelec.SelectedIndex
-        Dim PlayerIndex As Integer
+        Dim PlayerIndex As Integer = -1
         Dim nplayer As Integer
 
         nplayer = ToolStripListPlayer.SelectedIndex
         ' The list position is mapped to a row of Table_Players_2013 through the "Index" column of
         ' whichever table feeds the list in the current mode. With no selection, or with a mode
-        ' not listed here, PlayerIndex stays 0 and the paste is written to row 0.
+        ' not listed here, PlayerIndex stays -1 and nothing is pasted.
         Select Case indexCombo
             Case 0, 1, 2, 4, 5, 6, 7, 8, 12
                 If nplayer >= 0 Then
@@ -56,7 +56,7 @@ Partial Public Class Players_2013_Form
 
         End Select
 
-
+        If PlayerIndex < 0 Then Exit Sub
 
         ' Without text on the clipboard, nothing is changed and no message is shown.
         If Clipboard.GetDataObject.GetDataPresent(DataFormats.Text) Then
@@ -97,6 +97,9 @@ Partial Public Class Players_2013_Form
             ' The one-character string is passed as the separator, so the text is cut at every LF.
             ' Empty lines and lines with unknown labels match no branch and are ignored.
             ligne = rsp.Split(NewLine)
+
+            Main_Form.Table_Players_2013.Rows(PlayerIndex).BeginEdit()
+            Try
 
             ' All skill and position flags are cleared before parsing, so only the flags named in
             ' the pasted text end up True. Ratings and other fields absent from the text keep
@@ -401,8 +404,8 @@ Partial Public Class Players_2013_Form
                     ' letter case matters.
                     FindNat = "Nationalite_PSD LIKE '" & Jdata.Trim.Replace("'", "''") & "' "
                     Posn = Main_Form.Table_Nationalites_2013.Select(FindNat)
-                    ' If no nationality row matches, Posn is empty and this line throws. Fields
-                    ' already written for this player keep their new values. The first column of
+                    ' If no nationality row matches, Posn is empty and this line throws. Every
+                    ' field of the row returns to its value from before the paste. The first column of
                     ' the first matching row is stored as the nationality id.
                     nat_id = Posn(0)(0)
                     Main_Form.Table_Players_2013.Rows(PlayerIndex).Item("Nationalite") = nat_id
@@ -438,8 +441,8 @@ Partial Public Class Players_2013_Form
                 ElseIf champ.StartsWith("Attack") Then
                     tableau = champ.Split(":")
                     draw = tableau(1).trim
-                    ' CInt throws on empty or non-numeric text. That stops the paste, and the
-                    ' fields handled before this line keep their new values. Every rating branch
+                    ' CInt throws on empty or non-numeric text. That stops the paste, and every
+                    ' field of the row returns to its value from before the paste. Every rating branch
                     ' below follows the same rule.
                     Main_Form.Table_Players_2013.Rows(PlayerIndex).Item("Attaque") = CInt(draw.Trim)
                 ElseIf champ.StartsWith("Defence") Then
@@ -680,6 +683,12 @@ Partial Public Class Players_2013_Form
                 End If
 
             Next
+                Main_Form.Table_Players_2013.Rows(PlayerIndex).EndEdit()
+            Catch ex As Exception
+                Main_Form.Table_Players_2013.Rows(PlayerIndex).CancelEdit()
+                MessageBox.Show(ex.Message, "PEES Info", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
+            End Try
             ' The list is rebuilt to show the new values, and then the previous list position is
             ' selected again.
             AfficherListPlayer()
