@@ -69,9 +69,9 @@ Partial Public Class Players_2013_Form
                 ' k is at index NB_Max_Players_OF_2013 + k.
                 Buffer.BlockCopy(src, Offset_Edited_Players_OF_2013, Players_Data_OF2013, NB_Max_Players_OF_2013 * Data_Players_Lenght_2013, NB_Players_Edited_2013 * Data_Players_Lenght_2013)
         End Select
-        ' In every mode the loop count comes from the OF counts, not from NB_Players_Max_DB_2013.
-        ' The buffer must therefore hold at least that many records, or the copy below throws.
-        For i = 0 To NB_Max_Players_OF_2013 + NB_Players_Edited_2013 - 1
+        ' In every mode the loop count comes from the number of whole records in the buffer.
+        ' In the OF modes this equals NB_Max_Players_OF_2013 + NB_Players_Edited_2013.
+        For i = 0 To Players_Data_OF2013.Length \ Data_Players_Lenght_2013 - 1
             ' Each player gets its own array, so players_OF2013(i) does not share storage with
             ' Players_Data_OF2013.
             ReDim players_OF2013(i)(Data_Players_Lenght_2013 - 1)
