@@ -69,6 +69,10 @@ Partial Public Class Players_2013_Form
         selectionTeam = ToolStripComboSelec.SelectedIndex
         selectionTeam_Line = ToolStripListPlayer.SelectedIndex
 
+        If selectionTeam_Line < 0 Then
+            Exit Sub
+        End If
+
         ' The first combo decides which table backs the player list, so the same list row number
         ' is translated through the matching source. Cases 0–2, 4–8 and 12 read the sorted view, 3
         ' the formation list, 9 and 10 the two duplicate tables, and 11 the search table. Each
