@@ -73,6 +73,7 @@ Partial Public Class Players_2013_Form
             End Select
 
             'ColHeader
+            Try
 
             sw.Write("PlayerID")
             ' Whatever string CsvSeparator holds is inserted as-is between every pair of fields,
@@ -341,7 +342,11 @@ Partial Public Class Players_2013_Form
                 ' tableau_nationalites and not through the underlying table.
                 search = tableau_nationalites.Find(search3)
                 ' Name_English takes the place of the numeric nationality code in the file.
-                sw.Write(tableau_nationalites.Item(search).Item("Name_English").ToString)
+                If search >= 0 Then
+                    sw.Write(tableau_nationalites.Item(search).Item("Name_English").ToString)
+                Else
+                    sw.Write("")
+                End If
                 sw.Write(Parametres_Generaux.CsvSeparator)
                 sw.Write(Parametres_Generaux.Main_Form.Table_Players_2013.Rows.Item(a).Item("PiedFort"))
                 sw.Write(Parametres_Generaux.CsvSeparator)
@@ -600,9 +605,11 @@ Partial Public Class Players_2013_Form
 
             Next
 
+            Finally
             ' Close flushes the buffered text and releases the file. Until it runs, the file on
             ' disk can be incomplete and held open.
-            sw.Close()
+                If sw IsNot Nothing Then sw.Close()
+            End Try
 
             ' The message shows both the bare file name and the full chosen path, so the user can
             ' locate the export.
