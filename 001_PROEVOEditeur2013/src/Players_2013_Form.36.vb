@@ -64,6 +64,7 @@ Partial Public Class Players_2013_Form
         ' Runs Rows.Count + 1 times: pass 0 reads the header line and passes 1..N fill rows
         ' 0..N-1. For 3000 rows the file must hold at least 3001 lines, otherwise ReadLine returns
         ' Nothing and row.Contains throws.
+        Try
         For Recordtoimport = 0 To Main_Form.Table_Players_2013.Rows.Count
             ' The bar stops at Rows.Count even though there are Rows.Count + 1 steps, because
             ' PerformStep never goes past Maximum.
@@ -104,10 +105,8 @@ Partial Public Class Players_2013_Form
                     ' The ID is converted from text to Integer on assignment, so it must hold a
                     ' whole number.
                     Nati = nationalitesview.Item(result)("ID").ToString
+                    Main_Form.Table_Players_2013.Rows(Recordtoimport - 1)("Nationalite") = Nati
                 End If
-
-
-                Main_Form.Table_Players_2013.Rows(Recordtoimport - 1)("Nationalite") = Nati
                 'codenationality end here
 
                 Main_Form.Table_Players_2013.Rows(Recordtoimport - 1)("PiedFort") = theArray(6) ' Player foot
@@ -258,7 +257,9 @@ Partial Public Class Players_2013_Form
             Main_Form.ToolStripProgressBar1.PerformStep()
         Next
 
-        datastreamreader2.Close()
+        Finally
+            If datastreamreader2 IsNot Nothing Then datastreamreader2.Close()
+        End Try
         MessageBox.Show(OpenFileDialog1.SafeFileName & " have been imported !", "PEES Import Info", MessageBoxButtons.OK, MessageBoxIcon.Information)
         ' The player list is rebuilt only after every row has been written, so it shows the
         ' imported values.
