@@ -15,7 +15,7 @@ Partial Public Class Players_2013_Form
         '**********************************************************************
         'Trouver l'index du joueur dans la table _Players_2013
         '**********************************************************************
-        Dim Player_Index As Integer
+        Dim Player_Index As Integer = -1
         ' The chosen list decides which source maps the list position to the player's row. Each
         ' source must list its rows in the same order as ToolStripListPlayer shows them. A list
         ' index of -1 or above 12 matches no case, so nothing is written.
@@ -120,7 +120,7 @@ Partial Public Class Players_2013_Form
         '***********************************************************************************************************
         AfficherFreePlayer()
         ' The name is read back from the table, so the label shows the value just saved.
-        ToolStripStatusLabel1.Text = Main_Form.Table_Players_2013.Rows(Player_Index).Item("Nom") & " Player profile save !"
+        If Player_Index >= 0 Then ToolStripStatusLabel1.Text = Main_Form.Table_Players_2013.Rows(Player_Index).Item("Nom") & " Player profile save !"
     End Sub
     ''' <summary>
     ''' Copies the profile controls into row SI of Table_Players_2013. SI must be a valid row number
@@ -209,7 +209,7 @@ Partial Public Class Players_2013_Form
         '******************************************************************************************************
         Dim SelectedList As Integer = ToolStripComboBox1.SelectedIndex
         Dim PListIndex As Integer = ToolStripListPlayer.SelectedIndex
-        Dim Player_Index As Integer
+        Dim Player_Index As Integer = -1
         Dim SelectedPlayer As Integer = ToolStripComboSelec.SelectedIndex
         ' Computed before the check, for the message only. For example, 14 cards gives 3 to
         ' uncheck.
@@ -283,7 +283,7 @@ Partial Public Class Players_2013_Form
                 End If
         End Select
         ' The name is read back from Table_Players_2013 for the confirmation.
-        ToolStripStatusLabel1.Text = Main_Form.Table_Players_2013.Rows(Player_Index).Item("Nom") & " Skills save !"
+        If Player_Index >= 0 Then ToolStripStatusLabel1.Text = Main_Form.Table_Players_2013.Rows(Player_Index).Item("Nom") & " Skills save !"
 
     End Sub
     ''' <summary>
@@ -392,7 +392,7 @@ Partial Public Class Players_2013_Form
         '**********************************************************************
         'Trouver l'index du joueur dans la table _Players_2013
         '**********************************************************************
-        Dim Player_Index As Integer
+        Dim Player_Index As Integer = -1
         ' Same list-to-source mapping as the other save handlers. A list index with no case writes
         ' nothing.
         Select Case SelectedList
@@ -466,6 +466,6 @@ Partial Public Class Players_2013_Form
         End If
 
         ' The name comes from the table row that was just written.
-        ToolStripStatusLabel1.Text = Main_Form.Table_Players_2013.Rows(Player_Index).Item("Nom") & " Appearance save !"
+        If Player_Index >= 0 Then ToolStripStatusLabel1.Text = Main_Form.Table_Players_2013.Rows(Player_Index).Item("Nom") & " Appearance save !"
     End Sub
 End Class
