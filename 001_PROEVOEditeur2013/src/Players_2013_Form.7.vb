@@ -186,7 +186,7 @@ Partial Public Class Players_2013_Form
                     ToolStripListPlayer.Items.Add(drv("Nom"))
                 Next
             Case 23
-                vue_triee.Sort = "FrequenceBlessure"
+                vue_triee.Sort = "FrequenceBlessure DESC"
                 For NUM_LIGNE = 0 To vue_triee.Count - 1
                     Dim drv = vue_triee.Item(NUM_LIGNE)
                     ToolStripListPlayer.Items.Add(drv("Nom"))

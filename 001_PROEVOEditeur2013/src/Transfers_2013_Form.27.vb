@@ -473,7 +473,7 @@ Partial Public Class Transfers_2013_Form
                 Next
 
             Case 23
-                vuetriee_OF2013.Sort = "FrequenceBlessure"
+                vuetriee_OF2013.Sort = "FrequenceBlessure DESC"
                 vuetriee_OF2013.RowFilter = "PlayerID >0"
 
                 For ik As Integer = 0 To vuetriee_OF2013.Count - 1

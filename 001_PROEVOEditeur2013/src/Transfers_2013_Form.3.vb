@@ -135,9 +135,7 @@ Partial Public Class Transfers_2013_Form
                     Afficher_ListPlayer(x)
                 Next
             Case 23 ' Frequence Blessure
-                ' This is the only case without DESC, so it sorts ascending and the lowest injury
-                ' frequency comes first.
-                vue_triee_Players.Sort = "FrequenceBlessure"
+                vue_triee_Players.Sort = "FrequenceBlessure DESC"
                 For x = 0 To vue_triee_Players.Count - 1
                     Afficher_ListPlayer(x)
                 Next
