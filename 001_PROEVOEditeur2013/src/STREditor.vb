@@ -73,10 +73,11 @@ Public Class STREditor
         Dim numbertext As Integer = BitConverter.ToUInt32(DestUn1, 0)
         Dim ojbutf8 As New System.Text.UTF8Encoding
 
+        ComboBoxBlock.Items.Clear()
         For i = 0 To numbertext - 1
             rowStrData = tableStrData.NewRow()
             rowStrData("Index") = i
-            ' Block numbers are added to the combo here. Its items are not cleared in this method.
+            ' Block numbers are added to the combo here. Its items are cleared before the loop.
             ComboBoxBlock.Items.Add(i)
             ' The archive header holds the block count at offset 0. Block entries are 12 bytes
             ' each, starting at 8: data offset, length, then name offset. For block 2 these are
@@ -130,9 +131,9 @@ Public Class STREditor
     End Sub
 
     Private Sub SaveToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles SaveToolStripMenuItem.Click
-        ' Replacing ".bin.unz" with ".bin" yields TmpFile again when the opened name ends in .bin.
+        ' The compressed bytes are written to TmpFile, the copy TmpFileUnz was named from.
         ' The next line then copies the new compressed bytes over the original file.
-        File.WriteAllBytes(TmpFileUnz.Replace(".bin.unz", ".bin"), (New PESLib.Misc.Zlib).Compress(File.ReadAllBytes(TmpFileUnz)))
+        File.WriteAllBytes(TmpFile, (New PESLib.Misc.Zlib).Compress(File.ReadAllBytes(TmpFileUnz)))
 
         My.Computer.FileSystem.CopyFile(TmpFile, TmpSTRpathfile, True)
         MsgBox("File saved")
@@ -259,16 +260,17 @@ Public Class STREditor
                 ' Row numbers in tableBlockTmp match ListView item numbers because both are filled
                 ' in the same loop. This lets one index address both.
                 tableBlockTmp.Rows(poselected).Item("Text") = TextBoxStrText.Text
-                tableBlockTmp.Rows(poselected).Item("Used") = TextBoxStrText.TextLength
+                Dim usedlen As Integer = Math.Min(ojbutf8.GetByteCount(TextBoxStrText.Text.TrimEnd(ChrW(0))), CInt(tableBlockTmp.Rows(poselected).Item("Max")))
+                tableBlockTmp.Rows(poselected).Item("Used") = usedlen
                 ListView1.Items(poselected).SubItems(0).Text = TextBoxStrText.Text
-                ListView1.Items(poselected).SubItems(3).Text = TextBoxStrText.TextLength
+                ListView1.Items(poselected).SubItems(3).Text = usedlen
 
                 Dim offsetblockname As Integer = CInt(tableStrData.Rows(index).Item("Offset"))
                 Dim offsetblocktxt As Integer = CInt(tableBlockTmp.Rows(poselected).Item("OffsetBlock"))
                 Dim maxsize As Integer = CInt(tableBlockTmp.Rows(poselected).Item("Max"))
 
-                ' Used holds TextLength, which is a character count, while Max is read as a byte
-                ' count.
+                ' Used holds the UTF-8 byte count of the text without padding, the same unit as
+                ' Max.
                 Dim usedbyte() As Byte = BitConverter.GetBytes(tableBlockTmp.Rows(poselected).Item("Used"))
                 Dim txtbyte() As Byte = ojbutf8.GetBytes(tableBlockTmp.Rows(poselected).Item("Text"))
                 ' Resizing to Max cuts the UTF-8 bytes to the slot size or pads them with zero
@@ -294,7 +296,7 @@ Public Class STREditor
     Private Sub ToolStripBtnSave_Click(sender As System.Object, e As System.EventArgs) Handles ToolStripBtnSave.Click
         ' Same repack as the Save menu item: compress the edited .unz into TmpFile, then copy it
         ' over the opened file.
-        File.WriteAllBytes(TmpFileUnz.Replace(".bin.unz", ".bin"), (New PESLib.Misc.Zlib).Compress(File.ReadAllBytes(TmpFileUnz)))
+        File.WriteAllBytes(TmpFile, (New PESLib.Misc.Zlib).Compress(File.ReadAllBytes(TmpFileUnz)))
 
         My.Computer.FileSystem.CopyFile(TmpFile, TmpSTRpathfile, True)
         MessageBox.Show("File saved", "STR Editor", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -399,6 +401,7 @@ Public Class STREditor
             file = Output_Directory & "\STREditor_" & Path.GetFileName(ToolStripStatusLabel1.Text) & "_AllBlocks.txt"
         End If
         Dim cooderf As StreamWriter = Nothing
+        Try
 
 
         Select Case Export_Encoding
@@ -443,7 +446,9 @@ Public Class STREditor
             Next
             cooderf.WriteLine(" ")
         Next
-        cooderf.Close()
+        Finally
+            If cooderf IsNot Nothing Then cooderf.Close()
+        End Try
     End Sub
 
     ''' <summary>
