@@ -19,6 +19,7 @@ Public Partial Class Scan_Faces
         If FolderBrowserDialog1.ShowDialog() = Windows.Forms.DialogResult.Cancel Then Exit Sub
         Folder_2010 = FolderBrowserDialog1.SelectedPath
         TextBox_Folder_2010.Text = Folder_2010
+        ListBox1.Items.Clear()
 
 
         Dim files_list As String
@@ -36,8 +37,12 @@ Public Partial Class Scan_Faces
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        If String.IsNullOrEmpty(Folder_2010) OrElse String.IsNullOrEmpty(Folder_2011) Then
+            MessageBox.Show("Select the PES 2010 and PES 2011 folders first.", "PEES Info", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Exit Sub
+        End If
         Dim files_list As String
-        ' Throws if no source folder has been chosen yet.
+        ' Runs only once both folders have been chosen.
         For Each files_list In My.Computer.FileSystem.GetFiles(Folder_2010, FileIO.SearchOption.SearchTopLevelOnly, "PES2010_FACE*")
 
             Dim saved_2010 As Byte() = File.ReadAllBytes(files_list)
