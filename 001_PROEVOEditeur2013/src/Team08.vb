@@ -43,7 +43,8 @@ Public Class Team08
             Next
 
 
-            Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, &H0)
+            Dim nameBytes As Byte() = Text.Encoding.UTF8.GetBytes(value)
+            Buffer.BlockCopy(nameBytes, 0, teamData, &H0, Math.Min(nameBytes.Length, &H1D))
         End Set
     End Property
 
@@ -67,7 +68,8 @@ Public Class Team08
 
             Next
 
-            Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, &H46)
+            Dim nameBytes As Byte() = Text.Encoding.UTF8.GetBytes(value)
+            Buffer.BlockCopy(nameBytes, 0, teamData, &H46, Math.Min(nameBytes.Length, &H1D))
         End Set
 
     End Property
@@ -94,7 +96,8 @@ Public Class Team08
 
             Next
 
-            Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, &H8C)
+            Dim abrevBytes As Byte() = Text.Encoding.UTF8.GetBytes(value)
+            Buffer.BlockCopy(abrevBytes, 0, teamData, &H8C, Math.Min(abrevBytes.Length, &H3))
 
         End Set
     End Property
