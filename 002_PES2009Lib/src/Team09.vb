@@ -21,7 +21,12 @@ Public Class Team09
             For i As Integer = 70 To 98
                 teamData(i) = 0
             Next
-            Encoding.UTF8.GetBytes(value, 0, value.Length, Me.teamData, 70)
+            Dim nameBytes As Byte() = Encoding.UTF8.GetBytes(value)
+            Dim n As Integer = Math.Min(nameBytes.Length, 29)
+            While n > 0 AndAlso n < nameBytes.Length AndAlso (nameBytes(n) And &HC0) = &H80
+                n -= 1
+            End While
+            Buffer.BlockCopy(nameBytes, 0, Me.teamData, 70, n)
         End Set
     End Property
     Public Property TeamAbrev As String
@@ -33,7 +38,12 @@ Public Class Team09
             For i As Integer = 140 To 142
                 teamData(i) = 0
             Next
-            Encoding.UTF8.GetBytes(value, 0, value.Length, Me.teamData, 140)
+            Dim abrevBytes As Byte() = Encoding.UTF8.GetBytes(value)
+            Dim n As Integer = Math.Min(abrevBytes.Length, 3)
+            While n > 0 AndAlso n < abrevBytes.Length AndAlso (abrevBytes(n) And &HC0) = &H80
+                n -= 1
+            End While
+            Buffer.BlockCopy(abrevBytes, 0, Me.teamData, 140, n)
         End Set
     End Property
     Public Property Stadium As Integer
