@@ -23,7 +23,9 @@ Partial Public Class Teams_2013_Form
          ' Cap holds the captain's row index, 0 for the goalkeeper through 10 for P11, in the same
          ' row order the labels below use. Every branch sets all eleven images, so the previous
          ' team's captain mark is cleared. A value outside 0 to 10 matches no branch and leaves
-         ' every image as it was.
+         ' every main image as it was.
+         LabelControl_GK.Appearance.HoverImage = Nothing
+         LabelControl_GK.Appearance.PressedImage = Nothing
          If CapRow = 0 Then
             LabelControl_GK.Appearance.Image = My.Resources.Form_icon0_Cap
             LabelControl_GK.Appearance.HoverImage = My.Resources.Form_icon0_sel_cap
@@ -160,7 +162,7 @@ Partial Public Class Teams_2013_Form
             LabelControl_P11.Appearance.Image = My.Resources.Form_icon0_Cap
          End If
 
-         ' The empty Catch swallows every failure in this block, such as fewer than 11 rows in the
+         ' The Catch reports every failure in this block to the user, such as fewer than 11 rows in the
          ' table or view, a DBNull cell or a failed conversion. Updating stops at the failing
          ' line, so earlier labels show the new team while later ones keep what they showed
          ' before.
@@ -332,6 +334,7 @@ Partial Public Class Teams_2013_Form
             LabelControl_P11.Location = New Point(x11, y11)
             LabelP11.Location = New Point(x11 - 15, y11 + 22)
          Catch ex As Exception
+            System.Windows.Forms.MessageBox.Show(ex.Message)
          End Try
 
       End If

@@ -37,6 +37,8 @@ Partial Public Class Teams_2013_Form
             ' matching the row order used for numbers and names below. Every case sets all eleven
             ' markers so only one captain icon shows after a change. A Cap value outside 0 to 10
             ' matches no case, and the markers keep the icons from the previous call.
+            LabelControl_GK.Appearance.HoverImage = Nothing
+            LabelControl_GK.Appearance.PressedImage = Nothing
             Select Case Main_Form.Table_Formations_2013.Rows(Indexe).Item("Cap")
                 Case 0
                     LabelControl_GK.Appearance.Image = My.Resources.Form_icon0_Cap
@@ -351,7 +353,7 @@ Partial Public Class Teams_2013_Form
                 LabelP11.Location = New Point(M10 - 10 - 5, M11 + 22)
 
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message)
             End Try
         End If
     End Sub

@@ -41,6 +41,8 @@ Partial Public Class Teams_2013_Form
             ' Every case sets all eleven icons so that the marker of the previous captain is
             ' reset. A value outside 0 to 10 matches no case and leaves the icons of the team
             ' shown before.
+            LabelControl_GK.Appearance.HoverImage = Nothing
+            LabelControl_GK.Appearance.PressedImage = Nothing
             Select Case Main_Form.Table_Formations_2013.Rows(Index_Formation)("Cap")
 
                 Case Is = 0
@@ -230,8 +232,8 @@ Partial Public Class Teams_2013_Form
             '---------------------------------------------------------------------------------------------
 
             Try
-                ' Everything from here to the last position is inside one Try whose Catch is
-                ' empty. The update stops silently at the first failure, such as fewer than 11
+                ' Everything from here to the last position is inside one Try whose Catch
+                ' reports the error. The update stops at the first failure, such as fewer than 11
                 ' rows, a DBNull number or name (which VB cannot convert to String), or a
                 ' coordinate that is not numeric. Labels and positions set before that point stay
                 ' as they are.
@@ -456,7 +458,7 @@ Partial Public Class Teams_2013_Form
                 LabelP11.Location = New Point(X10 - 15, Y10 + 22)
 
             Catch ex As Exception
-
+                MessageBox.Show(ex.Message)
             End Try
 
 

@@ -431,6 +431,8 @@ Partial Public Class Teams_2013_Form
                     Markers(n).Appearance.PressedImage = My.Resources.Form_icon0_sel_cap
                 Else
                     Markers(n).Appearance.Image = My.Resources.Form_icon0
+                    Markers(n).Appearance.HoverImage = Nothing
+                    Markers(n).Appearance.PressedImage = Nothing
                 End If
                 If EDIT_MODE = "OF_MODE" Or EDIT_MODE = "OF_KITSERVER_MODE" Then
                     Markers(n).Text = dvOrder(n).Item("N°")
@@ -447,7 +449,7 @@ Partial Public Class Teams_2013_Form
                 End If
             Next
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 #End Region
