@@ -104,4 +104,20 @@ Public Class FifaToPesTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub NationalityFilter_OffersTheFirstNationalityToo()
+        Using form As New PROEVOEditeur2013.FIFAtoPES
+            Dim source As DataTable = CType(Member(form, "DataSet1"), DataSet).Tables(0)
+            For Each n In {"FRANCE", "ENGLAND", "FRANCE"}
+                Dim row As DataRow = source.NewRow()
+                row("LastName") = "Player" & source.Rows.Count : row("Nationality") = n
+                source.Rows.Add(row)
+            Next
+            CType(Member(form, "ComboBox1"), ComboBox).SelectedIndex = 2
+            Assert.Equal({"ENGLAND", "FRANCE"}, CType(Member(form, "ComboSelec"), ComboBox).Items.Cast(Of String)())
+            ' The first nationality is listed at once.
+            Assert.Equal("Player1", CType(Member(form, "ListView1"), ListView).Items.Cast(Of ListViewItem)().Single().Text)
+        End Using
+    End Sub
+
 End Class
