@@ -130,4 +130,46 @@ Public Class OtherFormsTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub FaceRelink_WithNoPlayerSelectedLinksNobody()
+        Using main = StartMain(), editor As New PROEVOEditeur2013.Players_2013_Form
+            Dim players = CType(Member(main, "Table_Players_2013"), DataTable)
+            AddRow(players, "Index", 0, "Nom", "Zidane", "FaceSlot", 1, "HairSlot", 1)
+            SetSetting("Players_Form", editor)
+            Using relink As New PROEVOEditeur2013.FaceRelink
+                relink.Show()
+                Dim list = CType(Member(relink, "ListViewFaces"), ListView)
+                list.Items(3).Selected = True
+                relink.GetType().GetMethod("ListViewFaces_DoubleClick", Flags).Invoke(relink, {list, EventArgs.Empty})
+            End Using
+            Assert.False(CBool(players.Rows(0)("LinkingFace")))
+            Assert.Equal(1, CInt(players.Rows(0)("FaceSlot")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub KitsRelink_LinksTheCLKitsOfTheTeamPickedInTheMap()
+        Using main = StartMain(), t = Answering(DialogResult.OK, Nothing)
+            SetModuleValue("ModuleBase", "Current_Team_Index", 0)
+            Dim teams = CType(Member(main, "Table_Teams_2013"), DataTable)
+            For i As Integer = 0 To CInt(ModuleValue("Parametres_2013", "NB_Teams_DB_2013")) - 1
+                AddRow(teams, "Index", i, "ID", 100 + i, "Teamname1", "Team" & i, "ActivPlHome", 255)
+            Next
+            Dim cl = CType(Member(main, "Table_CL_Kits_2013"), DataTable)
+            AddRow(cl, "Index", 0, "ID", 107, "ActivPlHome", 255)
+
+            Using relink As New PROEVOEditeur2013.KitsRelink
+                relink.Show()
+                CType(Member(relink, "ComboBox1"), ComboBox).SelectedIndex = 1
+                CType(Member(relink, "CheckBox_Use_Kits_Map"), CheckBox).Checked = True
+                CType(Member(relink, "ListViewKits"), ListView).Items(7).Selected = True
+                Dim base = CType(Member(relink, "ListView1"), ListView)
+                base.Items(9).Selected = True
+                relink.ListView1_DoubleClick(base, EventArgs.Empty)
+            End Using
+            Assert.Equal(0, CInt(cl.Rows(0)("ActivPlHome")))
+            Assert.Equal(9, CInt(cl.Rows(0)("PlHomeLoc")))
+        End Using
+    End Sub
+
 End Class
