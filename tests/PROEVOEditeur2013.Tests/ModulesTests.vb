@@ -165,4 +165,23 @@ Public Class ModulesTests
         Assert.Equal(expected, CStr(CallModule("Shared_Helpers", "Capitalize", "jean-PIERRE papin", mode)))
     End Sub
 
+    <Fact>
+    Public Sub Leagues_OptionFileTeams_ShowTheTeamWithTheLowestIdByItsOwnName()
+        Using main = StartMain(), form As New PROEVOEditeur2013.Leagues_2013_Form
+            SetSetting("Language_OF", "English")
+            Dim teams As DataTable = CType(Member(main, "Table_Teams_2013"), DataTable)
+            AddRow(teams, "Index", 0, "ID", 1, "TeamAbrev", "OM", "TeamName1", "Marseille")
+            AddRow(teams, "Index", 1, "ID", 2, "TeamAbrev", "PSG", "TeamName1", "Paris")
+            ' The league lists Paris, then Marseille, whose ID sorts first.
+            Dim blocks(100)() As Byte
+            blocks(0) = New Byte() {2, 0, 1, 0}
+            SetModuleValue("ModuleBase", "Block_Leagues_OF", blocks)
+            Dim leagues As ComboBox = CType(Member(form, "ComboBox_Leagues_OF"), ComboBox)
+            leagues.Items.Add("Ligue 1")
+            leagues.SelectedIndex = 0
+            Dim item As ListViewItem = CType(Member(form, "ListView5"), ListView).Items(1)
+            Assert.Equal({"1", "OM", "Marseille"}, item.SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(x) x.Text))
+        End Using
+    End Sub
+
 End Class
