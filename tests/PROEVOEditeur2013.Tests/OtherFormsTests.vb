@@ -172,4 +172,32 @@ Public Class OtherFormsTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ExpandBoots_MovesTheBlockAfterBlockZeroAndItsOffset()
+        Dim size = CInt(ModuleValue("Parametres_2011", "Data_Boots_Lenght"))
+        ' Two blocks: one boot at offset 32 (offset at 8, length at 12), then 4 bytes (at 20, 24).
+        Dim src(32 + size + 4 - 1) As Byte
+        src(0) = 2
+        Buffer.BlockCopy(BitConverter.GetBytes(32), 0, src, 8, 4)
+        Buffer.BlockCopy(BitConverter.GetBytes(size), 0, src, 12, 4)
+        Buffer.BlockCopy(BitConverter.GetBytes(32 + size), 0, src, 20, 4)
+        Buffer.BlockCopy(BitConverter.GetBytes(4), 0, src, 24, 4)
+        src(32) = 7 : src(32 + size) = 9
+        Dim first(size - 1) As Byte
+        Buffer.BlockCopy(src, 32, first, 0, size)
+        Dim path = IO.Path.GetTempFileName()
+        SetModuleValue("ModuleBase", "src_Boots", src)
+        CType(ModuleValue("Parametres_2012", "boots_OF2012"), Byte()())(0) = first
+        SetModuleValue("Parametres_Generaux", "Path_Boots_Data_DB", path)
+
+        Using expand As New PROEVOEditeur2013.Expand_Boots
+            expand.Expand_Boots_DB(2)
+        End Using
+        Dim saved = New PESLib.Misc.Zlib().DeCompress(File.ReadAllBytes(path))
+        File.Delete(path)
+        Assert.Equal(7, saved(32 + size))
+        Assert.Equal(32 + 2 * size, BitConverter.ToInt32(saved, 20))
+        Assert.Equal(9, saved(32 + 2 * size))
+    End Sub
+
 End Class
