@@ -112,4 +112,38 @@ Public Class PlayersFormTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub PasteWithNoPlayerPicked_AndCsvOfUnknownNationality_LeaveTheRowsAsTheyAre_Players_2013()
+        GetType(PROEVOEditeur2013.Main_2013_Form).Assembly.GetType("PROEVOEditeur2013.Parametres_Generaux").GetField("EDIT_MODE").SetValue(Nothing, "OF_MODE")
+        Using main As New PROEVOEditeur2013.Main_2013_Form
+            main.Show()
+            Dim players = CType(Member(main, "Table_Players_2013"), DataTable)
+            main.Lire_Listes_cfg_OF()
+            AddPlayer(players, 0, "Zidane", 95)
+            AddPlayer(players, 1, "Henry", 88)
+            AddPlayer(players, 2, "Pires", 84)
+            ' The shipped countries run from 0 to 253, so Pires's 300 is in none of them.
+            players.Rows(1)("Nationalite") = 120
+            players.Rows(2)("Nationalite") = 300
+
+            Using form As New PROEVOEditeur2013.Players_2013_Form
+                form.Show()
+                Dim list = CType(Member(form, "ToolStripListPlayer"), ToolStripComboBox)
+                Using Answering(DialogResult.OK, Nothing, IO.Path.Combine(TempFolder(), "players.csv"))
+                    ' Pires copied, then pasted with no player picked: no row takes his data.
+                    list.SelectedIndex = 2
+                    CType(Member(form, "CopyPlayerToolStripMenuItem"), ToolStripMenuItem).PerformClick()
+                    list.SelectedIndex = -1
+                    CType(Member(form, "PastePlayerToolStripMenuItem"), ToolStripMenuItem).PerformClick()
+                    Assert.Equal({"Zidane", "Henry", "Pires"}, {0, 1, 2}.Select(Function(i) CStr(players.Rows(i)("Nom"))))
+
+                    ' An export as CSV and an import of it keep every nationality, Pires's unknown one too.
+                    CType(Member(form, "ExportAllPlayersInCsvToolStripMenuItem"), ToolStripMenuItem).PerformClick()
+                    CType(Member(form, "ImportAllPlayersFromcsvFileAutomaticallyReplaceAllItemscolumnsFromcsvFileToolStripMenuItem1"), ToolStripMenuItem).PerformClick()
+                End Using
+                Assert.Equal({1, 120, 300}, {0, 1, 2}.Select(Function(i) CInt(players.Rows(i)("Nationalite"))))
+            End Using
+        End Using
+    End Sub
+
 End Class
