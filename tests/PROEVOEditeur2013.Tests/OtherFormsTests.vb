@@ -200,4 +200,27 @@ Public Class OtherFormsTests
         Assert.Equal(9, saved(32 + 2 * size))
     End Sub
 
+    <Fact>
+    Public Sub AddPlayersManager_ShowsEachBlockEntryWithItsOwnName()
+        Dim forms As Object = Program.GetType("PROEVOEditeur2013.My.MyProject").GetProperty("Forms", Flags).GetValue(Nothing)
+        Using main = CType(Member(forms, "Main_2013_Form"), Form)
+            SetSetting("Main_Form", main)
+            AddRow(CType(Member(main, "Table_Players_2013"), DataTable), "Index", 0, "PlayerID", 10UI, "Nom", "Zidane")
+
+            ' One block (offset 32, 12 bytes) of ID 10, ID 99 that no player has, and the empty
+            ' entry FFFFFFFF.
+            Dim locked(43) As Byte
+            For Each v In {({0, 1}), ({8, 32}), ({12, 12}), ({32, 10}), ({36, 99}), ({40, -1})}
+                BitConverter.GetBytes(v(1)).CopyTo(locked, v(0))
+            Next
+            SetModuleValue("Parametres_2013", "Extra_DLC_Locked_Players_DB_dt0f_Unz", locked)
+
+            Using manager As New PROEVOEditeur2013.Add_Players_Manager_2013
+                manager.Show()
+                Dim shown = CType(Member(manager, "ListView5"), ListView).Items.Cast(Of ListViewItem).Select(Function(i) i.Text & " " & i.SubItems(1).Text)
+                Assert.Equal({"10 Zidane", "99 ", "-1 ------------"}, shown)
+            End Using
+        End Using
+    End Sub
+
 End Class
