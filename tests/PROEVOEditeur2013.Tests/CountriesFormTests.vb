@@ -39,4 +39,25 @@ Public Class CountriesFormTests
         Directory.Delete(path, True)
     End Sub
 
+    <Fact>
+    Public Sub GameFolder_CountriesSearchOnPartOfAnIdShowsThatCountry()
+        Dim path As String = DatabaseModeTests.Game_Folder()
+        Using main As New PROEVOEditeur2013.Main_2013_Form, t = Answering(DialogResult.OK, Nothing)
+            main.Show()
+            main.Charger_DB_Base_Game(path)
+            Dim form = Countries(main)
+            Dim mode = CType(Member(form, "ToolStripComboBox_Search_Mode"), ToolStripComboBox)
+            ' Search by ID (mode 1), in contains mode (second entry), for "2": Italy.
+            mode.SelectedIndex = 1
+            CType(Member(form, "ToolStripComboBox1"), ToolStripComboBox).SelectedIndex = 1
+            CType(Member(form, "ToolStripTextRecherche"), ToolStripTextBox).Text = "2"
+            form.GetType().GetMethod("ToolStripTextRecherche_KeyUp", Flags).Invoke(form, {form, New KeyEventArgs(Keys.Enter)})
+            Assert.Equal(1, CType(Member(form, "ToolStripList_Countries"), ToolStripComboBox).SelectedIndex)
+            ' Back on search by name, the match buttons can be used again.
+            mode.SelectedIndex = 0
+            Assert.True(CType(Member(form, "ToolStripButtonSearchExact"), ToolStripButton).Enabled)
+        End Using
+        Directory.Delete(path, True)
+    End Sub
+
 End Class
