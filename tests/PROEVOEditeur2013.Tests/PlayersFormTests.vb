@@ -146,4 +146,42 @@ Public Class PlayersFormTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub AnIDThatIsNoNumber_AndAnImportWithNoPlayerPicked_LeaveThePlayersAsTheyWere()
+        ' A .player13 file of Platini; the loaded records are zeros.
+        Dim data As FieldInfo = Program.GetType("PROEVOEditeur2013.Parametres_2013", True).GetField("Players_Data_OF2013", Flags)
+        Dim saved As Object = data.GetValue(Nothing)
+        Dim record As New PES2013Lib.Player13 With {.playerData = New Byte(&HE4 - 1) {}}
+        record.PlayerName = "Platini"
+        Dim file As String = IO.Path.Combine(TempFolder(), "Platini.player13")
+        IO.File.WriteAllBytes(file, record.playerData)
+        SetSetting("EDIT_MODE", "OF_MODE")
+        Try
+            data.SetValue(Nothing, New Byte(3 * &HE4 - 1) {})
+            Using main As New PROEVOEditeur2013.Main_2013_Form
+                main.Show()
+                Dim players = CType(Member(main, "Table_Players_2013"), DataTable)
+                main.Lire_Listes_cfg_OF()
+                AddPlayer(players, 0, "Zidane", 95)
+                AddPlayer(players, 1, "Henry", 88)
+                Using form As New PROEVOEditeur2013.Players_2013_Form
+                    form.Show()
+                    ' Enter on an ID that is no number keeps Zidane's ID.
+                    CType(Member(form, "TextBoxID"), TextBox).Text = "abc"
+                    form.GetType().GetMethod("TextBoxID_KeyUp", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(form, {Nothing, New KeyEventArgs(Keys.Enter)})
+                    Assert.Equal(100, players.Rows(0)("PlayerID"))
+
+                    ' An import with no player picked imports into no one.
+                    CType(Member(form, "ToolStripListPlayer"), ToolStripComboBox).SelectedIndex = -1
+                    Using Answering(DialogResult.OK, Nothing, file)
+                        CType(Member(form, "ImportPlayerFromplayer13FileToolStripMenuItem"), ToolStripMenuItem).PerformClick()
+                    End Using
+                    Assert.Equal({"Zidane", "Henry"}, players.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("Nom"))))
+                End Using
+            End Using
+        Finally
+            data.SetValue(Nothing, saved)
+        End Try
+    End Sub
+
 End Class
