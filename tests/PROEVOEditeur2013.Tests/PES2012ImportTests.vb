@@ -82,4 +82,40 @@ Public Class PES2012ImportTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub Charger_OF2_2012_ASecondFile_LinksThePlayerFromItsOwnRoster()
+        Dim dir As String = TempFolder()
+        Try
+            Dim ids As String = IO.Path.Combine(dir, "teams.cfg")
+            IO.File.WriteAllLines(ids, {"Index;ID;Name;Real_Name", "0;113;OM;Olympique de Marseille"})
+            Dim nations As String = IO.Path.Combine(dir, "nations.cfg")
+            IO.File.WriteAllLines(nations, Enumerable.Range(0, Int("NB_Nationalities_DB_2012")).Select(Function(i) i & New String(";"c, 22)))
+            SetModuleValue("Parametres_2012", "Path_ID_Teams_2012_cfg", ids)
+            SetModuleValue("Parametres_2012", "Path_Nationalities_2012_cfg", nations)
+            Dim form = StartMain()
+            SetSetting("MyLog", New Global.PROEVOEditeur2013.cLog(False, dir))
+            ' Two files with player 1048577 in team 113, whose roster sits in slot 5 of the first and
+            ' slot 6 of the second; his number is the slot.
+            For Each slot As Integer In {5, 6}
+                Dim plain(Int("OF_Lenght_2012") - 1) As Byte
+                Buffer.BlockCopy(BitConverter.GetBytes(1048577), 0, plain, Int("Offset_OF_Players_2012") + 3 * Int("Data_Players_Lenght_2012"), 4)
+                Buffer.BlockCopy(BitConverter.GetBytes(CUShort(113)), 0, plain, Int("Offset_OF_TeamsNames_2012") + 2 * Int("Data_TeamNames_Lenght_2012") + 1456, 2)
+                Dim roster As Integer = Int("Offset_OF_Rosters_Numbers_2012") + slot * Int("Data_Rosters_Numbers_Lenght_2012")
+                Buffer.BlockCopy(BitConverter.GetBytes(CUShort(113)), 0, plain, roster, 2)
+                Buffer.BlockCopy(BitConverter.GetBytes(1048577), 0, plain, roster + 4, 4)
+                plain(roster + 4 + 128) = CByte(slot)
+                Global.PES2013Lib.Load_Option_File._encrypt(plain, plain.Length)
+                Dim path As String = IO.Path.Combine(dir, slot & ".bin")
+                IO.File.WriteAllBytes(path, plain)
+                Program.GetType("PROEVOEditeur2013.PES2012_OF2").GetMethod("Charger_OF2_2012").Invoke(Nothing, {path})
+            Next
+
+            Dim player As DataRow = Table(form, "Table_Players_2012_OF2").Rows(3)
+            Assert.Equal(2, CInt(player("SelNat")))
+            Assert.Equal("6", player("NumeroSelNat").ToString())
+        Finally
+            IO.Directory.Delete(dir, True)
+        End Try
+    End Sub
+
 End Class
