@@ -69,7 +69,7 @@ Public Class ModulesTests
     End Sub
 
     <Fact>
-    Public Sub Checksum_ReadsTheFileVersionAndSavesTheChosenOne()
+    Public Sub Checksum_ReadsTheFileVersionAndSavesTheChosenOne_AlsoTwice()
         Dim plain(1023) As Byte
         For i As Integer = 0 To plain.Length - 1
             plain(i) = CByte(i Mod 253)
@@ -86,7 +86,9 @@ Public Class ModulesTests
             End Using
             Assert.Equal("1.00", CStr(Member(form, "TextBox2").Text))
             Member(form, "ComboBox1").SelectedItem = "3.00"
+            ' A second save writes the same file: the loaded data is encrypted once each time.
             Using Answering(DialogResult.No, Nothing, "")
+                Member(form, "Button_Save").PerformClick()
                 Member(form, "Button_Save").PerformClick()
             End Using
         End Using
