@@ -105,15 +105,15 @@ Public Class DatabaseModeTests
     End Function
 
     ' An archive: the entry count at 4, then from 8 one 8-byte entry (offset, size) per slot. Each
-    ' packed file is followed by room to grow.
-    Private Shared Sub Write_Archive(ByVal path As String, ByVal count As Integer, ByVal files As Dictionary(Of Integer, Byte()))
+    ' packed file is followed by room bytes to grow.
+    Private Shared Sub Write_Archive(ByVal path As String, ByVal count As Integer, ByVal files As Dictionary(Of Integer, Byte()), Optional ByVal room As Integer = 256)
         Dim data As New List(Of Byte)(New Byte(8 + count * 8 - 1) {})
         data(4) = CByte(count)
         For i As Integer = 0 To count - 1
             Dim file As Byte() = If(Not files.ContainsKey(i), New Byte() {}, If(i = P("Flags_DB_2013"), files(i), New PESLib.Misc.Zlib().Compress(files(i))))
             Put(data, 8 + i * 8, data.Count, file.Length)
             data.AddRange(file)
-            If file.Length > 0 Then data.AddRange(New Byte(255) {})
+            If file.Length > 0 Then data.AddRange(New Byte(room - 1) {})
         Next
         File.WriteAllBytes(path, data.ToArray())
     End Sub
@@ -144,12 +144,12 @@ Public Class DatabaseModeTests
     End Sub
 
     ' A game folder whose img\ holds the database archives.
-    Friend Shared Function Game_Folder() As String
+    Friend Shared Function Game_Folder(Optional ByVal room As Integer = 256) As String
         Dim path As String = Folder()
         Dim files = Database()
         Dim dt03 As New Dictionary(Of Integer, Byte()) From {{P("Chants_DB_2013"), files(P("Chants_DB_2013"))}, {P("Callnames_DB_ENG_2013"), files(P("Callnames_DB_ENG_2013"))}}
-        Write_Archive(path & "img/dt04.img", P("Flags_DB_2013") + 2, files)
-        Write_Archive(path & "img/dt03.img", P("Chants_DB_2013") + 2, dt03)
+        Write_Archive(path & "img/dt04.img", P("Flags_DB_2013") + 2, files, room)
+        Write_Archive(path & "img/dt03.img", P("Chants_DB_2013") + 2, dt03, room)
         For Each name As String In {"dt05_f", "dt06", "dt07", "dt0b", "dt0c"}
             Write_Archive(path & "img/" & name & ".img", 1, New Dictionary(Of Integer, Byte()))
         Next
@@ -275,6 +275,24 @@ Public Class DatabaseModeTests
             Click(main, item)
             Assert.Equal(before, status.Text)
         End Using
+    End Sub
+
+    ' Files packed with no room between them: each fits its place exactly, so the save takes them.
+    <Fact>
+    Public Sub GameFolder_PackedTight_IsSavedWithTheEdit()
+        Dim path As String = Game_Folder(0)
+        SetSetting("Path_PES", path)
+        Dim texts As New List(Of String)
+        Using main As New PROEVOEditeur2013.Main_2013_Form, t = Answering(DialogResult.OK, texts)
+            main.Show()
+            Click(main, "OpenWithPresetFolderToolStripMenuItem1")
+            Table(main, "Table_Chants_2013").Rows(0)("Slot_0") = 240
+            Click(main, "SaveDatabaseToolStripMenuItem")
+            Click(main, "OpenWithPresetFolderToolStripMenuItem1")
+            Assert_Loaded(main, "Zidane", "Lyon", "France", "Predator", 240)
+        End Using
+        Assert.DoesNotContain("File too long !", texts)
+        Directory.Delete(path, True)
     End Sub
 
 End Class
