@@ -58,4 +58,32 @@ Public Class OptionsTests
         Assert.Equal("3", Setting("Export_Encoding"))
     End Sub
 
+    ' A backup of the boots map alone, then restored over the map as it was edited since.
+    <Fact>
+    Public Sub BackupOfAMapFile_IsMadeAndRestored()
+        Dim map As String = folder & "kitserver/GDB/Boots/map.txt"
+        Directory.CreateDirectory(Path.GetDirectoryName(map))
+        File.WriteAllText(map, "1,Predator")
+        SetSetting("MyLog", New PROEVOEditeur2013.cLog(False))
+        Using options As New PROEVOEditeur2013.Options, t = Answering(DialogResult.OK, Nothing)
+            ' Shown first, as its Load clears the profile's paths; on the Backups tab.
+            options.Show()
+            CType(Member(options, "TabControl1"), TabControl).SelectedTab = CType(Member(options, "TabPage3"), TabPage)
+            SetSetting("Path_PES", folder)
+            SetSetting("Path_Kitserver", folder & "kitserver" & Path.DirectorySeparatorChar)
+            SetSetting("Profil_Name", "Derby")
+            Dim click = Sub(handler As String) options.GetType().GetMethod(handler, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(options, {Nothing, EventArgs.Empty})
+            CType(Member(options, "ComboBoxProfilesBackup"), ComboBox).Items.Add("Derby")
+            CType(Member(options, "ComboBoxProfilesBackup"), ComboBox).SelectedItem = "Derby"
+            CType(Member(options, "CheckBoxMapBoots"), CheckBox).Checked = True
+            click("BtnCreateBackup_Click")
+            File.WriteAllText(map, "")
+            CType(Member(options, "ListViewBackup"), ListView).Items(0).Selected = True
+            click("ListviewBackup_Click")
+            CType(Member(options, "ListViewBackupContent"), ListView).Items.Cast(Of ListViewItem)().First(Function(r) r.Text = "map.txt").Checked = True
+            click("BtnRestoreBackup_Click")
+        End Using
+        Assert.Equal("1,Predator", File.ReadAllText(map))
+    End Sub
+
 End Class
