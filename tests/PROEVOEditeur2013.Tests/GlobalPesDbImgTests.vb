@@ -116,4 +116,66 @@ Public Class GlobalPesDbImgTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub GlobalEditing_ByTeam_AClubPastThe2012Clubs_ListsItsPlayers()
+        Using main As New PROEVOEditeur2013.Main_2013_Form
+            main.Show()
+            ' Team index 270 is a club in PES 2013 (88 to 285), past the clubs of PES 2012 (88 to 267).
+            AddRow(Member(main, "Table_Teams_2013"), "Index", 0, "ID", 500, "TeamName1", "Club", "Order_Base", 0)
+            AddRow(Member(main, "Table_ID_Teams_2013"), "ID", 500, "Index", 270)
+            Dim players = CType(Member(main, "Table_Players_2013"), DataTable)
+            AddRow(players, "Index", 0, "Nom", "Clubman", "Age", 25, "Team", 0, "Other", 5)
+            AddRow(players, "Index", 1, "Nom", "Outsider", "Age", 25, "Team", 5, "Other", 0)
+            Using form As New PROEVOEditeur2013.Global_Editing_2013_Form
+                form.Show()
+                CType(Member(form, "ToolStripComboBox_Teams_Filter"), ToolStripComboBox).SelectedIndex = 1
+                Assert.Equal({"Clubman"}, CType(Member(form, "tableStats"), DataView).Cast(Of DataRowView).Select(Function(r) CStr(r("Nom"))).ToArray())
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub PesDatabase_Merge_ANationalityMissingFromTheList_KeepsTheRowsNationality()
+        Dim dbDir As String = Path.Combine(Application.StartupPath, "Ressources", "DB")
+        Dim master As String = Path.Combine(TempFolder(), "Konami_Players_DB.csv")
+        File.WriteAllLines(master, {File.ReadAllLines(Path.Combine(dbDir, "Konami_Players_DB.csv"))(0), "0;100;Old name;;Brazil;0;0;0;;False;0;" & String.Concat(Enumerable.Repeat(";False", 27))})
+        SetSetting("Path_Konami_Players_DB", master)
+        Using main As New PROEVOEditeur2013.Main_2013_Form, t = Answering(DialogResult.No, Nothing)
+            main.Show()
+            AddRow(Member(main, "Table_Players_2013"), "PlayerID", 100, "Nom", "Ronaldo", "Nationalite", 4096 + 99, "Age", 27)
+            Using form As New PROEVOEditeur2013.PES_DB_2013_Form
+                form.Show()
+                CType(Member(form, "ImportToolStripMenuItem"), ToolStripMenuItem).PerformClick()
+                CType(Member(form, "Button_Update_DB"), Button).PerformClick()
+                Dim db = CType(Member(main, "Table_PES_Database_2013"), DataTable)
+                Assert.Equal({"Ronaldo", "Brazil", "27"}, {"Name", "Nationality", "Age"}.Select(Function(c) db.Rows(0)(c).ToString()).ToArray())
+            End Using
+        End Using
+        File.Delete(Path.Combine(dbDir, "Konami_Players_DB_2013_2.00.csv"))
+    End Sub
+
+    <Fact>
+    Public Sub ImgExplorer_AnArchiveWithASlotOfFiveBytes_ListsEverySlot()
+        Dim plain As Byte() = Text.Encoding.ASCII.GetBytes("unknown slot")
+        Dim img As New MemoryStream()
+        Dim w As New BinaryWriter(img)
+        w.Write(Text.Encoding.ASCII.GetBytes("AFS")) : w.Write(CByte(0)) : w.Write(2)
+        w.Write(&H20) : w.Write(5) : w.Write(&H40) : w.Write(plain.Length)
+        img.SetLength(&H40) : img.Position = &H40 : w.Write(plain)
+        Dim file As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".img")
+        IO.File.WriteAllBytes(file, img.ToArray())
+        Directory.CreateDirectory(Path.Combine(Application.StartupPath, "tmp", "tmp2"))
+        Try
+            Using main As New PROEVOEditeur2013.Main_2013_Form, t = Answering(DialogResult.No, Nothing, file)
+                main.Show()
+                CType(Member(main, "ToolStripButton_IMG_Explorer"), ToolStripButton).PerformClick()
+                Dim form = main.MdiChildren.OfType(Of PROEVOEditeur2013.IMG_Explorer_2013_Form).Single()
+                CType(Member(form, "ToolStripButton_Open"), ToolStripButton).PerformClick()
+                Assert.Equal({"unnamed_0.bin", "unnamed_1.unk"}, CType(Member(form, "ListViewIMG"), ListView).Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToArray())
+            End Using
+        Finally
+            IO.File.Delete(file)
+        End Try
+    End Sub
+
 End Class
