@@ -233,15 +233,12 @@ Partial Public Class Boots_2013_Form
         ImageSubOffset = BitConverter.ToUInt32(Boots_bin_Unz, 8)
         ImageSubSize = BitConverter.ToUInt32(Boots_bin_Unz, 12)
 
-        ' With a zero size the upper bound is 0, so the buffer is one byte long; the logo is
-        ' cleared and nothing is decoded.
+        ' A zero size means the entry holds no image: the logo is cleared and nothing is decoded.
         If ImageSubSize = 0 Then
-            ReDim Boots_Subfile(ImageSubSize)
             PictureBox_Boots_Brand.Image = Nothing
             Exit Sub
-        Else
-            ReDim Boots_Subfile(ImageSubSize - 1L)
         End If
+        ReDim Boots_Subfile(ImageSubSize - 1L)
         Buffer.BlockCopy(Boots_bin_Unz, ImageSubOffset, Boots_Subfile, 0, ImageSubSize)
 
         PictureBox_Boots_Brand.Image = Image.FromStream(Decode_Image(Boots_Subfile))
@@ -371,12 +368,10 @@ Partial Public Class Boots_2013_Form
         ImageSubSize = BitConverter.ToUInt32(Boots_bin_Unz, 12)
 
         If ImageSubSize = 0 Then
-            ReDim Boots_Subfile(ImageSubSize)
             PictureBox_Boots_3D_Preview.BackgroundImage = Nothing
             Exit Sub
-        Else
-            ReDim Boots_Subfile(ImageSubSize - 1L)
         End If
+        ReDim Boots_Subfile(ImageSubSize - 1L)
         Buffer.BlockCopy(Boots_bin_Unz, ImageSubOffset, Boots_Subfile, 0, ImageSubSize)
 
         PictureBox_Boots_3D_Preview.BackgroundImage = Image.FromStream(Decode_Image(Boots_Subfile))

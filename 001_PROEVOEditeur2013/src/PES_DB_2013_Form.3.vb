@@ -58,18 +58,10 @@ Partial Public Class PES_DB_2013_Form
                             ' -1 when it is, and the row then keeps its current nationality.
                             IndexNat1 = DV_Nat.Find(Main_Form.Table_Players_2013.Rows(j)("Nationalite") - 4096)
                             ' The English nationality name is stored, not the numeric code.
-                            If IndexNat1 >= 0 Then
-                                Nat = DV_Nat(IndexNat1)("Name_English")
-                            Else
-                                Nat = Nothing
-                            End If
+                            If IndexNat1 >= 0 Then Nat = DV_Nat(IndexNat1)("Name_English") Else Nat = Nothing
                         Else
                             IndexNat2 = DV_Nat.Find(Main_Form.Table_Players_2013.Rows(j)("Nationalite"))
-                            If IndexNat2 >= 0 Then
-                                Nat = DV_Nat(IndexNat2)("Name_English")
-                            Else
-                                Nat = Nothing
-                            End If
+                            If IndexNat2 >= 0 Then Nat = DV_Nat(IndexNat2)("Name_English") Else Nat = Nothing
                         End If
 
                         ' Nat is Nothing only when the code is missing from the table.
@@ -145,18 +137,10 @@ Partial Public Class PES_DB_2013_Form
                         ' The same 4096 offset rule as for IDs below 65535.
                         If Main_Form.Table_Players_2013.Rows(j)("Nationalite") > 4096 Then
                             IndexNat1 = DV_Nat.Find(Main_Form.Table_Players_2013.Rows(j)("Nationalite") - 4096)
-                            If IndexNat1 >= 0 Then
-                                Nat = DV_Nat(IndexNat1)("Name_English")
-                            Else
-                                Nat = Nothing
-                            End If
+                            If IndexNat1 >= 0 Then Nat = DV_Nat(IndexNat1)("Name_English") Else Nat = Nothing
                         Else
                             IndexNat2 = DV_Nat.Find(Main_Form.Table_Players_2013.Rows(j)("Nationalite"))
-                            If IndexNat2 >= 0 Then
-                                Nat = DV_Nat(IndexNat2)("Name_English")
-                            Else
-                                Nat = Nothing
-                            End If
+                            If IndexNat2 >= 0 Then Nat = DV_Nat(IndexNat2)("Name_English") Else Nat = Nothing
                         End If
 
                         If Nat IsNot Nothing Then Main_Form.Table_PES_Database_2013.Rows(i)("Nationality") = Nat
