@@ -32,12 +32,7 @@ Public Class Team09LM
             For i As Integer = &H46 To &H62
                 teamDataLM(i) = 0
             Next
-            Dim nameBytes As Byte() = Encoding.UTF8.GetBytes(value)
-            Dim n As Integer = Math.Min(nameBytes.Length, 29)
-            While n > 0 AndAlso n < nameBytes.Length AndAlso (nameBytes(n) And &HC0) = &H80
-                n -= 1
-            End While
-            Buffer.BlockCopy(nameBytes, 0, teamDataLM, &H46, n)
+            PES2009Lib.Team09.Write_UTF8(value, teamDataLM, &H46, 29)
         End Set
     End Property
 
@@ -52,12 +47,7 @@ Public Class Team09LM
             For i As Integer = &H8C To &H8E
                 teamDataLM(i) = 0
             Next
-            Dim abrevBytes As Byte() = Encoding.UTF8.GetBytes(value)
-            Dim n As Integer = Math.Min(abrevBytes.Length, 3)
-            While n > 0 AndAlso n < abrevBytes.Length AndAlso (abrevBytes(n) And &HC0) = &H80
-                n -= 1
-            End While
-            Buffer.BlockCopy(abrevBytes, 0, teamDataLM, &H8C, n)
+            PES2009Lib.Team09.Write_UTF8(value, teamDataLM, &H8C, 3)
         End Set
     End Property
 

@@ -21,12 +21,7 @@ Public Class Team09
             For i As Integer = 70 To 98
                 teamData(i) = 0
             Next
-            Dim nameBytes As Byte() = Encoding.UTF8.GetBytes(value)
-            Dim n As Integer = Math.Min(nameBytes.Length, 29)
-            While n > 0 AndAlso n < nameBytes.Length AndAlso (nameBytes(n) And &HC0) = &H80
-                n -= 1
-            End While
-            Buffer.BlockCopy(nameBytes, 0, Me.teamData, 70, n)
+            Write_UTF8(value, Me.teamData, 70, 29)
         End Set
     End Property
     Public Property TeamAbrev As String
@@ -38,12 +33,7 @@ Public Class Team09
             For i As Integer = 140 To 142
                 teamData(i) = 0
             Next
-            Dim abrevBytes As Byte() = Encoding.UTF8.GetBytes(value)
-            Dim n As Integer = Math.Min(abrevBytes.Length, 3)
-            While n > 0 AndAlso n < abrevBytes.Length AndAlso (abrevBytes(n) And &HC0) = &H80
-                n -= 1
-            End While
-            Buffer.BlockCopy(abrevBytes, 0, Me.teamData, 140, n)
+            Write_UTF8(value, Me.teamData, 140, 3)
         End Set
     End Property
     Public Property Stadium As Integer
@@ -154,4 +144,15 @@ Public Class Team09
             Me.teamData(147) = CByte(value)
         End Set
     End Property
+
+    ''' <summary>Writes value as UTF-8 at offset, cut to size bytes without splitting a character.</summary>
+    Public Shared Sub Write_UTF8(ByVal value As String, ByVal data As Byte(), ByVal offset As Integer, ByVal size As Integer)
+        Dim bytes As Byte() = Encoding.UTF8.GetBytes(value)
+        Dim n As Integer = Math.Min(bytes.Length, size)
+        While n > 0 AndAlso n < bytes.Length AndAlso (bytes(n) And &HC0) = &H80
+            n -= 1
+        End While
+        Buffer.BlockCopy(bytes, 0, data, offset, n)
+    End Sub
+
 End Class
