@@ -15,6 +15,20 @@ Public Class PES2012ImportTests
         Return CType(Member(form, name), DataTable)
     End Function
 
+    ' The main form, with the 2012 ID list (team 113 first, among the national teams) and
+    ' nationality list in dir, and a log there.
+    Private Shared Function Start(ByVal dir As String) As PROEVOEditeur2013.Main_2013_Form
+        Dim ids As String = IO.Path.Combine(dir, "teams.cfg")
+        IO.File.WriteAllLines(ids, {"Index;ID;Name;Real_Name", "0;113;OM;Olympique de Marseille"})
+        Dim nations As String = IO.Path.Combine(dir, "nations.cfg")
+        IO.File.WriteAllLines(nations, Enumerable.Range(0, Int("NB_Nationalities_DB_2012")).Select(Function(i) i & New String(";"c, 22)))
+        SetModuleValue("Parametres_2012", "Path_ID_Teams_2012_cfg", ids)
+        SetModuleValue("Parametres_2012", "Path_Nationalities_2012_cfg", nations)
+        Dim form = StartMain()
+        SetSetting("MyLog", New Global.PROEVOEditeur2013.cLog(False, dir))
+        Return form
+    End Function
+
     <Fact>
     Public Sub Charger_OF2_2012_FillsPlayersAndTeamsAndLinksTheRoster()
         Dim plain(Int("OF_Lenght_2012") - 1) As Byte
@@ -45,17 +59,7 @@ Public Class PES2012ImportTests
         Try
             Dim path As String = IO.Path.Combine(dir, "EDIT.bin")
             IO.File.WriteAllBytes(path, plain)
-            ' The ID list puts team 113 first, among the national teams.
-            Dim ids As String = IO.Path.Combine(dir, "teams.cfg")
-            IO.File.WriteAllLines(ids, {"Index;ID;Name;Real_Name", "0;113;OM;Olympique de Marseille"})
-            Dim nations As String = IO.Path.Combine(dir, "nations.cfg")
-            IO.File.WriteAllLines(nations, Enumerable.Range(0, Int("NB_Nationalities_DB_2012")).Select(Function(i) i & New String(";"c, 22)))
-            SetModuleValue("Parametres_2012", "Path_ID_Teams_2012_cfg", ids)
-            SetModuleValue("Parametres_2012", "Path_Nationalities_2012_cfg", nations)
-            Dim form = StartMain()
-            SetSetting("MyLog", New Global.PROEVOEditeur2013.cLog(False, dir))
-            ' Charger_OF2_2012 reads the DLC version from src, the option file being edited.
-            SetModuleValue("ModuleBase", "src", New Byte(800) {})
+            Dim form = Start(dir)
 
             Program.GetType("PROEVOEditeur2013.PES2012_OF2").GetMethod("Charger_OF2_2012").Invoke(Nothing, {path})
 
@@ -86,14 +90,7 @@ Public Class PES2012ImportTests
     Public Sub Charger_OF2_2012_ASecondFile_LinksThePlayerFromItsOwnRoster()
         Dim dir As String = TempFolder()
         Try
-            Dim ids As String = IO.Path.Combine(dir, "teams.cfg")
-            IO.File.WriteAllLines(ids, {"Index;ID;Name;Real_Name", "0;113;OM;Olympique de Marseille"})
-            Dim nations As String = IO.Path.Combine(dir, "nations.cfg")
-            IO.File.WriteAllLines(nations, Enumerable.Range(0, Int("NB_Nationalities_DB_2012")).Select(Function(i) i & New String(";"c, 22)))
-            SetModuleValue("Parametres_2012", "Path_ID_Teams_2012_cfg", ids)
-            SetModuleValue("Parametres_2012", "Path_Nationalities_2012_cfg", nations)
-            Dim form = StartMain()
-            SetSetting("MyLog", New Global.PROEVOEditeur2013.cLog(False, dir))
+            Dim form = Start(dir)
             ' Two files with player 1048577 in team 113, whose roster sits in slot 5 of the first and
             ' slot 6 of the second; his number is the slot.
             For Each slot As Integer In {5, 6}

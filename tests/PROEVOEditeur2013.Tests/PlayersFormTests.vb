@@ -114,7 +114,7 @@ Public Class PlayersFormTests
 
     <Fact>
     Public Sub PasteWithNoPlayerPicked_AndCsvOfUnknownNationality_LeaveTheRowsAsTheyAre_Players_2013()
-        GetType(PROEVOEditeur2013.Main_2013_Form).Assembly.GetType("PROEVOEditeur2013.Parametres_Generaux").GetField("EDIT_MODE").SetValue(Nothing, "OF_MODE")
+        SetSetting("EDIT_MODE", "OF_MODE")
         Using main As New PROEVOEditeur2013.Main_2013_Form
             main.Show()
             Dim players = CType(Member(main, "Table_Players_2013"), DataTable)
