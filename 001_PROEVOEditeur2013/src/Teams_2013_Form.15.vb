@@ -2,6 +2,9 @@ Imports PES2013Lib.Classe_PES_2013
 Partial Public Class Teams_2013_Form
     Inherits Form
 
+    Private Shared ReadOnly PoliceListeGras As New Font("Verdana", 9, FontStyle.Bold)
+    Private Shared ReadOnly PoliceListeNormale As New Font("Verdana", 9, FontStyle.Regular)
+
     ''' <summary>
     ''' Fills ListViewForm with the team's 32 squad slots: flag, position, name and shirt number.
     ''' Slots 0 to 31 of TableFormationTmp_2013 and entries 0 to 10 of TableauForm are always read,
@@ -173,10 +176,10 @@ Partial Public Class Teams_2013_Form
                         'Ajout de la position du joueur à la position du poste - Player's position'
                         If Line >= 0 And Line < 11 Then
                             'Remplaçants
-                            LviJ.SubItems.Add(Position, CouleurFond, Color.Black, New Font("Verdana", 9, FontStyle.Bold))
+                            LviJ.SubItems.Add(Position, CouleurFond, Color.Black, PoliceListeGras)
                         Else
                             'Joueur normal
-                            LviJ.SubItems.Add(Main_Form.Table_Players_2013.Rows(Id_Dans_TableTmp)("PositionEnregistree"), CouleurFont, Color.Gray, New Font("Verdana", 9, FontStyle.Bold))
+                            LviJ.SubItems.Add(Main_Form.Table_Players_2013.Rows(Id_Dans_TableTmp)("PositionEnregistree"), CouleurFont, Color.Gray, PoliceListeGras)
                         End If
 
                         'Ajout du nom et du numéro du joueur
@@ -185,18 +188,18 @@ Partial Public Class Teams_2013_Form
                             ' Else render the same way.
                             Case 0 To 10
                                 'Remplaçants
-                                LviJ.SubItems.Add(Main_Form.Table_Players_2013.Rows(Id_Dans_TableTmp)("Nom"), Color.Black, Color.Empty, New Font("Verdana", 9, FontStyle.Bold))
+                                LviJ.SubItems.Add(Main_Form.Table_Players_2013.Rows(Id_Dans_TableTmp)("Nom"), Color.Black, Color.Empty, PoliceListeGras)
                                 ' The shirt number belongs to the slot: it is read from the
                                 ' formation row, not from Table_Players_2013.
-                                LviJ.SubItems.Add(Main_Form.TableFormationTmp_2013.Rows(Line)("N°"), Color.Black, Color.Empty, New Font("Verdana", 9, FontStyle.Bold))
+                                LviJ.SubItems.Add(Main_Form.TableFormationTmp_2013.Rows(Line)("N°"), Color.Black, Color.Empty, PoliceListeGras)
                             Case 11 To 23
                                 'Joueurs normaux
-                                LviJ.SubItems.Add(Main_Form.Table_Players_2013.Rows(Id_Dans_TableTmp)("Nom"), Color.Black, Color.Empty, New Font("Verdana", 9, FontStyle.Regular))
-                                LviJ.SubItems.Add(Main_Form.TableFormationTmp_2013.Rows(Line)("N°"), Color.Black, Color.Empty, New Font("Verdana", 9, FontStyle.Regular))
+                                LviJ.SubItems.Add(Main_Form.Table_Players_2013.Rows(Id_Dans_TableTmp)("Nom"), Color.Black, Color.Empty, PoliceListeNormale)
+                                LviJ.SubItems.Add(Main_Form.TableFormationTmp_2013.Rows(Line)("N°"), Color.Black, Color.Empty, PoliceListeNormale)
 
                             Case Else
-                                LviJ.SubItems.Add(Main_Form.Table_Players_2013.Rows(Id_Dans_TableTmp)("Nom"), Color.Black, Color.Empty, New Font("Verdana", 9, FontStyle.Regular))
-                                LviJ.SubItems.Add(Main_Form.TableFormationTmp_2013.Rows(Line)("N°"), Color.Black, Color.Empty, New Font("Verdana", 9, FontStyle.Regular))
+                                LviJ.SubItems.Add(Main_Form.Table_Players_2013.Rows(Id_Dans_TableTmp)("Nom"), Color.Black, Color.Empty, PoliceListeNormale)
+                                LviJ.SubItems.Add(Main_Form.TableFormationTmp_2013.Rows(Line)("N°"), Color.Black, Color.Empty, PoliceListeNormale)
                         End Select
                     Else
                         LviJ.SubItems.Add("")
@@ -343,10 +346,10 @@ Partial Public Class Teams_2013_Form
                         'Ajout de la position du joueur à la position du poste - Player's position'
                         If Line >= 0 And Line < 11 Then
                             'Remplaçants
-                            LviJ.SubItems.Add(Position, CouleurFond, Color.Black, New Font("Verdana", 9, FontStyle.Bold))
+                            LviJ.SubItems.Add(Position, CouleurFond, Color.Black, PoliceListeGras)
                         Else
                             'Joueur normal
-                            LviJ.SubItems.Add(Main_Form.Table_Players_2013.Rows(Id_Dans_TableTmp)("PositionEnregistree"), CouleurFont, Color.Gray, New Font("Verdana", 9, FontStyle.Bold))
+                            LviJ.SubItems.Add(Main_Form.Table_Players_2013.Rows(Id_Dans_TableTmp)("PositionEnregistree"), CouleurFont, Color.Gray, PoliceListeGras)
                         End If
 
                         'Ajout du nom et du numéro du joueur
@@ -355,16 +358,16 @@ Partial Public Class Teams_2013_Form
                             ' identical.
                             Case 0 To 10
                                 'Remplaçants
-                                LviJ.SubItems.Add(Main_Form.Table_Players_2013.Rows(Id_Dans_TableTmp)("Nom"), Color.Black, Color.Empty, New Font("Verdana", 9, FontStyle.Bold))
-                                LviJ.SubItems.Add(Main_Form.TableFormationTmp_2013.Rows(Line)("N°"), Color.Black, Color.Empty, New Font("Verdana", 9, FontStyle.Bold))
+                                LviJ.SubItems.Add(Main_Form.Table_Players_2013.Rows(Id_Dans_TableTmp)("Nom"), Color.Black, Color.Empty, PoliceListeGras)
+                                LviJ.SubItems.Add(Main_Form.TableFormationTmp_2013.Rows(Line)("N°"), Color.Black, Color.Empty, PoliceListeGras)
                             Case 11 To 23
                                 'Joueurs normaux
-                                LviJ.SubItems.Add(Main_Form.Table_Players_2013.Rows(Id_Dans_TableTmp)("Nom"), Color.Black, Color.Empty, New Font("Verdana", 9, FontStyle.Regular))
-                                LviJ.SubItems.Add(Main_Form.TableFormationTmp_2013.Rows(Line)("N°"), Color.Black, Color.Empty, New Font("Verdana", 9, FontStyle.Regular))
+                                LviJ.SubItems.Add(Main_Form.Table_Players_2013.Rows(Id_Dans_TableTmp)("Nom"), Color.Black, Color.Empty, PoliceListeNormale)
+                                LviJ.SubItems.Add(Main_Form.TableFormationTmp_2013.Rows(Line)("N°"), Color.Black, Color.Empty, PoliceListeNormale)
 
                             Case Else
-                                LviJ.SubItems.Add(Main_Form.Table_Players_2013.Rows(Id_Dans_TableTmp)("Nom"), Color.Black, Color.Empty, New Font("Verdana", 9, FontStyle.Regular))
-                                LviJ.SubItems.Add(Main_Form.TableFormationTmp_2013.Rows(Line)("N°"), Color.Black, Color.Empty, New Font("Verdana", 9, FontStyle.Regular))
+                                LviJ.SubItems.Add(Main_Form.Table_Players_2013.Rows(Id_Dans_TableTmp)("Nom"), Color.Black, Color.Empty, PoliceListeNormale)
+                                LviJ.SubItems.Add(Main_Form.TableFormationTmp_2013.Rows(Line)("N°"), Color.Black, Color.Empty, PoliceListeNormale)
                         End Select
                     Else
                         ' Empty slot: no flag and two blank cells.
@@ -522,10 +525,10 @@ Partial Public Class Teams_2013_Form
                         'Ajout de la position du joueur à la position du poste - Player's position'
                         If Line >= 0 And Line < 11 Then
                             'Remplaçants
-                            LviJ.SubItems.Add(Position, CouleurFond, Color.Black, New Font("Verdana", 9, FontStyle.Bold))
+                            LviJ.SubItems.Add(Position, CouleurFond, Color.Black, PoliceListeGras)
                         Else
                             'Joueur normal
-                            LviJ.SubItems.Add(Main_Form.Table_Players_2013.Rows(Index_Dans_DataViewOrder)("PositionEnregistree"), CouleurFont, Color.Gray, New Font("Verdana", 9, FontStyle.Bold))
+                            LviJ.SubItems.Add(Main_Form.Table_Players_2013.Rows(Index_Dans_DataViewOrder)("PositionEnregistree"), CouleurFont, Color.Gray, PoliceListeGras)
                         End If
 
                         'Ajout du nom et du numéro du joueur
@@ -534,20 +537,20 @@ Partial Public Class Teams_2013_Form
                             ' identical.
                             Case 0 To 10
                                 'Remplaçants
-                                LviJ.SubItems.Add(Main_Form.Table_Players_2013.Rows(Index_Dans_DataViewOrder)("Nom"), Color.Black, Color.Empty, New Font("Verdana", 9, FontStyle.Bold))
+                                LviJ.SubItems.Add(Main_Form.Table_Players_2013.Rows(Index_Dans_DataViewOrder)("Nom"), Color.Black, Color.Empty, PoliceListeGras)
                                 ' The number comes from the same sorted view row as the player
                                 ' index, so name and number stay paired. Reading
                                 ' TableFormationTmp_2013.Rows(Line) here would pair them by raw
                                 ' row order instead.
-                                LviJ.SubItems.Add(dvOrder(Line)("N°"), Color.Black, Color.Empty, New Font("Verdana", 9, FontStyle.Bold))
+                                LviJ.SubItems.Add(dvOrder(Line)("N°"), Color.Black, Color.Empty, PoliceListeGras)
                             Case 11 To 23
                                 'Joueurs normaux
-                                LviJ.SubItems.Add(Main_Form.Table_Players_2013.Rows(Index_Dans_DataViewOrder)("Nom"), Color.Black, Color.Empty, New Font("Verdana", 9, FontStyle.Regular))
-                                LviJ.SubItems.Add(dvOrder(Line)("N°"), Color.Black, Color.Empty, New Font("Verdana", 9, FontStyle.Regular))
+                                LviJ.SubItems.Add(Main_Form.Table_Players_2013.Rows(Index_Dans_DataViewOrder)("Nom"), Color.Black, Color.Empty, PoliceListeNormale)
+                                LviJ.SubItems.Add(dvOrder(Line)("N°"), Color.Black, Color.Empty, PoliceListeNormale)
 
                             Case Else
-                                LviJ.SubItems.Add(Main_Form.Table_Players_2013.Rows(Index_Dans_DataViewOrder)("Nom"), Color.Black, Color.Empty, New Font("Verdana", 9, FontStyle.Regular))
-                                LviJ.SubItems.Add(dvOrder(Line)("N°"), Color.Black, Color.Empty, New Font("Verdana", 9, FontStyle.Regular))
+                                LviJ.SubItems.Add(Main_Form.Table_Players_2013.Rows(Index_Dans_DataViewOrder)("Nom"), Color.Black, Color.Empty, PoliceListeNormale)
+                                LviJ.SubItems.Add(dvOrder(Line)("N°"), Color.Black, Color.Empty, PoliceListeNormale)
                         End Select
                     Else
                         ' Empty slot: no flag and two blank cells.
