@@ -132,8 +132,9 @@ Partial Public Class Teams_2013_Form
                     additionalItem = CType(e.Data.GetData("System.Windows.Forms.ListViewItem"), ListViewItem)
 
                     ' The drop must land on an item: GetItemAt returns Nothing over empty space,
-                    ' and reading its Index then throws.
+                    ' and such a drop is ignored.
                     ligneCible = CType(sender, ListView).GetItemAt(targetPosX, targetPosY)
+                    If ligneCible Is Nothing Then Exit Sub
 
                     ' Calculate the index of the target insertion.
                     Dim ligneABouger As Integer = additionalItem.Index
@@ -181,7 +182,8 @@ Partial Public Class Teams_2013_Form
 
         If Not e.KeyCode = Keys.Enter Then Exit Sub
         Dim static_Index As Integer = Current_Team_Index
-        ' Needs a selected row, or this throws before anything is written.
+        ' Needs a selected row; with none, nothing is written.
+        If ListViewForm.SelectedIndices.Count = 0 Then Exit Sub
         Dim Index_Modified As Integer = CInt(ListViewForm.SelectedIndices(0).ToString)
 
         Main_Form.TableFormationTmp_2013.Rows(Index_Modified)("N°") = NumericUpDown_Number_Player.Value
