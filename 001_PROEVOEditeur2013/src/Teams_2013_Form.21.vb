@@ -128,9 +128,12 @@ Partial Public Class Teams_2013_Form
                         TextBoxFont.Text = "---"
                         TextBoxNumbers.Text = "---"
                         ComboBox_dt0f_LOC.Text = "N/A"
-                        ' Image.FromFile throws if the file is missing, and it keeps the file
-                        ' locked while the image is in use.
-                        Panel_Kit.BackgroundImage = Image.FromFile(Parametres_Generaux.Path_Kit_Base)
+                        ' Image.FromFile throws if the file is missing.
+                        Dim Old_Kit_Image As Image = Panel_Kit.BackgroundImage
+                        Using Base_Kit_Image As Image = Image.FromFile(Parametres_Generaux.Path_Kit_Base)
+                            Panel_Kit.BackgroundImage = New Bitmap(Base_Kit_Image)
+                        End Using
+                        If Old_Kit_Image IsNot Nothing Then Old_Kit_Image.Dispose()
 
                 End Select
                 '---------Model------------------
@@ -309,9 +312,12 @@ Partial Public Class Teams_2013_Form
                         TextBoxFont.Text = "---"
                         TextBoxNumbers.Text = "---"
                         ComboBox_dt0f_LOC.Text = "N/A"
-                        ' The base image file must exist; Image.FromFile throws otherwise and
-                        ' keeps the file locked while the image is shown.
-                        Panel_Kit.BackgroundImage = Image.FromFile(Parametres_Generaux.Path_Kit_Base)
+                        ' The base image file must exist; Image.FromFile throws otherwise.
+                        Dim Old_Kit_Image As Image = Panel_Kit.BackgroundImage
+                        Using Base_Kit_Image As Image = Image.FromFile(Parametres_Generaux.Path_Kit_Base)
+                            Panel_Kit.BackgroundImage = New Bitmap(Base_Kit_Image)
+                        End Using
+                        If Old_Kit_Image IsNot Nothing Then Old_Kit_Image.Dispose()
 
                 End Select
                 '---------Model------------------

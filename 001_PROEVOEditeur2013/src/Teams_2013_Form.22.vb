@@ -143,7 +143,11 @@ Partial Public Class Teams_2013_Form
                         TextBoxNumbers.Text = "---"
                         ComboBox_dt0f_LOC.Text = "N/A"
 
-                        Panel_Kit.BackgroundImage = Image.FromFile(PATH_KIT_BASE)
+                        Dim Old_Kit_Image As Image = Panel_Kit.BackgroundImage
+                        Using Base_Kit_Image As Image = Image.FromFile(PATH_KIT_BASE)
+                            Panel_Kit.BackgroundImage = New Bitmap(Base_Kit_Image)
+                        End Using
+                        If Old_Kit_Image IsNot Nothing Then Old_Kit_Image.Dispose()
 
                 End Select
 
@@ -294,7 +298,11 @@ Partial Public Class Teams_2013_Form
                         TextBoxNumbers.Text = "---"
                         ComboBox_dt0f_LOC.Text = "N/A"
 
-                        Panel_Kit.BackgroundImage = Image.FromFile(PATH_KIT_BASE)
+                        Dim Old_Kit_Image As Image = Panel_Kit.BackgroundImage
+                        Using Base_Kit_Image As Image = Image.FromFile(PATH_KIT_BASE)
+                            Panel_Kit.BackgroundImage = New Bitmap(Base_Kit_Image)
+                        End Using
+                        If Old_Kit_Image IsNot Nothing Then Old_Kit_Image.Dispose()
 
                 End Select
 
