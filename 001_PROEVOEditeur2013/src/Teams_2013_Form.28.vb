@@ -202,8 +202,12 @@ Partial Public Class Teams_2013_Form
         Dim File_Taille As Long = table_dt0c.Rows(Index).Item("Taille")
         If File_Taille = 0 Then
             Stream_dt0c.Close()
-            Panel_Kit.BackgroundImage = Image.FromFile(Path_Kit_Base)
-            My.Forms.KitsView.Panel_Kit.BackgroundImage = Image.FromFile(Path_Kit_Base)
+            Dim Old_Kit As Image = Panel_Kit.BackgroundImage
+            Dim Old_Kit_View As Image = My.Forms.KitsView.Panel_Kit.BackgroundImage
+            Panel_Kit.BackgroundImage = Image.FromStream(New MemoryStream(File.ReadAllBytes(Path_Kit_Base)))
+            My.Forms.KitsView.Panel_Kit.BackgroundImage = Image.FromStream(New MemoryStream(File.ReadAllBytes(Path_Kit_Base)))
+            If Old_Kit IsNot Nothing Then Old_Kit.Dispose()
+            If Old_Kit_View IsNot Nothing AndAlso Old_Kit_View IsNot Old_Kit Then Old_Kit_View.Dispose()
         Else
             ReDim FileTmp(File_Taille - 1)
             Stream_dt0c.Seek(File_Offset, SeekOrigin.Begin)
