@@ -115,6 +115,8 @@ Partial Public Class Teams_2013_Form
                 Case "OF_MODE"
                     ChargerTeamdansTableFormationTMP(RealDataIndex)
                     ChargerTeamdansTableFormationAffichage(RealDataIndex)
+                    Afficher_Teams_Manager(RealDataIndex)
+                    Afficher_Banner(RealDataIndex)
                     AfficherTeamInfoGene(RealDataIndex)
                     Afficher_Kits(RealDataIndex)
                     Afficher_Chants(RealDataIndex)
