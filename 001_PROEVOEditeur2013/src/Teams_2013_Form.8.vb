@@ -179,8 +179,8 @@ Partial Public Class Teams_2013_Form
             rost13.Pl32 = Main_Form.TableFormationTmp_2013.Rows(31).Item("IDJoueur")
             ' The destination uses the same 164-byte layout as in Save_Rosters_Data_DB: 4
             ' untouched bytes, then 128 roster bytes, then 32 number bytes.
-            Buffer.BlockCopy(rosters_OF2013(I4), 0, Rosters_Numbers_Data_OF2013, 4 + 164 * (SI4), 128)
-            Buffer.BlockCopy(numbers_OF2013(I4), 0, Rosters_Numbers_Data_OF2013, 132 + 164 * (SI4), 32)
+            Buffer.BlockCopy(rosters_OF2013(I4), 0, Rosters_Numbers_Data_OF2013, 4 + 164 * (I4), 128)
+            Buffer.BlockCopy(numbers_OF2013(I4), 0, Rosters_Numbers_Data_OF2013, 132 + 164 * (I4), 32)
         End If
     End Sub
 #End Region
