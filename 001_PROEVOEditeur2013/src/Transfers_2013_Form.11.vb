@@ -362,8 +362,6 @@ Partial Public Class Transfers_2013_Form
                         AfficherListTeam2_2013_OF1(Index_Team2_Transfer_Tab)
 
                     Case "[PES 2013] OF2"
-
-                    Case "[PES 2013] OF2"
                         AfficherListTeam2_2013_OF2(Index_Team2_Transfer_Tab)
 
                     Case "[PES 2011] OF2"
