@@ -239,7 +239,7 @@ Partial Public Class Transfers_2013_Form
                 ComboBox_Filter_2.SelectedIndex = index
                 Select Case index
                     Case 0
-                        Tri_Teams_2_OF2_2011(0, NB_Max_Teams_OF_2013 - 1)
+                        Tri_Teams_2_OF2_2011(0, NB_Max_Teams_OF_2011 - 1)
                         ComboLST2.SelectedIndex = 0
 
                     Case 1
