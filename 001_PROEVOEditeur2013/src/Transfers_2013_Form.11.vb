@@ -299,6 +299,13 @@ Partial Public Class Transfers_2013_Form
                 ' the Catch below shows "Select a player !". Any other exception in this block
                 ' ends in the same message.
                 Index_listview = CInt(listSelectionMoreOne(0).ToString)
+                Dim nb_valeur As Byte
+                Try
+                    nb_valeur = CByte(TextBox_Nb_Player_1.Text)
+                Catch exNb As Exception
+                    MsgBox("Invalid number !")
+                    Exit Sub
+                End Try
 
                 Main_Form.TableFormationTmp1_2013.Rows.Item(Index_listview).Item("N°") = TextBox_Nb_Player_1.Text
 
@@ -343,9 +350,9 @@ Partial Public Class Transfers_2013_Form
                 If Find_Index_Rosters(IDteam_) = "" Then
                 Else
                     Dim Find_Index_Rosters_OF2_2013 As Integer = CInt(Find_Index_Rosters(IDteam_))
-                    ' CByte needs a number from 0 to 255. A larger value throws OverflowException,
-                    ' which reaches the same message box. The roster slot is addressed by list
-                    ' position, so roster order must match formation-table order.
+                    ' The text was checked as a number from 0 to 255 before any write above. The
+                    ' roster slot is addressed by list position, so roster order must match
+                    ' formation-table order.
                     numbers_OF2013(Find_Index_Rosters_OF2_2013)(Index_listview) = CByte(Main_Form.TableFormationTmp1_2013.Rows(Index_listview).Item("N°"))
                 End If
 

@@ -28,6 +28,13 @@ Partial Class Transfers_2013_Form
             ' With no row selected, SelectedIndices(0) throws and the Catch shows "Select a player
             ' !". This is the only guard against having no selection.
             ligne = CInt(ListView2.SelectedIndices(0).ToString())
+            Dim nb_valeur As Byte
+            Try
+              nb_valeur = CByte(TextBox_Nb_Player_2.Text)
+            Catch exNb As Exception
+              MsgBox("Invalid number !")
+              Exit Sub
+            End Try
             Main_Form.TableFormationTmp2_2013.Rows(ligne)("N°") = TextBox_Nb_Player_2.Text
             ListView2.Items(ligne).SubItems(3).Text = TextBox_Nb_Player_2.Text
             index_joueur = CInt(Main_Form.TableFormationTmp2_2013.Rows(ligne)("Index"))
@@ -59,10 +66,9 @@ Partial Class Transfers_2013_Form
             index_roster = CInt(Main_Form.Table_Teams_2013.Rows(index_roster)("ID"))
             If Find_Index_Rosters(index_roster) <> "" Then
               Dim index_roster_2 As Integer = CInt(Find_Index_Rosters(index_roster))
-              ' CByte throws when the text is not a whole number from 0 to 255. The Catch then
-              ' shows the prompt, but the writes to the formation table, the list and the player
-              ' record made above stay in place. Example: "300" fails here, yet row ligne already
-              ' shows 300.
+              ' The text was checked as a number from 0 to 255 before any write above, so the
+              ' conversion here matches what the formation table, the list and the player record
+              ' received.
               numbers_OF2013(index_roster_2)(ligne) = CByte(Main_Form.TableFormationTmp2_2013.Rows(ligne)("N°"))
             End If
 
@@ -255,7 +261,7 @@ Partial Class Transfers_2013_Form
     ' Each formation record is 132 bytes, stored back to back. Example: index 2 copies bytes 264
     ' to 395 into a fresh 132-byte array.
     Buffer.BlockCopy(Formations_Data_OF2_2013, 132 * index, formation_OF2_2013(index), 0, 132)
-    form12_DB.formationData = formation_OF2013(index)
+    form12_DB.formationData = formation_OF2_2013(index)
     ' Only rows 1 to 10 get X and Y coordinates. Row 0 gets a position but no coordinates.
     Main_Form.TableFormationTmp_OF2_2013.Rows(1).Item("PlayerPositionX") = form12_DB.PlayerPosition2X
     Main_Form.TableFormationTmp_OF2_2013.Rows(2).Item("PlayerPositionX") = form12_DB.PlayerPosition3X
