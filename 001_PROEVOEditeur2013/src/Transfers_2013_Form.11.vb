@@ -6,6 +6,8 @@ Partial Public Class Transfers_2013_Form
     Inherits System.Windows.Forms.Form
 
     Public Sub AfficherListTeam1()    'TEAM 1 LISTING
+        If FontBoldListTeam Is Nothing Then FontBoldListTeam = New Font(Calibri_FF, 9, FontStyle.Bold)
+        If FontRegularListTeam Is Nothing Then FontRegularListTeam = New Font(Calibri_FF, 9, FontStyle.Regular)
 
         Dim DV_Nationality As New System.Data.DataView(Main_Form.Table_Nationalites_2013)
         ' DataView.Find searches the sort key, so the sort must be "ID" for nationality IDs to be
@@ -91,23 +93,23 @@ Partial Public Class Transfers_2013_Form
 
                 ' Rows 0 to 10 show their position text in black and rows 11 on in gray.
                 If Index >= 0 And Index < 11 Then
-                    List_Team1.SubItems.Add(CStr(Main_Form.Table_Players_2013.Rows(IDPlayer_).Item("PositionEnregistree")), PosColor_, Color.Black, New Font(Calibri_FF, 9, FontStyle.Bold))
+                    List_Team1.SubItems.Add(CStr(Main_Form.Table_Players_2013.Rows(IDPlayer_).Item("PositionEnregistree")), PosColor_, Color.Black, FontBoldListTeam)
                 Else
-                    List_Team1.SubItems.Add(CStr(Main_Form.Table_Players_2013.Rows(IDPlayer_).Item("PositionEnregistree")), PosColor_, Color.Gray, New Font(Calibri_FF, 9, FontStyle.Bold))
+                    List_Team1.SubItems.Add(CStr(Main_Form.Table_Players_2013.Rows(IDPlayer_).Item("PositionEnregistree")), PosColor_, Color.Gray, FontBoldListTeam)
                 End If
 
                 Select Case Index
 
                     ' Rows 0 to 10 are drawn bold and all later rows regular.
                     Case 0 To 10
-                        List_Team1.SubItems.Add(CStr(Main_Form.Table_Players_2013.Rows(IDPlayer_).Item("Nom")), Color.Black, Color.Empty, New Font(Calibri_FF, 9, FontStyle.Bold))
-                        List_Team1.SubItems.Add(CStr(Main_Form.TableFormationTmp1_2013.Rows(Index).Item("N°")), Color.Black, Color.Empty, New Font(Calibri_FF, 9, FontStyle.Bold))
+                        List_Team1.SubItems.Add(CStr(Main_Form.Table_Players_2013.Rows(IDPlayer_).Item("Nom")), Color.Black, Color.Empty, FontBoldListTeam)
+                        List_Team1.SubItems.Add(CStr(Main_Form.TableFormationTmp1_2013.Rows(Index).Item("N°")), Color.Black, Color.Empty, FontBoldListTeam)
                     Case 11 To 23
-                        List_Team1.SubItems.Add(CStr(Main_Form.Table_Players_2013.Rows(IDPlayer_).Item("Nom")), Color.Black, Color.Empty, New Font(Calibri_FF, 9, FontStyle.Regular))
-                        List_Team1.SubItems.Add(CStr(Main_Form.TableFormationTmp1_2013.Rows(Index).Item("N°")), Color.Black, Color.Empty, New Font(Calibri_FF, 9, FontStyle.Regular))
+                        List_Team1.SubItems.Add(CStr(Main_Form.Table_Players_2013.Rows(IDPlayer_).Item("Nom")), Color.Black, Color.Empty, FontRegularListTeam)
+                        List_Team1.SubItems.Add(CStr(Main_Form.TableFormationTmp1_2013.Rows(Index).Item("N°")), Color.Black, Color.Empty, FontRegularListTeam)
                     Case Else
-                        List_Team1.SubItems.Add(CStr(Main_Form.Table_Players_2013.Rows(IDPlayer_).Item("Nom")), Color.Black, Color.Empty, New Font(Calibri_FF, 9, FontStyle.Regular))
-                        List_Team1.SubItems.Add(CStr(Main_Form.TableFormationTmp1_2013.Rows(Index).Item("N°")), Color.Black, Color.Empty, New Font(Calibri_FF, 9, FontStyle.Regular))
+                        List_Team1.SubItems.Add(CStr(Main_Form.Table_Players_2013.Rows(IDPlayer_).Item("Nom")), Color.Black, Color.Empty, FontRegularListTeam)
+                        List_Team1.SubItems.Add(CStr(Main_Form.TableFormationTmp1_2013.Rows(Index).Item("N°")), Color.Black, Color.Empty, FontRegularListTeam)
 
                 End Select
             Else

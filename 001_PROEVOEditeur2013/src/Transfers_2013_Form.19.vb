@@ -18,6 +18,8 @@ Partial Public Class Transfers_2013_Form
     ''' and are drawn bold.
     ''' </summary>
     Public Sub AfficherListTeam2_2013_OF1(ByVal SI4 As Integer)
+        If FontBoldListTeam Is Nothing Then FontBoldListTeam = New Font(Calibri_FF, 9, FontStyle.Bold)
+        If FontRegularListTeam Is Nothing Then FontRegularListTeam = New Font(Calibri_FF, 9, FontStyle.Regular)
 
         Dim NT As Integer
         Dim Index_Country As Integer
@@ -90,10 +92,10 @@ Partial Public Class Transfers_2013_Form
                 ' The background shows the role colour. The text is black for starters and gray
                 ' for the others.
                 If I >= 0 And I < 11 Then
-                    LItem2.SubItems.Add(Main_Form.Table_Players_2013.Rows(IDJoueur)("PositionEnregistree"), Couleur2, Color.Black, New Font(Calibri_FF, 9, FontStyle.Bold))
+                    LItem2.SubItems.Add(Main_Form.Table_Players_2013.Rows(IDJoueur)("PositionEnregistree"), Couleur2, Color.Black, FontBoldListTeam)
 
                 Else
-                    LItem2.SubItems.Add(Main_Form.Table_Players_2013.Rows(IDJoueur)("PositionEnregistree"), Couleur2, Color.Gray, New Font(Calibri_FF, 9, FontStyle.Bold))
+                    LItem2.SubItems.Add(Main_Form.Table_Players_2013.Rows(IDJoueur)("PositionEnregistree"), Couleur2, Color.Gray, FontBoldListTeam)
 
                 End If
 
@@ -101,19 +103,19 @@ Partial Public Class Transfers_2013_Form
                 Select Case I
 
                     Case 0 To 10
-                        LItem2.SubItems.Add(Main_Form.Table_Players_2013.Rows(IDJoueur)("Nom"), Color.Black, Color.Empty, New Font(Calibri_FF, 9, FontStyle.Bold))
-                        LItem2.SubItems.Add(Main_Form.TableFormationTmp2_2013.Rows(I)("N°"), Color.Black, Color.Empty, New Font(Calibri_FF, 9, FontStyle.Bold))
+                        LItem2.SubItems.Add(Main_Form.Table_Players_2013.Rows(IDJoueur)("Nom"), Color.Black, Color.Empty, FontBoldListTeam)
+                        LItem2.SubItems.Add(Main_Form.TableFormationTmp2_2013.Rows(I)("N°"), Color.Black, Color.Empty, FontBoldListTeam)
 
 
 
                     ' Slots 11 to 23 and the rest are drawn the same way.
                     Case 11 To 23
-                        LItem2.SubItems.Add(Main_Form.Table_Players_2013.Rows(IDJoueur)("Nom"), Color.Black, Color.Empty, New Font(Calibri_FF, 9, FontStyle.Regular))
-                        LItem2.SubItems.Add(Main_Form.TableFormationTmp2_2013.Rows(I)("N°"), Color.Black, Color.Empty, New Font(Calibri_FF, 9, FontStyle.Regular))
+                        LItem2.SubItems.Add(Main_Form.Table_Players_2013.Rows(IDJoueur)("Nom"), Color.Black, Color.Empty, FontRegularListTeam)
+                        LItem2.SubItems.Add(Main_Form.TableFormationTmp2_2013.Rows(I)("N°"), Color.Black, Color.Empty, FontRegularListTeam)
 
                     Case Else
-                        LItem2.SubItems.Add(Main_Form.Table_Players_2013.Rows(IDJoueur)("Nom"), Color.Black, Color.Empty, New Font(Calibri_FF, 9, FontStyle.Regular))
-                        LItem2.SubItems.Add(Main_Form.TableFormationTmp2_2013.Rows(I)("N°"), Color.Black, Color.Empty, New Font(Calibri_FF, 9, FontStyle.Regular))
+                        LItem2.SubItems.Add(Main_Form.Table_Players_2013.Rows(IDJoueur)("Nom"), Color.Black, Color.Empty, FontRegularListTeam)
+                        LItem2.SubItems.Add(Main_Form.TableFormationTmp2_2013.Rows(I)("N°"), Color.Black, Color.Empty, FontRegularListTeam)
 
                 End Select
 

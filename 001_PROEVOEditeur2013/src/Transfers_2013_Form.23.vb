@@ -47,11 +47,16 @@ Partial Public Class Transfers_2013_Form
         Next
     End Sub
 
+    Private FontBoldListTeam As Font
+    Private FontRegularListTeam As Font
+
     ''' <summary>
     ''' Fills ListView2 with 32 rows from TableFormationTmp_OF2_2013. Its "Index" column points into
     ''' Table_Players_2013_OF2.
     ''' </summary>
     Public Sub AfficherListTeam2_2013_OF2(ByVal SI4 As Integer)
+        If FontBoldListTeam Is Nothing Then FontBoldListTeam = New Font(Calibri_FF, 9, FontStyle.Bold)
+        If FontRegularListTeam Is Nothing Then FontRegularListTeam = New Font(Calibri_FF, 9, FontStyle.Regular)
         Dim View As New DataView(Main_Form.Table_Nationalites_2013)
         ' DataView.Find searches on the sort key, so the sort has to be "ID".
         View.Sort = "ID"
@@ -148,24 +153,24 @@ Partial Public Class Transfers_2013_Form
                 ' gray.
                 Select Case i
                     Case 0 To 10
-                        lv.SubItems.Add(CStr(Main_Form.Table_Players_2013_OF2.Rows(IndexPlayer)("PositionEnregistree")), colorLine, Color.Black, New Font(Calibri_FF, 9, FontStyle.Bold))
+                        lv.SubItems.Add(CStr(Main_Form.Table_Players_2013_OF2.Rows(IndexPlayer)("PositionEnregistree")), colorLine, Color.Black, FontBoldListTeam)
                     Case Else
-                        lv.SubItems.Add(CStr(Main_Form.Table_Players_2013_OF2.Rows(IndexPlayer)("PositionEnregistree")), colorLine, Color.Gray, New Font(Calibri_FF, 9, FontStyle.Bold))
+                        lv.SubItems.Add(CStr(Main_Form.Table_Players_2013_OF2.Rows(IndexPlayer)("PositionEnregistree")), colorLine, Color.Gray, FontBoldListTeam)
 
                 End Select
 
                 Select Case i
                     Case 0 To 10
-                        lv.SubItems.Add(CStr(Main_Form.Table_Players_2013_OF2.Rows(IndexPlayer)("Nom")), Color.Black, Color.Empty, New Font(Calibri_FF, 9, FontStyle.Bold))
-                        lv.SubItems.Add(CStr(Main_Form.TableFormationTmp_OF2_2013.Rows(i)("N°")), Color.Black, Color.Empty, New Font(Calibri_FF, 9, FontStyle.Bold))
+                        lv.SubItems.Add(CStr(Main_Form.Table_Players_2013_OF2.Rows(IndexPlayer)("Nom")), Color.Black, Color.Empty, FontBoldListTeam)
+                        lv.SubItems.Add(CStr(Main_Form.TableFormationTmp_OF2_2013.Rows(i)("N°")), Color.Black, Color.Empty, FontBoldListTeam)
                     Case 11 To 23
-                        lv.SubItems.Add(CStr(Main_Form.Table_Players_2013_OF2.Rows(IndexPlayer)("Nom")), Color.Black, Color.Empty, New Font(Calibri_FF, 9, FontStyle.Regular))
-                        lv.SubItems.Add(CStr(Main_Form.TableFormationTmp_OF2_2013.Rows(i)("N°")), Color.Black, Color.Empty, New Font(Calibri_FF, 9, FontStyle.Regular))
+                        lv.SubItems.Add(CStr(Main_Form.Table_Players_2013_OF2.Rows(IndexPlayer)("Nom")), Color.Black, Color.Empty, FontRegularListTeam)
+                        lv.SubItems.Add(CStr(Main_Form.TableFormationTmp_OF2_2013.Rows(i)("N°")), Color.Black, Color.Empty, FontRegularListTeam)
 
                     Case Else
 
-                        lv.SubItems.Add(CStr(Main_Form.Table_Players_2013_OF2.Rows(IndexPlayer)("Nom")), Color.Black, Color.Empty, New Font(Calibri_FF, 9, FontStyle.Regular))
-                        lv.SubItems.Add(CStr(Main_Form.TableFormationTmp_OF2_2013.Rows(i)("N°")), Color.Black, Color.Empty, New Font(Calibri_FF, 9, FontStyle.Regular))
+                        lv.SubItems.Add(CStr(Main_Form.Table_Players_2013_OF2.Rows(IndexPlayer)("Nom")), Color.Black, Color.Empty, FontRegularListTeam)
+                        lv.SubItems.Add(CStr(Main_Form.TableFormationTmp_OF2_2013.Rows(i)("N°")), Color.Black, Color.Empty, FontRegularListTeam)
                 End Select
             Else
                 lv.SubItems.Add("")

@@ -85,6 +85,7 @@ Partial Public Class Transfers_2013_Form
     ''' when the list shows a team. The item's Tag keeps the player's row in Table_Players_2013_OF2.
     ''' </summary>
     Private Sub Afficher_ListPlayer_OF2013(ByVal Index As Integer)
+        If FontBoldListTeam Is Nothing Then FontBoldListTeam = New Font(Calibri_FF, 9, FontStyle.Bold)
 
         Dim dv6 As New DataView(Main_Form.Table_Nationalites_2013)
         dv6.Sort = "ID"
@@ -114,8 +115,8 @@ Partial Public Class Transfers_2013_Form
         Item_Player.Tag = index_player
         Dim T1 As Integer = dv6.Find(Main_Form.Table_Players_2013_OF2.Rows(index_player)("Nationalite"))
         If T1 >= 0 Then Item_Player.ImageIndex = CInt(dv6(T1)("Index").ToString)
-        Item_Player.SubItems.Add(Pos, Couleur, Color.Black, New Font(Calibri_FF, 9, FontStyle.Bold))
-        Item_Player.SubItems.Add(CStr(Main_Form.Table_Players_2013_OF2.Rows(index_player)("Nom")), Color.Black, Color.Empty, New Font(Calibri_FF, 9, FontStyle.Bold))
+        Item_Player.SubItems.Add(Pos, Couleur, Color.Black, FontBoldListTeam)
+        Item_Player.SubItems.Add(CStr(Main_Form.Table_Players_2013_OF2.Rows(index_player)("Nom")), Color.Black, Color.Empty, FontBoldListTeam)
         ListPlayers_OF2013.Items.Add(Item_Player)
 
     End Sub

@@ -148,6 +148,7 @@ Partial Public Class Transfers_2013_Form
     ''' handler maps item positions back through the same source.
     ''' </summary>
     Private Sub Afficher_ListPlayer(ByVal Index As Integer)
+        If FontBoldListTeam Is Nothing Then FontBoldListTeam = New Font(Calibri_FF, 9, FontStyle.Bold)
 
         Dim dv6 As New DataView(Main_Form.Table_Nationalites_2013)
         dv6.Sort = "ID"
@@ -233,8 +234,8 @@ Partial Public Class Transfers_2013_Form
         Item_Player.ImageIndex = CInt(dv6(T1)("Index").ToString)
         ' The position code is drawn in its position colour on a black background. The name on the
         ' next line is drawn in black on the default background.
-        Item_Player.SubItems.Add(Main_Form.Table_Players_2013.Rows(index_player)("PositionEnregistree"), color, Color.Black, New Font(Calibri_FF, 9, FontStyle.Bold))
-        Item_Player.SubItems.Add(Main_Form.Table_Players_2013.Rows(index_player)("Nom"), Color.Black, Color0.Empty, New Font(Calibri_FF, 9, FontStyle.Bold))
+        Item_Player.SubItems.Add(Main_Form.Table_Players_2013.Rows(index_player)("PositionEnregistree"), color, Color.Black, FontBoldListTeam)
+        Item_Player.SubItems.Add(Main_Form.Table_Players_2013.Rows(index_player)("Nom"), Color.Black, Color0.Empty, FontBoldListTeam)
         ListPlayer.Items.Add(Item_Player)   'Ajout du système de liste
     End Sub
 
