@@ -20,6 +20,14 @@ Partial Public Class Transfers_2013_Form
         Dim addYinsert As Integer = tmpListview.PointToClient(New Point(e.X, e.Y)).Y
 
         Dim insertIndex As Integer
+        Dim itemUnderDrop As ListViewItem = tmpListview.GetItemAt(addXinsert, addYinsert)
+        If ListView2.SelectedIndices.Count > 0 Then
+            insertIndex = ListView2.SelectedIndices(0)
+        ElseIf itemUnderDrop IsNot Nothing Then
+            insertIndex = itemUnderDrop.Index
+        ElseIf Not ((ListPlayer.Focused And ctrlPress = 1) Or (ListView1.Focused And RBtnAjout.Checked)) Then
+            Return
+        End If
 
         Dim uneRow As DataRow
         uneRow = Main_Form.TableFormationTmp_OF2_2013.NewRow()
@@ -33,8 +41,8 @@ Partial Public Class Transfers_2013_Form
 
         ' The source list is told apart by which control has focus, not by the drag data.
         ' ListPlayer is the pool, ListView1 is team 1, and ListView2 is team 2 reordering its own
-        ' rows. In every branch the target row is ListView2's selected row, not the row under the
-        ' drop point.
+        ' rows. In every branch the target row is ListView2's selected row, or the row under the
+        ' drop point when none is selected. Only an append needs neither.
         If ListPlayer.Focused And (e.Data.GetDataPresent("System.Windows.Forms.ListViewItem", False)) Then
             Dim A As ListViewItem = CType(e.Data.GetData("System.Windows.Forms.ListViewItem"), ListViewItem)
 
@@ -86,12 +94,12 @@ Partial Public Class Transfers_2013_Form
 
             Index = Main_Form.Table_Players_2013.Rows(indexreel_Player)("Index")
 
-            ' This needs a selected row in ListView2. With none selected, SelectedIndices(0)
-            ' throws before anything is written.
-            row = ListView2.SelectedIndices(0)
+            ' The target is the selected team 2 row, or the row under the drop point when none
+            ' is selected.
+            row = insertIndex
 
-            ' With ctrlPress 0, the selected team 2 row is overwritten. With 1, the player goes
-            ' into the first row after the filled ones. Any other value writes nothing.
+            ' With ctrlPress 0, the target team 2 row is overwritten. With 1, the player goes
+            ' into the first empty row. Any other value writes nothing.
             Select Case ctrlPress
                 Case 0
                     Main_Form.TableFormationTmp2_2013.Rows(row)("Nom") = Nom
@@ -99,17 +107,15 @@ Partial Public Class Transfers_2013_Form
                     Main_Form.TableFormationTmp2_2013.Rows(row)("IDJoueur") = DQ
                     Main_Form.TableFormationTmp2_2013.Rows(row)("Index") = Index
                 Case 1
-                    Dim tempSearch1 As DataView
-                    tempSearch1 = New DataView(Main_Form.TableFormationTmp2_2013)
-                    ' The append position is the count of rows with IDJoueur > 0, so filled rows
-                    ' must sit together at the top. For example, 23 filled rows means the player
-                    ' is written into row 23.
-                    tempSearch1.RowFilter = "IDJoueur > 0"
-                    Dim Nombre_Joueur5 As Integer = tempSearch1.Count
-                    Main_Form.TableFormationTmp2_2013.Rows(Nombre_Joueur5)("Nom") = Nom
-                    Main_Form.TableFormationTmp2_2013.Rows(Nombre_Joueur5)("N°") = NUMfinal
-                    Main_Form.TableFormationTmp2_2013.Rows(Nombre_Joueur5)("IDJoueur") = DQ
-                    Main_Form.TableFormationTmp2_2013.Rows(Nombre_Joueur5)("Index") = Index
+                    ' The append position is the first row whose IDJoueur is not above 0. When
+                    ' every row is filled, nothing is written.
+                    Dim Nombre_Joueur5 As Integer = FirstEmptyRow(Main_Form.TableFormationTmp2_2013)
+                    If Nombre_Joueur5 >= 0 Then
+                        Main_Form.TableFormationTmp2_2013.Rows(Nombre_Joueur5)("Nom") = Nom
+                        Main_Form.TableFormationTmp2_2013.Rows(Nombre_Joueur5)("N°") = NUMfinal
+                        Main_Form.TableFormationTmp2_2013.Rows(Nombre_Joueur5)("IDJoueur") = DQ
+                        Main_Form.TableFormationTmp2_2013.Rows(Nombre_Joueur5)("Index") = Index
+                    End If
                 Case Else
             End Select
 
@@ -127,7 +133,7 @@ Partial Public Class Transfers_2013_Form
             Dim row As Integer
 
             Dim rowsrc As Integer = A.Index
-            Dim row2 As Integer = ListView2.SelectedIndices(0)
+            Dim row2 As Integer = insertIndex
 
             ' The ListView1 item index is used directly as a TMP1 row index. ListView1 must
             ' therefore list TMP1 rows in table order.
@@ -175,7 +181,7 @@ Partial Public Class Transfers_2013_Form
                 ' stored position. If there is none, the fallback is any row whose column named by
                 ' that position is True and that is not the incoming player. PES is pasted into
                 ' the filter text, so for the fallback it must be a column name of TMP1. If both
-                ' filters come back empty, Rempla12(0) throws.
+                ' filters come back empty, no replacement is read.
                 Rempla1.RowFilter = "IDligne > 10" & " And " & "PositionEnre = " & " '" & PES & "' "
                 Dim countRempla As Integer
                 countRempla = Rempla1.Count
@@ -192,9 +198,11 @@ Partial Public Class Transfers_2013_Form
                     Dim count As Integer
                     count = Rempla12.Count
 
-                    IDJoueurRemplacant2 = CInt(Rempla12(0)("IDJoueur"))
-                    IDligneRemplacant2 = CInt(Rempla12(0)("IDLigne"))
-                    IndexRemplacant2 = CInt(Rempla12(0)("Index"))
+                    If count > 0 Then
+                        IDJoueurRemplacant2 = CInt(Rempla12(0)("IDJoueur"))
+                        IDligneRemplacant2 = CInt(Rempla12(0)("IDLigne"))
+                        IndexRemplacant2 = CInt(Rempla12(0)("Index"))
+                    End If
                 Else
                     IDJoueurRemplacant2 = CInt(Rempla1(0)("IDJoueur"))
                     IDligneRemplacant2 = CInt(Rempla1(0)("IDLigne"))
@@ -216,12 +224,9 @@ Partial Public Class Transfers_2013_Form
 
             ' Add writes the player into the first empty team 2 slot and then vacates the team 1
             ' slot the same way Replace does.
-            If RBtnAjout.Checked Then
+            If RBtnAjout.Checked AndAlso FirstEmptyRow(Main_Form.TableFormationTmp2_2013) >= 0 Then
 
-                Dim tempSearch1 As DataView
-                tempSearch1 = New DataView(Main_Form.TableFormationTmp2_2013)
-                tempSearch1.RowFilter = "IDJoueur > 0"
-                Dim Nombre_Joueur2 As Integer = tempSearch1.Count
+                Dim Nombre_Joueur2 As Integer = FirstEmptyRow(Main_Form.TableFormationTmp2_2013)
 
                 Main_Form.TableFormationTmp2_2013.Rows(Nombre_Joueur2)("Nom") = Nom
                 Main_Form.TableFormationTmp2_2013.Rows(Nombre_Joueur2)("N°") = NUMfinal
@@ -252,9 +257,11 @@ Partial Public Class Transfers_2013_Form
                     Dim count As Integer
                     count = Rempla12.Count
 
-                    IDJoueurRemplacant2 = CInt(Rempla12(0)("IDJoueur"))
-                    IDligneRemplacant2 = CInt(Rempla12(0)("IDLigne"))
-                    IndexRemplacant2 = CInt(Rempla12(0)("Index"))
+                    If count > 0 Then
+                        IDJoueurRemplacant2 = CInt(Rempla12(0)("IDJoueur"))
+                        IDligneRemplacant2 = CInt(Rempla12(0)("IDLigne"))
+                        IndexRemplacant2 = CInt(Rempla12(0)("Index"))
+                    End If
                 Else
                     IDJoueurRemplacant2 = CInt(Rempla1(0)("IDJoueur"))
                     IDligneRemplacant2 = CInt(Rempla1(0)("IDLigne"))
@@ -292,7 +299,7 @@ Partial Public Class Transfers_2013_Form
             Dim Index_after As String
             Dim DQ_after As String
             Dim rowsrc As Integer = A.Index
-            Dim row2 As Integer = ListView2.SelectedIndices(0)
+            Dim row2 As Integer = insertIndex
 
 
             ' Both rows are read in full before either is written. Writing one row first would
@@ -350,6 +357,14 @@ Partial Public Class Transfers_2013_Form
         Players_2013_Form.FindPlayerInTeamAndClub()
 
     End Sub
+
+    Private Function FirstEmptyRow(table As DataTable) As Integer
+        For i As Integer = 0 To table.Rows.Count - 1
+            Dim id As Object = table.Rows(i)("IDJoueur")
+            If IsDBNull(id) OrElse CLng(id) <= 0 Then Return i
+        Next
+        Return -1
+    End Function
 
     ''' <summary>
     ''' The current team 1 order is stored as the team's formation player order, only in OF modes.

@@ -201,8 +201,8 @@ Partial Public Class Transfers_2013_Form
     ''' <summary>
     ''' Mirror of ListView2_DragDrop: a drop onto team 1 from the pool, from team 2 (an OF team, or
     ''' an OF2 team whose player is first found or imported in the OF) or from team 1 itself. The
-    ''' target row is ListView1's selected row; with Ctrl (ctrlPress 1) the player goes after the
-    ''' filled rows.
+    ''' target row is ListView1's selected row, or the row under the drop point when none is
+    ''' selected; with Ctrl (ctrlPress 1) the player goes into the first empty row.
     ''' </summary>
     Private Sub ListView1_DragDrop(sender As Object, e As System.Windows.Forms.DragEventArgs) Handles ListView1.DragDrop
 
@@ -213,10 +213,17 @@ Partial Public Class Transfers_2013_Form
         Dim Tmp2 As DataTable = Main_Form.TableFormationTmp2_2013
         Dim Team2_Changed As Boolean = False
 
-        Dim Filled As New DataView(Tmp1)
-        Filled.RowFilter = "IDJoueur > 0"
-        Dim row1 As Integer
-        If ctrlPress = 1 Then row1 = Filled.Count Else row1 = ListView1.SelectedIndices(0)
+        Dim row1 As Integer = -1
+        Dim Sous As ListViewItem = ListView1.GetItemAt(ListView1.PointToClient(New Point(e.X, e.Y)).X, ListView1.PointToClient(New Point(e.X, e.Y)).Y)
+        If ctrlPress = 1 Then
+            row1 = FirstEmptyRow(Tmp1)
+        ElseIf ListView1.SelectedIndices.Count > 0 Then
+            row1 = ListView1.SelectedIndices(0)
+        ElseIf Sous IsNot Nothing Then
+            row1 = Sous.Index
+        End If
+        ' Only an Add from an OF team 2 needs no target row; a full team 1 takes no player.
+        If row1 < 0 And Not (ListView2.Focused And RBtnAjout.Checked And ComboBox_Show_OF2_ListTeam2.SelectedItem = "[PES 2013] OF") Then Exit Sub
 
         If ListPlayer.Focused Then
             Dim indexreel_Player As Integer
@@ -245,8 +252,8 @@ Partial Public Class Transfers_2013_Form
                         Ecrire_Ligne_Formation(Tmp2, rowsrc, Tmp1.Rows(row1)("Nom"), Tmp1.Rows(row1)("N°"), Tmp1.Rows(row1)("IDJoueur"), Tmp1.Rows(row1)("Index"))
                         Ecrire_Ligne_Formation(Tmp1, row1, Nom, NUM, DQ, Index)
                     End If
-                    If RBtnRemplace.Checked Or RBtnAjout.Checked Then
-                        If RBtnAjout.Checked Then row1 = Filled.Count
+                    If RBtnRemplace.Checked Or (RBtnAjout.Checked AndAlso FirstEmptyRow(Tmp1) >= 0) Then
+                        If RBtnAjout.Checked Then row1 = FirstEmptyRow(Tmp1)
                         Ecrire_Ligne_Formation(Tmp1, row1, Nom, NUM, DQ, Index)
                         If CheckBoxAS.Checked Then
                             autosub(Tmp2, rowsrc, Index_Team2_Transfer_Tab)
