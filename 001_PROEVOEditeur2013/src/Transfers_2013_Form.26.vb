@@ -72,6 +72,12 @@ Partial Public Class Transfers_2013_Form
                 ' Each Case tries its alternative positions in the listed order and keeps the
                 ' first one that has a bench player. If all of them fail, an information message
                 ' is shown and the first non-empty bench entry of any position is used.
+                dvFiltre = New DataView(TableFormation)
+                dvFiltre.RowFilter = "IDJoueur <> 0 and IDLigne > 10"
+                If dvFiltre.Count = 0 Then
+                    MessageBox.Show("There is no player on the bench to replace this player !", "Player's position error", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    Exit Sub
+                End If
                 Select Case PositionEnre.ToString
                     Case "GK"
                         MessageBox.Show("There is no player with this position in the team !" & ControlChars.CrLf & "This player will be replace by another with different position !", "Player's position error", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -668,6 +674,12 @@ Partial Public Class Transfers_2013_Form
                             Remp_IndexJoueurGarde = dvFiltre(0).Item("Index")
 
                         End If
+
+                    Case Else
+                        MessageBox.Show("There is no player with this position in the team !" & ControlChars.CrLf & "This player will be replace by another with different position !", "Player's position error", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                        Remp_IDJoueur = dvFiltre(0).Item("IDJoueur")
+                        Remp_IDLigne = dvFiltre(0).Item("IDLigne")
+                        Remp_IndexJoueurGarde = dvFiltre(0).Item("Index")
 
                 End Select
 
