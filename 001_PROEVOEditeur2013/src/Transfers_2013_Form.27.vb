@@ -116,13 +116,14 @@ Partial Public Class Transfers_2013_Form
                 ' the column named in Sort, so Sort must stay "PlayerID".
                 Dim found2 As Integer = dvt2.Find(Main_Form.TableFormationListPlayer_2013_OF2.Rows(TryCount).Item("IDJoueur"))
 
-                ' When the ID is not found, the Index cell is not overwritten and keeps whatever
-                ' the row held before.
+                ' When the ID is not found, the Index cell is set to 0, as in an empty slot.
                 If found2 >= 0 Then
 
                     ' Index is stored as text in the formation table.
                     Dim idun As String = dvt2(found2).Item("Index").ToString
                     Main_Form.TableFormationListPlayer_2013_OF2.Rows(TryCount).Item("Index") = idun
+                Else
+                    Main_Form.TableFormationListPlayer_2013_OF2.Rows(TryCount).Item("Index") = 0
                 End If
             Next
 
@@ -193,9 +194,8 @@ Partial Public Class Transfers_2013_Form
 
         vuetriee_OF2013 = New DataView(Main_Form.Table_Players_2013_OF2)
         vuetriee_OF2013.Sort = "Nom ASC"
-        ' This filter has no PlayerID >0 condition, unlike the other lists, so rows with PlayerID
-        ' 0 or below that match the nationality are listed too.
-        vuetriee_OF2013.RowFilter = "Nationalite =  '" & test2 & "' "
+        ' Like the other lists, rows with PlayerID 0 or below are left out.
+        vuetriee_OF2013.RowFilter = "PlayerID >0 and Nationalite =  '" & test2 & "' "
 
         For io As Integer = 0 To vuetriee_OF2013.Count - 1
 
