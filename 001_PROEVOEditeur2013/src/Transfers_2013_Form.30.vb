@@ -55,12 +55,15 @@ Partial Public Class Transfers_2013_Form
 
             ' Inclusive range, so OF1 5 to 7 with OF2 start 10 pairs 5→10, 6→11, 7→12. If the last
             ' index is below the first, nothing is copied but success is still shown.
+            If Last_Index_OF1 >= First_Index_OF1 AndAlso First_Index_OF2 + (Last_Index_OF1 - First_Index_OF1) >= dvTeam_OF2.Count Then
+                MsgBox("The OF2 range goes past the last OF2 team")
+                Exit Sub
+            End If
             For i As Integer = First_Index_OF1 To Last_Index_OF1
-                Main_Form.ToolStripProgressBar1.Maximum = Last_Index_OF1
+                Main_Form.ToolStripProgressBar1.Maximum = Last_Index_OF1 - First_Index_OF1 + 1
                 Dim Index_Equipe_OF1 As Integer = vue_triee_Teams_OF1_2013(i).Item("Index")
                 ChargerTeamdansTableFormationTMPOF1_2013(Index_Equipe_OF1)
-                ' If the OF2 range runs past the view's end, the indexer throws; pairs already
-                ' imported stay imported.
+                ' The OF2 range is checked against the view's end before the loop starts.
                 Dim Index_Equipe_OF2 As Integer = dvTeam_OF2(First_Index_OF2).Item("Index")
                 ChargerTeamdansTableFormationTMP_OF2_2013(Index_Equipe_OF2)
                 Import_datas_teams_OF2_2013(Index_Equipe_OF1, Index_Equipe_OF2)
