@@ -324,7 +324,7 @@ Partial Public Class Transfers_2013_Form
                 Main_Form.Table_Formations_2013.Rows(Index_TeamOF1).Item("Defensive_Line_PT1") = Main_Form.Table_Formations_2013_OF2.Rows(Index_TeamOF2).Item("Defensive_Line_PT1")
                 Main_Form.Table_Formations_2013.Rows(Index_TeamOF1).Item("Compactness_PT1") = Main_Form.Table_Formations_2013_OF2.Rows(Index_TeamOF2).Item("Compactness_PT1")
 
-                Main_Form.Table_Formations_2013.Rows(Index_TeamOF1).Item("Preset_Tactics_2") = Main_Form.Table_Formations_2013_OF2.Rows(Index_TeamOF2).Item("Preset_Tactics_1")
+                Main_Form.Table_Formations_2013.Rows(Index_TeamOF1).Item("Preset_Tactics_2") = Main_Form.Table_Formations_2013_OF2.Rows(Index_TeamOF2).Item("Preset_Tactics_2")
                 Main_Form.Table_Formations_2013.Rows(Index_TeamOF1).Item("Player_Support_PT2") = Main_Form.Table_Formations_2013_OF2.Rows(Index_TeamOF2).Item("Player_Support_PT2")
                 Main_Form.Table_Formations_2013.Rows(Index_TeamOF1).Item("Support_Range_PT2") = Main_Form.Table_Formations_2013_OF2.Rows(Index_TeamOF2).Item("Support_Range_PT2")
                 Main_Form.Table_Formations_2013.Rows(Index_TeamOF1).Item("Position_Switch_PT2") = Main_Form.Table_Formations_2013_OF2.Rows(Index_TeamOF2).Item("Position_Switch_PT2")
@@ -333,7 +333,7 @@ Partial Public Class Transfers_2013_Form
                 Main_Form.Table_Formations_2013.Rows(Index_TeamOF1).Item("Defensive_Line_PT2") = Main_Form.Table_Formations_2013_OF2.Rows(Index_TeamOF2).Item("Defensive_Line_PT2")
                 Main_Form.Table_Formations_2013.Rows(Index_TeamOF1).Item("Compactness_PT2") = Main_Form.Table_Formations_2013_OF2.Rows(Index_TeamOF2).Item("Compactness_PT2")
 
-                Main_Form.Table_Formations_2013.Rows(Index_TeamOF1).Item("Preset_Tactics_3") = Main_Form.Table_Formations_2013_OF2.Rows(Index_TeamOF2).Item("Preset_Tactics_1")
+                Main_Form.Table_Formations_2013.Rows(Index_TeamOF1).Item("Preset_Tactics_3") = Main_Form.Table_Formations_2013_OF2.Rows(Index_TeamOF2).Item("Preset_Tactics_3")
                 Main_Form.Table_Formations_2013.Rows(Index_TeamOF1).Item("Player_Support_PT3") = Main_Form.Table_Formations_2013_OF2.Rows(Index_TeamOF2).Item("Player_Support_PT3")
                 Main_Form.Table_Formations_2013.Rows(Index_TeamOF1).Item("Support_Range_PT3") = Main_Form.Table_Formations_2013_OF2.Rows(Index_TeamOF2).Item("Support_Range_PT3")
                 Main_Form.Table_Formations_2013.Rows(Index_TeamOF1).Item("Position_Switch_PT3") = Main_Form.Table_Formations_2013_OF2.Rows(Index_TeamOF2).Item("Position_Switch_PT3")
@@ -342,7 +342,7 @@ Partial Public Class Transfers_2013_Form
                 Main_Form.Table_Formations_2013.Rows(Index_TeamOF1).Item("Defensive_Line_PT3") = Main_Form.Table_Formations_2013_OF2.Rows(Index_TeamOF2).Item("Defensive_Line_PT3")
                 Main_Form.Table_Formations_2013.Rows(Index_TeamOF1).Item("Compactness_PT3") = Main_Form.Table_Formations_2013_OF2.Rows(Index_TeamOF2).Item("Compactness_PT3")
 
-                Main_Form.Table_Formations_2013.Rows(Index_TeamOF1).Item("Preset_Tactics_4") = Main_Form.Table_Formations_2013_OF2.Rows(Index_TeamOF2).Item("Preset_Tactics_1")
+                Main_Form.Table_Formations_2013.Rows(Index_TeamOF1).Item("Preset_Tactics_4") = Main_Form.Table_Formations_2013_OF2.Rows(Index_TeamOF2).Item("Preset_Tactics_4")
                 Main_Form.Table_Formations_2013.Rows(Index_TeamOF1).Item("Player_Support_PT4") = Main_Form.Table_Formations_2013_OF2.Rows(Index_TeamOF2).Item("Player_Support_PT4")
                 Main_Form.Table_Formations_2013.Rows(Index_TeamOF1).Item("Support_Range_PT4") = Main_Form.Table_Formations_2013_OF2.Rows(Index_TeamOF2).Item("Support_Range_PT4")
                 Main_Form.Table_Formations_2013.Rows(Index_TeamOF1).Item("Position_Switch_PT4") = Main_Form.Table_Formations_2013_OF2.Rows(Index_TeamOF2).Item("Position_Switch_PT4")
