@@ -257,8 +257,8 @@ Partial Public Class Transfers_2013_Form
             ' Sort must be set before Find is called.
             vue.Sort = "PlayerID"
             ' DataView.Find only searches the column named in Sort and returns -1 when no PlayerID
-            ' matches. In that case Index, PositionEnre and the rating columns of that row are not
-            ' touched, so they keep whatever the previous team left there.
+            ' matches. In that case Index gets 0 and Nom "", as an empty slot, and PositionEnre and
+            ' the rating columns of that row keep whatever the previous team left there.
             SI3 = vue.Find(Main_Form.TableFormationTmp2_2013.Rows(SI1)("IDJoueur"))
             If SI3 >= 0 Then
                 ' Values are written as text and converted to the column types by the DataTable.
@@ -280,6 +280,9 @@ Partial Public Class Transfers_2013_Form
                 Main_Form.TableFormationTmp2_2013.Rows(SI1)("RWF") = vue(SI3)("RWF").ToString
                 Main_Form.TableFormationTmp2_2013.Rows(SI1)("SS") = vue(SI3)("SS").ToString
                 Main_Form.TableFormationTmp2_2013.Rows(SI1)("CF") = vue(SI3)("CF").ToString
+            Else
+                Main_Form.TableFormationTmp2_2013.Rows(SI1)("Index") = 0
+                Main_Form.TableFormationTmp2_2013.Rows(SI1)("Nom") = ""
             End If
         Next SI1
 

@@ -314,13 +314,16 @@ Partial Public Class Transfers_2013_Form
                 ' Find searches on the sort key, so the view must be sorted by PlayerID.
                 dv.Sort = "PlayerID"
                 RowIndex = dv.Find(Main_Form.TableFormationTmpOF1_2013.Rows(i).Item("IDJoueur"))
-                ' Find returns -1 for an ID missing from the player table. That row then keeps the
-                ' Index and Nom from an earlier load.
+                ' Find returns -1 for an ID missing from the player table. That row then gets
+                ' Index 0 and an empty Nom, as an empty slot.
                 If RowIndex >= 0 Then
                     Indexjoueur = dv.Item(RowIndex).Item("Index").ToString
                     nom = dv.Item(RowIndex).Item("Nom").ToString
                     Main_Form.TableFormationTmpOF1_2013.Rows(i).Item("Index") = Indexjoueur
                     Main_Form.TableFormationTmpOF1_2013.Rows(i).Item("Nom") = nom
+                Else
+                    Main_Form.TableFormationTmpOF1_2013.Rows(i).Item("Index") = 0
+                    Main_Form.TableFormationTmpOF1_2013.Rows(i).Item("Nom") = ""
                 End If
             Next
         End If

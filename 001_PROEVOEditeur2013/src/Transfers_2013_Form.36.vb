@@ -245,9 +245,9 @@ Partial Public Class Transfers_2013_Form
                 ' Find. Changing the sort key would make the lookup match against a different
                 ' column.
                 dView11.Sort = "PlayerID"
-                ' Find returns -1 when no player has this ID. That slot then keeps whatever Index
-                ' and Nom it already held, which may come from a previously loaded team. If
-                ' several players share one PlayerID, only one of them is returned.
+                ' Find returns -1 when no player has this ID. That slot then gets Index 0 and an
+                ' empty Nom, as an empty slot. If several players share one PlayerID, only one of
+                ' them is returned.
                 RowIndex5 = dView11.Find(Main_Form.TableFormationTmp_OF2_2013.Rows(SI4).Item("IDJoueur"))
                 If RowIndex5 >= 0 Then
 
@@ -268,6 +268,9 @@ Partial Public Class Transfers_2013_Form
 
 
                     End Select
+                Else
+                    Main_Form.TableFormationTmp_OF2_2013.Rows(SI4).Item("Index") = 0
+                    Main_Form.TableFormationTmp_OF2_2013.Rows(SI4).Item("Nom") = ""
                 End If
             Next
 

@@ -122,11 +122,13 @@ Partial Public Class Transfers_2013_Form
             For i = 0 To 31
                 dv16.Sort = "PlayerID"
                 _I = dv16.Find(TableFormationListPlayer_2013_Bis.Rows(i)("IDJoueur"))
-                ' Find returns -1 for an ID missing from Table_Players_2013. That row then keeps
-                ' whatever Index value it held before.
+                ' Find returns -1 for an ID missing from Table_Players_2013. That row then gets
+                ' Index 0, as an empty slot.
                 If _I >= 0 Then
                     Dim Indexxxx As String = dv16(_I)("Index").ToString
                     TableFormationListPlayer_2013_Bis.Rows(i)("Index") = Indexxxx
+                Else
+                    TableFormationListPlayer_2013_Bis.Rows(i)("Index") = 0
                 End If
             Next
 

@@ -198,7 +198,8 @@ Partial Public Class Transfers_2013_Form
                 temp_1.Sort = "PlayerID"
                 X = temp_1.Find(Parametres_Generaux.Main_Form.TableFormationTmp1_2013.Rows(Y).Item("IDJoueur"))
                 ' Find returns -1 when the ID is not in Table_Players_2013; that row keeps its new
-                ' number and ID but the Index, position and ratings it held before.
+                ' number and ID, gets Index 0 and an empty Nom, and keeps the position and ratings
+                ' it held before.
                 If X >= 0 Then
                     ' Values are written as text through ToString, whatever type the source
                     ' columns hold.
@@ -218,6 +219,9 @@ Partial Public Class Transfers_2013_Form
                     Parametres_Generaux.Main_Form.TableFormationTmp1_2013.Rows(Y).Item("RWF") = temp_1.Item(X).Item("RWF").ToString
                     Parametres_Generaux.Main_Form.TableFormationTmp1_2013.Rows(Y).Item("SS") = temp_1.Item(X).Item("SS").ToString
                     Parametres_Generaux.Main_Form.TableFormationTmp1_2013.Rows(Y).Item("CF") = temp_1.Item(X).Item("CF").ToString
+                Else
+                    Parametres_Generaux.Main_Form.TableFormationTmp1_2013.Rows(Y).Item("Index") = 0
+                    Parametres_Generaux.Main_Form.TableFormationTmp1_2013.Rows(Y).Item("Nom") = ""
                 End If
             Next Y
 
