@@ -108,6 +108,7 @@ Partial Public Class Transfers_2013_Form
 
     Private Sub EditPlayerToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditPlayerToolStripMenuItem.Click
         ' Needs a selected player in ListView1 and a selected team in ComboLST1.
+        If ListView1.SelectedIndices.Count = 0 OrElse ComboLST1.SelectedIndex < 0 Then Exit Sub
         Parametres_Generaux.Selected_Player_From_ListFormation = ListView1.SelectedIndices(0)
         ' The player screen takes "Order_Base", not "Index", to find the team.
         Parametres_Generaux.Selected_Team_From_ListFormation = vue_triee_Teams_1.Item(ComboLST1.SelectedIndex)("Order_Base")
