@@ -123,6 +123,7 @@ Partial Public Class Main_2013_Form
 
             ' The Read_ methods fill the decompressed buffers that the form readers below parse,
             ' so they must run first.
+            Try
             Read_dt04_After_DLC()
             Read_dt07()
             Read_dt0b()
@@ -160,13 +161,18 @@ Partial Public Class Main_2013_Form
             Leagues_2013_Form.Lire_Leagues_Data_DB()
             Countries_2013_Form.Lire_Nationalities_Groups_DB()
 
+            Catch
+                Me.SplashScreenManager1.CloseWaitForm()
+                Throw
+            Finally
             ' The archive streams opened by the Read_ methods stay open through all the readers
-            ' above and are closed only here.
-            Stream_dt04.Close()
-            Stream_dt07.Close()
-            Stream_dt0b.Close()
-            Stream_dt0c.Close()
-            Stream_dt0f.Close()
+            ' above and are closed here, or when a read fails.
+            If Stream_dt04 IsNot Nothing Then Stream_dt04.Close()
+            If Stream_dt07 IsNot Nothing Then Stream_dt07.Close()
+            If Stream_dt0b IsNot Nothing Then Stream_dt0b.Close()
+            If Stream_dt0c IsNot Nothing Then Stream_dt0c.Close()
+            If Stream_dt0f IsNot Nothing Then Stream_dt0f.Close()
+            End Try
             ' Initialisation : active ou inactive les boutons 
             ' -----------------------------------------------
             Initialisation_DB_After_DLC()

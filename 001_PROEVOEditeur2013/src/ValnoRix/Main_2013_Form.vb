@@ -300,7 +300,7 @@ Partial Public Class Main_2013_Form
 
             ' The newest version is whatever text the update file on the server holds, compared
             ' with the running assembly's version.
-            If Current_Version < New_Version Then
+            If New Version(CStr(Current_Version).Trim) < New Version(CStr(New_Version).Trim) Then
 
                 Updates.ShowDialog()
 
@@ -342,7 +342,7 @@ Partial Public Class Main_2013_Form
             mrURI.Close()
             Current_Version = My.Application.Info.Version.ToString
 
-            If Current_Version < New_Version Then
+            If New Version(CStr(Current_Version).Trim) < New Version(CStr(New_Version).Trim) Then
                 Updates.ShowDialog()
             End If
 
@@ -570,6 +570,7 @@ Partial Public Class Main_2013_Form
 
             ' Archive reads come before the form readers, which are called only after all seven
             ' archive paths have been checked.
+            Try
             Read_dt03()
             Read_dt04_Base_Game()
             Read_dt07()
@@ -598,13 +599,18 @@ Partial Public Class Main_2013_Form
             Countries_2013_Form.Lire_Nationalities_Groups_DB()
             Teams_2013_Form.Lire_CL_Kits_DB()
 
+            Catch
+                SplashScreenManager1.CloseWaitForm()
+                Throw
+            Finally
             ' The streams opened by the Read_ calls stay open through every form reader above and
-            ' are closed only here, before the menus are enabled.
-            Stream_dt03.Close()
-            Stream_dt04.Close()
-            Stream_dt07.Close()
-            Stream_dt0b.Close()
-            Stream_dt0c.Close()
+            ' are closed here, before the menus are enabled, or when a read fails.
+            If Stream_dt03 IsNot Nothing Then Stream_dt03.Close()
+            If Stream_dt04 IsNot Nothing Then Stream_dt04.Close()
+            If Stream_dt07 IsNot Nothing Then Stream_dt07.Close()
+            If Stream_dt0b IsNot Nothing Then Stream_dt0b.Close()
+            If Stream_dt0c IsNot Nothing Then Stream_dt0c.Close()
+            End Try
 
             Initialisation_DB_Base_Game()
             MyLog.Write("[PES 2013] DB Game Base loaded", cLog.LEVEL._NORMAL)
