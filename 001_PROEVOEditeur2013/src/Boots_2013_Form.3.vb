@@ -27,10 +27,9 @@ Partial Public Class Boots_2013_Form
         Offset_DB_04_Boots_2013 = BootsOffset(0)
         ReDim Boots_Data_OF2013(CInt(BootsLength(0) - 1))
         Buffer.BlockCopy(Boots_dt04_Unz, Offset_DB_04_Boots_2013, Boots_Data_OF2013, 0, CInt(BootsLength(0)))
-        ' "/" gives a Double and CInt rounds it to the nearest integer, so the block length is
-        ' expected to be a whole multiple of the record length. For example, 4000 bytes of 40-byte
-        ' records gives 100 boots.
-        NB_Boots = CInt(Boots_Data_OF2013.Length / Data_Boots_Lenght_2013)
+        ' "\" is integer division, so a partial trailing record is dropped. For example, 4000 bytes
+        ' of 40-byte records gives 100 boots.
+        NB_Boots = Boots_Data_OF2013.Length \ Data_Boots_Lenght_2013
         For i As Integer = 0 To NB_Boots - 1
             ' Only the inner array is resized here, so boots_OF2013 must already have at least
             ' NB_Boots outer entries. Each record gets its own array, separate from

@@ -99,7 +99,7 @@ Public Class Expand_Boots
         Buffer.BlockCopy(src_Boots, Offset_DB_04_Boots_2012, Boots_Data_OF2012, 0, Boots_Data_DB_Lenght(0))
         ' Records in block 0 = block length / record length, e.g. 6200 bytes of 200-byte records
         ' gives 31.
-        NB_Boots_DB_2012 = Boots_Data_OF2012.Length / Data_Boots_Lenght_2012
+        NB_Boots_DB_2012 = Boots_Data_OF2012.Length \ Data_Boots_Lenght_2012
         For j = 0 To NB_Boots_DB_2012 - 1
             ReDim boots_OF2012(j)(Data_Boots_Lenght_2012 - 1)
             Buffer.BlockCopy(Boots_Data_OF2012, Data_Boots_Lenght_2012 * j, boots_OF2012(j), 0, Data_Boots_Lenght_2012)

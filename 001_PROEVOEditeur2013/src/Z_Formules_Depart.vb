@@ -42,9 +42,9 @@ Module Z_Formules_Depart
 
         Next
         Offset_DB_04_Boots_2012 = Offset_Boots(0)
-        ' "/" is floating-point division and the result is rounded on assignment, not truncated. A
-        ' length of 270 with 100-byte records gives 3, so the range check then requires 300 bytes.
-        NBBoots_9 = Length_Boots(0) / Data_Boots_Lenght
+        ' "\" is integer division, so a partial trailing record is dropped. A length of 270 with
+        ' 100-byte records gives 2, so the range check then requires 200 bytes.
+        NBBoots_9 = Length_Boots(0) \ Data_Boots_Lenght
         Verifier_Plage(src_Boots, CLng(Offset_DB_04_Boots_2012), CLng(NBBoots_9) * Data_Boots_Lenght)
         SW_Boots.WriteLine("[Boots]")
         For i = 0 To NBBoots_9 - 1
@@ -77,7 +77,7 @@ Module Z_Formules_Depart
         Next
         Offset_DB_Balls = Offset_Balls(0)
         ' Ball records are 72 bytes, hence the 71 upper bound below.
-        NBBalls_1 = Length_Balls(0) / 72
+        NBBalls_1 = Length_Balls(0) \ 72
         Verifier_Plage(src_Balls, CLng(Offset_DB_Balls), CLng(NBBalls_1) * 72)
         For i = 0 To NBBalls_1 - 1
             balls_OF2012(i) = New Byte(71) {}
@@ -331,15 +331,16 @@ Module Z_Formules_Depart
                 ' Extraction de l'image
                 Dim Imagedecode() As Byte
                 Imagedecode = Decode_Image_To_Byte(Dest)
-                ' Append mode adds to any existing file of this name instead of replacing it.
-                Dim stream As New FileStream(filename & i & ".png", FileMode.Append)
+                ' Create mode replaces any existing file of this name.
+                Dim stream As New FileStream(filename & i & ".png", FileMode.Create)
                 stream.Write(Imagedecode, 0, Imagedecode.Length)
                 stream.Close()
 
 
                 ' RenameFile takes a bare name, so the file stays in the source file's folder as
-                ' i.png. 0 + i is numeric, giving names like 5.png. The call throws if that name
-                ' already exists there.
+                ' i.png. 0 + i is numeric, giving names like 5.png. An existing file of that name
+                ' there is deleted first.
+                File.Delete(Path.Combine(Path.GetDirectoryName(Path.GetFullPath(filename)), 0 + i & ".png"))
                 My.Computer.FileSystem.RenameFile(filename & i & ".png", 0 + i & ".png")
 
 
