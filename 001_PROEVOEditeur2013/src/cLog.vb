@@ -60,7 +60,7 @@ Public Class cLog
             End Select
             ' Example: with _Level _NORMAL (2), ERROR, WARNING and NORMAL are written, while EVENT
             ' (3) and DEBUG (4) are dropped.
-            If CInt(LogLevel) <= CInt(_Level) Then
+            If CInt(LogLevel) <= CInt(_Level) AndAlso Not (_Stream Is Nothing) Then
                 _Stream.WriteLine("[" & Format$(Now(), "yyyy/MM/dd-HH:mm:ss") & "] " & sMessage)
             End If
         End If
@@ -81,7 +81,7 @@ Public Class cLog
                 End If
             Next
         Catch ex As Exception
-            Write("Log file can't be deleted: " & ex.Message.ToString, LEVEL._ERROR)
+            If Not (_Stream Is Nothing) Then _Stream.WriteLine("[" & Format$(Now(), "yyyy/MM/dd-HH:mm:ss") & "] [ERROR] " & vbTab & "Log file can't be deleted: " & ex.Message.ToString)
         End Try
     End Sub
 
