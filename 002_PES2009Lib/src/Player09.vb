@@ -187,7 +187,7 @@ Public Class Player09
             ' byte.
             If value = -1 And playerData(115) <= 0 Then
                 playerData(115) += CByte(8)
-            ElseIf value = 0 And playerData(115) > 0 Then
+            ElseIf value = 0 And playerData(115) = 8 Then
                 playerData(115) -= CByte(8)
             End If
         End Set
@@ -2058,7 +2058,7 @@ Public Class Player09
             Return False
         End Get
         Set(ByVal value As Boolean)
-            If value And playerData(148) < &H47 Then
+            If value And playerData(148) <= &H47 Then
                 playerData(148) += CByte(&H80)
             ElseIf value = False And playerData(148) > &H47 Then
                 playerData(148) -= CByte(&H80)
@@ -3006,9 +3006,7 @@ Public Class Player09
             Return playerData(201)
         End Get
         Set(ByVal value As Integer)
-            Buffer.BlockCopy(BitConverter.GetBytes(value), 0, playerData, 200, 2)
-            Dim the1Boot As Integer = BitConverter.ToUInt16(playerData, 200) \ 32
-            playerData(200) = CByte(playerData(200) - the1Boot * &H20 + value * &H20)
+            playerData(201) = CByte(value)
         End Set
     End Property
 #End Region

@@ -444,12 +444,11 @@ Partial Public Class Player11
             Return If(playerData(Active_Callname_Offset) = 8, -1, 0)
         End Get
         Set(ByVal value As Integer)
-            ' 8 is added only to a zero byte, while setting 0 subtracts 8 from any nonzero byte.
-            ' Both toggles therefore assume the byte holds only 8 or 0. Values other than -1 and 0
-            ' are ignored.
+            ' 8 is added only to a zero byte, and setting 0 removes it only from a byte of exactly
+            ' 8. Values other than -1 and 0 are ignored.
             If value = -1 And playerData(Active_Callname_Offset) <= 0 Then
                 playerData(Active_Callname_Offset) += 8
-            ElseIf value = 0 And playerData(Active_Callname_Offset) > 0 Then
+            ElseIf value = 0 And playerData(Active_Callname_Offset) = 8 Then
                 playerData(Active_Callname_Offset) -= 8
             End If
         End Set

@@ -419,12 +419,12 @@ Partial Public Class Player13
             Return If(playerData(Active_Callname_Offset) = 8, -1, 0)
         End Get
         Set(ByVal value As Integer)
-            ' The byte is unsigned, so "<= 0" only matches 0. The setter adds or removes 8 only
-            ' when the byte is exactly empty or non-empty, so asking for the state it already has
-            ' leaves it unchanged.
+            ' The byte is unsigned, so "<= 0" only matches 0. The setter adds 8 only to an empty
+            ' byte and removes it only from a byte of exactly 8, so asking for the state it already
+            ' has leaves it unchanged.
             If value = -1 And playerData(Active_Callname_Offset) <= 0 Then
                 playerData(Active_Callname_Offset) += 8
-            ElseIf value = 0 And playerData(Active_Callname_Offset) > 0 Then
+            ElseIf value = 0 And playerData(Active_Callname_Offset) = 8 Then
                 playerData(Active_Callname_Offset) -= 8
             End If
         End Set

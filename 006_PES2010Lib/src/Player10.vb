@@ -303,10 +303,10 @@ Partial Public Class Player10
         End Get
         Set(ByVal value As Integer)
             ' Because a Byte is never negative, "<= 0" matches only 0. Setting -1 turns 0 into 8,
-            ' and setting 0 subtracts 8 from any nonzero byte.
+            ' and setting 0 turns 8 back into 0.
             If value = -1 And playerData(115) <= 0 Then
                 playerData(115) = CByte(playerData(115) + 8)
-            ElseIf value = 0 And playerData(115) > 0 Then
+            ElseIf value = 0 And playerData(115) = 8 Then
                 playerData(115) = CByte(playerData(115) - 8)
             End If
         End Set
