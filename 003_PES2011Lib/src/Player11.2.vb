@@ -709,6 +709,8 @@ Partial Public Class Player11
                 playerData(Favoured_Side_Offset) = playerData(Favoured_Side_Offset) - (FavouredSalePortion * 64) + 64
             ElseIf value = "Both" Then
                 playerData(Favoured_Side_Offset) = playerData(Favoured_Side_Offset) - (FavouredSalePortion * 64) + 128
+            ElseIf value = "Nothing" Then
+                playerData(Favoured_Side_Offset) = playerData(Favoured_Side_Offset) - (FavouredSalePortion * 64) + 192
             ElseIf (FirstStrongerFootDigit > 1 And value = "Both") AndAlso Left = value Then
                 If playerData(Favoured_Side_Offset) > 128 Then
                     playerData(Favoured_Side_Offset) = playerData(Favoured_Side_Offset) - 128

@@ -775,8 +775,8 @@ Partial Public Class Player13
     ''' <summary>
     ''' The stored side is relative to the strong foot, not absolute. Bit 0 of the byte at
     ''' Stronger_Foot_Offset is the strong foot (1 = Left, 0 = Right), and bits 6-7 of the
-    ''' Favoured_Side_Offset byte hold 0 = strong side, 1 = weak side, 2 = both. Bits 0-5 of that
-    ''' byte are always kept.
+    ''' Favoured_Side_Offset byte hold 0 = strong side, 1 = weak side, 2 = both, 3 = nothing. Bits
+    ''' 0-5 of that byte are always kept.
     ''' </summary>
     Public Property FavouredSide As String
         Set(value As String)
@@ -817,6 +817,8 @@ Partial Public Class Player13
 
             ElseIf value = "Both" Then
                 playerData(Favoured_Side_Offset) = CByte(playerData(Favoured_Side_Offset) - temp * 64 + 128)
+            ElseIf value = "Nothing" Then
+                playerData(Favoured_Side_Offset) = CByte(playerData(Favoured_Side_Offset) - temp * 64 + 192)
             ElseIf leftFoot > 1 And value = "Both" Then
                 If StrongFootSide = value Then
                     If playerData(Favoured_Side_Offset) > 128 Then

@@ -259,9 +259,11 @@ Partial Public Class Player10
                 'If FW tries to play Left and has a right foot, mixup the two.
                 playerData(145) = (playerData(145) - (currentSide * 64)) + 64
             ElseIf value = "Both" Then
-                ' "Both" writes code 2 regardless of byte 116. "Nothing" and any other string
-                ' match no branch, so the byte stays as it was.
+                ' "Both" writes code 2 regardless of byte 116. Any other string but "Nothing"
+                ' matches no branch, so the byte stays as it was.
                 playerData(145) = (playerData(145) - (currentSide * 64)) + 128
+            ElseIf value = "Nothing" Then
+                playerData(145) = (playerData(145) - (currentSide * 64)) + 192
             ElseIf rightFoot > 1 And value = "Both" Then
                 'If a FW has both feet, doesn't make sense, so only set setting to Both... must choose a foot
                 If leftSide = value Then
