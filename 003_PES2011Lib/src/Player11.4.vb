@@ -442,6 +442,9 @@ Partial Public Class Player11
                         playerData(Edited_Mode3_Offset) += 64
                     ElseIf firstBit_Mode = 1 Then
                         playerData(Hair_Mode_Offset) -= 64
+                        If firstBit_EditedMode3 = 0 Then
+                            playerData(Edited_Mode3_Offset) += 64
+                        End If
                     End If
             End Select
         End Set
