@@ -822,7 +822,12 @@ Partial Public Class Player11
                 Case Else
                     Select Case parteB
                         Case 0
-                            playerData(Beard_Darkness_Offset) = CByte(playerData(Beard_Darkness_Offset) - parteB * 1 + (value - 1) * 1)
+                            If parteZ > 0 Then
+                                playerData(Beard_Darkness_Offset) = CByte(playerData(Beard_Darkness_Offset) - parteB * 1 - (value - 1) * 1)
+                            ElseIf value > 1 Then
+                                ' With no beard, 5 - value is type 1 with this darkness.
+                                playerData(Beard_Darkness_Offset) = CByte(playerData(Beard_Darkness_Offset) - parteB * 1 + (5 - value) * 1)
+                            End If
                         Case Else
                             playerData(Beard_Darkness_Offset) = CByte(playerData(Beard_Darkness_Offset) - parteB * 1 + (5 - value) * 1)
                     End Select
