@@ -35,13 +35,13 @@ Public Class Stadium11
             For cx = Stadium_Name1_Offset To Stadium_Name1_Offset + Stadium_Name_Lenght
                 StadiumData(cx) = 0
             Next
-            ' The full UTF-8 form is written with no length limit. A name longer than 30 bytes
-            ' runs into the following bytes, and Nothing throws on value.Length.
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, StadiumData, Stadium_Name1_Offset)
+            ' At most 30 bytes of the UTF-8 form are written, cut at a character boundary, and
+            ' Nothing throws when it is encoded.
+            WriteName(value, StadiumData, Stadium_Name1_Offset, Stadium_Name_Lenght)
             For cx = Stadium_Name2_Offset To Stadium_Name2_Offset + Stadium_Name_Lenght
                 StadiumData(cx) = 0
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, StadiumData, Stadium_Name2_Offset)
+            WriteName(value, StadiumData, Stadium_Name2_Offset, Stadium_Name_Lenght)
         End Set
     End Property
 
@@ -57,12 +57,21 @@ Public Class Stadium11
             For cx = Edited_Stadium_Name1_Offset To Edited_Stadium_Name1_Offset + Edited_Stadium_Name_Lenght
                 Edited_StadiumData(cx) = 0
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, Edited_StadiumData, Edited_Stadium_Name1_Offset)
+            WriteName(value, Edited_StadiumData, Edited_Stadium_Name1_Offset, Edited_Stadium_Name_Lenght)
             For cx = Edited_Stadium_Name2_Offset To Edited_Stadium_Name2_Offset + Edited_Stadium_Name_Lenght
                 Edited_StadiumData(cx) = 0
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, Edited_StadiumData, Edited_Stadium_Name2_Offset)
+            WriteName(value, Edited_StadiumData, Edited_Stadium_Name2_Offset, Edited_Stadium_Name_Lenght)
         End Set
     End Property
+
+    Friend Shared Sub WriteName(ByVal value As String, ByVal data() As Byte, ByVal offset As Integer, ByVal length As Integer)
+        Dim b() As Byte = Encoding.UTF8.GetBytes(value)
+        Dim n As Integer = Math.Min(b.Length, length)
+        While n > 0 AndAlso n < b.Length AndAlso (b(n) And &HC0) = &H80
+            n -= 1
+        End While
+        Array.Copy(b, 0, data, offset, n)
+    End Sub
 
 End Class

@@ -19,7 +19,7 @@ Public Class Stadium11DB
             For cx = 137 To 235
                 StadiumDataDB(cx) = 0
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, StadiumDataDB, 137)
+            Stadium11.WriteName(value, StadiumDataDB, 137, 99)
         End Set
     End Property
 
