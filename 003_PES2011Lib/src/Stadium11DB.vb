@@ -24,12 +24,12 @@ Public Class Stadium11DB
     End Property
 
     ''' <summary>
-    ''' The value is read unsigned but returned as Integer, so only 0..2147483647 round-trips. A
-    ''' stored -1 reads back as 4294967295, and the conversion fails.
+    ''' The value is read signed and returned as Integer, so the full Integer range round-trips. A
+    ''' stored -1 reads back as -1.
     ''' </summary>
     Public Property Construction() As Integer
         Get
-            Return BitConverter.ToUInt32(Me.StadiumDataDB, 36)
+            Return BitConverter.ToInt32(Me.StadiumDataDB, 36)
         End Get
         Set(ByVal Value As Integer)
             Buffer.BlockCopy(BitConverter.GetBytes(CInt(Value)), 0, Me.StadiumDataDB, 36, 4)
@@ -41,7 +41,7 @@ Public Class Stadium11DB
     ''' </summary>
     Public Property Seats() As Integer
         Get
-            Return BitConverter.ToUInt32(Me.StadiumDataDB, 32)
+            Return BitConverter.ToInt32(Me.StadiumDataDB, 32)
         End Get
         Set(ByVal Value As Integer)
             Buffer.BlockCopy(BitConverter.GetBytes(CInt(Value)), 0, Me.StadiumDataDB, 32, 4)

@@ -49,9 +49,9 @@ Public Class Stadium13DB
 
     Public Property Construction As Integer
         Get
-            ' The year is stored as four bytes in the machine's byte order and read back as
-            ' unsigned.
-            Return BitConverter.ToUInt32(StadiumDataDB, Construction_Offset)
+            ' The year is stored as four bytes in the machine's byte order and read back signed,
+            ' as the setter writes it.
+            Return BitConverter.ToInt32(StadiumDataDB, Construction_Offset)
         End Get
         Set(ByVal Value As Integer)
             Buffer.BlockCopy(BitConverter.GetBytes(Value), 0, StadiumDataDB, Construction_Offset, 4)
@@ -60,7 +60,7 @@ Public Class Stadium13DB
 
     Public Property Seats As Integer
         Get
-            Return BitConverter.ToUInt32(StadiumDataDB, Seats_Offset)
+            Return BitConverter.ToInt32(StadiumDataDB, Seats_Offset)
         End Get
         Set(ByVal Value As Integer)
             Buffer.BlockCopy(BitConverter.GetBytes(Value), 0, StadiumDataDB, Seats_Offset, 4)

@@ -27,8 +27,8 @@ Public Class Stadium10DB
     End Property
     Public Property Construction() As Integer
         Get
-            ' Stored as four bytes at offset 36 and read unsigned.
-            Return BitConverter.ToUInt32(Me.StadiumDataDB, 36)
+            ' Stored as four bytes at offset 36 and read signed, as the setter writes it.
+            Return BitConverter.ToInt32(Me.StadiumDataDB, 36)
         End Get
         Set(ByVal Value As Integer)
             Buffer.BlockCopy(BitConverter.GetBytes(Value), 0, Me.StadiumDataDB, 36, 4)
@@ -37,7 +37,7 @@ Public Class Stadium10DB
     Public Property Seats() As Integer
         Get
             ' The seat count sits in bytes 32..35, just before Construction.
-            Return BitConverter.ToUInt32(Me.StadiumDataDB, 32)
+            Return BitConverter.ToInt32(Me.StadiumDataDB, 32)
         End Get
         Set(ByVal Value As Integer)
             Buffer.BlockCopy(BitConverter.GetBytes(Value), 0, Me.StadiumDataDB, 32, 4)
