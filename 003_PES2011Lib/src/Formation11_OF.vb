@@ -180,9 +180,9 @@ Public Class Formation11_OF
             ' The byte count comes from UTF-8, not from the window size. ASCII takes 1 byte per
             ' character, Cyrillic and Greek take 2, and most Chinese, Japanese and Korean
             ' characters take 3. A name keeps a terminating NUL inside the 29 bytes only up to 28
-            ' encoded bytes, for example 14 Cyrillic letters or 9 CJK characters. Passing Nothing
-            ' fails on value.Length after the slot has already been cleared.
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, Me.formationData, Me.TeamName_English_Offset)
+            ' encoded bytes, for example 14 Cyrillic letters or 9 CJK characters; a longer one is
+            ' cut to the 29 bytes at a character boundary.
+            Stadium11.WriteName(value, Me.formationData, Me.TeamName_English_Offset, Me.TeamNames_Lenght)
         End Set
     End Property
 
@@ -195,7 +195,7 @@ Public Class Formation11_OF
             For i As Integer = Me.TeamName_French_Offset To Me.TeamName_French_Offset + Me.TeamNames_Lenght - 1 Step 1
                 Me.formationData(i) = CByte(0)
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, Me.formationData, Me.TeamName_French_Offset)
+            Stadium11.WriteName(value, Me.formationData, Me.TeamName_French_Offset, Me.TeamNames_Lenght)
         End Set
     End Property
 
@@ -208,7 +208,7 @@ Public Class Formation11_OF
             For i As Integer = Me.TeamName_German_Offset To Me.TeamName_German_Offset + Me.TeamNames_Lenght - 1 Step 1
                 Me.formationData(i) = CByte(0)
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, Me.formationData, Me.TeamName_German_Offset)
+            Stadium11.WriteName(value, Me.formationData, Me.TeamName_German_Offset, Me.TeamNames_Lenght)
         End Set
     End Property
 
@@ -221,7 +221,7 @@ Public Class Formation11_OF
             For i As Integer = Me.TeamName_Italian_Offset To Me.TeamName_Italian_Offset + Me.TeamNames_Lenght - 1 Step 1
                 Me.formationData(i) = CByte(0)
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, Me.formationData, Me.TeamName_Italian_Offset)
+            Stadium11.WriteName(value, Me.formationData, Me.TeamName_Italian_Offset, Me.TeamNames_Lenght)
         End Set
     End Property
 
@@ -234,7 +234,7 @@ Public Class Formation11_OF
             For i As Integer = Me.TeamName_Spanish_Offset To Me.TeamName_Spanish_Offset + Me.TeamNames_Lenght - 1 Step 1
                 Me.formationData(i) = CByte(0)
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, Me.formationData, Me.TeamName_Spanish_Offset)
+            Stadium11.WriteName(value, Me.formationData, Me.TeamName_Spanish_Offset, Me.TeamNames_Lenght)
         End Set
     End Property
 
@@ -247,7 +247,7 @@ Public Class Formation11_OF
             For i As Integer = Me.TeamName_Japanese_Offset To Me.TeamName_Japanese_Offset + Me.TeamNames_Lenght - 1 Step 1
                 Me.formationData(i) = CByte(0)
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, Me.formationData, Me.TeamName_Japanese_Offset)
+            Stadium11.WriteName(value, Me.formationData, Me.TeamName_Japanese_Offset, Me.TeamNames_Lenght)
         End Set
     End Property
 
@@ -260,7 +260,7 @@ Public Class Formation11_OF
             For i As Integer = Me.TeamName_Korean_Offset To Me.TeamName_Korean_Offset + Me.TeamNames_Lenght - 1 Step 1
                 Me.formationData(i) = CByte(0)
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, Me.formationData, Me.TeamName_Korean_Offset)
+            Stadium11.WriteName(value, Me.formationData, Me.TeamName_Korean_Offset, Me.TeamNames_Lenght)
         End Set
     End Property
 
@@ -273,7 +273,7 @@ Public Class Formation11_OF
             For i As Integer = Me.TeamName_Chinese_Offset To Me.TeamName_Chinese_Offset + Me.TeamNames_Lenght - 1 Step 1
                 Me.formationData(i) = CByte(0)
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, Me.formationData, Me.TeamName_Chinese_Offset)
+            Stadium11.WriteName(value, Me.formationData, Me.TeamName_Chinese_Offset, Me.TeamNames_Lenght)
         End Set
     End Property
 
@@ -286,7 +286,7 @@ Public Class Formation11_OF
             For i As Integer = Me.TeamName_USA_Offset To Me.TeamName_USA_Offset + Me.TeamNames_Lenght - 1 Step 1
                 Me.formationData(i) = CByte(0)
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, Me.formationData, Me.TeamName_USA_Offset)
+            Stadium11.WriteName(value, Me.formationData, Me.TeamName_USA_Offset, Me.TeamNames_Lenght)
         End Set
     End Property
 
@@ -299,7 +299,7 @@ Public Class Formation11_OF
             For i As Integer = Me.TeamName_Polish_Offset To Me.TeamName_Polish_Offset + Me.TeamNames_Lenght - 1 Step 1
                 Me.formationData(i) = CByte(0)
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, Me.formationData, Me.TeamName_Polish_Offset)
+            Stadium11.WriteName(value, Me.formationData, Me.TeamName_Polish_Offset, Me.TeamNames_Lenght)
         End Set
     End Property
 
@@ -312,7 +312,7 @@ Public Class Formation11_OF
             For i As Integer = Me.TeamName_Portugues_Offset To Me.TeamName_Portugues_Offset + Me.TeamNames_Lenght - 1 Step 1
                 Me.formationData(i) = CByte(0)
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, Me.formationData, Me.TeamName_Portugues_Offset)
+            Stadium11.WriteName(value, Me.formationData, Me.TeamName_Portugues_Offset, Me.TeamNames_Lenght)
         End Set
     End Property
 
@@ -325,7 +325,7 @@ Public Class Formation11_OF
             For i As Integer = Me.TeamName_Mexican_Offset To Me.TeamName_Mexican_Offset + Me.TeamNames_Lenght - 1 Step 1
                 Me.formationData(i) = CByte(0)
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, Me.formationData, Me.TeamName_Mexican_Offset)
+            Stadium11.WriteName(value, Me.formationData, Me.TeamName_Mexican_Offset, Me.TeamNames_Lenght)
         End Set
     End Property
 
@@ -338,7 +338,7 @@ Public Class Formation11_OF
             For i As Integer = Me.TeamName_Russian_Offset To Me.TeamName_Russian_Offset + Me.TeamNames_Lenght - 1 Step 1
                 Me.formationData(i) = CByte(0)
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, Me.formationData, Me.TeamName_Russian_Offset)
+            Stadium11.WriteName(value, Me.formationData, Me.TeamName_Russian_Offset, Me.TeamNames_Lenght)
         End Set
     End Property
 
@@ -351,7 +351,7 @@ Public Class Formation11_OF
             For i As Integer = Me.TeamName_Greek_Offset To Me.TeamName_Greek_Offset + Me.TeamNames_Lenght - 1 Step 1
                 Me.formationData(i) = CByte(0)
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, Me.formationData, Me.TeamName_Greek_Offset)
+            Stadium11.WriteName(value, Me.formationData, Me.TeamName_Greek_Offset, Me.TeamNames_Lenght)
         End Set
     End Property
 
@@ -364,7 +364,7 @@ Public Class Formation11_OF
             For i As Integer = Me.TeamName_Swedish_Offset To Me.TeamName_Swedish_Offset + Me.TeamNames_Lenght - 1 Step 1
                 Me.formationData(i) = CByte(0)
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, Me.formationData, Me.TeamName_Swedish_Offset)
+            Stadium11.WriteName(value, Me.formationData, Me.TeamName_Swedish_Offset, Me.TeamNames_Lenght)
         End Set
     End Property
 
@@ -377,7 +377,7 @@ Public Class Formation11_OF
             For i As Integer = Me.TeamName_Dutch_Offset To Me.TeamName_Dutch_Offset + Me.TeamNames_Lenght - 1 Step 1
                 Me.formationData(i) = CByte(0)
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, Me.formationData, Me.TeamName_Dutch_Offset)
+            Stadium11.WriteName(value, Me.formationData, Me.TeamName_Dutch_Offset, Me.TeamNames_Lenght)
         End Set
     End Property
 
@@ -390,7 +390,7 @@ Public Class Formation11_OF
             For i As Integer = Me.TeamName_Brasilian_Offset To Me.TeamName_Brasilian_Offset + Me.TeamNames_Lenght - 1 Step 1
                 Me.formationData(i) = CByte(0)
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, Me.formationData, Me.TeamName_Brasilian_Offset)
+            Stadium11.WriteName(value, Me.formationData, Me.TeamName_Brasilian_Offset, Me.TeamNames_Lenght)
         End Set
     End Property
 
@@ -403,7 +403,7 @@ Public Class Formation11_OF
             For i As Integer = Me.TeamName_Turkish_Offset To Me.TeamName_Turkish_Offset + Me.TeamNames_Lenght - 1 Step 1
                 Me.formationData(i) = CByte(0)
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, Me.formationData, Me.TeamName_Turkish_Offset)
+            Stadium11.WriteName(value, Me.formationData, Me.TeamName_Turkish_Offset, Me.TeamNames_Lenght)
         End Set
     End Property
 
@@ -419,7 +419,7 @@ Public Class Formation11_OF
             For i As Integer = Me.TeamName_Unk_Offset To Me.TeamName_Unk_Offset + Me.TeamNames_Lenght - 1 Step 1
                 Me.formationData(i) = CByte(0)
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, Me.formationData, Me.TeamName_Unk_Offset)
+            Stadium11.WriteName(value, Me.formationData, Me.TeamName_Unk_Offset, Me.TeamNames_Lenght)
         End Set
     End Property
     ''' <summary>
@@ -435,9 +435,9 @@ Public Class Formation11_OF
             For i As Integer = Me.TeamName_Abrev_Offset To Me.TeamName_Abrev_Offset + 3 - 1 Step 1
                 Me.formationData(i) = CByte(0)
             Next
-            ' The UTF-8 form has to stay within 3 bytes to remain in the window; a single Cyrillic
+            ' Only whole characters that fit in the 3-byte window are written; a single Cyrillic
             ' letter already takes 2 of them.
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, Me.formationData, Me.TeamName_Abrev_Offset)
+            Stadium11.WriteName(value, Me.formationData, Me.TeamName_Abrev_Offset, 3)
         End Set
     End Property
     ''' <summary>

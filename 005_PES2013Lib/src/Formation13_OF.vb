@@ -129,6 +129,21 @@ Public Class Formation13_OF
         End Set
     End Property
 
+    ''' <summary>
+    ''' Writes the UTF-8 bytes of value at offset, at most size bytes, and only whole characters.
+    ''' </summary>
+    Private Sub WriteUtf8(ByVal value As String, ByVal offset As Integer, ByVal size As Integer)
+        Dim bytes As Byte() = System.Text.Encoding.UTF8.GetBytes(value)
+        Dim count As Integer = Math.Min(bytes.Length, size)
+        ' Step back so a multi-byte character is not split at the window end.
+        If count < bytes.Length Then
+            While count > 0 AndAlso (bytes(count) And &HC0) = &H80
+                count -= 1
+            End While
+        End If
+        Buffer.BlockCopy(bytes, 0, formationData, offset, count)
+    End Sub
+
 
     ''' <summary>
     ''' The two ID bytes read as one little-endian 16-bit number on the little-endian hardware .NET
@@ -188,11 +203,10 @@ Public Class Formation13_OF
             For i = TeamName_English_Offset To TeamName_English_Offset + TeamNames_Lenght - 1
                 formationData(i) = &H0
             Next
-            ' Writes every encoded byte with no cap at the window size. The caller must keep the
-            ' UTF-8 length within 29 bytes, because value.Length counts characters, not bytes. For
-            ' example, six Cyrillic letters take 12 bytes. Anything past 29 bytes spills into the
-            ' following slot bytes. A Nothing value fails at value.Length.
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, formationData, TeamName_English_Offset)
+            ' Writes the encoded bytes, stopping at the 29-byte window. value.Length counts
+            ' characters, not bytes; for example, six Cyrillic letters take 12 bytes. A character
+            ' that would not fit whole is left out. A Nothing value fails at GetBytes.
+            WriteUtf8(value, TeamName_English_Offset, TeamNames_Lenght)
         End Set
     End Property
     ''' <summary>
@@ -207,7 +221,7 @@ Public Class Formation13_OF
             For i = TeamName_French_Offset To TeamName_French_Offset + TeamNames_Lenght - 1
                 formationData(i) = &H0
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, formationData, TeamName_French_Offset)
+            WriteUtf8(value, TeamName_French_Offset, TeamNames_Lenght)
         End Set
     End Property
     Public Property TeamName_German As String
@@ -218,7 +232,7 @@ Public Class Formation13_OF
             For i = TeamName_German_Offset To TeamName_German_Offset + TeamNames_Lenght - 1
                 formationData(i) = &H0
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, formationData, TeamName_German_Offset)
+            WriteUtf8(value, TeamName_German_Offset, TeamNames_Lenght)
         End Set
     End Property
     Public Property TeamName_Italian As String
@@ -229,7 +243,7 @@ Public Class Formation13_OF
             For i = TeamName_Italian_Offset To TeamName_Italian_Offset + TeamNames_Lenght - 1
                 formationData(i) = &H0
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, formationData, TeamName_Italian_Offset)
+            WriteUtf8(value, TeamName_Italian_Offset, TeamNames_Lenght)
         End Set
     End Property
     Public Property TeamName_Spanish As String
@@ -240,7 +254,7 @@ Public Class Formation13_OF
             For i = TeamName_Spanish_Offset To TeamName_Spanish_Offset + TeamNames_Lenght - 1
                 formationData(i) = &H0
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, formationData, TeamName_Spanish_Offset)
+            WriteUtf8(value, TeamName_Spanish_Offset, TeamNames_Lenght)
         End Set
     End Property
     Public Property TeamName_Japanese As String
@@ -251,7 +265,7 @@ Public Class Formation13_OF
             For i = TeamName_Japanese_Offset To TeamName_Japanese_Offset + TeamNames_Lenght - 1
                 formationData(i) = &H0
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, formationData, TeamName_Japanese_Offset)
+            WriteUtf8(value, TeamName_Japanese_Offset, TeamNames_Lenght)
         End Set
     End Property
     Public Property TeamName_Korean As String
@@ -262,7 +276,7 @@ Public Class Formation13_OF
             For i = TeamName_Korean_Offset To TeamName_Korean_Offset + TeamNames_Lenght - 1
                 formationData(i) = &H0
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, formationData, TeamName_Korean_Offset)
+            WriteUtf8(value, TeamName_Korean_Offset, TeamNames_Lenght)
         End Set
     End Property
     Public Property TeamName_Chinese As String
@@ -273,7 +287,7 @@ Public Class Formation13_OF
             For i = TeamName_Chinese_Offset To TeamName_Chinese_Offset + TeamNames_Lenght - 1
                 formationData(i) = &H0
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, formationData, TeamName_Chinese_Offset)
+            WriteUtf8(value, TeamName_Chinese_Offset, TeamNames_Lenght)
         End Set
     End Property
     Public Property TeamName_USA As String
@@ -284,7 +298,7 @@ Public Class Formation13_OF
             For i = TeamName_USA_Offset To TeamName_USA_Offset + TeamNames_Lenght - 1
                 formationData(i) = &H0
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, formationData, TeamName_USA_Offset)
+            WriteUtf8(value, TeamName_USA_Offset, TeamNames_Lenght)
         End Set
     End Property
     Public Property TeamName_Polish As String
@@ -295,7 +309,7 @@ Public Class Formation13_OF
             For i = TeamName_Polish_Offset To TeamName_Polish_Offset + TeamNames_Lenght - 1
                 formationData(i) = &H0
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, formationData, TeamName_Polish_Offset)
+            WriteUtf8(value, TeamName_Polish_Offset, TeamNames_Lenght)
         End Set
     End Property
     Public Property TeamName_Portugues As String
@@ -306,7 +320,7 @@ Public Class Formation13_OF
             For i = TeamName_Portugues_Offset To TeamName_Portugues_Offset + TeamNames_Lenght - 1
                 formationData(i) = &H0
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, formationData, TeamName_Portugues_Offset)
+            WriteUtf8(value, TeamName_Portugues_Offset, TeamNames_Lenght)
         End Set
     End Property
     Public Property TeamName_Mexican As String
@@ -317,7 +331,7 @@ Public Class Formation13_OF
             For i = TeamName_Mexican_Offset To TeamName_Mexican_Offset + TeamNames_Lenght - 1
                 formationData(i) = &H0
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, formationData, TeamName_Mexican_Offset)
+            WriteUtf8(value, TeamName_Mexican_Offset, TeamNames_Lenght)
         End Set
     End Property
     Public Property TeamName_Russian As String
@@ -328,7 +342,7 @@ Public Class Formation13_OF
             For i = TeamName_Russian_Offset To TeamName_Russian_Offset + TeamNames_Lenght - 1
                 formationData(i) = &H0
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, formationData, TeamName_Russian_Offset)
+            WriteUtf8(value, TeamName_Russian_Offset, TeamNames_Lenght)
         End Set
     End Property
     Public Property TeamName_Greek As String
@@ -339,7 +353,7 @@ Public Class Formation13_OF
             For i = TeamName_Greek_Offset To TeamName_Greek_Offset + TeamNames_Lenght - 1
                 formationData(i) = &H0
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, formationData, TeamName_Greek_Offset)
+            WriteUtf8(value, TeamName_Greek_Offset, TeamNames_Lenght)
         End Set
     End Property
     Public Property TeamName_Swedish As String
@@ -350,7 +364,7 @@ Public Class Formation13_OF
             For i = TeamName_Swedish_Offset To TeamName_Swedish_Offset + TeamNames_Lenght - 1
                 formationData(i) = &H0
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, formationData, TeamName_Swedish_Offset)
+            WriteUtf8(value, TeamName_Swedish_Offset, TeamNames_Lenght)
         End Set
     End Property
     Public Property TeamName_Dutch As String
@@ -361,7 +375,7 @@ Public Class Formation13_OF
             For i = TeamName_Dutch_Offset To TeamName_Dutch_Offset + TeamNames_Lenght - 1
                 formationData(i) = &H0
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, formationData, TeamName_Dutch_Offset)
+            WriteUtf8(value, TeamName_Dutch_Offset, TeamNames_Lenght)
         End Set
     End Property
     Public Property TeamName_Brasilian As String
@@ -372,7 +386,7 @@ Public Class Formation13_OF
             For i = TeamName_Brasilian_Offset To TeamName_Brasilian_Offset + TeamNames_Lenght - 1
                 formationData(i) = &H0
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, formationData, TeamName_Brasilian_Offset)
+            WriteUtf8(value, TeamName_Brasilian_Offset, TeamNames_Lenght)
         End Set
     End Property
     Public Property TeamName_Turkish As String
@@ -383,7 +397,7 @@ Public Class Formation13_OF
             For i = TeamName_Turkish_Offset To TeamName_Turkish_Offset + TeamNames_Lenght - 1
                 formationData(i) = &H0
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, formationData, TeamName_Turkish_Offset)
+            WriteUtf8(value, TeamName_Turkish_Offset, TeamNames_Lenght)
         End Set
     End Property
     ''' <summary>
@@ -397,7 +411,7 @@ Public Class Formation13_OF
             For i = TeamName_Unk_Offset To TeamName_Unk_Offset + TeamNames_Lenght - 1
                 formationData(i) = &H0
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, formationData, TeamName_Unk_Offset)
+            WriteUtf8(value, TeamName_Unk_Offset, TeamNames_Lenght)
         End Set
     End Property
     Public Property TeamName_Arabic As String
@@ -408,7 +422,7 @@ Public Class Formation13_OF
             For i = TeamName_Arabic_Offset To TeamName_Arabic_Offset + TeamNames_Lenght - 1
                 formationData(i) = &H0
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, formationData, TeamName_Arabic_Offset)
+            WriteUtf8(value, TeamName_Arabic_Offset, TeamNames_Lenght)
         End Set
     End Property
     ''' <summary>
@@ -424,9 +438,8 @@ Public Class Formation13_OF
             For i = TeamName_Abrev_Offset To TeamName_Abrev_Offset + 3 - 1
                 formationData(i) = &H0
             Next
-            ' The caller must keep the UTF-8 length within 3 bytes. A fourth byte lands at 0x5A5,
-            ' and a seventh would overwrite Po1 at 0x5A8.
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, formationData, TeamName_Abrev_Offset)
+            ' Only whole characters that fit in the 3-byte window are written.
+            WriteUtf8(value, TeamName_Abrev_Offset, 3)
         End Set
     End Property
 

@@ -68,6 +68,17 @@ Public Class Team13
         End Set
     End Property
 
+    ''' <summary>
+    ''' Writes the UTF-8 bytes of Value at Offset, at most Size bytes and only whole characters.
+    ''' </summary>
+    Private Sub WriteUtf8(ByVal Value As String, ByVal Offset As Integer, ByVal Size As Integer)
+        Dim Bytes As Byte() = System.Text.Encoding.UTF8.GetBytes(Value)
+        Dim Count As Integer = Math.Min(Bytes.Length, Size)
+        While Count > 0 AndAlso Count < Bytes.Length AndAlso (Bytes(Count) And &HC0) = &H80
+            Count -= 1
+        End While
+        Buffer.BlockCopy(Bytes, 0, teamData, Offset, Count)
+    End Sub
 
 #Region "TeamName"
     Public Property TeamName As String
@@ -85,10 +96,10 @@ Public Class Team13
                 teamData(i) = 0
             Next
 
-            ' The name must encode to 29 bytes or fewer, and non-ASCII letters take two or more
-            ' bytes each. An empty string writes nothing and leaves the field zeroed. A null value
-            ' throws on Value.Length.
-            System.Text.Encoding.UTF8.GetBytes(Value, 0, Value.Length, teamData, TeamName_English_Offset)
+            ' At most 29 bytes are written, cut at a whole character, and non-ASCII letters take
+            ' two or more bytes each. An empty string writes nothing and leaves the field zeroed. A
+            ' null value throws in GetBytes.
+            WriteUtf8(Value, TeamName_English_Offset, TeamNames_Lenght)
 
         End Set
     End Property
@@ -107,7 +118,7 @@ Public Class Team13
                 teamData(i) = 0
             Next
 
-            System.Text.Encoding.UTF8.GetBytes(Value, 0, Value.Length, teamData, TeamName_French_Offset)
+            WriteUtf8(Value, TeamName_French_Offset, TeamNames_Lenght)
 
         End Set
     End Property
@@ -123,7 +134,7 @@ Public Class Team13
                 teamData(i) = 0
             Next
 
-            System.Text.Encoding.UTF8.GetBytes(Value, 0, Value.Length, teamData, TeamName_German_Offset)
+            WriteUtf8(Value, TeamName_German_Offset, TeamNames_Lenght)
 
         End Set
     End Property
@@ -139,7 +150,7 @@ Public Class Team13
                 teamData(i) = 0
             Next
 
-            System.Text.Encoding.UTF8.GetBytes(Value, 0, Value.Length, teamData, TeamName_Italian_Offset)
+            WriteUtf8(Value, TeamName_Italian_Offset, TeamNames_Lenght)
 
         End Set
     End Property
@@ -155,7 +166,7 @@ Public Class Team13
                 teamData(i) = 0
             Next
 
-            System.Text.Encoding.UTF8.GetBytes(Value, 0, Value.Length, teamData, TeamName_Spanish_Offset)
+            WriteUtf8(Value, TeamName_Spanish_Offset, TeamNames_Lenght)
 
         End Set
     End Property
@@ -171,7 +182,7 @@ Public Class Team13
                 teamData(i) = 0
             Next
 
-            System.Text.Encoding.UTF8.GetBytes(Value, 0, Value.Length, teamData, TeamName_Japanese_Offset)
+            WriteUtf8(Value, TeamName_Japanese_Offset, TeamNames_Lenght)
 
         End Set
     End Property
@@ -187,7 +198,7 @@ Public Class Team13
                 teamData(i) = 0
             Next
 
-            System.Text.Encoding.UTF8.GetBytes(Value, 0, Value.Length, teamData, TeamName_Korean_Offset)
+            WriteUtf8(Value, TeamName_Korean_Offset, TeamNames_Lenght)
 
         End Set
     End Property
@@ -202,7 +213,7 @@ Public Class Team13
                 teamData(i) = 0
             Next
 
-            System.Text.Encoding.UTF8.GetBytes(Value, 0, Value.Length, teamData, TeamName_Chinese_Offset)
+            WriteUtf8(Value, TeamName_Chinese_Offset, TeamNames_Lenght)
 
         End Set
     End Property
@@ -217,7 +228,7 @@ Public Class Team13
                 teamData(i) = 0
             Next
 
-            System.Text.Encoding.UTF8.GetBytes(Value, 0, Value.Length, teamData, TeamName_USA_Offset)
+            WriteUtf8(Value, TeamName_USA_Offset, TeamNames_Lenght)
 
         End Set
     End Property
@@ -232,7 +243,7 @@ Public Class Team13
                 teamData(i) = 0
             Next
 
-            System.Text.Encoding.UTF8.GetBytes(Value, 0, Value.Length, teamData, TeamName_Polish_Offset)
+            WriteUtf8(Value, TeamName_Polish_Offset, TeamNames_Lenght)
 
         End Set
     End Property
@@ -247,7 +258,7 @@ Public Class Team13
                 teamData(i) = 0
             Next
 
-            System.Text.Encoding.UTF8.GetBytes(Value, 0, Value.Length, teamData, TeamName_Portugues_Offset)
+            WriteUtf8(Value, TeamName_Portugues_Offset, TeamNames_Lenght)
 
         End Set
     End Property
@@ -262,7 +273,7 @@ Public Class Team13
                 teamData(i) = 0
             Next
 
-            System.Text.Encoding.UTF8.GetBytes(Value, 0, Value.Length, teamData, TeamName_Mexican_Offset)
+            WriteUtf8(Value, TeamName_Mexican_Offset, TeamNames_Lenght)
 
         End Set
     End Property
@@ -277,7 +288,7 @@ Public Class Team13
                 teamData(i) = 0
             Next
 
-            System.Text.Encoding.UTF8.GetBytes(Value, 0, Value.Length, teamData, TeamName_Russian_Offset)
+            WriteUtf8(Value, TeamName_Russian_Offset, TeamNames_Lenght)
 
         End Set
     End Property
@@ -292,7 +303,7 @@ Public Class Team13
                 teamData(i) = 0
             Next
 
-            System.Text.Encoding.UTF8.GetBytes(Value, 0, Value.Length, teamData, TeamName_Greek_Offset)
+            WriteUtf8(Value, TeamName_Greek_Offset, TeamNames_Lenght)
 
         End Set
     End Property
@@ -307,7 +318,7 @@ Public Class Team13
                 teamData(i) = 0
             Next
 
-            System.Text.Encoding.UTF8.GetBytes(Value, 0, Value.Length, teamData, TeamName_Swedish_Offset)
+            WriteUtf8(Value, TeamName_Swedish_Offset, TeamNames_Lenght)
 
         End Set
     End Property
@@ -322,7 +333,7 @@ Public Class Team13
                 teamData(i) = 0
             Next
 
-            System.Text.Encoding.UTF8.GetBytes(Value, 0, Value.Length, teamData, TeamName_Dutch_Offset)
+            WriteUtf8(Value, TeamName_Dutch_Offset, TeamNames_Lenght)
 
         End Set
     End Property
@@ -337,7 +348,7 @@ Public Class Team13
                 teamData(i) = 0
             Next
 
-            System.Text.Encoding.UTF8.GetBytes(Value, 0, Value.Length, teamData, TeamName_Brasilian_Offset)
+            WriteUtf8(Value, TeamName_Brasilian_Offset, TeamNames_Lenght)
 
         End Set
     End Property
@@ -352,7 +363,7 @@ Public Class Team13
                 teamData(i) = 0
             Next
 
-            System.Text.Encoding.UTF8.GetBytes(Value, 0, Value.Length, teamData, TeamName_Turkish_Offset)
+            WriteUtf8(Value, TeamName_Turkish_Offset, TeamNames_Lenght)
 
         End Set
     End Property
@@ -367,7 +378,7 @@ Public Class Team13
                 teamData(i) = 0
             Next
 
-            System.Text.Encoding.UTF8.GetBytes(Value, 0, Value.Length, teamData, TeamName_Unk_Offset)
+            WriteUtf8(Value, TeamName_Unk_Offset, TeamNames_Lenght)
 
         End Set
     End Property
@@ -382,7 +393,7 @@ Public Class Team13
                 teamData(i) = 0
             Next
 
-            System.Text.Encoding.UTF8.GetBytes(Value, 0, Value.Length, teamData, TeamName_Arabic_Offset)
+            WriteUtf8(Value, TeamName_Arabic_Offset, TeamNames_Lenght)
 
         End Set
     End Property
