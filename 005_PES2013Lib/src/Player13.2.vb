@@ -28,13 +28,13 @@ Partial Public Class Player13
     End Property
     Public Property Defence_Resistance As Integer
         Set(value As Integer)
-            ' The writer removes all seven low bits (byte Mod 128), not only the two that the
-            ' getter reads. Only bit 7 survives, and value - 1 is then added. For example, byte
-            ' 133 set to 3 becomes 133 - 5 + 2 = 130.
-            Dim oldResistance As Integer = playerData(Defence_Resistance_Offset) Mod 128
+            ' The writer removes only bits 0-1 (byte Mod 4), the two that the getter reads.
+            ' Bits 2-7 survive, and value - 1 is then added. For example, byte 133 set to 3
+            ' becomes 133 - 1 + 2 = 134.
+            Dim oldResistance As Integer = playerData(Defence_Resistance_Offset) Mod 4
             Dim offset As Integer = 1
             ' CByte raises OverflowException if the result leaves 0..255. For example, value 0 on
-            ' a byte with bit 7 clear gives -1.
+            ' byte 0 gives -1.
             playerData(Defence_Resistance_Offset) = CByte(playerData(Defence_Resistance_Offset) - oldResistance * offset + ((value - 1) * offset))
         End Set
         Get
