@@ -139,7 +139,7 @@ Partial Public Class Player11
 
     ''' <summary>
     ''' byte \ 64 is nonzero for any byte of 64 or more. The setter adds 64 only below 64 and
-    ''' subtracts 64 only at 64 or more.
+    ''' clears both bits 6 and 7 at 64 or more.
     ''' </summary>
     Public Property S17_FlipFlap() As Boolean
         Get
@@ -155,7 +155,7 @@ Partial Public Class Player11
             If value = True And firstBit < 1 Then
                 playerData(S17_Offset) += 64
             ElseIf value = False And firstBit > 0 Then
-                playerData(S17_Offset) -= 64
+                playerData(S17_Offset) -= firstBit * 64
             End If
         End Set
     End Property
@@ -177,7 +177,7 @@ Partial Public Class Player11
             If value = True And firstBit < 1 Then
                 playerData(S18_Offset) += 64
             ElseIf value = False And firstBit > 0 Then
-                playerData(S18_Offset) -= 64
+                playerData(S18_Offset) -= firstBit * 64
             End If
         End Set
     End Property

@@ -300,8 +300,8 @@ Partial Public Class Player13
     End Property
     Public Property S17_FlipFlap As Boolean
         Get
-            ' Dividing by 64 covers bits 6 and 7, so any byte of 64 or more reads as True.
-            Dim Value As Integer = playerData(S08_Offset) \ 64
+            ' This is bit 6 (value 64), with bit 7 ignored.
+            Dim Value As Integer = (playerData(S08_Offset) Mod 128) \ 64
             If Value > 0 Then
                 Return True
             Else
@@ -309,7 +309,7 @@ Partial Public Class Player13
             End If
         End Get
         Set(ByVal value As Boolean)
-            Dim flag As Integer = playerData(S08_Offset) \ 64
+            Dim flag As Integer = (playerData(S08_Offset) Mod 128) \ 64
             If value = True And flag < 1 Then
                 playerData(S08_Offset) += 64
             ElseIf value = False And flag > 0 Then
@@ -319,8 +319,8 @@ Partial Public Class Player13
     End Property
     Public Property S18_CR7 As Boolean
         Get
-            ' Dividing by 64 covers bits 6 and 7, so any byte of 64 or more reads as True.
-            Dim Value As Integer = playerData(S09_Offset) \ 64
+            ' This is bit 6 (value 64), with bit 7 ignored.
+            Dim Value As Integer = (playerData(S09_Offset) Mod 128) \ 64
             If Value > 0 Then
                 Return True
             Else
@@ -328,7 +328,7 @@ Partial Public Class Player13
             End If
         End Get
         Set(ByVal value As Boolean)
-            Dim flag As Integer = playerData(S09_Offset) \ 64
+            Dim flag As Integer = (playerData(S09_Offset) Mod 128) \ 64
             If value = True And flag < 1 Then
                 playerData(S09_Offset) += 64
             ElseIf value = False And flag > 0 Then
@@ -620,6 +620,9 @@ Partial Public Class Player13
                         playerData(Edited_Mode3_Offset) += 64
                     ElseIf value1 = 1 Then
                         playerData(Hair_Mode_Offset) -= 64
+                        If value2 = 0 Then
+                            playerData(Edited_Mode3_Offset) += 64
+                        End If
                     End If
             End Select
         End Set
