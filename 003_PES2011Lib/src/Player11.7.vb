@@ -775,11 +775,10 @@ Partial Public Class Player11
                     playerData(Beard_Type_Offset) = CByte(playerData(Beard_Type_Offset) - beardByte)
                 Case Else
                     ' The current darkness decides how far below type * 4 the new value is
-                    ' written, so darkness must already read 1 to 4 before a nonzero type is set.
-                    ' If darkness reads 0 or anything else, no case matches and the byte is left
-                    ' unchanged.
+                    ' written. With no beard, darkness reads 0 and the type is written with
+                    ' darkness 1.
                     Select Case Beard_Darkness
-                        Case 1
+                        Case 0, 1
                             playerData(Beard_Type_Offset) = CByte(playerData(Beard_Type_Offset) - beardByte + value * 4)
                         Case 2, 3, 4
                             ' Example: type 3 with darkness 4 writes 12 - 3 = 9 into the low bits.

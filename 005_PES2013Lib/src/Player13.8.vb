@@ -218,8 +218,8 @@ Partial Public Class Player13
             Dim num As Integer = playerData(Beard_Type_Offset) Mod 128
             Dim num2 As Integer = num \ 4
             Dim num3 As Integer = num Mod 4
-            ' Value 0 clears all of bits 0-6, darkness included. Other values are written only
-            ' when Beard_Darkness reads 1-4; when it reads 0, nothing is written.
+            ' Value 0 clears all of bits 0-6, darkness included. Other values keep the current
+            ' darkness; when Beard_Darkness reads 0, the type is written with darkness 1.
             Select Case value
                 Case 0
                     playerData(Beard_Type_Offset) = playerData(Beard_Type_Offset) - num
@@ -227,7 +227,7 @@ Partial Public Class Player13
                     ' The darkness is read as it is stored now, so it is folded into the new type
                     ' value.
                     Select Case Beard_Darkness
-                        Case 1
+                        Case 0, 1
                             playerData(Beard_Type_Offset) = playerData(Beard_Type_Offset) - num + ((value * 4) - 0)
 
                         Case 2, 3, 4
@@ -267,7 +267,12 @@ Partial Public Class Player13
                 Case Else
                     Select Case num3
                         Case 0
-                            playerData(Beard_Darkness_Offset) = playerData(Beard_Darkness_Offset) - (num3 * 1) + ((value - 1) * 1)
+                            If num2 > 0 Then
+                                playerData(Beard_Darkness_Offset) = playerData(Beard_Darkness_Offset) - (num3 * 1) - ((value - 1) * 1)
+                            ElseIf value > 1 Then
+                                ' With no beard, 5 - value is type 1 with this darkness.
+                                playerData(Beard_Darkness_Offset) = playerData(Beard_Darkness_Offset) - (num3 * 1) + ((5 - value) * 1)
+                            End If
 
                         ' Stores 5 - value in bits 0-1. For example, value 3 stores 2, and the
                         ' getter's 5 - 2 gives 3 back.
