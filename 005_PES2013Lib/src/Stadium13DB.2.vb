@@ -11,7 +11,7 @@ Partial Public Class Stadium13DB
     Private Country_Offset As Integer = 117
     Private Country_Lenght As Integer = 117
     Private City_Offset As Integer = 99
-    Private City_Lenght As Integer = 99
+    Private City_Lenght As Integer = Country_Offset - City_Offset
 
     ''' <summary>
     ''' Bytes 16 to 31 are read as UTF-8 and cut at the first zero byte, so an all-zero field gives
@@ -62,11 +62,16 @@ Partial Public Class Stadium13DB
         End Get
         Set(ByVal Value As String)
 
-            For i As Integer = City_Offset To City_Offset + City_Lenght
+            For i As Integer = City_Offset To City_Offset + City_Lenght - 1
                 StadiumDataDB_Infos(i) = 0
             Next
 
-            System.Text.Encoding.UTF8.GetBytes(Value, 0, Value.Length, StadiumDataDB_Infos, City_Offset)
+            Dim CityBytes As Byte() = System.Text.Encoding.UTF8.GetBytes(Value)
+            Dim Count As Integer = Math.Min(CityBytes.Length, City_Lenght)
+            While Count > 0 AndAlso Count < CityBytes.Length AndAlso (CityBytes(Count) And &HC0) = &H80
+                Count -= 1
+            End While
+            Array.Copy(CityBytes, 0, StadiumDataDB_Infos, City_Offset, Count)
 
         End Set
     End Property
