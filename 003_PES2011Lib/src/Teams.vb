@@ -358,7 +358,7 @@ Public Class Team11
             For i As Integer = TeamName_Abrev_Offset To TeamName_Abrev_Offset + 3 - 1
                 teamData(i) = Convert.ToByte(&H0)
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, TeamName_Abrev_Offset)
+            Stadium11.WriteName(value, teamData, TeamName_Abrev_Offset, 3)
         End Set
     End Property
 

@@ -415,7 +415,7 @@ Public Class Team13
                 teamData(i) = 0
             Next
 
-            System.Text.Encoding.UTF8.GetBytes(Value, 0, Value.Length, teamData, TeamName_Abrev_Offset)
+            WriteUtf8(Value, TeamName_Abrev_Offset, 3)
 
         End Set
     End Property
