@@ -75,10 +75,10 @@ Public Class Team11
             For i As Integer = TeamName_English_Offset To TeamName_English_Offset + TeamNames_Lenght - 1
                 teamData(i) = Convert.ToByte(&H0)
             Next
-            ' The encoded value must fit in the 29 bytes just cleared. GetBytes writes its full
-            ' length with no terminator and relies on the zeros above. An empty string writes
+            ' The encoded value is cut to the 29 bytes just cleared, at a character boundary. It
+            ' is written with no terminator and relies on the zeros above. An empty string writes
             ' nothing and reads back as empty.
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, TeamName_English_Offset)
+            Stadium11.WriteName(value, teamData, TeamName_English_Offset, TeamNames_Lenght)
         End Set
     End Property
 
@@ -92,7 +92,7 @@ Public Class Team11
             For i As Integer = TeamName_French_Offset To TeamName_French_Offset + TeamNames_Lenght - 1
                 teamData(i) = Convert.ToByte(&H0)
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, TeamName_French_Offset)
+            Stadium11.WriteName(value, teamData, TeamName_French_Offset, TeamNames_Lenght)
         End Set
     End Property
 
@@ -106,7 +106,7 @@ Public Class Team11
             For i As Integer = TeamName_German_Offset To TeamName_German_Offset + TeamNames_Lenght - 1
                 teamData(i) = Convert.ToByte(&H0)
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, TeamName_German_Offset)
+            Stadium11.WriteName(value, teamData, TeamName_German_Offset, TeamNames_Lenght)
         End Set
     End Property
 
@@ -120,7 +120,7 @@ Public Class Team11
             For i As Integer = TeamName_Italian_Offset To TeamName_Italian_Offset + TeamNames_Lenght - 1
                 teamData(i) = Convert.ToByte(&H0)
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, TeamName_Italian_Offset)
+            Stadium11.WriteName(value, teamData, TeamName_Italian_Offset, TeamNames_Lenght)
         End Set
     End Property
 
@@ -134,7 +134,7 @@ Public Class Team11
             For i As Integer = TeamName_Spanish_Offset To TeamName_Spanish_Offset + TeamNames_Lenght - 1
                 teamData(i) = Convert.ToByte(&H0)
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, TeamName_Spanish_Offset)
+            Stadium11.WriteName(value, teamData, TeamName_Spanish_Offset, TeamNames_Lenght)
         End Set
     End Property
 
@@ -148,7 +148,7 @@ Public Class Team11
             For i As Integer = TeamName_Japanese_Offset To TeamName_Japanese_Offset + TeamNames_Lenght - 1
                 teamData(i) = Convert.ToByte(&H0)
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, TeamName_Japanese_Offset)
+            Stadium11.WriteName(value, teamData, TeamName_Japanese_Offset, TeamNames_Lenght)
         End Set
     End Property
 
@@ -163,7 +163,7 @@ Public Class Team11
             For i As Integer = TeamName_Korean_Offset To TeamName_Korean_Offset + TeamNames_Lenght - 1
                 teamData(i) = Convert.ToByte(&H0)
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, TeamName_Korean_Offset)
+            Stadium11.WriteName(value, teamData, TeamName_Korean_Offset, TeamNames_Lenght)
         End Set
     End Property
 
@@ -178,7 +178,7 @@ Public Class Team11
             For i As Integer = TeamName_Chinese_Offset To TeamName_Chinese_Offset + TeamNames_Lenght - 1
                 teamData(i) = Convert.ToByte(&H0)
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, TeamName_Chinese_Offset)
+            Stadium11.WriteName(value, teamData, TeamName_Chinese_Offset, TeamNames_Lenght)
         End Set
     End Property
 
@@ -193,7 +193,7 @@ Public Class Team11
             For i As Integer = TeamName_USA_Offset To TeamName_USA_Offset + TeamNames_Lenght - 1
                 teamData(i) = Convert.ToByte(&H0)
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, TeamName_USA_Offset)
+            Stadium11.WriteName(value, teamData, TeamName_USA_Offset, TeamNames_Lenght)
         End Set
     End Property
 
@@ -208,7 +208,7 @@ Public Class Team11
             For i As Integer = TeamName_Polish_Offset To TeamName_Polish_Offset + TeamNames_Lenght - 1
                 teamData(i) = Convert.ToByte(&H0)
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, TeamName_Polish_Offset)
+            Stadium11.WriteName(value, teamData, TeamName_Polish_Offset, TeamNames_Lenght)
         End Set
     End Property
 
@@ -223,7 +223,7 @@ Public Class Team11
             For i As Integer = TeamName_Portugues_Offset To TeamName_Portugues_Offset + TeamNames_Lenght - 1
                 teamData(i) = Convert.ToByte(&H0)
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, TeamName_Portugues_Offset)
+            Stadium11.WriteName(value, teamData, TeamName_Portugues_Offset, TeamNames_Lenght)
         End Set
     End Property
 
@@ -237,7 +237,7 @@ Public Class Team11
             For i As Integer = TeamName_Mexican_Offset To TeamName_Mexican_Offset + TeamNames_Lenght - 1
                 teamData(i) = Convert.ToByte(&H0)
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, TeamName_Mexican_Offset)
+            Stadium11.WriteName(value, teamData, TeamName_Mexican_Offset, TeamNames_Lenght)
         End Set
     End Property
 
@@ -252,7 +252,7 @@ Public Class Team11
             For i As Integer = TeamName_Russian_Offset To TeamName_Russian_Offset + TeamNames_Lenght - 1
                 teamData(i) = Convert.ToByte(&H0)
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, TeamName_Russian_Offset)
+            Stadium11.WriteName(value, teamData, TeamName_Russian_Offset, TeamNames_Lenght)
         End Set
     End Property
 
@@ -267,7 +267,7 @@ Public Class Team11
             For i As Integer = TeamName_Greek_Offset To TeamName_Greek_Offset + TeamNames_Lenght - 1
                 teamData(i) = Convert.ToByte(&H0)
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, TeamName_Greek_Offset)
+            Stadium11.WriteName(value, teamData, TeamName_Greek_Offset, TeamNames_Lenght)
         End Set
     End Property
 
@@ -282,7 +282,7 @@ Public Class Team11
             For i As Integer = TeamName_Swedish_Offset To TeamName_Swedish_Offset + TeamNames_Lenght - 1
                 teamData(i) = Convert.ToByte(&H0)
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, TeamName_Swedish_Offset)
+            Stadium11.WriteName(value, teamData, TeamName_Swedish_Offset, TeamNames_Lenght)
         End Set
     End Property
 
@@ -296,7 +296,7 @@ Public Class Team11
             For i As Integer = TeamName_Dutch_Offset To TeamName_Dutch_Offset + TeamNames_Lenght - 1
                 teamData(i) = Convert.ToByte(&H0)
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, TeamName_Dutch_Offset)
+            Stadium11.WriteName(value, teamData, TeamName_Dutch_Offset, TeamNames_Lenght)
         End Set
     End Property
 
@@ -311,7 +311,7 @@ Public Class Team11
             For i As Integer = TeamName_Brasilian_Offset To TeamName_Brasilian_Offset + TeamNames_Lenght - 1
                 teamData(i) = Convert.ToByte(&H0)
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, TeamName_Brasilian_Offset)
+            Stadium11.WriteName(value, teamData, TeamName_Brasilian_Offset, TeamNames_Lenght)
         End Set
     End Property
 
@@ -326,7 +326,7 @@ Public Class Team11
             For i As Integer = TeamName_Turkish_Offset To TeamName_Turkish_Offset + TeamNames_Lenght - 1
                 teamData(i) = Convert.ToByte(&H0)
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, TeamName_Turkish_Offset)
+            Stadium11.WriteName(value, teamData, TeamName_Turkish_Offset, TeamNames_Lenght)
         End Set
     End Property
 
@@ -340,7 +340,7 @@ Public Class Team11
             For i As Integer = TeamName_Unk_Offset To TeamName_Unk_Offset + TeamNames_Lenght - 1
                 teamData(i) = Convert.ToByte(&H0)
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamData, TeamName_Unk_Offset)
+            Stadium11.WriteName(value, teamData, TeamName_Unk_Offset, TeamNames_Lenght)
         End Set
     End Property
 
@@ -517,7 +517,7 @@ Public Class Team11DB
             For i As Integer = 0 To 28
                 teamDBData(i) = Convert.ToByte(&H0)
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamDBData, 0)
+            Stadium11.WriteName(value, teamDBData, 0, 29)
         End Set
     End Property
 
@@ -532,7 +532,7 @@ Public Class Team11DB
             For i As Integer = 74 To 102
                 teamDBData(i) = Convert.ToByte(&H0)
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, teamDBData, 74)
+            Stadium11.WriteName(value, teamDBData, 74, 29)
         End Set
     End Property
 

@@ -29,7 +29,8 @@ Public Class Team13DB
                 teamDBData(i) = 0
             Next
 
-            System.Text.Encoding.UTF8.GetBytes(Value, 0, Value.Length, teamDBData, 0)
+            Dim NameBytes As Byte() = System.Text.Encoding.UTF8.GetBytes(Value)
+            Array.Copy(NameBytes, 0, teamDBData, 0, FitNameLength(NameBytes))
 
         End Set
     End Property
@@ -46,10 +47,22 @@ Public Class Team13DB
                 teamDBData(i) = 0
             Next
 
-            System.Text.Encoding.UTF8.GetBytes(Value, 0, Value.Length, teamDBData, 74)
+            Dim NameBytes As Byte() = System.Text.Encoding.UTF8.GetBytes(Value)
+            Array.Copy(NameBytes, 0, teamDBData, 74, FitNameLength(NameBytes))
 
         End Set
     End Property
+
+    ' Number of leading bytes that fit the 29-byte field without splitting a UTF-8 character.
+    Private Shared Function FitNameLength(ByVal NameBytes As Byte()) As Integer
+        Dim Length As Integer = Math.Min(NameBytes.Length, 29)
+        If Length < NameBytes.Length Then
+            While Length > 0 AndAlso (NameBytes(Length) And &HC0) = &H80
+                Length -= 1
+            End While
+        End If
+        Return Length
+    End Function
 
 #End Region
 
