@@ -912,7 +912,7 @@ Partial Public Class Player10
             Return False
         End Get
         Set(ByVal value As Boolean)
-            If value = True And playerData(148) < 71 Then
+            If value = True And playerData(148) <= 71 Then
                 playerData(148) += 128
             ElseIf value = False And playerData(148) > 71 Then
                 playerData(148) -= 128
