@@ -426,7 +426,8 @@ Partial Public Class Player11
                 Case "Default"
                     If firstBit_Mode = 1 Then
                         playerData(Hair_Mode_Offset) -= 64
-                    ElseIf firstBit_Mode = 0 And firstBit_EditedMode3 > 0 Then
+                    End If
+                    If firstBit_Mode < 2 And firstBit_EditedMode3 > 0 Then
                         playerData(Edited_Mode3_Offset) -= 64
                     End If
                 Case "Special"

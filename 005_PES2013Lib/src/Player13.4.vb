@@ -604,7 +604,8 @@ Partial Public Class Player13
                 Case "Default"
                     If value1 = 1 Then
                         playerData(Hair_Mode_Offset) -= 64
-                    ElseIf value1 = 0 And value2 > 0 Then
+                    End If
+                    If value1 < 2 And value2 > 0 Then
                         playerData(Edited_Mode3_Offset) -= 64
                     End If
                 Case "Special"

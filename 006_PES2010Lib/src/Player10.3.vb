@@ -720,13 +720,13 @@ Partial Public Class Player10
 #Region "ceda8 A5 Value Choice = Default, Special, Build"
     ''' <summary>
     ''' Bit 6 at Hair_Mode_Offset means Special and takes precedence. Otherwise a byte at
-    ''' Edited_Mode_Offset of &amp;H40 or more means Build, and anything else is Default.
+    ''' Edited_Mode3_Offset of &amp;H40 or more means Build, and anything else is Default.
     ''' </summary>
     Public Property HairMode As String
         Get
             Dim tester1 As Integer = playerData(Hair_Mode_Offset) Mod &H80
             Dim tester2 As Integer = tester1 \ &H40
-            Dim tester3 As Integer = playerData(Edited_Mode_Offset) \ &H40
+            Dim tester3 As Integer = playerData(Edited_Mode3_Offset) \ &H40
             If tester2 = 0 And tester3 = 0 Then
                 Return "Default"
             ElseIf tester2 = 1 Then
@@ -738,17 +738,18 @@ Partial Public Class Player10
             End If
         End Get
         Set(ByVal value As String) 'Default, Build, Special
-            Dim tester2 As Integer = playerData(Hair_Mode_Offset) \ &H40
+            Dim tester2 As Integer = (playerData(Hair_Mode_Offset) Mod &H80) \ &H40
             Dim tester3 As Integer = playerData(Edited_Mode3_Offset) \ &H40
             ' Only Default, Special and Build are handled. Any other value leaves playerData
             ' unchanged.
             Select Case value
                 Case "Default"
-                    ' Default clears whichever flag is set, testing Special first to match the
-                    ' getter's precedence.
+                    ' Default clears each flag that is set, so neither Special nor Build is
+                    ' reported afterwards.
                     If tester2 = 1 Then
                         playerData(Hair_Mode_Offset) -= &H40
-                    ElseIf tester2 = 0 And tester3 > 0 Then
+                    End If
+                    If tester3 > 0 Then
                         playerData(Edited_Mode3_Offset) -= &H40
                     End If
                 Case "Special"
@@ -760,9 +761,10 @@ Partial Public Class Player10
                         playerData(Hair_Mode_Offset) += &H40
                     End If
                 Case "Build"
-                    If tester2 = 0 And tester3 = 0 Then
+                    If tester3 = 0 Then
                         playerData(Edited_Mode3_Offset) += &H40
-                    ElseIf tester2 = 1 Then
+                    End If
+                    If tester2 = 1 Then
                         playerData(Hair_Mode_Offset) -= &H40
                     End If
             End Select
