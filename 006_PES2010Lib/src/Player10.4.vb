@@ -104,7 +104,7 @@ Partial Public Class Player10
                         playerData(&HA3) += &H10
                         playerData(&HD7) = 0
                     End If
-                ElseIf HL > &H98 And HL < &HD1 And FMode = &H80 Then
+                ElseIf HL > &H98 And HL < &HD1 And FMode = &H80 And HL + If(HasLinkedHair2, &H50, &H10) <= &HFF Then
                     If HasLinkedFace2 And HasLinkedHair2 Then
                         playerData(&HA3) += &H50
                         playerData(&HD7) = 0
@@ -112,7 +112,7 @@ Partial Public Class Player10
                         playerData(&HA3) += &H10
                         playerData(&HD7) = 0
                     End If
-                ElseIf HL > &HD8 And FMode = &H80 Then
+                ElseIf HL > &HD8 And FMode = &H80 And HL + If(HasLinkedHair2, &H50, &H10) <= &HFF Then
                     If HasLinkedFace2 And HasLinkedHair2 Then
                         playerData(&HA3) += &H50
                         playerData(&HD7) = 0
@@ -248,7 +248,7 @@ Partial Public Class Player10
                         playerData(&HA3) += &H60
                         playerData(&HD7) = 0
                     End If
-                ElseIf HL > &H98 And HL < &HD1 And FMode = &H80 Then
+                ElseIf HL > &H98 And HL < &HD1 And FMode = &H80 And HL + If(HasLinkedFace2 And Not HasLinkedHair2, &H20, &H60) <= &HFF Then
                     If HasLinkedFace2 And Not HasLinkedHair2 Then
                         playerData(&HA3) += &H20
                         playerData(&HD7) = 0
@@ -256,7 +256,7 @@ Partial Public Class Player10
                         playerData(&HA3) += &H60
                         playerData(&HD7) = 0
                     End If
-                ElseIf HL > &HD8 And FMode = &H80 Then
+                ElseIf HL > &HD8 And FMode = &H80 And HL + If(HasLinkedFace2 And Not HasLinkedHair2, &H20, &H60) <= &HFF Then
                     If HasLinkedFace2 And Not HasLinkedHair2 Then
                         playerData(&HA3) += &H20
                         playerData(&HD7) = 0
