@@ -23,9 +23,9 @@ Partial Public Class Player10
             Dim b3 As Integer = bits Mod 16
             Select Case Value
                 Case 0 To 7
-                    Me.playerData(Me.Mouth_Upper_Lip_Thickness_Offset) = Me.playerData(Me.Mouth_Upper_Lip_Thickness_Offset) - (b3 * 1) + (Value * 1)
+                    Me.playerData(Me.Mouth_Upper_Lip_Shape_Offset) = Me.playerData(Me.Mouth_Upper_Lip_Shape_Offset) - (b3 * 1) + (Value * 1)
                 Case -7 To -1
-                    Me.playerData(Me.Mouth_Upper_Lip_Thickness_Offset) = Me.playerData(Me.Mouth_Upper_Lip_Thickness_Offset) - (b3 * 1) + ((16 + Value) * 1)
+                    Me.playerData(Me.Mouth_Upper_Lip_Shape_Offset) = Me.playerData(Me.Mouth_Upper_Lip_Shape_Offset) - (b3 * 1) + ((16 + Value) * 1)
             End Select
         End Set
     End Property
@@ -311,7 +311,9 @@ Partial Public Class Player10
                 Case Else
                     Select Case bD
                         Case 0
-                            Me.playerData(Me.Beard_Darkness_Offset) = Me.playerData(Me.Beard_Darkness_Offset) - (bD * 1) + ((Value - 1) * 1)
+                            ' Darkness 1 is stored as type * 4, and darkness 2-4 sit 1-3 below it. With no
+                            ' type yet (bB 0) there is nothing below, so the step goes up as before.
+                            Me.playerData(Me.Beard_Darkness_Offset) = Me.playerData(Me.Beard_Darkness_Offset) - (bD * 1) + If(bB > 0, 1 - Value, Value - 1)
                         Case Else
                             Me.playerData(Me.Beard_Darkness_Offset) = Me.playerData(Me.Beard_Darkness_Offset) - (bD * 1) + ((5 - Value) * 1)
                     End Select
