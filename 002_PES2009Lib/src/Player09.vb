@@ -119,11 +119,9 @@ Public Class Player09
             For z = &H32 To &H5F
                 playerData(z) = 0
             Next
-            ' value.Length counts characters, but UTF-8 needs more than one byte for each
-            ' non-ASCII character. Nothing caps the write at the 46-byte field, and the bytes
-            ' after 0x5F belong to ShirtName, so callers must keep the encoded name within 46
-            ' bytes. A null value throws on value.Length.
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, playerData, &H32)
+            ' A longer encoded name is cut to 46 bytes, at a character boundary, since the bytes
+            ' after 0x5F belong to ShirtName.
+            Team09.Write_UTF8(value, playerData, &H32, 46)
         End Set
     End Property
 
@@ -146,8 +144,8 @@ Public Class Player09
             For z = &H60 To &H6F
                 playerData(z) = 0
             Next
-            ' The encoded bytes must fit in 16; the two bytes after 0x6F hold CallName.
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, playerData, &H60)
+            ' A longer encoded name is cut to 16 bytes; the two bytes after 0x6F hold CallName.
+            Team09.Write_UTF8(value, playerData, &H60, 16)
         End Set
     End Property
 

@@ -395,13 +395,12 @@ Partial Public Class Player11
             Return strPlayer_Name
         End Get
         Set(ByVal value As String)
-            ' The whole field is zeroed first so a shorter name leaves no tail of the old one.
-            ' GetBytes only checks against the end of playerData, so an encoded name longer than
-            ' 46 bytes runs on into the shirt name.
+            ' The whole field is zeroed first so a shorter name leaves no tail of the old one. An
+            ' encoded name longer than 46 bytes is cut at a character boundary.
             For i As Integer = Player_Name_Offset To Player_Name_Offset + Player_Name_Lenght - 1
                 playerData(i) = 0
             Next
-            Encoding.UTF8.GetBytes(value, 0, value.Length, playerData, Player_Name_Offset)
+            Stadium11.WriteName(value, playerData, Player_Name_Offset, Player_Name_Lenght)
         End Set
     End Property
 
@@ -418,7 +417,7 @@ Partial Public Class Player11
             For i As Integer = Shirt_Name_Offset To Shirt_Name_Offset + Shirt_Name_Lenght - 1
                 playerData(i) = 0
             Next
-            Encoding.UTF8.GetBytes(value, 0, value.Length, playerData, Shirt_Name_Offset)
+            Stadium11.WriteName(value, playerData, Shirt_Name_Offset, Shirt_Name_Lenght)
         End Set
     End Property
 

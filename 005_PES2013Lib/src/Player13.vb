@@ -370,9 +370,9 @@ Partial Public Class Player13
             For i As Integer = Player_Japanese_Name_Offset To (Player_Japanese_Name_Offset + Player_Japanese_Name_Lenght) - 1
                 playerData(i) = 0
             Next
-            ' The encoded bytes must fit in 46. The encoder writes straight past the field into
-            ' PlayerName at 50, and it throws only at the end of the array.
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, playerData, Player_Japanese_Name_Offset)
+            ' The encoded bytes are cut to 46 at a character boundary, so they stop before
+            ' PlayerName at 50.
+            WriteName(value, playerData, Player_Japanese_Name_Offset, Player_Japanese_Name_Lenght)
         End Set
     End Property
     Public Property PlayerName() As String
@@ -385,8 +385,8 @@ Partial Public Class Player13
             For i As Integer = Player_Name_Offset To (Player_Name_Offset + Player_Name_Lenght) - 1
                 playerData(i) = 0
             Next
-            ' The encoded bytes must fit in 46, or they run into ShirtName.
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, playerData, Player_Name_Offset)
+            ' The encoded bytes are cut to 46, so they stop before ShirtName.
+            WriteName(value, playerData, Player_Name_Offset, Player_Name_Lenght)
         End Set
     End Property
     Public Property ShirtName() As String
@@ -399,10 +399,18 @@ Partial Public Class Player13
             For i As Integer = Shirt_Name_Offset To (Shirt_Name_Offset + Shirt_Name_Lenght) - 1
                 playerData(i) = 0
             Next
-            ' The encoded bytes must fit in 16, or they run into CallName at 112.
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, playerData, Shirt_Name_Offset)
+            ' The encoded bytes are cut to 16, so they stop before CallName at 112.
+            WriteName(value, playerData, Shirt_Name_Offset, Shirt_Name_Lenght)
         End Set
     End Property
+    Private Shared Sub WriteName(ByVal value As String, ByVal data() As Byte, ByVal offset As Integer, ByVal length As Integer)
+        Dim b() As Byte = System.Text.Encoding.UTF8.GetBytes(value)
+        Dim n As Integer = Math.Min(b.Length, length)
+        While n > 0 AndAlso n < b.Length AndAlso (b(n) And &HC0) = &H80
+            n -= 1
+        End While
+        Array.Copy(b, 0, data, offset, n)
+    End Sub
     Public Property CallName() As UInteger
         Get
             ' Bytes 112 to 115, directly before Spacing at 116.

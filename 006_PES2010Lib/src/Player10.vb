@@ -241,9 +241,9 @@ Partial Public Class Player10
             For i = WE_Player_Name_Offset To WE_Player_Name_Offset + Player_Name_Lenght - 1
                 playerData(i) = 0
             Next
-            ' The encoded name must fit in 46 bytes. GetBytes writes as many bytes as the string
-            ' needs, and one character can take more than one byte in UTF-8.
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, playerData, WE_Player_Name_Offset)
+            ' The encoded name is cut at a character boundary so that it fits in 46 bytes, since
+            ' one character can take more than one byte in UTF-8.
+            Write_UTF8(value, playerData, WE_Player_Name_Offset, Player_Name_Lenght)
         End Set
     End Property
 
@@ -258,7 +258,7 @@ Partial Public Class Player10
             For i = Player_Name_Offset To 95
                 playerData(i) = 0
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, playerData, Player_Name_Offset)
+            Write_UTF8(value, playerData, Player_Name_Offset, Player_Name_Lenght)
         End Set
     End Property
     Public Property ShirtName() As String
@@ -270,14 +270,23 @@ Partial Public Class Player10
             Return value.Trim(" "c)
         End Get
         Set(ByVal value As String)
-            ' Bytes 96 through 111 are the 16 bytes of Shirt_Name_Lenght. The new name must encode
-            ' to 16 bytes or fewer.
+            ' Bytes 96 through 111 are the 16 bytes of Shirt_Name_Lenght. A longer encoded name is
+            ' cut to fit in 16 bytes.
             For i = Shirt_Name_Offset To 111
                 playerData(i) = 0
             Next
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, playerData, Shirt_Name_Offset)
+            Write_UTF8(value, playerData, Shirt_Name_Offset, Shirt_Name_Lenght)
         End Set
     End Property
+
+    Friend Shared Sub Write_UTF8(ByVal value As String, ByVal data As Byte(), ByVal offset As Integer, ByVal size As Integer)
+        Dim bytes As Byte() = Encoding.UTF8.GetBytes(value)
+        Dim n As Integer = Math.Min(bytes.Length, size)
+        While n > 0 AndAlso n < bytes.Length AndAlso (bytes(n) And &HC0) = &H80
+            n -= 1
+        End While
+        Buffer.BlockCopy(bytes, 0, data, offset, n)
+    End Sub
 #End Region
 
 #Region "Callname"
