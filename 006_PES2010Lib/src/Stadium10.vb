@@ -22,8 +22,8 @@ Public Class Stadium10
                 Me.StadiumData(i) = 0
             Next
 
-            ' The encoded name must be 30 bytes or less to stay inside the field.
-            System.Text.Encoding.UTF8.GetBytes(Value, 0, Value.Length, Me.StadiumData, 97)
+            ' A longer encoded name is cut to 30 bytes, at a character boundary, to stay inside the field.
+            Player10.Write_UTF8(Value, Me.StadiumData, 97, 30)
         End Set
     End Property
 #End Region
