@@ -21,8 +21,8 @@ Public Class Stadium10DB
                 Me.StadiumDataDB(i) = 0
             Next
 
-            ' The encoded name must be 99 bytes or less to stay inside the field.
-            System.Text.Encoding.UTF8.GetBytes(Value, 0, Value.Length, Me.StadiumDataDB, 137)
+            ' A longer encoded name is cut to 99 bytes, at a character boundary, to stay inside the field.
+            Player10.Write_UTF8(Value, Me.StadiumDataDB, 137, 99)
         End Set
     End Property
     Public Property Construction() As Integer
