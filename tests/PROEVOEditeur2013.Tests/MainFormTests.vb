@@ -55,4 +55,21 @@ Public Class MainFormTests
         IO.Directory.Delete(folder, True)
     End Sub
 
+    ' Help > Check Update on a server whose version file holds the running version and a line end:
+    ' the versions are compared as versions, so the window says it is up to date.
+    <Fact>
+    Public Sub CheckUpdate_ServerHoldsTheRunningVersion_SaysUpToDate()
+        Dim folder As String = TempFolder()
+        Dim info As Object = Program.GetType("PROEVOEditeur2013.My.MyProject").GetProperty("Application", Flags).GetValue(Nothing).Info
+        IO.File.WriteAllText(IO.Path.Combine(folder, CStr(Setting("Update_File_Server"))), info.Version.ToString() & vbCrLf)
+        Dim texts As New List(Of String)
+        Using main As New PROEVOEditeur2013.Main_2013_Form, t = Answering(DialogResult.OK, texts)
+            main.Show()
+            SetSetting("Serveur_URL", New Uri(folder & IO.Path.DirectorySeparatorChar).AbsoluteUri)
+            CType(Member(main, "CheckUpdateToolStripMenuItem"), ToolStripMenuItem).PerformClick()
+        End Using
+        Assert.Contains("Your version is up to date !", texts)
+        IO.Directory.Delete(folder, True)
+    End Sub
+
 End Class
