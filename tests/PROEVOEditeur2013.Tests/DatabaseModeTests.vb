@@ -295,4 +295,24 @@ Public Class DatabaseModeTests
         Directory.Delete(path, True)
     End Sub
 
+    ' A players file that holds no block makes the load fail: the wait form is closed and the
+    ' archives are let go, so another program can open them.
+    <Fact>
+    Public Sub GameFolder_WithAPlayersFileOfNoBlock_FailsAndReleasesTheArchives()
+        Dim path As String = Game_Folder()
+        Dim files = Database()
+        files(P("Players_DB_2013")) = New Byte(7) {}
+        Write_Archive(path & "img/dt04.img", P("Flags_DB_2013") + 2, files)
+        SetSetting("Path_PES", path)
+        Using main As New PROEVOEditeur2013.Main_2013_Form, t = Answering(DialogResult.OK, Nothing)
+            main.Show()
+            Assert.ThrowsAny(Of Exception)(Sub() Click(main, "OpenWithPresetFolderToolStripMenuItem1"))
+            Assert.Empty(Application.OpenForms.OfType(Of PROEVOEditeur2013.WaitForm1)())
+        End Using
+        For Each name As String In {"dt03", "dt04", "dt07", "dt0b", "dt0c"}
+            File.Open(path & "img/" & name & ".img", FileMode.Open, FileAccess.ReadWrite, FileShare.None).Close()
+        Next
+        Directory.Delete(path, True)
+    End Sub
+
 End Class
