@@ -186,4 +186,18 @@ Public Class ModulesTests
         End Using
     End Sub
 
+    ' The log of the day cannot be opened (its name is taken by a folder): the error is shown and
+    ' the write goes on without a file.
+    <Fact>
+    Public Sub Log_WhoseFileCannotBeOpened_WritesWithoutFailing()
+        Dim dir As String = TempFolder()
+        Dim info As Object = Program.GetType("PROEVOEditeur2013.My.MyProject").GetProperty("Application", Flags).GetValue(Nothing).Info
+        Directory.CreateDirectory(Path.Combine(dir, Format(Now, "yyyyMMdd") & "_" & info.AssemblyName & ".log"))
+        Dim log As New PROEVOEditeur2013.cLog(True, dir)
+        Using Answering(DialogResult.OK, Nothing)
+            log.Write("Editor started")
+        End Using
+        Directory.Delete(dir, True)
+    End Sub
+
 End Class
