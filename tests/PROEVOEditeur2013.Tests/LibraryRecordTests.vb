@@ -20,4 +20,55 @@ Public Class LibraryRecordTests
         Assert.Equal(0, data(2))
     End Sub
 
+    <Fact>
+    Public Sub Player10_LongNameIsCutAtACharacterInsideItsField()
+        Dim data(219) As Byte
+        Dim player As New PES2010Lib.Player10 With {.playerData = data}
+        player.ShirtName = "KEEP"
+        ' 49 bytes of UTF-8: only "a" and 22 two-byte letters fit the 46-byte field.
+        player.PlayerName = "a" & New String("é"c, 24)
+        Assert.Equal("a" & New String("é"c, 22), player.PlayerName)
+        Assert.Equal("KEEP", player.ShirtName)
+    End Sub
+
+    <Fact>
+    Public Sub Player10_UpperLipShapeIsWrittenToItsOwnByte()
+        Dim data(219) As Byte
+        Dim player As New PES2010Lib.Player10 With {.playerData = data}
+        player.Mouth_Upper_Lip_Shape = -3
+        Assert.Equal(-3, player.Mouth_Upper_Lip_Shape)
+        Assert.Equal(0, player.Mouth_Upper_Lip_Thickness)
+    End Sub
+
+    <Fact>
+    Public Sub Player10_HairModeReadsBackEachModeSet()
+        Dim data(219) As Byte
+        Dim player As New PES2010Lib.Player10 With {.playerData = data}
+        player.HairMode = "Special"
+        player.HairMode = "Build"
+        Assert.Equal("Build", player.HairMode)
+        player.HairMode = "Default"
+        Assert.Equal("Default", player.HairMode)
+    End Sub
+
+    <Fact>
+    Public Sub Player10_BeardDarknessKeepsTheBeardType()
+        Dim data(219) As Byte
+        data(168) = 20 ' beard type 5, darkness 1
+        Dim player As New PES2010Lib.Player10 With {.playerData = data}
+        player.Beard_Darkness = 2
+        Assert.Equal(2, player.Beard_Darkness)
+        Assert.Equal(5, player.Beard_Type)
+    End Sub
+
+    <Fact>
+    Public Sub Player09_Boot2ReadsBackAndLeavesBootAlone()
+        Dim data(219) As Byte
+        data(200) = &H65
+        Dim player As New PES2009Lib.Player09 With {.playerData = data}
+        player.Boot2 = 5
+        Assert.Equal(5, player.Boot2)
+        Assert.Equal(&H65, CInt(data(200)))
+    End Sub
+
 End Class
