@@ -110,4 +110,38 @@ Public Class TransfersFormTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub DropFromTeam1OntoTeam2_WithNoRowSelected_ExchangesWithTheRowUnderTheDropPoint()
+        Using main = Loaded(), form As New PROEVOEditeur2013.Transfers_2013_Form
+            form.Show()
+            Dim team1 = CType(Member(form, "ListView1"), ListView), team2 = CType(Member(form, "ListView2"), ListView)
+            CType(Member(form, "ComboLST2"), ComboBox).SelectedIndex = 1
+            team2.SelectedItems.Clear()
+            team1.Focus()
+            Application.DoEvents()
+            Dim b = team2.Items(1).Bounds, p = team2.PointToScreen(New System.Drawing.Point(b.X + 5, b.Y + 5))
+            Call_(form, "ListView2_DragDrop", team2, New DragEventArgs(New DataObject(team1.Items(0)), 1, p.X, p.Y, DragDropEffects.Move, DragDropEffects.Move))
+            Assert.Equal({14, 12}, RosterIDs(0))
+            Assert.Equal({13, 11}, RosterIDs(1))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ReplaceFromTeam1_WithNoSubstituteInTeam1_MovesThePlayerWithoutLeavingHimInTeam1()
+        Using main = Loaded(), form As New PROEVOEditeur2013.Transfers_2013_Form
+            ' The only goalkeeper: no other team 1 row has his position.
+            Table(main, "Table_Players_2013").Select("PlayerID = 11")(0)("PositionEnregistree") = "GK"
+            form.Show()
+            Dim team1 = CType(Member(form, "ListView1"), ListView), team2 = CType(Member(form, "ListView2"), ListView)
+            CType(Member(form, "ComboLST2"), ComboBox).SelectedIndex = 1
+            CType(Member(form, "RBtnRemplace"), RadioButton).Checked = True
+            team2.Items(0).Selected = True
+            team1.Focus()
+            Application.DoEvents()
+            Call_(form, "ListView2_DragDrop", team2, New DragEventArgs(New DataObject(team1.Items(0)), 1, 0, 0, DragDropEffects.Move, DragDropEffects.Move))
+            Assert.Equal({0, 12}, RosterIDs(0))
+            Assert.Equal({11, 14}, RosterIDs(1))
+        End Using
+    End Sub
+
 End Class
