@@ -144,4 +144,18 @@ Public Class TransfersFormTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ShirtNumberAbove255_EnteredOnTeam2_IsRefusedBeforeAnythingIsWritten()
+        Using main = Loaded(), form As New PROEVOEditeur2013.Transfers_2013_Form, t = Answering(DialogResult.OK, Nothing)
+            form.Show()
+            Dim team2 = CType(Member(form, "ListView2"), ListView), box = CType(Member(form, "TextBox_Nb_Player_2"), TextBox)
+            CType(Member(form, "ComboLST2"), ComboBox).SelectedIndex = 1
+            team2.Items(0).Selected = True
+            box.Text = "300"
+            Call_(form, "TextBox282_KeyUp", box, New KeyEventArgs(Keys.Enter))
+            Assert.Equal(255, CInt(Table(main, "TableFormationTmp2_2013").Rows(0)("N°")))
+            Assert.Equal("255", team2.Items(0).SubItems(3).Text)
+        End Using
+    End Sub
+
 End Class
