@@ -47,8 +47,8 @@ Partial Public Class Transfers_2013_Form
             If Num_Joueurs_2013Of1 < Num_Joueurs_2013OF2 Then
 
                 If i > Num_Joueurs_2013Of1 - 1 And i <= Num_Joueurs_2013OF2 - 1 Then
-                    Main_Form.TableFormationTmpOF1_2013.Rows(i)("Index") = view_Joueurs_2013_Libres(i)("Index")
-                    Main_Form.TableFormationTmpOF1_2013.Rows(i)("IDJoueur") = view_Joueurs_2013_Libres(i)("PlayerID")
+                    Main_Form.TableFormationTmpOF1_2013.Rows(i)("Index") = view_Joueurs_2013_Libres(i - Num_Joueurs_2013Of1)("Index")
+                    Main_Form.TableFormationTmpOF1_2013.Rows(i)("IDJoueur") = view_Joueurs_2013_Libres(i - Num_Joueurs_2013Of1)("PlayerID")
                 End If
 
             ElseIf Num_Joueurs_2013Of1 > Num_Joueurs_2013OF2 Then
