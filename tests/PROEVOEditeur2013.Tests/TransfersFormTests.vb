@@ -158,4 +158,23 @@ Public Class TransfersFormTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub AutoSub_StarterWhosePositionHasNoCase_TakesABenchPlayer_AndKeepsTheGoalkeeper()
+        Using main = Loaded(), form As New PROEVOEditeur2013.Transfers_2013_Form, t = Answering(DialogResult.OK, Nothing)
+            Dim players = Table(main, "Table_Players_2013")
+            For Each r As DataRow In players.Rows
+                r("NumeroSelNat") = "9"
+            Next
+            ' Goalkeeper player 13 in line 0, side back player 11 (SB, as the older files name him)
+            ' in line 1, forward player 12 on the bench in line 11.
+            players.Rows(1)("PositionEnregistree") = "SB"
+            Dim team = Table(main, "TableFormationTmp1_2013").Clone()
+            For i As Integer = 0 To 31
+                AddRow(team, "IDLigne", i, "N°", 255, "IDJoueur", If(i = 0, 13, If(i = 1, 11, If(i = 11, 12, 0))), "Index", If(i = 0, 3, If(i = 1, 1, If(i = 11, 2, 0))), "PositionEnre", If(i = 11, "CF", ""))
+            Next
+            Call_(form, "autosub", team, 1, 0)
+            Assert.Equal({13, 12, 32}, {CInt(team.Rows(0)("IDJoueur")), CInt(team.Rows(1)("IDJoueur")), team.Rows.Count})
+        End Using
+    End Sub
+
 End Class
