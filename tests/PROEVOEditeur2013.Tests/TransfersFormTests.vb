@@ -177,4 +177,19 @@ Public Class TransfersFormTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub OF2TeamWithMorePlayers_FillsTheExtraSlotsFromTheFirstFreePlayers()
+        Using main = Loaded(), form As New PROEVOEditeur2013.Transfers_2013_Form
+            ' The OF1 team holds players 11 and 12, the OF2 team five players; four free players exist.
+            Call_(form, "ChargerTeamdansTableFormationTMPOF1_2013", 0)
+            Dim of2 = Table(main, "TableFormationTmp_OF2_2013")
+            For i As Integer = 0 To 31
+                of2.Rows(i)("IDJoueur") = If(i < 5, 21 + i, 0)
+            Next
+            Call_(form, "Ajuster_Nb_players_2013_Team_OF1")
+            Dim added = Enumerable.Range(2, 3).Select(Function(i) CInt(Table(main, "TableFormationTmpOF1_2013").Rows(i)("IDJoueur")))
+            Assert.Equal(3, added.Intersect({15, 16, 17, 18}).Count())
+        End Using
+    End Sub
+
 End Class
