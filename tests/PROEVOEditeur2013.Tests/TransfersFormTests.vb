@@ -192,4 +192,15 @@ Public Class TransfersFormTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub OF2TeamWithAnUnknownPlayerID_LeavesThatSlotEmpty_NotWithThePreviousTeamsPlayer()
+        Using main = Loaded(), form As New PROEVOEditeur2013.Transfers_2013_Form
+            Call_(form, "ChargerTeamdansTableFormationTMP_OF2_2013", 0)
+            CType(ModuleValue("Parametres_2013", "rosters_OF2_2013"), Byte()())(0) = Roster(21, 99)
+            Call_(form, "ChargerTeamdansTableFormationTMP_OF2_2013", 0)
+            Dim slot = Table(main, "TableFormationTmp_OF2_2013").Rows(1)
+            Assert.Equal({"0", ""}, {CStr(slot("Index")), CStr(slot("Nom"))})
+        End Using
+    End Sub
+
 End Class
