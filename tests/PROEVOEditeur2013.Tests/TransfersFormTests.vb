@@ -203,4 +203,17 @@ Public Class TransfersFormTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub OF2FormationImport_CopiesEachPresetTacticIntoItsOwnSlot()
+        Using main = Loaded(), form As New PROEVOEditeur2013.Transfers_2013_Form
+            AddRow(Table(main, "Table_Formations_2013"), "ID", 999)
+            AddRow(Table(main, "Table_Formations_2013_OF2"), "ID", 100, "Preset_Tactics_1", 1, "Preset_Tactics_2", 2, "Preset_Tactics_3", 3, "Preset_Tactics_4", 4)
+            CType(Member(form, "CheckBox_Import_Rosters_OF2013"), CheckBox).Checked = False
+            CType(Member(form, "CheckBox_Import_Formation_OF2013"), CheckBox).Checked = True
+            Call_(form, "Import_datas_teams_OF2_2013", 0, 0)
+            Dim row = Table(main, "Table_Formations_2013").Rows(0)
+            Assert.Equal({1, 2, 3, 4}, Enumerable.Range(1, 4).Select(Function(k) CInt(row("Preset_Tactics_" & k))).ToArray())
+        End Using
+    End Sub
+
 End Class
