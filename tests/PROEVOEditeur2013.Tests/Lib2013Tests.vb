@@ -77,4 +77,41 @@ Public Class Lib2013Tests
         Assert.Equal(-1, other.Chant)
     End Sub
 
+    <Fact>
+    Public Sub Player13_DefenceResistanceKeepsTheOtherBitsOfItsByte()
+        ' Byte 127 also holds S16 (bit 7) and bits 2-6; only bits 0-1 are the resistance.
+        Dim pl As New Player13 With {.playerData = New Byte(227) {}}
+        pl.playerData(127) = 133
+        pl.Defence_Resistance = 3
+        Assert.Equal(134, CInt(pl.playerData(127)))
+        Assert.Equal(3, pl.Defence_Resistance)
+    End Sub
+
+    <Fact>
+    Public Sub Player13_HairModeGoesFromSpecialToBuild()
+        Dim pl As New Player13 With {.playerData = New Byte(227) {}}
+        pl.HairMode = "Special"
+        pl.HairMode = "Build"
+        Assert.Equal("Build", pl.HairMode)
+    End Sub
+
+    <Fact>
+    Public Sub Player13_BeardIsGivenToABeardlessPlayerInTheOrderTheSaveWritesIt()
+        ' Save_Players_OF writes Beard_Darkness, then Beard_Type.
+        Dim pl As New Player13 With {.playerData = New Byte(227) {}}
+        pl.Beard_Darkness = 2
+        pl.Beard_Type = 3
+        Assert.Equal(3, pl.Beard_Type)
+        Assert.Equal(2, pl.Beard_Darkness)
+    End Sub
+
+    <Fact>
+    Public Sub Player13_LongShirtNameIsCutAndLeavesTheCallname()
+        Dim pl As New Player13 With {.playerData = New Byte(227) {}}
+        pl.CallName = 12345UI
+        pl.ShirtName = "VAN DER SAR-JANSSEN"
+        Assert.Equal("VAN DER SAR-JANS", pl.ShirtName)
+        Assert.Equal(12345UI, pl.CallName)
+    End Sub
+
 End Class
