@@ -156,4 +156,13 @@ Public Class OptionFileJobsTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub Team13_ALongAbbreviationIsCutToItsThreeBytes_AndID3Stays()
+        Dim team As New Team13 With {.TeamByte = New Byte(P("Data_TeamNames_Lenght_2013") - 1) {}}
+        team.ID3 = 7
+        team.TeamAbrev = "MARSE"
+        Assert.Equal("MAR", team.TeamAbrev)
+        Assert.Equal(7, team.ID3)
+    End Sub
+
 End Class
