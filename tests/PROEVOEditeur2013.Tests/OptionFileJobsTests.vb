@@ -165,4 +165,14 @@ Public Class OptionFileJobsTests
         Assert.Equal(7, team.ID3)
     End Sub
 
+    <Fact>
+    Public Sub Team13_ALongNameIsCutToWholeLettersOfItsWindow_AndTheNextLanguageStays()
+        Dim team As New Team13 With {.TeamByte = New Byte(P("Data_TeamNames_Lenght_2013") - 1) {}}
+        team.TeamName_French = "Olympique"
+        ' 40 Cyrillic letters take 80 bytes; 14 whole letters fit in the 29-byte window.
+        team.TeamName = New String(ChrW(&H41B), 40)
+        Assert.Equal("Olympique", team.TeamName_French)
+        Assert.Equal(New String(ChrW(&H41B), 14), team.TeamName)
+    End Sub
+
 End Class
