@@ -157,4 +157,24 @@ Public Class TeamsFormTests
         IO.Directory.Delete(folder, True)
     End Sub
 
+    <Fact>
+    Public Sub NumberBox_EnterWithNoRowSelected_WritesNoNumber()
+        Using main As New PROEVOEditeur2013.Main_2013_Form
+            main.Show()
+            Build_Option_File()
+            Read_Option_File(main)
+            Using form As New PROEVOEditeur2013.Teams_2013_Form
+                form.Show()
+                CType(Member(form, "ListViewForm"), ListView).SelectedIndices.Clear()
+                Dim squad = CType(Member(main, "TableFormationTmp_2013"), DataTable)
+                Dim numbers = Function() squad.Rows.Cast(Of DataRow)().Select(Function(r) r("N°").ToString).ToArray()
+                Dim before() As String = numbers()
+                Dim box = CType(Member(form, "NumericUpDown_Number_Player"), NumericUpDown)
+                box.Value = 42
+                form.GetType().GetMethod("NumericUpDown_Number_Player_KeyUp", Flags).Invoke(form, {box, New KeyEventArgs(Keys.Enter)})
+                Assert.Equal(before, numbers())
+            End Using
+        End Using
+    End Sub
+
 End Class
