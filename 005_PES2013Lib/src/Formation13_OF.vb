@@ -133,15 +133,7 @@ Public Class Formation13_OF
     ''' Writes the UTF-8 bytes of value at offset, at most size bytes, and only whole characters.
     ''' </summary>
     Private Sub WriteUtf8(ByVal value As String, ByVal offset As Integer, ByVal size As Integer)
-        Dim bytes As Byte() = System.Text.Encoding.UTF8.GetBytes(value)
-        Dim count As Integer = Math.Min(bytes.Length, size)
-        ' Step back so a multi-byte character is not split at the window end.
-        If count < bytes.Length Then
-            While count > 0 AndAlso (bytes(count) And &HC0) = &H80
-                count -= 1
-            End While
-        End If
-        Buffer.BlockCopy(bytes, 0, formationData, offset, count)
+        Player13.WriteName(value, formationData, offset, size)
     End Sub
 
 

@@ -403,7 +403,7 @@ Partial Public Class Player13
             WriteName(value, playerData, Shirt_Name_Offset, Shirt_Name_Lenght)
         End Set
     End Property
-    Private Shared Sub WriteName(ByVal value As String, ByVal data() As Byte, ByVal offset As Integer, ByVal length As Integer)
+    Friend Shared Sub WriteName(ByVal value As String, ByVal data() As Byte, ByVal offset As Integer, ByVal length As Integer)
         Dim b() As Byte = System.Text.Encoding.UTF8.GetBytes(value)
         Dim n As Integer = Math.Min(b.Length, length)
         While n > 0 AndAlso n < b.Length AndAlso (b(n) And &HC0) = &H80

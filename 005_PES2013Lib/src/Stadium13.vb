@@ -30,12 +30,12 @@ Public Class Stadium13
             Next
             ' At most 30 bytes of s are written, cut at a whole character, and a null s throws
             ' when it is encoded. An empty s leaves only zeros, which read back as an empty name.
-            WriteName(s, StadiumData, Stadium_Name1_Offset, Stadium_Name_Lenght)
+            Player13.WriteName(s, StadiumData, Stadium_Name1_Offset, Stadium_Name_Lenght)
             For t = Stadium_Name2_Offset To Stadium_Name2_Offset + Stadium_Name_Lenght
                 StadiumData(t) = &H0 'Clean Stadium Name 2
             Next
             ' The same string goes to both copies, so they match after any set.
-            WriteName(s, StadiumData, Stadium_Name2_Offset, Stadium_Name_Lenght)
+            Player13.WriteName(s, StadiumData, Stadium_Name2_Offset, Stadium_Name_Lenght)
         End Set
     End Property
     Public Property Stadium_Name2() As String
@@ -50,11 +50,11 @@ Public Class Stadium13
             For t = Stadium_Name1_Offset To Stadium_Name1_Offset + Stadium_Name_Lenght
                 StadiumData(t) = &H0 'Clean Stadium Name 1
             Next
-            WriteName(s, StadiumData, Stadium_Name1_Offset, Stadium_Name_Lenght)
+            Player13.WriteName(s, StadiumData, Stadium_Name1_Offset, Stadium_Name_Lenght)
             For t = Stadium_Name2_Offset To Stadium_Name2_Offset + Stadium_Name_Lenght
                 StadiumData(t) = &H0 'Clean Stadium Name 2
             Next
-            WriteName(s, StadiumData, Stadium_Name2_Offset, Stadium_Name_Lenght)
+            Player13.WriteName(s, StadiumData, Stadium_Name2_Offset, Stadium_Name_Lenght)
         End Set
     End Property
 #End Region
@@ -89,23 +89,15 @@ Public Class Stadium13
             For t = Edited_Stadium_Name1_Offset To Edited_Stadium_Name1_Offset + Edited_Stadium_Name_Lenght
                 Edited_StadiumData(t) = &H0 'Clean Stadium Name 1
             Next
-            WriteName(s, Edited_StadiumData, Edited_Stadium_Name1_Offset, Edited_Stadium_Name_Lenght)
+            Player13.WriteName(s, Edited_StadiumData, Edited_Stadium_Name1_Offset, Edited_Stadium_Name_Lenght)
             For t = Edited_Stadium_Name2_Offset To Edited_Stadium_Name2_Offset + Edited_Stadium_Name_Lenght
                 Edited_StadiumData(t) = &H0 'Clean Stadium Name 2
             Next
-            WriteName(s, Edited_StadiumData, Edited_Stadium_Name2_Offset, Edited_Stadium_Name_Lenght)
+            Player13.WriteName(s, Edited_StadiumData, Edited_Stadium_Name2_Offset, Edited_Stadium_Name_Lenght)
         End Set
     End Property
 #End Region
 #End Region
 
-    Private Shared Sub WriteName(ByVal s As String, ByVal data() As Byte, ByVal offset As Integer, ByVal length As Integer)
-        Dim b() As Byte = Encoding.UTF8.GetBytes(s)
-        Dim n As Integer = Math.Min(b.Length, length)
-        While n > 0 AndAlso n < b.Length AndAlso (b(n) And &HC0) = &H80
-            n -= 1
-        End While
-        Array.Copy(b, 0, data, offset, n)
-    End Sub
 
 End Class

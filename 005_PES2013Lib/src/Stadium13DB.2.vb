@@ -66,12 +66,7 @@ Partial Public Class Stadium13DB
                 StadiumDataDB_Infos(i) = 0
             Next
 
-            Dim CityBytes As Byte() = System.Text.Encoding.UTF8.GetBytes(Value)
-            Dim Count As Integer = Math.Min(CityBytes.Length, City_Lenght)
-            While Count > 0 AndAlso Count < CityBytes.Length AndAlso (CityBytes(Count) And &HC0) = &H80
-                Count -= 1
-            End While
-            Array.Copy(CityBytes, 0, StadiumDataDB_Infos, City_Offset, Count)
+            Player13.WriteName(Value, StadiumDataDB_Infos, City_Offset, City_Lenght)
 
         End Set
     End Property

@@ -42,12 +42,7 @@ Public Class Stadium13DB
             ' The bytes are cleared first so that a shorter name leaves no tail of the old one.
             ' A longer name is cut to the field length, at a whole character; "Olímpico" is 8
             ' characters but 9 UTF-8 bytes.
-            Dim NameBytes() As Byte = System.Text.Encoding.UTF8.GetBytes(Value)
-            Dim Count As Integer = Math.Min(NameBytes.Length, Stadium_Name_Lenght)
-            While Count > 0 AndAlso Count < NameBytes.Length AndAlso (NameBytes(Count) And &HC0) = &H80
-                Count -= 1
-            End While
-            Buffer.BlockCopy(NameBytes, 0, StadiumDataDB, Stadium_Name_Offset, Count)
+            Player13.WriteName(Value, StadiumDataDB, Stadium_Name_Offset, Stadium_Name_Lenght)
 
         End Set
     End Property

@@ -72,12 +72,7 @@ Public Class Team13
     ''' Writes the UTF-8 bytes of Value at Offset, at most Size bytes and only whole characters.
     ''' </summary>
     Private Sub WriteUtf8(ByVal Value As String, ByVal Offset As Integer, ByVal Size As Integer)
-        Dim Bytes As Byte() = System.Text.Encoding.UTF8.GetBytes(Value)
-        Dim Count As Integer = Math.Min(Bytes.Length, Size)
-        While Count > 0 AndAlso Count < Bytes.Length AndAlso (Bytes(Count) And &HC0) = &H80
-            Count -= 1
-        End While
-        Buffer.BlockCopy(Bytes, 0, teamData, Offset, Count)
+        Player13.WriteName(Value, teamData, Offset, Size)
     End Sub
 
 #Region "TeamName"

@@ -29,8 +29,7 @@ Public Class Team13DB
                 teamDBData(i) = 0
             Next
 
-            Dim NameBytes As Byte() = System.Text.Encoding.UTF8.GetBytes(Value)
-            Array.Copy(NameBytes, 0, teamDBData, 0, FitNameLength(NameBytes))
+            Player13.WriteName(Value, teamDBData, 0, 29)
 
         End Set
     End Property
@@ -47,22 +46,10 @@ Public Class Team13DB
                 teamDBData(i) = 0
             Next
 
-            Dim NameBytes As Byte() = System.Text.Encoding.UTF8.GetBytes(Value)
-            Array.Copy(NameBytes, 0, teamDBData, 74, FitNameLength(NameBytes))
+            Player13.WriteName(Value, teamDBData, 74, 29)
 
         End Set
     End Property
-
-    ' Number of leading bytes that fit the 29-byte field without splitting a UTF-8 character.
-    Private Shared Function FitNameLength(ByVal NameBytes As Byte()) As Integer
-        Dim Length As Integer = Math.Min(NameBytes.Length, 29)
-        If Length < NameBytes.Length Then
-            While Length > 0 AndAlso (NameBytes(Length) And &HC0) = &H80
-                Length -= 1
-            End While
-        End If
-        Return Length
-    End Function
 
 #End Region
 

@@ -21,12 +21,7 @@ Public Class Team_Stadium_Name13
                 team_Stadium_Name_Data(i) = 0
             Next
 
-            Dim NameBytes() As Byte = System.Text.Encoding.UTF8.GetBytes(Value)
-            Dim Count As Integer = Math.Min(NameBytes.Length, Name_Lenght)
-            While Count > 0 AndAlso Count < NameBytes.Length AndAlso (NameBytes(Count) And &HC0) = &H80
-                Count -= 1
-            End While
-            Array.Copy(NameBytes, 0, team_Stadium_Name_Data, Name_Offset, Count)
+            Player13.WriteName(Value, team_Stadium_Name_Data, Name_Offset, Name_Lenght)
 
         End Set
     End Property
