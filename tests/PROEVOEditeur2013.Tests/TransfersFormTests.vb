@@ -216,4 +216,20 @@ Public Class TransfersFormTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub DropFromTeam2OntoTeam1_WithNoRowSelected_ExchangesWithTheRowUnderTheDropPoint()
+        Using main = Loaded(), form As New PROEVOEditeur2013.Transfers_2013_Form
+            form.Show()
+            Dim team1 = CType(Member(form, "ListView1"), ListView), team2 = CType(Member(form, "ListView2"), ListView)
+            CType(Member(form, "ComboLST2"), ComboBox).SelectedIndex = 1
+            team1.SelectedItems.Clear()
+            team2.Focus()
+            Application.DoEvents()
+            Dim b = team1.Items(1).Bounds, p = team1.PointToScreen(New System.Drawing.Point(b.X + 5, b.Y + 5))
+            Call_(form, "ListView1_DragDrop", team1, New DragEventArgs(New DataObject(team2.Items(0)), 1, p.X, p.Y, DragDropEffects.Move, DragDropEffects.Move))
+            Assert.Equal({11, 13}, RosterIDs(0))
+            Assert.Equal({12, 14}, RosterIDs(1))
+        End Using
+    End Sub
+
 End Class
