@@ -78,11 +78,7 @@ Public Class PlayerBAL_Now
                 playerDataBAL(i) = 0
             Next
             ' Only 16 bytes here; a longer encoding is cut to the whole characters that fit.
-            Dim ShirtName__1 As Integer = Value.Length
-            Do While System.Text.Encoding.UTF8.GetByteCount(Value.Substring(0, ShirtName__1)) > 16
-                ShirtName__1 -= 1
-            Loop
-            System.Text.Encoding.UTF8.GetBytes(Value, 0, ShirtName__1, playerDataBAL, 96)
+            PES2009Lib.Team09.Write_UTF8(Value, playerDataBAL, 96, 16)
         End Set
     End Property
 
@@ -3562,18 +3558,7 @@ Public Class PlayerBAL_Now
                         Case 24, 25, 26, 27, 28, 29, 30, 31
                             playerDataBAL(204) = playerDataBAL(204) - (Boot2__1 * 32 + 768) + Value * 32
                     End Select
-                Case 2
-                    Select Case Value
-                        Case 0, 1, 2, 3, 4, 5, 6, 7
-                            playerDataBAL(204) = playerDataBAL(204) - Boot2__1 * 32 + Value * 32
-                        Case 8, 9, 10, 11, 12, 13, 14, 15
-                            playerDataBAL(204) = playerDataBAL(204) - (Boot2__1 * 32 + 256) + Value * 32
-                        Case 16, 17, 18, 19, 20, 21, 22, 23
-                            playerDataBAL(204) = playerDataBAL(204) - (Boot2__1 * 32 + 512) + Value * 32
-                        Case 24, 25, 26, 27, 28, 29, 30, 31
-                            playerDataBAL(204) = playerDataBAL(204) - (Boot2__1 * 32 + 768) + Value * 32
-                    End Select
-                Case 3
+                Case 2, 3
                     Select Case Value
                         Case 0, 1, 2, 3, 4, 5, 6, 7
                             playerDataBAL(204) = playerDataBAL(204) - Boot2__1 * 32 + Value * 32

@@ -87,11 +87,7 @@ Public Class PlayerBAL_Start
                 playerDataBALStart(i) = 0
             Next
             ' A longer encoding is cut to the whole characters that fit in the 16 bytes.
-            Dim length As Integer = value.Length
-            Do While Text.Encoding.UTF8.GetByteCount(value.Substring(0, length)) > 16
-                length -= 1
-            Loop
-            Text.Encoding.UTF8.GetBytes(value, 0, length, playerDataBALStart, 96)
+            PES2009Lib.Team09.Write_UTF8(value, playerDataBALStart, 96, 16)
         End Set
     End Property
 
@@ -3628,18 +3624,7 @@ Public Class PlayerBAL_Start
                     Case 24, 25, 26, 27, 28, 29, 30, 31
                         playerDataBALStart(204) = (playerDataBALStart(204) - ((tmp1 * 32) + 768)) + (value * 32)
                 End Select
-            Case 2
-                Select Case value
-                    Case 0, 1, 2, 3, 4, 5, 6, 7
-                        playerDataBALStart(204) = (playerDataBALStart(204) - (tmp1 * 32)) + (value * 32)
-                    Case 8, 9, 10, 11, 12, 13, 14, 15
-                        playerDataBALStart(204) = (playerDataBALStart(204) - ((tmp1 * 32) + 256)) + (value * 32)
-                    Case 16, 17, 18, 19, 20, 21, 22, 23
-                        playerDataBALStart(204) = (playerDataBALStart(204) - ((tmp1 * 32) + 512)) + (value * 32)
-                    Case 24, 25, 26, 27, 28, 29, 30, 31
-                        playerDataBALStart(204) = (playerDataBALStart(204) - ((tmp1 * 32) + 768)) + (value * 32)
-                End Select
-            Case 3
+            Case 2, 3
                 Select Case value
                     Case 0, 1, 2, 3, 4, 5, 6, 7
                         playerDataBALStart(204) = (playerDataBALStart(204) - (tmp1 * 32)) + (value * 32)
