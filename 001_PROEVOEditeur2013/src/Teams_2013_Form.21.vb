@@ -129,11 +129,7 @@ Partial Public Class Teams_2013_Form
                         TextBoxNumbers.Text = "---"
                         ComboBox_dt0f_LOC.Text = "N/A"
                         ' Image.FromFile throws if the file is missing.
-                        Dim Old_Kit_Image As Image = Panel_Kit.BackgroundImage
-                        Using Base_Kit_Image As Image = Image.FromFile(Parametres_Generaux.Path_Kit_Base)
-                            Panel_Kit.BackgroundImage = New Bitmap(Base_Kit_Image)
-                        End Using
-                        If Old_Kit_Image IsNot Nothing Then Old_Kit_Image.Dispose()
+                        Show_Base_Kit()
 
                 End Select
                 '---------Model------------------
@@ -313,11 +309,7 @@ Partial Public Class Teams_2013_Form
                         TextBoxNumbers.Text = "---"
                         ComboBox_dt0f_LOC.Text = "N/A"
                         ' The base image file must exist; Image.FromFile throws otherwise.
-                        Dim Old_Kit_Image As Image = Panel_Kit.BackgroundImage
-                        Using Base_Kit_Image As Image = Image.FromFile(Parametres_Generaux.Path_Kit_Base)
-                            Panel_Kit.BackgroundImage = New Bitmap(Base_Kit_Image)
-                        End Using
-                        If Old_Kit_Image IsNot Nothing Then Old_Kit_Image.Dispose()
+                        Show_Base_Kit()
 
                 End Select
                 '---------Model------------------

@@ -143,11 +143,7 @@ Partial Public Class Teams_2013_Form
                         TextBoxNumbers.Text = "---"
                         ComboBox_dt0f_LOC.Text = "N/A"
 
-                        Dim Old_Kit_Image As Image = Panel_Kit.BackgroundImage
-                        Using Base_Kit_Image As Image = Image.FromFile(PATH_KIT_BASE)
-                            Panel_Kit.BackgroundImage = New Bitmap(Base_Kit_Image)
-                        End Using
-                        If Old_Kit_Image IsNot Nothing Then Old_Kit_Image.Dispose()
+                        Show_Base_Kit()
 
                 End Select
 
@@ -298,11 +294,7 @@ Partial Public Class Teams_2013_Form
                         TextBoxNumbers.Text = "---"
                         ComboBox_dt0f_LOC.Text = "N/A"
 
-                        Dim Old_Kit_Image As Image = Panel_Kit.BackgroundImage
-                        Using Base_Kit_Image As Image = Image.FromFile(PATH_KIT_BASE)
-                            Panel_Kit.BackgroundImage = New Bitmap(Base_Kit_Image)
-                        End Using
-                        If Old_Kit_Image IsNot Nothing Then Old_Kit_Image.Dispose()
+                        Show_Base_Kit()
 
                 End Select
 
@@ -343,6 +335,19 @@ Partial Public Class Teams_2013_Form
 
         End If
 
+    End Sub
+
+    ''' <summary>
+    ''' Shows the base kit image for a team with no kit. The file is copied into a new bitmap, so it
+    ''' is not kept locked, and the image shown before is disposed. Image.FromFile throws if the
+    ''' file is missing.
+    ''' </summary>
+    Private Sub Show_Base_Kit()
+        Dim Old_Kit_Image As Image = Panel_Kit.BackgroundImage
+        Using Base_Kit_Image As Image = Image.FromFile(Parametres_Generaux.Path_Kit_Base)
+            Panel_Kit.BackgroundImage = New Bitmap(Base_Kit_Image)
+        End Using
+        If Old_Kit_Image IsNot Nothing Then Old_Kit_Image.Dispose()
     End Sub
 
 End Class

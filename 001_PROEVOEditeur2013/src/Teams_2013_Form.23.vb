@@ -100,11 +100,7 @@ Partial Public Class Teams_2013_Form
                         TextBoxFont.Text = "---"
                         TextBoxNumbers.Text = "---"
                         ComboBox_dt0f_LOC.Text = "N/A"
-                        Dim Old_Kit_Image As Image = Panel_Kit.BackgroundImage
-                        Using Base_Kit_Image As Image = Image.FromFile(Path_Kit_Base)
-                            Panel_Kit.BackgroundImage = New Bitmap(Base_Kit_Image)
-                        End Using
-                        If Old_Kit_Image IsNot Nothing Then Old_Kit_Image.Dispose()
+                        Show_Base_Kit()
                 End Select
                 ' The fields below load for every activation value, including 255. A stored value
                 ' outside a NumericUpDown's Minimum and Maximum throws
