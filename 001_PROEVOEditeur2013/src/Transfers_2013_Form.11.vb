@@ -6,8 +6,6 @@ Partial Public Class Transfers_2013_Form
     Inherits System.Windows.Forms.Form
 
     Public Sub AfficherListTeam1()    'TEAM 1 LISTING
-        If FontBoldListTeam Is Nothing Then FontBoldListTeam = New Font(Calibri_FF, 9, FontStyle.Bold)
-        If FontRegularListTeam Is Nothing Then FontRegularListTeam = New Font(Calibri_FF, 9, FontStyle.Regular)
 
         Dim DV_Nationality As New System.Data.DataView(Main_Form.Table_Nationalites_2013)
         ' DataView.Find searches the sort key, so the sort must be "ID" for nationality IDs to be

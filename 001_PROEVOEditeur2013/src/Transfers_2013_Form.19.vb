@@ -18,8 +18,6 @@ Partial Public Class Transfers_2013_Form
     ''' and are drawn bold.
     ''' </summary>
     Public Sub AfficherListTeam2_2013_OF1(ByVal SI4 As Integer)
-        If FontBoldListTeam Is Nothing Then FontBoldListTeam = New Font(Calibri_FF, 9, FontStyle.Bold)
-        If FontRegularListTeam Is Nothing Then FontRegularListTeam = New Font(Calibri_FF, 9, FontStyle.Regular)
 
         Dim NT As Integer
         Dim Index_Country As Integer

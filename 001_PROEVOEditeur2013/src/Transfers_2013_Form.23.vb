@@ -47,16 +47,31 @@ Partial Public Class Transfers_2013_Form
         Next
     End Sub
 
-    Private FontBoldListTeam As Font
-    Private FontRegularListTeam As Font
+    Private Bold_List_Font, Regular_List_Font As Font
+
+    ''' <summary>
+    ''' The fonts of the team and player lists, made once on first use, after the main form's Load
+    ''' has set Calibri_FF, and shared by every redraw.
+    ''' </summary>
+    Private ReadOnly Property FontBoldListTeam As Font
+        Get
+            If Bold_List_Font Is Nothing Then Bold_List_Font = New Font(Calibri_FF, 9, FontStyle.Bold)
+            Return Bold_List_Font
+        End Get
+    End Property
+
+    Private ReadOnly Property FontRegularListTeam As Font
+        Get
+            If Regular_List_Font Is Nothing Then Regular_List_Font = New Font(Calibri_FF, 9, FontStyle.Regular)
+            Return Regular_List_Font
+        End Get
+    End Property
 
     ''' <summary>
     ''' Fills ListView2 with 32 rows from TableFormationTmp_OF2_2013. Its "Index" column points into
     ''' Table_Players_2013_OF2.
     ''' </summary>
     Public Sub AfficherListTeam2_2013_OF2(ByVal SI4 As Integer)
-        If FontBoldListTeam Is Nothing Then FontBoldListTeam = New Font(Calibri_FF, 9, FontStyle.Bold)
-        If FontRegularListTeam Is Nothing Then FontRegularListTeam = New Font(Calibri_FF, 9, FontStyle.Regular)
         Dim View As New DataView(Main_Form.Table_Nationalites_2013)
         ' DataView.Find searches on the sort key, so the sort has to be "ID".
         View.Sort = "ID"

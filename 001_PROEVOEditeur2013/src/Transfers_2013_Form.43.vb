@@ -85,7 +85,6 @@ Partial Public Class Transfers_2013_Form
     ''' when the list shows a team. The item's Tag keeps the player's row in Table_Players_2013_OF2.
     ''' </summary>
     Private Sub Afficher_ListPlayer_OF2013(ByVal Index As Integer)
-        If FontBoldListTeam Is Nothing Then FontBoldListTeam = New Font(Calibri_FF, 9, FontStyle.Bold)
 
         Dim dv6 As New DataView(Main_Form.Table_Nationalites_2013)
         dv6.Sort = "ID"

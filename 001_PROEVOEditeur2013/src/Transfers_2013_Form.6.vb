@@ -150,7 +150,6 @@ Partial Public Class Transfers_2013_Form
     ''' handler maps item positions back through the same source.
     ''' </summary>
     Private Sub Afficher_ListPlayer(ByVal Index As Integer)
-        If FontBoldListTeam Is Nothing Then FontBoldListTeam = New Font(Calibri_FF, 9, FontStyle.Bold)
 
         Dim dv6 As New DataView(Main_Form.Table_Nationalites_2013)
         dv6.Sort = "ID"
