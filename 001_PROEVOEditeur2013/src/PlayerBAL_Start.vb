@@ -3421,15 +3421,7 @@ Public Class PlayerBAL_Start
                 ' Unlike Special, Scan always writes. It adds 32 when only the face is linked and
                 ' 96 for every other flag combination. Example: byte 163 = 3 with no linked face
                 ' becomes 99.
-                If (temp1 >= 1 And temp1 <= 8 And temp2 >= 0 And temp2 < 128) Then
-                    If (HasLinkedFace2 And (HasLinkedHair2 = False)) Then
-                        playerDataBALStart(163) += 32
-                        playerDataBALStart(215) = 0
-                    Else
-                        playerDataBALStart(163) += 96
-                        playerDataBALStart(215) = 0
-                    End If
-                ElseIf (temp1 >= 129 And temp1 <= 136 And temp2 >= 0 And temp2 < 128) Then
+                If ((temp1 >= 1 And temp1 <= 8) Or (temp1 >= 129 And temp1 <= 136)) And (temp2 >= 0 And temp2 < 128) Then
                     If (HasLinkedFace2 And (HasLinkedHair2 = False)) Then
                         playerDataBALStart(163) += 32
                         playerDataBALStart(215) = 0
