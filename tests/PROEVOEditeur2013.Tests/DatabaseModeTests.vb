@@ -8,7 +8,7 @@ Imports PES2013Lib
 ' loose in a Kitserver folder) on files the test builds in the layout the loaders read, packed by
 ' PESLib's Compress: they load, an edit made in the tables is saved, and it is there when the files
 ' are loaded again. Each job starts from its menu item, with the folder of the profile. Needs the
-' test project to reference 001_PROEVOEditeur2013; modules and tables are Friend, hence the
+' test project to reference PROEVOEditeur2013; modules and tables are Friend, hence the
 ' reflection. The boxes the loaders and saves show are closed by a timer.
 Public Class DatabaseModeTests
     Inherits KeepsProgramState

@@ -4,7 +4,7 @@ Imports System.Windows.Forms
 Imports Xunit
 
 ' Global Editing, PES Database and IMG Explorer on tables filled as the readers fill them. Needs
-' the test project to reference 001_PROEVOEditeur2013; the controls are Friend, hence the
+' the test project to reference PROEVOEditeur2013; the controls are Friend, hence the
 ' reflection. Their "Done !" boxes and the IMG open dialog are answered by a timer.
 Public Class GlobalPesDbImgTests
     Inherits KeepsProgramState

@@ -2,7 +2,7 @@ Imports Xunit
 Imports PES2013Lib
 
 ' The loader lives in the program, so this file needs the test project to reference
-' 001_PROEVOEditeur2013. The program's modules are Friend, hence the reflection.
+' PROEVOEditeur2013. The program's modules are Friend, hence the reflection.
 Public Class LoadOptionFileTests
     Inherits KeepsProgramState
 

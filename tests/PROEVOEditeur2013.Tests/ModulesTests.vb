@@ -6,7 +6,7 @@ Imports Xunit
 Imports PES2013Lib
 
 ' The shared modules (INI files, colours, names) and the jobs of the Countries, Boots, Checksum
-' and Leagues editors. Needs the test project to reference 001_PROEVOEditeur2013; the program's
+' and Leagues editors. Needs the test project to reference PROEVOEditeur2013; the program's
 ' modules and controls are Friend, hence the reflection.
 Public Class ModulesTests
     Inherits KeepsProgramState

@@ -6,7 +6,7 @@ Imports PES2013Lib
 
 ' The main window's option-file jobs on an option file the test builds: open, a refused file,
 ' save and reopen, version change, and compress/decompress and encrypt/decrypt through the Tools
-' menu. Needs the test project to reference 001_PROEVOEditeur2013; modules and controls are Friend,
+' menu. Needs the test project to reference PROEVOEditeur2013; modules and controls are Friend,
 ' hence the reflection.
 Public Class OptionFileJobsTests
     Inherits KeepsProgramState

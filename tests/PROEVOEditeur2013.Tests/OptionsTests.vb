@@ -5,7 +5,7 @@ Imports Xunit
 
 ' The Options dialog's jobs: a profile written by Save_Profil, listed by the dialog and read back
 ' by Load_Profil; preferences saved to PEES.ini and read back. Needs the test project to reference
-' 001_PROEVOEditeur2013; the settings module and the controls are Friend, hence the reflection.
+' PROEVOEditeur2013; the settings module and the controls are Friend, hence the reflection.
 Public Class OptionsTests
     Inherits KeepsProgramState
 

@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports Xunit
 
 ' The 2012 import lives in the program, so this file needs the test project to reference
-' 001_PROEVOEditeur2013. The program's modules and most of the main form's tables are Friend, hence
+' PROEVOEditeur2013. The program's modules and most of the main form's tables are Friend, hence
 ' the reflection.
 Public Class PES2012ImportTests
     Inherits KeepsProgramState
