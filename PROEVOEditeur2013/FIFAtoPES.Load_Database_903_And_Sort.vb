@@ -155,11 +155,11 @@ Partial Public Class FIFAtoPES
                 ComboSelec.Items.Clear()
                 AfficherEquipes()
 
-                Dim FloneIndex As Integer
-                FloneIndex = Players_Form.ToolStripComboBox1.SelectedIndex
+                Dim EditorFilterIndex As Integer
+                EditorFilterIndex = Players_Form.ToolStripComboBox1.SelectedIndex
                 ' Index 3 of the editor's own combo is its team filter. The label only reports
                 ' whether that filter is set; it does not block the listing.
-                If FloneIndex = 3 Then
+                If EditorFilterIndex = 3 Then
                     Label6.Text = "ok !"
                 Else
                     Label6.Text = "You have to filter by Teams in editor !"
@@ -188,9 +188,9 @@ Partial Public Class FIFAtoPES
             Case 3 ' Jou par Equipes
 
                 TriJoueursParEquipe()
-                Dim FloneIndex As Integer
-                FloneIndex = Players_Form.ToolStripComboBox1.SelectedIndex
-                If FloneIndex = 3 Then
+                Dim EditorFilterIndex As Integer
+                EditorFilterIndex = Players_Form.ToolStripComboBox1.SelectedIndex
+                If EditorFilterIndex = 3 Then
                     Label6.Text = "ok !"
                 Else
                     Label6.Text = "You have to filter by Teams in editor !"
@@ -216,13 +216,13 @@ Partial Public Class FIFAtoPES
 
         ListView1.Items.Clear()
 
-        Dim QQQ As String
+        Dim MinimumAge As String
         vuetriee = New DataView(DataSet1.Tables(0))
-        QQQ = NUDMinimumAge.Value.ToString
+        MinimumAge = NUDMinimumAge.Value.ToString
         vuetriee.Sort = "Index ASC"
         ' The comparison is strictly greater than, so a minimum of 17 leaves out players whose Age
         ' is exactly 17.
-        vuetriee.RowFilter = "Age >  '" & QQQ & "' "
+        vuetriee.RowFilter = "Age >  '" & MinimumAge & "' "
 
         ProgressBar1.Step = 1
         ProgressBar1.Minimum = 0
@@ -259,11 +259,11 @@ Partial Public Class FIFAtoPES
 
         ListView1.Items.Clear()
 
-        Dim QQQ As String
+        Dim MinimumAge As String
         vuetriee = New DataView(DataSet1.Tables(0))
-        QQQ = NUDMinimumAge.Value.ToString
+        MinimumAge = NUDMinimumAge.Value.ToString
         vuetriee.Sort = "LastName ASC"
-        vuetriee.RowFilter = "Age >  '" & QQQ & "' "
+        vuetriee.RowFilter = "Age >  '" & MinimumAge & "' "
 
         ProgressBar1.Step = 1
         ProgressBar1.Minimum = 0
@@ -365,9 +365,9 @@ Partial Public Class FIFAtoPES
 
         ListView1.Items.Clear()
 
-        Dim ZZZ As String
+        Dim Selection As String
         ' ComboSelec must have a selected item here, or ToString on Nothing throws.
-        ZZZ = ComboSelec.SelectedItem.ToString
+        Selection = ComboSelec.SelectedItem.ToString
 
 
         vuetriee = New DataView(DataSet1.Tables(0))
@@ -375,7 +375,7 @@ Partial Public Class FIFAtoPES
         ' Single quotes are doubled so a name such as O'Neill stays inside the filter literal.
         ' This filter has no Age condition, so changing the minimum age re-runs this list without
         ' narrowing it.
-        vuetriee.RowFilter = "Nationality =  '" & ZZZ.Replace("'", "''") & "' "
+        vuetriee.RowFilter = "Nationality =  '" & Selection.Replace("'", "''") & "' "
         ' Only the last Sort assignment applies, so rows matching the nationality are ordered by
         ' surname.
         vuetriee.Sort = "LastName ASC"
@@ -417,17 +417,17 @@ Partial Public Class FIFAtoPES
 
         ListView1.Items.Clear()
 
-        Dim ZZZ As String
-        ZZZ = ComboSelec.SelectedItem.ToString
+        Dim Selection As String
+        Selection = ComboSelec.SelectedItem.ToString
 
-        Dim QQQ As String
-        QQQ = NUDMinimumAge.Value.ToString
+        Dim MinimumAge As String
+        MinimumAge = NUDMinimumAge.Value.ToString
 
         vuetriee = New DataView(DataSet1.Tables(0))
         vuetriee.Sort = "Club ASC"
         ' The club and the age conditions must both hold. Only the club text has its quotes
         ' doubled, because the age comes from a numeric control.
-        vuetriee.RowFilter = "Club =  '" & ZZZ.Replace("'", "''") & "' And Age >  '" & QQQ & "' "
+        vuetriee.RowFilter = "Club =  '" & Selection.Replace("'", "''") & "' And Age >  '" & MinimumAge & "' "
         vuetriee.Sort = "LastName ASC"
         ProgressBar1.Step = 1
         ProgressBar1.Minimum = 0
@@ -465,52 +465,52 @@ Partial Public Class FIFAtoPES
 
         ListView1.Items.Clear()
 
-        Dim ZZZ As String
-        ZZZ = ComboSelec.SelectedItem.ToString
+        Dim Selection As String
+        Selection = ComboSelec.SelectedItem.ToString
 
-        Dim QQQ As String
-        QQQ = NUDMinimumAge.Value.ToString
+        Dim MinimumAge As String
+        MinimumAge = NUDMinimumAge.Value.ToString
 
         vuetriee = New DataView(DataSet1.Tables(0))
-        Dim WWW As String
-        WWW = ComboSelec.SelectedItem.ToString
+        Dim Position As String
+        Position = ComboSelec.SelectedItem.ToString
 
         ' ComboSelec is filled only from the fixed position list, so one of these cases always
         ' sets a filter. A player is listed only when the column for that position holds exactly
         ' 20.
-        Select Case WWW
+        Select Case Position
             Case "GK"
-                vuetriee.RowFilter = "Goalkeeper = 20 And Age >  '" & QQQ & "' "
+                vuetriee.RowFilter = "Goalkeeper = 20 And Age >  '" & MinimumAge & "' "
             Case "SW"
-                vuetriee.RowFilter = "Sweeper = 20 And Age >  '" & QQQ & "' "
+                vuetriee.RowFilter = "Sweeper = 20 And Age >  '" & MinimumAge & "' "
             Case "DL"
-                vuetriee.RowFilter = "DefenderLeft = 20 And Age >  '" & QQQ & "' "
+                vuetriee.RowFilter = "DefenderLeft = 20 And Age >  '" & MinimumAge & "' "
             Case "DC"
-                vuetriee.RowFilter = "DefenderCentral = 20 And Age >  '" & QQQ & "' "
+                vuetriee.RowFilter = "DefenderCentral = 20 And Age >  '" & MinimumAge & "' "
             Case "DR"
-                vuetriee.RowFilter = "DefenderRight = 20 And Age >  '" & QQQ & "' "
+                vuetriee.RowFilter = "DefenderRight = 20 And Age >  '" & MinimumAge & "' "
             Case "DM"
-                vuetriee.RowFilter = "DefensiveMidfielderCentral = 20 And Age >  '" & QQQ & "' "
+                vuetriee.RowFilter = "DefensiveMidfielderCentral = 20 And Age >  '" & MinimumAge & "' "
             Case "WBL"
-                vuetriee.RowFilter = "WingBackLeft = 20 And Age >  '" & QQQ & "' "
+                vuetriee.RowFilter = "WingBackLeft = 20 And Age >  '" & MinimumAge & "' "
             Case "WBR"
-                vuetriee.RowFilter = "WingBackRight = 20 And Age >  '" & QQQ & "' "
+                vuetriee.RowFilter = "WingBackRight = 20 And Age >  '" & MinimumAge & "' "
             Case "ML"
-                vuetriee.RowFilter = "MidfielderLeft = 20 And Age >  '" & QQQ & "' "
+                vuetriee.RowFilter = "MidfielderLeft = 20 And Age >  '" & MinimumAge & "' "
             Case "MC"
-                vuetriee.RowFilter = "MidfielderCentral = 20 And Age >  '" & QQQ & "' "
+                vuetriee.RowFilter = "MidfielderCentral = 20 And Age >  '" & MinimumAge & "' "
             Case "MR"
-                vuetriee.RowFilter = "MidfielderRight = 20 And Age >  '" & QQQ & "' "
+                vuetriee.RowFilter = "MidfielderRight = 20 And Age >  '" & MinimumAge & "' "
             Case "AML"
-                vuetriee.RowFilter = "AttackingMidLeft = 20 And Age >  '" & QQQ & "' "
+                vuetriee.RowFilter = "AttackingMidLeft = 20 And Age >  '" & MinimumAge & "' "
             Case "AMC"
-                vuetriee.RowFilter = "AttackingMidCentral = 20 And Age >  '" & QQQ & "' "
+                vuetriee.RowFilter = "AttackingMidCentral = 20 And Age >  '" & MinimumAge & "' "
             Case "AMR"
-                vuetriee.RowFilter = "AttackingMidRight = 20 And Age >  '" & QQQ & "' "
+                vuetriee.RowFilter = "AttackingMidRight = 20 And Age >  '" & MinimumAge & "' "
             Case "ST"
-                vuetriee.RowFilter = "AttackerCentral = 20 And Age >  '" & QQQ & "' "
+                vuetriee.RowFilter = "AttackerCentral = 20 And Age >  '" & MinimumAge & "' "
             Case "FR"
-                vuetriee.RowFilter = "FreeRole = 20 And Age >  '" & QQQ & "' "
+                vuetriee.RowFilter = "FreeRole = 20 And Age >  '" & MinimumAge & "' "
 
         End Select
 
