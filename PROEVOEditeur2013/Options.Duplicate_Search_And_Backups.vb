@@ -217,7 +217,7 @@ Partial Public Class Options
             ' bare file name.
             For i As Integer = 0 To ListViewBackupContent.Items.Count - 1
                 If ListViewBackupContent.Items(i).Checked = True Then
-                    Dim FileName As String = CStr(ListViewBackupContent.Items.Item(i).SubItems(0).Text)
+                    Dim FileName As String = ListViewBackupContent.Items.Item(i).SubItems(0).Text
                     For Each FilePath As String In My.Computer.FileSystem.GetFiles(Save_Folder, FileIO.SearchOption.SearchAllSubDirectories)
                         Dim FileInfos As IO.FileInfo = My.Computer.FileSystem.GetFileInfo(FilePath)
                         ' The backup is found by the file name alone, and it is copied back to the

@@ -49,9 +49,7 @@ Partial Public Class Options
             ' Subfolders are not searched.
             For Each foundFile As String In My.Computer.FileSystem.GetFiles(Application.StartupPath + "\Languages\", FileIO.SearchOption.SearchTopLevelOnly, "*.lng")
 
-                Dim File_Name_Path As String = CStr(foundFile)
-
-                Dim File_Info As System.IO.FileInfo = My.Computer.FileSystem.GetFileInfo(File_Name_Path)
+                Dim File_Info As System.IO.FileInfo = My.Computer.FileSystem.GetFileInfo(foundFile)
                 Dim langue_fichier As String = File_Info.FullName
                 Dim nom_langue_fichier As String = File_Info.Name
 
