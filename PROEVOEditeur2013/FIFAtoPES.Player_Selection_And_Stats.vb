@@ -30,106 +30,106 @@ Partial Public Class FIFAtoPES
         ' screen.
         For Each indexselected In selectedcells
             ' The list row index is used directly as the row index into vuetriee, so vuetriee must
-            ' stay in the same order as the rows of ListView1. After the loop, SI2 keeps the last
+            ' stay in the same order as the rows of ListView1. After the loop, SelectedListIndex keeps the last
             ' selected index.
-            SI2 = indexselected
+            SelectedListIndex = indexselected
             ' Column indices are fixed positions in the row layout. 81, 82 and 83 (date of birth,
             ' nickname, squad number) sit after the position block, so inserting or moving a
             ' column shifts every index that follows it.
-            TextBoxLastName.Text = (vuetriee(SI2)(1)).ToString
-            TextBoxFirstName.Text = (vuetriee(SI2)(2)).ToString
-            TextBoxNickName.Text = (vuetriee(SI2)(82)).ToString
-            TextBoxAge2.Text = (vuetriee(SI2)(3)).ToString
-            TextBoxDateOfBirth.Text = (vuetriee(SI2)(81)).ToString
-            TextBoxNationality2.Text = (vuetriee(SI2)(4)).ToString
-            TextBoxHeight2.Text = (vuetriee(SI2)(6)).ToString
-            TextBoxWeight2.Text = (vuetriee(SI2)(7)).ToString
-            TextBoxClub2.Text = (vuetriee(SI2)(5)).ToString
-            TextBoxSquadNumber.Text = (vuetriee(SI2)(83)).ToString
+            TextBoxLastName.Text = (vuetriee(SelectedListIndex)(1)).ToString
+            TextBoxFirstName.Text = (vuetriee(SelectedListIndex)(2)).ToString
+            TextBoxNickName.Text = (vuetriee(SelectedListIndex)(82)).ToString
+            TextBoxAge2.Text = (vuetriee(SelectedListIndex)(3)).ToString
+            TextBoxDateOfBirth.Text = (vuetriee(SelectedListIndex)(81)).ToString
+            TextBoxNationality2.Text = (vuetriee(SelectedListIndex)(4)).ToString
+            TextBoxHeight2.Text = (vuetriee(SelectedListIndex)(6)).ToString
+            TextBoxWeight2.Text = (vuetriee(SelectedListIndex)(7)).ToString
+            TextBoxClub2.Text = (vuetriee(SelectedListIndex)(5)).ToString
+            TextBoxSquadNumber.Text = (vuetriee(SelectedListIndex)(83)).ToString
 
             ' Columns 8 to 59 are the abilities in a fixed order, and 60 and 61 are left and right
             ' foot. Unlike the identity fields above, these are assigned without ToString.
-            TextBoxCorners.Text = (vuetriee(SI2)(8))
-            TextBoxCrossing.Text = (vuetriee(SI2)(9))
-            TextBoxDribbling.Text = (vuetriee(SI2)(10))
-            TextBoxFinishing.Text = (vuetriee(SI2)(11))
-            TextBoxFirstTouch.Text = (vuetriee(SI2)(12))
-            TextBoxFK.Text = (vuetriee(SI2)(13))
-            TextBoxHeading.Text = (vuetriee(SI2)(14))
-            TextBoxLongShots.Text = (vuetriee(SI2)(15))
-            TextBoxLongThrows.Text = (vuetriee(SI2)(16))
-            TextBoxMarking.Text = (vuetriee(SI2)(17))
-            TextBoxPassing.Text = (vuetriee(SI2)(18))
-            TextBoxPenTaking.Text = (vuetriee(SI2)(19))
-            TextBoxTackling.Text = (vuetriee(SI2)(20))
-            TextBoxTechnique.Text = (vuetriee(SI2)(21))
-            TextBoxAggression.Text = (vuetriee(SI2)(22))
-            TextBoxAnticipation.Text = (vuetriee(SI2)(23))
-            TextBoxBravery.Text = (vuetriee(SI2)(24))
-            TextBoxComposure.Text = (vuetriee(SI2)(25))
-            TextBoxConcentration.Text = (vuetriee(SI2)(26))
-            TextBoxCreativity.Text = (vuetriee(SI2)(27))
-            TextBoxDecisions.Text = (vuetriee(SI2)(28))
-            TextBoxDetermination.Text = (vuetriee(SI2)(29))
-            TextBoxFlair.Text = (vuetriee(SI2)(30))
-            TextBoxInfluence.Text = (vuetriee(SI2)(31))
-            TextBoxOffTheBall.Text = (vuetriee(SI2)(32))
-            TextBoxPositionning.Text = (vuetriee(SI2)(33))
-            TextBoxTeamwork.Text = (vuetriee(SI2)(34))
-            TextBoxWorkRate.Text = (vuetriee(SI2)(35))
-            TextBoxAcceleration.Text = (vuetriee(SI2)(36))
-            TextBoxAgility.Text = (vuetriee(SI2)(37))
-            TextBoxBalance.Text = (vuetriee(SI2)(38))
-            TextBoxJumping.Text = (vuetriee(SI2)(39))
-            TextBoxNaturalFitness.Text = (vuetriee(SI2)(40))
-            TextBoxPace.Text = (vuetriee(SI2)(41))
-            TextBoxStamina.Text = (vuetriee(SI2)(42))
-            TextBoxStrength.Text = (vuetriee(SI2)(43))
-            TextBoxConsistency.Text = (vuetriee(SI2)(44))
-            TextBoxDirtiness.Text = (vuetriee(SI2)(45))
-            TextBoxImportantMatch.Text = (vuetriee(SI2)(46))
-            TextBoxInjuryProness.Text = (vuetriee(SI2)(47))
-            TextBoxVersatility.Text = (vuetriee(SI2)(48))
-            TextBoxAerialAbility.Text = (vuetriee(SI2)(49))
-            TextBoxCommandofAera.Text = (vuetriee(SI2)(50))
-            TextBoxCommunication.Text = (vuetriee(SI2)(51))
-            TextBoxEccentricity.Text = (vuetriee(SI2)(52))
-            TextBoxHandling.Text = (vuetriee(SI2)(53))
-            TextBoxKicking.Text = (vuetriee(SI2)(54))
-            TextBoxOneonOnes.Text = (vuetriee(SI2)(55))
-            TextBoxReflexes.Text = (vuetriee(SI2)(56))
-            TextBoxRushingOut.Text = (vuetriee(SI2)(57))
-            TextBoxTendencyPunch.Text = (vuetriee(SI2)(58))
-            TextBoxThrowing.Text = (vuetriee(SI2)(59))
-            TextBoxLeftFoot.Text = (vuetriee(SI2)(60))
-            TextBoxRightFoot.Text = (vuetriee(SI2)(61))
+            TextBoxCorners.Text = (vuetriee(SelectedListIndex)(8))
+            TextBoxCrossing.Text = (vuetriee(SelectedListIndex)(9))
+            TextBoxDribbling.Text = (vuetriee(SelectedListIndex)(10))
+            TextBoxFinishing.Text = (vuetriee(SelectedListIndex)(11))
+            TextBoxFirstTouch.Text = (vuetriee(SelectedListIndex)(12))
+            TextBoxFK.Text = (vuetriee(SelectedListIndex)(13))
+            TextBoxHeading.Text = (vuetriee(SelectedListIndex)(14))
+            TextBoxLongShots.Text = (vuetriee(SelectedListIndex)(15))
+            TextBoxLongThrows.Text = (vuetriee(SelectedListIndex)(16))
+            TextBoxMarking.Text = (vuetriee(SelectedListIndex)(17))
+            TextBoxPassing.Text = (vuetriee(SelectedListIndex)(18))
+            TextBoxPenTaking.Text = (vuetriee(SelectedListIndex)(19))
+            TextBoxTackling.Text = (vuetriee(SelectedListIndex)(20))
+            TextBoxTechnique.Text = (vuetriee(SelectedListIndex)(21))
+            TextBoxAggression.Text = (vuetriee(SelectedListIndex)(22))
+            TextBoxAnticipation.Text = (vuetriee(SelectedListIndex)(23))
+            TextBoxBravery.Text = (vuetriee(SelectedListIndex)(24))
+            TextBoxComposure.Text = (vuetriee(SelectedListIndex)(25))
+            TextBoxConcentration.Text = (vuetriee(SelectedListIndex)(26))
+            TextBoxCreativity.Text = (vuetriee(SelectedListIndex)(27))
+            TextBoxDecisions.Text = (vuetriee(SelectedListIndex)(28))
+            TextBoxDetermination.Text = (vuetriee(SelectedListIndex)(29))
+            TextBoxFlair.Text = (vuetriee(SelectedListIndex)(30))
+            TextBoxInfluence.Text = (vuetriee(SelectedListIndex)(31))
+            TextBoxOffTheBall.Text = (vuetriee(SelectedListIndex)(32))
+            TextBoxPositionning.Text = (vuetriee(SelectedListIndex)(33))
+            TextBoxTeamwork.Text = (vuetriee(SelectedListIndex)(34))
+            TextBoxWorkRate.Text = (vuetriee(SelectedListIndex)(35))
+            TextBoxAcceleration.Text = (vuetriee(SelectedListIndex)(36))
+            TextBoxAgility.Text = (vuetriee(SelectedListIndex)(37))
+            TextBoxBalance.Text = (vuetriee(SelectedListIndex)(38))
+            TextBoxJumping.Text = (vuetriee(SelectedListIndex)(39))
+            TextBoxNaturalFitness.Text = (vuetriee(SelectedListIndex)(40))
+            TextBoxPace.Text = (vuetriee(SelectedListIndex)(41))
+            TextBoxStamina.Text = (vuetriee(SelectedListIndex)(42))
+            TextBoxStrength.Text = (vuetriee(SelectedListIndex)(43))
+            TextBoxConsistency.Text = (vuetriee(SelectedListIndex)(44))
+            TextBoxDirtiness.Text = (vuetriee(SelectedListIndex)(45))
+            TextBoxImportantMatch.Text = (vuetriee(SelectedListIndex)(46))
+            TextBoxInjuryProness.Text = (vuetriee(SelectedListIndex)(47))
+            TextBoxVersatility.Text = (vuetriee(SelectedListIndex)(48))
+            TextBoxAerialAbility.Text = (vuetriee(SelectedListIndex)(49))
+            TextBoxCommandofAera.Text = (vuetriee(SelectedListIndex)(50))
+            TextBoxCommunication.Text = (vuetriee(SelectedListIndex)(51))
+            TextBoxEccentricity.Text = (vuetriee(SelectedListIndex)(52))
+            TextBoxHandling.Text = (vuetriee(SelectedListIndex)(53))
+            TextBoxKicking.Text = (vuetriee(SelectedListIndex)(54))
+            TextBoxOneonOnes.Text = (vuetriee(SelectedListIndex)(55))
+            TextBoxReflexes.Text = (vuetriee(SelectedListIndex)(56))
+            TextBoxRushingOut.Text = (vuetriee(SelectedListIndex)(57))
+            TextBoxTendencyPunch.Text = (vuetriee(SelectedListIndex)(58))
+            TextBoxThrowing.Text = (vuetriee(SelectedListIndex)(59))
+            TextBoxLeftFoot.Text = (vuetriee(SelectedListIndex)(60))
+            TextBoxRightFoot.Text = (vuetriee(SelectedListIndex)(61))
 
             ' Columns 62 to 77 are the position ratings, GK through FR. Column 62 also decides
             ' which conversion runs below.
-            TextBoxGK.Text = (vuetriee(SI2)(62))
-            TextBoxSW.Text = (vuetriee(SI2)(63))
-            TextBoxDL.Text = (vuetriee(SI2)(64))
-            TextBoxDC.Text = (vuetriee(SI2)(65))
-            TextBoxDR.Text = (vuetriee(SI2)(66))
-            TextBoxDM.Text = (vuetriee(SI2)(67))
-            TextBoxWBL.Text = (vuetriee(SI2)(68))
-            TextBoxWBR.Text = (vuetriee(SI2)(69))
-            TextBoxML.Text = (vuetriee(SI2)(70))
-            TextBoxMC.Text = (vuetriee(SI2)(71))
-            TextBoxMR.Text = (vuetriee(SI2)(72))
-            TextBoxAML.Text = (vuetriee(SI2)(73))
-            TextBoxAMC.Text = (vuetriee(SI2)(74))
-            TextBoxAMR.Text = (vuetriee(SI2)(75))
-            TextBoxST.Text = (vuetriee(SI2)(76))
-            TextBoxFR.Text = (vuetriee(SI2)(77))
+            TextBoxGK.Text = (vuetriee(SelectedListIndex)(62))
+            TextBoxSW.Text = (vuetriee(SelectedListIndex)(63))
+            TextBoxDL.Text = (vuetriee(SelectedListIndex)(64))
+            TextBoxDC.Text = (vuetriee(SelectedListIndex)(65))
+            TextBoxDR.Text = (vuetriee(SelectedListIndex)(66))
+            TextBoxDM.Text = (vuetriee(SelectedListIndex)(67))
+            TextBoxWBL.Text = (vuetriee(SelectedListIndex)(68))
+            TextBoxWBR.Text = (vuetriee(SelectedListIndex)(69))
+            TextBoxML.Text = (vuetriee(SelectedListIndex)(70))
+            TextBoxMC.Text = (vuetriee(SelectedListIndex)(71))
+            TextBoxMR.Text = (vuetriee(SelectedListIndex)(72))
+            TextBoxAML.Text = (vuetriee(SelectedListIndex)(73))
+            TextBoxAMC.Text = (vuetriee(SelectedListIndex)(74))
+            TextBoxAMR.Text = (vuetriee(SelectedListIndex)(75))
+            TextBoxST.Text = (vuetriee(SelectedListIndex)(76))
+            TextBoxFR.Text = (vuetriee(SelectedListIndex)(77))
 
             ' Columns 78 to 80 are the left, centre and right side ratings.
-            TextBoxLeft.Text = (vuetriee(SI2)(78))
-            TextBoxCentre.Text = (vuetriee(SI2)(79))
-            TextBoxRight.Text = (vuetriee(SI2)(80))
+            TextBoxLeft.Text = (vuetriee(SelectedListIndex)(78))
+            TextBoxCentre.Text = (vuetriee(SelectedListIndex)(79))
+            TextBoxRight.Text = (vuetriee(SelectedListIndex)(80))
 
             'Conversion automatique des données
-            If vuetriee(SI2)(62) = 20 Then
+            If vuetriee(SelectedListIndex)(62) = 20 Then
                 ' Column 62 is the GK position rating shown in TextBoxGK. Only a rating of exactly
                 ' 20 takes the goalkeeper conversion, so a player rated 19 in goal goes through
                 ' the outfield path.

@@ -225,7 +225,7 @@ Partial Public Class FIFAtoPES
     ''' <summary>
     ''' This starts at 0 until assigned.
     ''' </summary>
-    Private SI2 As Integer
+    Private SelectedListIndex As Integer
     ''' <summary>
     ''' A String field with no initializer is Nothing, not an empty string, so calls made on it
     ''' before assignment throw.
