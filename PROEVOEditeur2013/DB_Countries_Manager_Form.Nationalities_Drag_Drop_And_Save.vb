@@ -19,12 +19,12 @@ Partial Public Class DB_Countries_Manager_Form
 
         ComboBox_Nationalities.Items.Clear()
 
-        Dim reader_test As StreamReader = New StreamReader(Path_Nationalities_Groups_cfg, Encoding.Default)
+        Dim reader_cfg As StreamReader = New StreamReader(Path_Nationalities_Groups_cfg, Encoding.Default)
         ' One cfg line is read per block, so this must run after Load_Nationalities_Data_DB has
         ' set the count, and combo index i names block i.
         Try
         For i As Integer = 0 To Nb_Nationalities_Block - 1
-            Nationalities_name = reader_test.ReadLine
+            Nationalities_name = reader_cfg.ReadLine
             ComboBox_Nationalities.Items.Add(Nationalities_name)
             Dim nbb As Integer = Nb_Nationalities_Block
             Select Case nbb
@@ -33,7 +33,7 @@ Partial Public Class DB_Countries_Manager_Form
             End Select
         Next
         Finally
-            reader_test.Close()
+            reader_cfg.Close()
         End Try
 
         ' Setting index 0 raises SelectedIndexChanged, which builds the list for block 0 from

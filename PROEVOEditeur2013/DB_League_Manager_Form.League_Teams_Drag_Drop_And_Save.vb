@@ -279,9 +279,9 @@ Partial Public Class DB_League_Manager_Form
                         row(1) = Teamname
 
                         ' copy an item and insert it in the destination listview 
-                        Dim Item_test As New ListViewItem(row)
+                        Dim newItem As New ListViewItem(row)
 
-                        ListView5.Items.Insert(IndexOfInsertion, Item_test)
+                        ListView5.Items.Insert(IndexOfInsertion, newItem)
 
                     Else
 
@@ -297,8 +297,8 @@ Partial Public Class DB_League_Manager_Form
                         row(1) = Teamname
 
                         ' copy an item and insert it in the destination listview 
-                        Dim Item_test As New ListViewItem(row)
-                        ListView5.Items.Insert(IndexOfInsertion, Item_test)
+                        Dim newItem As New ListViewItem(row)
+                        ListView5.Items.Insert(IndexOfInsertion, newItem)
 
                     End If
 
@@ -316,9 +316,9 @@ Partial Public Class DB_League_Manager_Form
                     row(1) = Teamname
 
                     ' copy an item and add it to the destination listview 
-                    Dim Item_test As New ListViewItem(row)
+                    Dim newItem As New ListViewItem(row)
 
-                    ListView5.Items.Add(Item_test)
+                    ListView5.Items.Add(newItem)
 
             End Select
 

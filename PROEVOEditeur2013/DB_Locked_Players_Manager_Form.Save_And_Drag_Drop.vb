@@ -115,7 +115,7 @@ Partial Public Class DB_Locked_Players_Manager_Form
         Dim dtcolID As DataColumn = tableBlockTmp.Columns.Add("ID", Type.GetType("System.Int32"))
         Dim dtcolname As DataColumn = tableBlockTmp.Columns.Add("Name", Type.GetType("System.String"))
 
-        Dim Lenght_GB As Integer = Table_Locked_Players.Rows(v)("Offset")
+        Dim Offset_GB As Integer = Table_Locked_Players.Rows(v)("Offset")
         Dim Lenght_Block_GB As Integer = Table_Locked_Players.Rows(v)("Lenght")
         Dim Nb_Players As Integer = Lenght_Block_GB / 4
 
@@ -172,7 +172,7 @@ Partial Public Class DB_Locked_Players_Manager_Form
         Dim pointX As Integer
         Dim pointY As Integer
         Dim targetIndex As Integer
-        Dim listview1 As New ListViewItem
+        Dim itemAtPoint As New ListViewItem
         Dim listview1_obj As ListView
 
         listview1_obj = CType(sender, ListView)
@@ -185,9 +185,9 @@ Partial Public Class DB_Locked_Players_Manager_Form
 
         ' Get the item that is located at the specified screen
         ' coordinates and return its index.
-        listview1 = CType(sender, ListView).GetItemAt(pointX, pointY)
-        If listview1 Is Nothing Then Return
-        targetIndex = listview1.Index
+        itemAtPoint = CType(sender, ListView).GetItemAt(pointX, pointY)
+        If itemAtPoint Is Nothing Then Return
+        targetIndex = itemAtPoint.Index
         If targetIndex >= 0 Then
 
             If e.KeyState = 9 Then
@@ -212,15 +212,15 @@ Partial Public Class DB_Locked_Players_Manager_Form
 
     Private Sub ListView5_DragDrop(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles ListView5.DragDrop
         ' This method will be called when the user drops the item.
-        Dim listview2 As New ListViewItem
+        Dim draggedItem As New ListViewItem
         Dim listview2_obj As ListView
         listview2_obj = CType(sender, ListView)
 
         ' Code to insert item into second listview if it is 
         ' dragged from the first listview.
         If e.Data.GetDataPresent("System.Windows.Forms.ListViewItem", False) = True Then
-            listview2 = CType(e.Data.GetData("System.Windows.Forms.ListViewItem"), ListViewItem)
-            Dim targetIndex As Integer = listview2.Index
+            draggedItem = CType(e.Data.GetData("System.Windows.Forms.ListViewItem"), ListViewItem)
+            Dim targetIndex As Integer = draggedItem.Index
 
             Dim targetIndex2, NewLenght, Lenght_GB, Diff_Lenght As Integer
             targetIndex2 = ListView5.SelectedIndices(0)
@@ -241,17 +241,17 @@ Partial Public Class DB_Locked_Players_Manager_Form
                     Dim nb_lig As Integer = dview2.Count
                     If nbsel <= nb_lig Then
                         NUD_Nb_Players.Value = NUD_Nb_Players.Value + 1
-                        Dim pingItem(1) As String
+                        Dim Row_Data(1) As String
                         Dim drow As DataRow
                         drow = tableBlockTmp.NewRow
 
                         drow("ID") = TextBox_PlayerID.Text
                         drow("Name") = Player_Name
                         tableBlockTmp.Rows.InsertAt(drow, targetIndex2)
-                        pingItem(0) = TextBox_PlayerID.Text
-                        pingItem(1) = Player_Name
-                        Dim pingNode As New ListViewItem(pingItem)
-                        ListView5.Items.Insert(targetIndex2, pingNode)
+                        Row_Data(0) = TextBox_PlayerID.Text
+                        Row_Data(1) = Player_Name
+                        Dim ListData As New ListViewItem(Row_Data)
+                        ListView5.Items.Insert(targetIndex2, ListData)
                     Else
 
                         Dim drow As DataRow
@@ -260,12 +260,12 @@ Partial Public Class DB_Locked_Players_Manager_Form
                         drow("Name") = Player_Name
                         tableBlockTmp.Rows.InsertAt(drow, targetIndex2)
 
-                        Dim pingItem(1) As String
+                        Dim Row_Data(1) As String
 
-                        pingItem(0) = TextBox_PlayerID.Text
-                        pingItem(1) = Player_Name
-                        Dim pingNode As New ListViewItem(pingItem)
-                        ListView5.Items.Insert(targetIndex2, pingNode)
+                        Row_Data(0) = TextBox_PlayerID.Text
+                        Row_Data(1) = Player_Name
+                        Dim ListData As New ListViewItem(Row_Data)
+                        ListView5.Items.Insert(targetIndex2, ListData)
                     End If
 
                 Case 2
@@ -277,12 +277,12 @@ Partial Public Class DB_Locked_Players_Manager_Form
                     drow("Name") = Player_Name
                     tableBlockTmp.Rows.Add(drow)
 
-                    Dim pingItem(1) As String
+                    Dim Row_Data(1) As String
 
-                    pingItem(0) = TextBox_PlayerID.Text
-                    pingItem(1) = Player_Name
-                    Dim pingNode As New ListViewItem(pingItem)
-                    ListView5.Items.Add(pingNode)
+                    Row_Data(0) = TextBox_PlayerID.Text
+                    Row_Data(1) = Player_Name
+                    Dim ListData As New ListViewItem(Row_Data)
+                    ListView5.Items.Add(ListData)
             End Select
 
 
