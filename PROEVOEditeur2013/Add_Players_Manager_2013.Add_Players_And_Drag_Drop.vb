@@ -229,13 +229,13 @@ Partial Public Class Add_Players_Manager_2013
             Sel_ID_Player = BitConverter.ToInt32(Block_Locked_Players(index_block), 0 + x * 4)
             row("ID") = Sel_ID_Player
             If Sel_ID_Player >= 0 Then
-                index_player = CInt(View.Find(Sel_ID_Player))
+                index_player = View.Find(Sel_ID_Player)
                 Player_Name = ""
 
                 If index_player >= 0 Then
                     ' Find gives a position in the sorted view, not in the table, so the row's
                     ' Index column is used to reach the table row.
-                    index_Table_players = CStr(View.Item(index_player).Item("Index").ToString)
+                    index_Table_players = View.Item(index_player).Item("Index").ToString
 
                     Player_Name = Main_Form.Table_Players_2013.Rows(CInt(index_Table_players))("Nom")
                     row("Name") = Player_Name

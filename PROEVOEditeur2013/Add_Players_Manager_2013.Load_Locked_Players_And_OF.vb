@@ -31,7 +31,7 @@ Partial Public Class Add_Players_Manager_2013
             ' then text offset. Block 2 reads bytes 32, 36 and 40.
             Block_Offset = CInt(BitConverter.ToUInt32(Extra_DLC_Locked_Players_DB_dt0f_Unz, 8 + i * 12))
             Block_Lenght = CInt(BitConverter.ToUInt32(Extra_DLC_Locked_Players_DB_dt0f_Unz, 12 + i * 12))
-            Block_Offset_Text = CInt(BitConverter.ToInt32(Extra_DLC_Locked_Players_DB_dt0f_Unz, 16 + i * 12))
+            Block_Offset_Text = BitConverter.ToInt32(Extra_DLC_Locked_Players_DB_dt0f_Unz, 16 + i * 12)
 
             row.Item("Offset") = Block_Offset
             row.Item("Lenght") = Block_Lenght
@@ -132,7 +132,7 @@ Partial Public Class Add_Players_Manager_2013
 
         Dim Nb_Players_max_OF, Index_To_Multi As Integer
 
-        Nb_Players_max_OF = CInt(DATA_OF_Query.Count)
+        Nb_Players_max_OF = DATA_OF_Query.Count
 
 
         Dim Nb_players_generated As Integer

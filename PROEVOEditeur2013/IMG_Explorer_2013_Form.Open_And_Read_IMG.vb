@@ -299,9 +299,9 @@ Partial Public Class IMG_Explorer_2013_Form
 
                                     ' The little-endian UInt16 at 0x40 is shown as the number of
                                     ' ADX files held in the AIX entry.
-                                    Other_Info = CStr(BitConverter.ToUInt16(src2, &H40)) & " ADX files".ToString()
+                                    Other_Info = CStr(BitConverter.ToUInt16(src2, &H40)) & " ADX files"
 
-                                    row.Item("Other_Info") = CStr(BitConverter.ToUInt16(src2, &H40)) & " ADX files".ToString()
+                                    row.Item("Other_Info") = CStr(BitConverter.ToUInt16(src2, &H40)) & " ADX files"
 
                                 ElseIf (cu.GetString(src2, lenght_txt, 3) = "CRI") Then
 
@@ -516,9 +516,9 @@ Partial Public Class IMG_Explorer_2013_Form
                                     listitem2.ImageIndex = 1
 
 
-                                    Other_Info = CStr(BitConverter.ToUInt16(src2, &H40)) & " ADX files".ToString()
+                                    Other_Info = CStr(BitConverter.ToUInt16(src2, &H40)) & " ADX files"
 
-                                    row.Item("Other_Info") = CStr(BitConverter.ToUInt16(src2, &H40)) & " ADX files".ToString()
+                                    row.Item("Other_Info") = CStr(BitConverter.ToUInt16(src2, &H40)) & " ADX files"
 
                                 ElseIf (cu.GetString(src2, lenght, 3) = "CRI") Then
 
