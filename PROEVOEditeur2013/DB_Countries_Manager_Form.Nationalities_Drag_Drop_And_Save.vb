@@ -26,8 +26,7 @@ Partial Public Class DB_Countries_Manager_Form
         For i As Integer = 0 To Nb_Nationalities_Block - 1
             Nationalities_name = reader_cfg.ReadLine
             ComboBox_Nationalities.Items.Add(Nationalities_name)
-            Dim nbb As Integer = Nb_Nationalities_Block
-            Select Case nbb
+            Select Case Nb_Nationalities_Block
                 Case 17 To Nb_Nationalities_Block - 1
                     ComboBox_Nationalities.Items.Add("???")
             End Select
@@ -145,8 +144,7 @@ Partial Public Class DB_Countries_Manager_Form
                 b.Sort = "ID"
                 Dim p3 As Integer = b.Find(TeamID)
                 If p3 >= 0 Then
-                    Dim r As String = b(p3)("Name_English").ToString
-                    Name_Tmp = r
+                    Name_Tmp = b(p3)("Name_English").ToString
                 End If
 
                 Nrow("Name") = Name_Tmp
@@ -248,8 +246,6 @@ Partial Public Class DB_Countries_Manager_Form
         If e.Data.GetDataPresent("System.Windows.Forms.ListViewItem", False) Then
             'Get the dragged item
             lvt = CType(e.Data.GetData("System.Windows.Forms.ListViewItem"), ListViewItem)
-
-            Dim diff As Integer = lvt.Index   'position on listview1
 
             ' The target is the row DragOver selected. The ID and name come from the last
             ' ListView11 selection, not from the dragged item. With nothing selected in this list,
@@ -530,7 +526,6 @@ Partial Public Class DB_Countries_Manager_Form
             If e.KeyCode = Keys.Enter Then
 
                 Dim DropPosition As Integer = ListView5.SelectedIndices.Item(0)
-                Dim DropPosition2 As Integer = ListView5.SelectedIndices.Item(0)
                 ' tableBlockTmp, the list and the byte block take the new ID here. The name stays
                 ' that of the row being edited.
                 tableBlockTmp.Rows.Item(ListView5.SelectedIndices.Item(0)).Item("ID") = TextBox1.Text

@@ -19,7 +19,6 @@ Partial Public Class DB_League_Manager_Form
     ''' </summary>
     Private Sub DeleteSelectedTeamToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteSelectedTeamToolStripMenuItem.Click
 
-        Dim ItemID As Integer
         Dim Nb_Teams As Integer
         Dim i, j As Integer
 
@@ -27,8 +26,6 @@ Partial Public Class DB_League_Manager_Form
 
         Dim vueTmp As New DataView(tableBlockTmp)
         Dim Index As Integer
-        Dim Index2 As Integer
-        Dim RC As Integer = vueTmp.Count
 
         Dim New_Length As Integer
 

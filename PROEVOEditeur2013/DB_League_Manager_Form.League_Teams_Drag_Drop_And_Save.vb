@@ -123,9 +123,7 @@ Partial Public Class DB_League_Manager_Form
         Dim Position As Integer
 
         For Each t In lv
-            Dim campo As Integer = ComboBox_Filter_1.SelectedIndex
-
-            Select Case campo
+            Select Case ComboBox_Filter_1.SelectedIndex
                 Case 0
                     ' Both sorted views give the row number in Table_Teams_2013, but under
                     ' different column names depending on the active filter.
@@ -370,9 +368,6 @@ Partial Public Class DB_League_Manager_Form
         Dim TailleFichier As Integer = Table_Leagues_DB.Rows(Nb_Leagues - 1)("Offset") + Table_Leagues_DB.Rows(Nb_Leagues - 1)("Lenght")
         Dim bufferFile(TailleFichier - 1) As Byte
 
-        ' lit l'offset de la première ligue
-        Dim Offset_1000_ = Table_Leagues_DB.Rows(0)("Offset")
-
         ' Copie dans le nouveau buffer l'entête du fichier LEAGUELIST.BIN original
         Buffer.BlockCopy(Leagues_DB_dt04_Unz, 0, bufferFile, 0, Table_Leagues_DB.Rows(0)("Offset"))
 
@@ -406,8 +401,6 @@ Partial Public Class DB_League_Manager_Form
 
     Private Sub RemoveSelectedTeamToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles RemoveSelectedTeamToolStripMenuItem.Click
         Dim NewOffsetDelta As Integer
-
-        Dim tmp As Integer = Convert.ToInt32(NUDNbTeams66.Value)
 
         ' Throws if no row of ListView5 is selected. The table row is removed first because the
         ' index is read from the ListView selection, which still points to the same row here.

@@ -130,7 +130,6 @@ Partial Public Class DB_League_Manager_Form
 
     Public Sub Load_League_Data_DB(filename As String)
         Dim size, Value, i_end_limit, i, i02, K, zero As Integer
-        Dim Temp_Str As String
         Dim ms As MemoryStream
         Dim br As BinaryReader
 

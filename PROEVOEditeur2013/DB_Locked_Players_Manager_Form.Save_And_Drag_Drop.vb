@@ -317,7 +317,6 @@ Partial Public Class DB_Locked_Players_Manager_Form
 
         Dim Offset_Paquet As Integer
         Dim Data(0 To Lenght_GB - 1) As Byte
-        Dim OffsetParent = Table_Locked_Players.Rows(0)("Offset")
 
         Buffer.BlockCopy(src_Locked_Players, 0, Data, 0, Table_Locked_Players.Rows(0)("Offset"))
 

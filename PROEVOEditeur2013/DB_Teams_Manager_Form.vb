@@ -38,7 +38,6 @@ Partial Public Class DB_Teams_Manager_Form
         listViewEx1.Items.Clear()
 
         Dim Continent As String = ""
-        Dim Continent_INT As Integer = 0
 
         Dim License As String = ""
 

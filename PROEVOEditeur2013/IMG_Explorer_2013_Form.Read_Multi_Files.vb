@@ -31,8 +31,6 @@ Partial Public Class IMG_Explorer_2013_Form
         For i As Integer = 0 To count '| Pour le nombre de fichiers contenus
             row = Main_Form.Table_Open_IMG2_File.NewRow
             '///////////////////////////////////////////////////////////////////////////////////////////////
-            Dim Lst_Item_Rcn_Fil As ListViewItem = New ListViewItem
-            '///////////////////////////////////////////////////////////////////////////////////////////////
             Select Case i
                 Case 0 To count - 2
                     offset = BitConverter.ToUInt32(source, &H18 + i * &HC) + &H10 '| Lecture de son adresse dans l'archive

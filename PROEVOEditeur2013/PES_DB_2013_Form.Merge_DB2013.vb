@@ -27,8 +27,6 @@ Partial Public Class PES_DB_2013_Form
         Main_Form.ToolStripProgressBar1.Minimum = 0
         Main_Form.ToolStripProgressBar1.Value = 0
 
-        Dim ID_Commun As Integer = 0
-
         For i As Integer = 0 To Main_Form.Table_PES_Database_2013.Rows.Count - 1
 
             ' Maximum equals the master row count because PerformStep below runs once per master
