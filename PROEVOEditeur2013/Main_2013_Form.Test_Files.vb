@@ -26,20 +26,20 @@ Partial Public Class Main_2013_Form
 
             ' Every matching directory overwrites the same setting, so only the last one returned
             ' is kept. The same applies to the other three folder searches.
-            For Each deleted In My.Computer.FileSystem.GetDirectories(Parametres_Generaux.Path_Kitserver_Img, FileIO.SearchOption.SearchTopLevelOnly, Parametres_2013.DataBase_IMG_Search_2013)
-                Parametres_Generaux.Path_Kitserver_Database_Folder = deleted
+            For Each folder In My.Computer.FileSystem.GetDirectories(Parametres_Generaux.Path_Kitserver_Img, FileIO.SearchOption.SearchTopLevelOnly, Parametres_2013.DataBase_IMG_Search_2013)
+                Parametres_Generaux.Path_Kitserver_Database_Folder = folder
             Next
 
-            For Each deleted In My.Computer.FileSystem.GetDirectories(Parametres_Generaux.Path_Kitserver_Img, FileIO.SearchOption.SearchTopLevelOnly, Parametres_2013.Extra_DLC_IMG_Search_2013)
-                Parametres_Generaux.Path_Kitserver_Extra_DLC_Folder = deleted
+            For Each folder In My.Computer.FileSystem.GetDirectories(Parametres_Generaux.Path_Kitserver_Img, FileIO.SearchOption.SearchTopLevelOnly, Parametres_2013.Extra_DLC_IMG_Search_2013)
+                Parametres_Generaux.Path_Kitserver_Extra_DLC_Folder = folder
             Next
 
-            For Each deleted In My.Computer.FileSystem.GetDirectories(Parametres_Generaux.Path_Kitserver_Img, FileIO.SearchOption.SearchTopLevelOnly, Parametres_2013.Chants_Map_IMG_Name_2013_Search)
-                Parametres_Generaux.Path_Kitserver_Chants_Map_Folder = deleted
+            For Each folder In My.Computer.FileSystem.GetDirectories(Parametres_Generaux.Path_Kitserver_Img, FileIO.SearchOption.SearchTopLevelOnly, Parametres_2013.Chants_Map_IMG_Name_2013_Search)
+                Parametres_Generaux.Path_Kitserver_Chants_Map_Folder = folder
             Next
 
-            For Each deleted In My.Computer.FileSystem.GetDirectories(Parametres_Generaux.Path_Kitserver_Img, FileIO.SearchOption.SearchTopLevelOnly, Parametres_2013.Boots_IMG_2013_Search)
-                Parametres_Generaux.Path_Kitserver_Graphics_Folder = deleted
+            For Each folder In My.Computer.FileSystem.GetDirectories(Parametres_Generaux.Path_Kitserver_Img, FileIO.SearchOption.SearchTopLevelOnly, Parametres_2013.Boots_IMG_2013_Search)
+                Parametres_Generaux.Path_Kitserver_Graphics_Folder = folder
             Next
 
         Else
