@@ -300,7 +300,7 @@ Partial Public Class Main_2013_Form
 
             ' The newest version is whatever text the update file on the server holds, compared
             ' with the running assembly's version.
-            If New Version(CStr(Current_Version).Trim) < New Version(CStr(New_Version).Trim) Then
+            If New Version(Current_Version.Trim) < New Version(New_Version.Trim) Then
 
                 Updates.ShowDialog()
 
@@ -342,7 +342,7 @@ Partial Public Class Main_2013_Form
             mrURI.Close()
             Current_Version = My.Application.Info.Version.ToString
 
-            If New Version(CStr(Current_Version).Trim) < New Version(CStr(New_Version).Trim) Then
+            If New Version(Current_Version.Trim) < New Version(New_Version.Trim) Then
                 Updates.ShowDialog()
             End If
 
