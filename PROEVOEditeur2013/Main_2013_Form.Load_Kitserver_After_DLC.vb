@@ -31,22 +31,19 @@ Partial Public Class Main_2013_Form
     End Sub
 
     Private Sub OpenWithPresetKitserverFolderToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenWithPresetKitserverFolderToolStripMenuItem2.Click
-        Dim myResult = True
-        ' myResult is always True, so this Select acts as If/Else on whether the saved folder
-        ' exists.
+        ' This Select acts as If/Else on whether the saved folder exists.
         Select Case System.IO.Directory.Exists(Path_Kitserver_Img)
             Case False
                 MyLog.Write("No profil loaded for Preset Folder Loader", cLog.LEVEL._ERROR)
                 MessageBox.Show("There is no profile loaded" & vbLf & "Go to Option => Configuration" & vbLf & "Create a profile => Check Load Profile at startup => Save Profile", "PEES Info", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
-            Case myResult
+            Case True
 
                 Charger_Kitserver_After_DLC_1(Path_Kitserver_Img)
         End Select
     End Sub
 
     Sub Charger_Kitserver_After_DLC_1(ByVal path As String)
-        Dim myResult = True
         ' The folder is checked again here because this is also called from the folder picker, not
         ' only with the profile path.
         Select Case System.IO.Directory.Exists(path)
@@ -54,7 +51,7 @@ Partial Public Class Main_2013_Form
                 MyLog.Write("No profil loaded for Preset Folder Loader", cLog.LEVEL._ERROR)
                 MessageBox.Show("There is no profile loaded" & vbLf & "Go to Option => Configuration" & vbLf & "Create a profile => Check Load Profile at startup => Save Profile", "PEES Info", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
-            Case myResult
+            Case True
 
                 SplashScreenManager1.ShowWaitForm()
                 Try

@@ -42,9 +42,6 @@ Partial Public Class Main_2013_Form
     ''' either is missing, the user is told to set up a profile and nothing is read.
     ''' </summary>
     Private Sub OptionFileKitserverFilesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OptionFileKitserverFilesToolStripMenuItem.Click
-        Dim WBdata As Boolean
-        WBdata = True
-
         If IO.File.Exists(Parametres_Generaux.Path_OF) = True Then
             Parametres_Generaux.MyLog.Write(Parametres_Generaux.Path_OF + " found", cLog.LEVEL._EVENT)
 
@@ -65,9 +62,6 @@ Partial Public Class Main_2013_Form
     End Sub
 
     Public Sub Charger_OF_and_Kitserver(path As String)
-        Dim WBdata As Boolean
-        WBdata = True
-
         ' A False result stops here, before the wait form opens or the edit mode changes, so
         ' the earlier state is kept.
         Select Case Load_OF(Parametres_Generaux.Path_OF)

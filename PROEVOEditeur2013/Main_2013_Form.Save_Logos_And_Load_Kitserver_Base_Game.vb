@@ -143,8 +143,6 @@ Partial Public Class Main_2013_Form
         'Load files from Kitserver without asking
         '*************************************************************************
 
-        Dim _exists As Boolean = True
-
         Dim Test_Kitserver_Path_exits As Boolean = Directory.Exists(Path_Kitserver_Img)
         ' Directory.Exists is also false for an empty or Nothing path, so an unset profile path
         ' ends up here.
@@ -154,7 +152,7 @@ Partial Public Class Main_2013_Form
             MessageBox.Show("There is no profile loaded" & ControlChars.Lf & "Go to Option => Configuration" & ControlChars.Lf & "Create a profile => Check Load Profile at startup => Save Profile", "PEES Info", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
 
-        ElseIf Test_Kitserver_Path_exits = _exists Then
+        ElseIf Test_Kitserver_Path_exits = True Then
 
             Call Charger_Kitserver_Base_Game(Path_Kitserver_Img)
 
@@ -169,8 +167,6 @@ Partial Public Class Main_2013_Form
     ''' </summary>
     Public Sub Charger_Kitserver_Base_Game(path As String)
 
-        Dim _exists As Boolean = True
-
         Dim Test_Kitserver_Path_exits As Boolean = Directory.Exists(path)
         If Test_Kitserver_Path_exits = False Then
 
@@ -178,7 +174,7 @@ Partial Public Class Main_2013_Form
             MessageBox.Show("There is no profile loaded" & ControlChars.Lf & "Go to Option => Configuration" & ControlChars.Lf & "Create a profile => Check Load Profile at startup => Save Profile", "PEES Info", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
 
-        ElseIf Test_Kitserver_Path_exits = _exists Then
+        ElseIf Test_Kitserver_Path_exits = True Then
 
             SplashScreenManager1.ShowWaitForm()
             Try
