@@ -143,16 +143,16 @@ Partial Public Class Main_2013_Form
         'Load files from Kitserver without asking
         '*************************************************************************
 
-        Dim Test_Kitserver_Path_exits As Boolean = Directory.Exists(Path_Kitserver_Img)
+        Dim Kitserver_Path_Exists As Boolean = Directory.Exists(Path_Kitserver_Img)
         ' Directory.Exists is also false for an empty or Nothing path, so an unset profile path
         ' ends up here.
-        If Test_Kitserver_Path_exits = False Then
+        If Kitserver_Path_Exists = False Then
 
             MyLog.Write("No profil loaded for Preset Folder Loader", cLog.LEVEL._ERROR)
             MessageBox.Show("There is no profile loaded" & ControlChars.Lf & "Go to Option => Configuration" & ControlChars.Lf & "Create a profile => Check Load Profile at startup => Save Profile", "PEES Info", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
 
-        ElseIf Test_Kitserver_Path_exits = True Then
+        ElseIf Kitserver_Path_Exists = True Then
 
             Call Charger_Kitserver_Base_Game(Path_Kitserver_Img)
 
@@ -167,14 +167,14 @@ Partial Public Class Main_2013_Form
     ''' </summary>
     Public Sub Charger_Kitserver_Base_Game(path As String)
 
-        Dim Test_Kitserver_Path_exits As Boolean = Directory.Exists(path)
-        If Test_Kitserver_Path_exits = False Then
+        Dim Kitserver_Path_Exists As Boolean = Directory.Exists(path)
+        If Kitserver_Path_Exists = False Then
 
             MyLog.Write("No profil loaded for Preset Folder Loader", cLog.LEVEL._ERROR)
             MessageBox.Show("There is no profile loaded" & ControlChars.Lf & "Go to Option => Configuration" & ControlChars.Lf & "Create a profile => Check Load Profile at startup => Save Profile", "PEES Info", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
 
-        ElseIf Test_Kitserver_Path_exits = True Then
+        ElseIf Kitserver_Path_Exists = True Then
 
             SplashScreenManager1.ShowWaitForm()
             Try
