@@ -216,9 +216,9 @@ Public Class Player09
             ' Only bit 0 of byte 116 is the foot (Mod 32 then Mod 2 is just Mod 2), and set means
             ' Left. Bits 1-4 are FreeKickStyle and bits 5-7 PenaltyKickStyle, in the same byte.
             favouredSideSpareInt = playerData(116) Mod 32
-            Dim the1InFoot As Integer = 0
-            the1InFoot = favouredSideSpareInt Mod 2
-            If the1InFoot > 0 Then
+            Dim leftFootBit As Integer = 0
+            leftFootBit = favouredSideSpareInt Mod 2
+            If leftFootBit > 0 Then
                 Return "Left"
             End If
             Return "Right"
@@ -229,18 +229,18 @@ Public Class Player09
             ' except Both.
             Dim favouredSideSpareInt As Integer = 0
             favouredSideSpareInt = playerData(116) Mod 32
-            Dim the1InFoot As Integer = 0
-            the1InFoot = favouredSideSpareInt Mod 2
+            Dim leftFootBit As Integer = 0
+            leftFootBit = favouredSideSpareInt Mod 2
 
             ' Any string other than "Right", including null or another letter case, is treated as
             ' Left. The bit is changed by one only when it differs, so the kick styles stay
             ' intact.
             If value = "Right" Then
-                If the1InFoot > 0 Then
+                If leftFootBit > 0 Then
                     playerData(116) -= CByte(1)
                 End If
             Else
-                If the1InFoot <= 0 Then
+                If leftFootBit <= 0 Then
                     playerData(116) += CByte(1)
                 End If
             End If
@@ -1324,8 +1324,8 @@ Public Class Player09
             ' Upper nibble of byte 117. Codes 0 and 2..12 name positions; 1 and 13..15 have no
             ' name and fall back to GK. The low nibble holds DropKickStyle (bits 2-3) and
             ' DribblingStyle (bits 0-1).
-            Dim the116eredIDSpareInt As Integer = playerData(117) \ 16
-            Select Case the116eredIDSpareInt
+            Dim registeredSpareInt As Integer = playerData(117) \ 16
+            Select Case registeredSpareInt
                 Case 0
                     Return "GK"
                 Case 2
@@ -1356,31 +1356,31 @@ Public Class Player09
         Set(ByVal value As String)
             ' Replaces only the upper nibble, and an unknown string leaves the byte unchanged.
             ' Example: 0x37 (CB) set to CF becomes 0x37 - 0x30 + 0xC0 = 0xC7.
-            Dim the116eredIDSpareInt As Integer = playerData(117) \ 16
+            Dim registeredSpareInt As Integer = playerData(117) \ 16
             If value = "GK" Then
-                playerData(117) = CByte(playerData(117) - the116eredIDSpareInt * &H10 + &H0)
+                playerData(117) = CByte(playerData(117) - registeredSpareInt * &H10 + &H0)
             ElseIf value = "SWP" Then
-                playerData(117) = CByte(playerData(117) - the116eredIDSpareInt * &H10 + &H20)
+                playerData(117) = CByte(playerData(117) - registeredSpareInt * &H10 + &H20)
             ElseIf value = "CB" Then
-                playerData(117) = CByte(playerData(117) - the116eredIDSpareInt * &H10 + &H30)
+                playerData(117) = CByte(playerData(117) - registeredSpareInt * &H10 + &H30)
             ElseIf value = "SB" Then
-                playerData(117) = CByte(playerData(117) - the116eredIDSpareInt * &H10 + &H40)
+                playerData(117) = CByte(playerData(117) - registeredSpareInt * &H10 + &H40)
             ElseIf value = "DMF" Then
-                playerData(117) = CByte(playerData(117) - the116eredIDSpareInt * &H10 + &H50)
+                playerData(117) = CByte(playerData(117) - registeredSpareInt * &H10 + &H50)
             ElseIf value = "WB" Then
-                playerData(117) = CByte(playerData(117) - the116eredIDSpareInt * &H10 + &H60)
+                playerData(117) = CByte(playerData(117) - registeredSpareInt * &H10 + &H60)
             ElseIf value = "CMF" Then
-                playerData(117) = CByte(playerData(117) - the116eredIDSpareInt * &H10 + &H70)
+                playerData(117) = CByte(playerData(117) - registeredSpareInt * &H10 + &H70)
             ElseIf value = "SMF" Then
-                playerData(117) = CByte(playerData(117) - the116eredIDSpareInt * &H10 + &H80)
+                playerData(117) = CByte(playerData(117) - registeredSpareInt * &H10 + &H80)
             ElseIf value = "AMF" Then
-                playerData(117) = CByte(playerData(117) - the116eredIDSpareInt * &H10 + &H90)
+                playerData(117) = CByte(playerData(117) - registeredSpareInt * &H10 + &H90)
             ElseIf value = "WF" Then
-                playerData(117) = CByte(playerData(117) - the116eredIDSpareInt * &H10 + &HA0)
+                playerData(117) = CByte(playerData(117) - registeredSpareInt * &H10 + &HA0)
             ElseIf value = "SS" Then
-                playerData(117) = CByte(playerData(117) - the116eredIDSpareInt * &H10 + &HB0)
+                playerData(117) = CByte(playerData(117) - registeredSpareInt * &H10 + &HB0)
             ElseIf value = "CF" Then
-                playerData(117) = CByte(playerData(117) - the116eredIDSpareInt * &H10 + &HC0)
+                playerData(117) = CByte(playerData(117) - registeredSpareInt * &H10 + &HC0)
             End If
         End Set
     End Property
@@ -1397,11 +1397,11 @@ Public Class Player09
             ' Right.
             Dim favouredSideSpareInt As Integer = 0
             favouredSideSpareInt = playerData(116) Mod 32
-            Dim the1InFoot As Integer = 0
-            the1InFoot = favouredSideSpareInt Mod 2
+            Dim leftFootBit As Integer = 0
+            leftFootBit = favouredSideSpareInt Mod 2
             Dim Fav As String
             Dim Norm As String
-            If the1InFoot > 0 Then
+            If leftFootBit > 0 Then
                 Fav = "Left"
                 Norm = "Right"
             Else
@@ -1423,11 +1423,11 @@ Public Class Player09
         Set(ByVal value As String)
             Dim favouredSideSpareInt As Integer = 0
             favouredSideSpareInt = playerData(116) Mod 32
-            Dim the1InFoot As Integer = 0
-            the1InFoot = favouredSideSpareInt Mod 2
+            Dim leftFootBit As Integer = 0
+            leftFootBit = favouredSideSpareInt Mod 2
             Dim Fav As String
             Dim Norm As String
-            If the1InFoot > 0 Then
+            If leftFootBit > 0 Then
                 Fav = "Left"
                 Norm = "Right"
             Else
@@ -1438,17 +1438,17 @@ Public Class Player09
             ' Turns the requested side into the relative code using the current foot bit, keeping
             ' the low six bits of byte 145. Only Left, Right and Both are handled; Nothing cannot
             ' be written.
-            If the1InFoot = 0 And value = "Right" Then
+            If leftFootBit = 0 And value = "Right" Then
                 playerData(145) = CByte(playerData(145) - sparefavouredSide * 64 + &H0)
-            ElseIf the1InFoot = 1 And value = "Right" Then
+            ElseIf leftFootBit = 1 And value = "Right" Then
                 playerData(145) = CByte(playerData(145) - sparefavouredSide * 64 + &H40)
-            ElseIf the1InFoot = 1 And value = "Left" Then
+            ElseIf leftFootBit = 1 And value = "Left" Then
                 playerData(145) = CByte(playerData(145) - sparefavouredSide * 64 + &H0)
-            ElseIf the1InFoot = 0 And value = "Left" Then
+            ElseIf leftFootBit = 0 And value = "Left" Then
                 playerData(145) = CByte(playerData(145) - sparefavouredSide * 64 + &H40)
             ElseIf value = "Both" Then
                 playerData(145) = CByte(playerData(145) - sparefavouredSide * 64 + &H80)
-            ElseIf the1InFoot > 1 And value = "Both" AndAlso Fav = value Then
+            ElseIf leftFootBit > 1 And value = "Both" AndAlso Fav = value Then
                 If playerData(145) > &H80 Then
                     playerData(145) -= CByte(&H80)
                 ElseIf playerData(145) > &H40 And playerData(145) < &H80 Then
@@ -2959,18 +2959,18 @@ Public Class Player09
             ' The boot number is split. Bits 5-7 of byte 200 give 0..7, and a nonzero low nibble
             ' of byte 201 adds 8. Example: byte 200 at 0x65 with low nibble 1 gives (0x65 + 256) \
             ' 32 = 11.
-            Dim the1Boot As Integer = playerData(200) \ 32
+            Dim bootLowBits As Integer = playerData(200) \ 32
             Dim Spare As Integer = playerData(201) Mod 128
             Dim spare0 As Integer = Spare Mod 64
             Dim spare00 As Integer = spare0 Mod 32
             Dim spare000 As Integer = spare00 Mod 16
             If spare000 = 0 Then
-                Return the1Boot
+                Return bootLowBits
             End If
             Return (playerData(200) + 256) \ 32
         End Get
         Set(ByVal value As Integer)
-            Dim the1Boot As Integer = playerData(200) \ 32
+            Dim bootLowBits As Integer = playerData(200) \ 32
             Dim Spare As Integer = playerData(201) Mod 128
             Dim spare0 As Integer = Spare Mod 64
             Dim spare00 As Integer = spare0 Mod 32
@@ -2979,16 +2979,16 @@ Public Class Player09
             ' to value \ 8, which is 0 or 1. Only a stored low nibble of 0 or 1 is handled; any
             ' other leaves both bytes unchanged. Values must stay within 0..15.
             If spare000 = 0 And value <= 7 Then
-                playerData(200) = CByte(playerData(200) - the1Boot * &H20 + value * &H20)
+                playerData(200) = CByte(playerData(200) - bootLowBits * &H20 + value * &H20)
                 playerData(201) = CByte(playerData(201) - spare000 + value \ &H8)
             ElseIf spare000 = 1 And value > 7 Then
-                playerData(200) = CByte(playerData(200) - (the1Boot * &H20 + &H100) + value * &H20)
+                playerData(200) = CByte(playerData(200) - (bootLowBits * &H20 + &H100) + value * &H20)
                 playerData(201) = CByte(playerData(201) - spare000 + value \ &H8)
             ElseIf spare000 = 1 And value <= 7 Then
-                playerData(200) = CByte(playerData(200) - the1Boot * &H20 + value * &H20)
+                playerData(200) = CByte(playerData(200) - bootLowBits * &H20 + value * &H20)
                 playerData(201) = CByte(playerData(201) - spare000 + value \ &H8)
             ElseIf spare000 = 0 And value > 7 Then
-                playerData(200) = CByte(playerData(200) - (the1Boot * &H20 + &H100) + value * &H20)
+                playerData(200) = CByte(playerData(200) - (bootLowBits * &H20 + &H100) + value * &H20)
                 playerData(201) = CByte(playerData(201) - spare000 + value \ &H8)
             End If
         End Set
@@ -3262,17 +3262,17 @@ Public Class Player09
     ''' <returns>Integer ("0->7")</returns>
     Public Property UniformSocks As Integer
         Get
-            Dim the209pparel As Integer = 0
+            Dim apparelBits As Integer = 0
             ' Only bit 5 of byte 209 is read ((b Mod 64) \ 32), so the result is 0 or 1. The
             ' setter expects the same range, since a value of 2 or more adds into bit 6 and up.
-            the209pparel = playerData(209) Mod 64
-            Dim sparesocks As Integer = the209pparel \ 32
+            apparelBits = playerData(209) Mod 64
+            Dim sparesocks As Integer = apparelBits \ 32
             Return sparesocks
         End Get
         Set(ByVal value As Integer)
-            Dim the209pparel As Integer = 0
-            the209pparel = playerData(209) Mod 64
-            Dim sparesocks As Integer = the209pparel \ 32
+            Dim apparelBits As Integer = 0
+            apparelBits = playerData(209) Mod 64
+            Dim sparesocks As Integer = apparelBits \ 32
             playerData(209) = CByte(playerData(209) - sparesocks * 32 + value * 32)
         End Set
     End Property
