@@ -170,9 +170,9 @@ Partial Public Class Player10
 
     Public WriteOnly Property PlayerByte() As Byte()
         Set(ByVal value() As Byte)
-            ' CType on a Byte() keeps the same reference, so every edit made here changes the
+            ' The array is kept by reference, not copied, so every edit made here changes the
             ' caller's buffer directly.
-            playerData = CType(value, Byte())
+            playerData = value
         End Set
     End Property
     Public HasLinkedFace2, HasLinkedHair2 As Boolean
@@ -326,7 +326,7 @@ Partial Public Class Player10
         Get
             ' The value is stored minus one, so byte 0 reads as 1. The setter accepts 1–256, and
             ' anything outside that makes CByte throw.
-            Return CInt(playerData(114) + 1)
+            Return playerData(114) + 1
         End Get
         Set(ByVal value As Integer)
             playerData(114) = CByte(value - 1)
@@ -377,7 +377,7 @@ Partial Public Class Player10
     Public Property Age() As Integer
         Get
             ' The value is stored as age minus 15, so 27 is kept as 12. The setter accepts 15–270.
-            Return CInt(playerData(218) + 15)
+            Return playerData(218) + 15
         End Get
         Set(ByVal value As Integer)
             playerData(218) = CByte(value - 15)

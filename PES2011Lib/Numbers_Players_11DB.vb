@@ -19,7 +19,7 @@ Public Class Numbers_Players_11DB
         Set(ByVal Index_Fakes_Value As Integer)
             ' Only the low two bytes are written, so 70000 reads back as 4464 and -1 reads back as
             ' 65535.
-            Buffer.BlockCopy(BitConverter.GetBytes(CInt(Index_Fakes_Value)), 0, NbPlData, Players_Index_Fakes_Offset, 2)
+            Buffer.BlockCopy(BitConverter.GetBytes(Index_Fakes_Value), 0, NbPlData, Players_Index_Fakes_Offset, 2)
         End Set
 
     End Property
@@ -28,7 +28,7 @@ Public Class Numbers_Players_11DB
             Return BitConverter.ToUInt16(NbPlData, (Players_Index_Extended_Offset))
         End Get
         Set(ByVal Index_Extended_Value As Integer)
-            Buffer.BlockCopy(BitConverter.GetBytes(CInt(Index_Extended_Value)), 0, NbPlData, Players_Index_Extended_Offset, 2)
+            Buffer.BlockCopy(BitConverter.GetBytes(Index_Extended_Value), 0, NbPlData, Players_Index_Extended_Offset, 2)
         End Set
     End Property
     Public Property Max() As Integer
@@ -36,7 +36,7 @@ Public Class Numbers_Players_11DB
             Return BitConverter.ToUInt16(NbPlData, (Players_Max_Offset))
         End Get
         Set(ByVal Max_Value As Integer)
-            Buffer.BlockCopy(BitConverter.GetBytes(CInt(Max_Value)), 0, NbPlData, Players_Max_Offset, 2)
+            Buffer.BlockCopy(BitConverter.GetBytes(Max_Value), 0, NbPlData, Players_Max_Offset, 2)
         End Set
     End Property
 

@@ -79,7 +79,7 @@ Partial Public Class Player11
             Dim data16B As Integer = data16 - Calc * 128 + Beard_Color3_B_value * 128
             ' Only the low two bytes are written back. Setting 10 on 6789 stores
             ' 6789-6784+1280=1285, keeping bits 0-6 and 13-15 for values 0..63.
-            Buffer.BlockCopy(BitConverter.GetBytes(CInt(data16B)), 0, playerData, Beard_Color3_B_Offset, 2)
+            Buffer.BlockCopy(BitConverter.GetBytes(data16B), 0, playerData, Beard_Color3_B_Offset, 2)
         End Set
     End Property
 

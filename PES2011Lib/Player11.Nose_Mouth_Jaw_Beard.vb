@@ -81,7 +81,7 @@ Partial Public Class Player11
             ' setter here behaves the same way.
             Select Case value
                 Case 0, 1, 2, 3, 4, 5, 6, 7
-                    newValue = data - CInt(parteB * 64) + CInt(value * 64)
+                    newValue = data - parteB * 64 + value * 64
                     ' On a little-endian machine, the first two bytes of the Int32 are its low 16
                     ' bits, which is the same pair ToUInt16 read. The offset and the byte after it
                     ' must both lie inside playerData.
@@ -89,7 +89,7 @@ Partial Public Class Player11
                 Case -7 To -1
                     ' Negatives are stored as 16 + value. Example: -3 is stored as 13, which adds
                     ' 13 * 64 = 832 to the field's bits.
-                    newValue = data - CInt(parteB * 64) + CInt((16 + value) * 64)
+                    newValue = data - parteB * 64 + (16 + value) * 64
                     Buffer.BlockCopy(BitConverter.GetBytes(newValue), 0, playerData, Nose_Nose_Depth_Size2_Offset, 2)
             End Select
         End Set
@@ -135,10 +135,10 @@ Partial Public Class Player11
                 Case 0, 1, 2, 3, 4, 5, 6, 7
                     ' Only bits 5 to 8 change. Example: word 480 set to 2 becomes 480 - 480 + 64 =
                     ' 64.
-                    newValue = data - CInt(parteB * 32) + CInt(value * 32)
+                    newValue = data - parteB * 32 + value * 32
                     Buffer.BlockCopy(BitConverter.GetBytes(newValue), 0, playerData, Nasal_Bridge_Width_Lenght_Offset, 2)
                 Case -7 To -1
-                    newValue = data - CInt(parteB * 32) + CInt((16 + value) * 32)
+                    newValue = data - parteB * 32 + (16 + value) * 32
                     Buffer.BlockCopy(BitConverter.GetBytes(newValue), 0, playerData, Nasal_Bridge_Width_Lenght_Offset, 2)
             End Select
         End Set
@@ -323,10 +323,10 @@ Partial Public Class Player11
             Dim newValue As Integer
             Select Case value
                 Case 0, 1, 2, 3, 4, 5, 6, 7
-                    newValue = data - CInt(parteB * 32) + CInt(value * 32)
+                    newValue = data - parteB * 32 + value * 32
                     Buffer.BlockCopy(BitConverter.GetBytes(newValue), 0, playerData, Nostril_Size_Offset, 2)
                 Case -7 To -1
-                    newValue = data - CInt(parteB * 32) + CInt((16 + value) * 32)
+                    newValue = data - parteB * 32 + (16 + value) * 32
                     Buffer.BlockCopy(BitConverter.GetBytes(newValue), 0, playerData, Nostril_Size_Offset, 2)
             End Select
         End Set
@@ -479,10 +479,10 @@ Partial Public Class Player11
             Dim newValue As Integer
             Select Case value
                 Case 0, 1, 2, 3, 4, 5, 6, 7
-                    newValue = data - CInt(parteB * 32) + CInt(value * 32)
+                    newValue = data - parteB * 32 + value * 32
                     Buffer.BlockCopy(BitConverter.GetBytes(newValue), 0, playerData, Mouth_Depth_Offset, 2)
                 Case -7 To -1
-                    newValue = data - CInt(parteB * 32) + CInt((16 + value) * 32)
+                    newValue = data - parteB * 32 + (16 + value) * 32
                     Buffer.BlockCopy(BitConverter.GetBytes(newValue), 0, playerData, Mouth_Depth_Offset, 2)
             End Select
         End Set
@@ -581,10 +581,10 @@ Partial Public Class Player11
             Dim newValue As Integer
             Select Case value
                 Case 0, 1, 2, 3, 4, 5, 6, 7
-                    newValue = data - CInt(parteB * 64) + CInt(value * 64)
+                    newValue = data - parteB * 64 + value * 64
                     Buffer.BlockCopy(BitConverter.GetBytes(newValue), 0, playerData, Mouth_Lower_Lip_Thickness_Offset, 2)
                 Case -7 To -1
-                    newValue = data - CInt(parteB * 64) + CInt((16 + value) * 64)
+                    newValue = data - parteB * 64 + (16 + value) * 64
                     Buffer.BlockCopy(BitConverter.GetBytes(newValue), 0, playerData, Mouth_Lower_Lip_Thickness_Offset, 2)
             End Select
         End Set
@@ -647,10 +647,10 @@ Partial Public Class Player11
             Dim newValue As Integer
             Select Case value
                 Case 0, 1, 2, 3, 4, 5, 6, 7
-                    newValue = data - CInt(parteB * 64) + CInt(value * 64)
+                    newValue = data - parteB * 64 + value * 64
                     Buffer.BlockCopy(BitConverter.GetBytes(newValue), 0, playerData, Mouth_Shape_Offset, 2)
                 Case -7 To -1
-                    newValue = data - CInt(parteB * 64) + CInt((16 + value) * 64)
+                    newValue = data - parteB * 64 + (16 + value) * 64
                     Buffer.BlockCopy(BitConverter.GetBytes(newValue), 0, playerData, Mouth_Shape_Offset, 2)
             End Select
         End Set

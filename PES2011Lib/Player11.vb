@@ -643,11 +643,11 @@ Partial Public Class Player11
             tmpInjury = playerData(Injury_Offset) \ 64
             Select Case value
                 Case "C"
-                    playerData(Injury_Offset) = playerData(Injury_Offset) - tmpInjury * 64 + CInt(&H0)
+                    playerData(Injury_Offset) = playerData(Injury_Offset) - tmpInjury * 64 + &H0
                 Case "B"
-                    playerData(Injury_Offset) = playerData(Injury_Offset) - tmpInjury * 64 + CInt(&H40)
+                    playerData(Injury_Offset) = playerData(Injury_Offset) - tmpInjury * 64 + &H40
                 Case "A"
-                    playerData(Injury_Offset) = playerData(Injury_Offset) - tmpInjury * 64 + CInt(&H80)
+                    playerData(Injury_Offset) = playerData(Injury_Offset) - tmpInjury * 64 + &H80
             End Select
         End Set
     End Property

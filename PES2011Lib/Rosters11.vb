@@ -31,7 +31,7 @@ Public Class Rosters11
             Dim b() As Byte = New Byte(3) {}
             ' GetBytes and ToInt32 use the same machine byte order, so a value written here reads
             ' back as the same number.
-            b = BitConverter.GetBytes(CInt(Value))
+            b = BitConverter.GetBytes(Value)
             ' Exactly four bytes are copied, so the slot starting at byte 4 is never touched.
             Buffer.BlockCopy(b, 0, Me.RosterData, 0, 4)
         End Set
@@ -45,7 +45,7 @@ Public Class Rosters11
         End Get
         Set(ByVal Value As Integer)
             Dim b() As Byte = New Byte(3) {}
-            b = BitConverter.GetBytes(CInt(Value))
+            b = BitConverter.GetBytes(Value)
             Buffer.BlockCopy(b, 0, Me.RosterData, 4, 4)
         End Set
     End Property
@@ -57,7 +57,7 @@ Public Class Rosters11
         End Get
         Set(ByVal Value As Integer)
             Dim b() As Byte = New Byte(3) {}
-            b = BitConverter.GetBytes(CInt(Value))
+            b = BitConverter.GetBytes(Value)
             Buffer.BlockCopy(b, 0, Me.RosterData, 8, 4)
         End Set
     End Property
@@ -68,7 +68,7 @@ Public Class Rosters11
         End Get
         Set(ByVal Value As Integer)
             Dim b() As Byte = New Byte(3) {}
-            b = BitConverter.GetBytes(CInt(Value))
+            b = BitConverter.GetBytes(Value)
             Buffer.BlockCopy(b, 0, Me.RosterData, 12, 4)
         End Set
     End Property
@@ -79,7 +79,7 @@ Public Class Rosters11
         End Get
         Set(ByVal Value As Integer)
             Dim b() As Byte = New Byte(3) {}
-            b = BitConverter.GetBytes(CInt(Value))
+            b = BitConverter.GetBytes(Value)
             Buffer.BlockCopy(b, 0, Me.RosterData, 16, 4)
         End Set
     End Property
@@ -90,7 +90,7 @@ Public Class Rosters11
         End Get
         Set(ByVal Value As Integer)
             Dim b() As Byte = New Byte(3) {}
-            b = BitConverter.GetBytes(CInt(Value))
+            b = BitConverter.GetBytes(Value)
             Buffer.BlockCopy(b, 0, Me.RosterData, 20, 4)
         End Set
     End Property
@@ -102,7 +102,7 @@ Public Class Rosters11
         End Get
         Set(ByVal Value As Integer)
             Dim b() As Byte = New Byte(3) {}
-            b = BitConverter.GetBytes(CInt(Value))
+            b = BitConverter.GetBytes(Value)
             Buffer.BlockCopy(b, 0, Me.RosterData, 24, 4)
         End Set
     End Property
@@ -113,7 +113,7 @@ Public Class Rosters11
         End Get
         Set(ByVal Value As Integer)
             Dim b() As Byte = New Byte(3) {}
-            b = BitConverter.GetBytes(CInt(Value))
+            b = BitConverter.GetBytes(Value)
             Buffer.BlockCopy(b, 0, Me.RosterData, 28, 4)
         End Set
     End Property
@@ -125,7 +125,7 @@ Public Class Rosters11
         End Get
         Set(ByVal Value As Integer)
             Dim b() As Byte = New Byte(3) {}
-            b = BitConverter.GetBytes(CInt(Value))
+            b = BitConverter.GetBytes(Value)
             Buffer.BlockCopy(b, 0, Me.RosterData, 32, 4)
         End Set
     End Property
@@ -136,7 +136,7 @@ Public Class Rosters11
         End Get
         Set(ByVal Value As Integer)
             Dim b() As Byte = New Byte(3) {}
-            b = BitConverter.GetBytes(CInt(Value))
+            b = BitConverter.GetBytes(Value)
             Buffer.BlockCopy(b, 0, Me.RosterData, 36, 4)
         End Set
     End Property
@@ -147,7 +147,7 @@ Public Class Rosters11
         End Get
         Set(ByVal Value As Integer)
             Dim b() As Byte = New Byte(3) {}
-            b = BitConverter.GetBytes(CInt(Value))
+            b = BitConverter.GetBytes(Value)
             Buffer.BlockCopy(b, 0, Me.RosterData, 40, 4)
         End Set
     End Property
@@ -158,7 +158,7 @@ Public Class Rosters11
         End Get
         Set(ByVal Value As Integer)
             Dim b() As Byte = New Byte(3) {}
-            b = BitConverter.GetBytes(CInt(Value))
+            b = BitConverter.GetBytes(Value)
             Buffer.BlockCopy(b, 0, Me.RosterData, 44, 4)
         End Set
     End Property
@@ -169,7 +169,7 @@ Public Class Rosters11
         End Get
         Set(ByVal Value As Integer)
             Dim b() As Byte = New Byte(3) {}
-            b = BitConverter.GetBytes(CInt(Value))
+            b = BitConverter.GetBytes(Value)
             Buffer.BlockCopy(b, 0, Me.RosterData, 48, 4)
         End Set
     End Property
@@ -180,7 +180,7 @@ Public Class Rosters11
         End Get
         Set(ByVal Value As Integer)
             Dim b() As Byte = New Byte(3) {}
-            b = BitConverter.GetBytes(CInt(Value))
+            b = BitConverter.GetBytes(Value)
             Buffer.BlockCopy(b, 0, Me.RosterData, 52, 4)
         End Set
     End Property
@@ -191,7 +191,7 @@ Public Class Rosters11
         End Get
         Set(ByVal Value As Integer)
             Dim b() As Byte = New Byte(3) {}
-            b = BitConverter.GetBytes(CInt(Value))
+            b = BitConverter.GetBytes(Value)
             Buffer.BlockCopy(b, 0, Me.RosterData, 56, 4)
         End Set
     End Property
@@ -202,7 +202,7 @@ Public Class Rosters11
         End Get
         Set(ByVal Value As Integer)
             Dim b() As Byte = New Byte(3) {}
-            b = BitConverter.GetBytes(CInt(Value))
+            b = BitConverter.GetBytes(Value)
             Buffer.BlockCopy(b, 0, Me.RosterData, 60, 4)
         End Set
     End Property
@@ -214,7 +214,7 @@ Public Class Rosters11
         End Get
         Set(ByVal Value As Integer)
             Dim b() As Byte = New Byte(3) {}
-            b = BitConverter.GetBytes(CInt(Value))
+            b = BitConverter.GetBytes(Value)
             Buffer.BlockCopy(b, 0, Me.RosterData, 64, 4)
         End Set
     End Property
@@ -225,7 +225,7 @@ Public Class Rosters11
         End Get
         Set(ByVal Value As Integer)
             Dim b() As Byte = New Byte(3) {}
-            b = BitConverter.GetBytes(CInt(Value))
+            b = BitConverter.GetBytes(Value)
             Buffer.BlockCopy(b, 0, Me.RosterData, 68, 4)
         End Set
     End Property
@@ -236,7 +236,7 @@ Public Class Rosters11
         End Get
         Set(ByVal Value As Integer)
             Dim b() As Byte = New Byte(3) {}
-            b = BitConverter.GetBytes(CInt(Value))
+            b = BitConverter.GetBytes(Value)
             Buffer.BlockCopy(b, 0, Me.RosterData, 72, 4)
         End Set
     End Property
@@ -247,7 +247,7 @@ Public Class Rosters11
         End Get
         Set(ByVal Value As Integer)
             Dim b() As Byte = New Byte(3) {}
-            b = BitConverter.GetBytes(CInt(Value))
+            b = BitConverter.GetBytes(Value)
             Buffer.BlockCopy(b, 0, Me.RosterData, 76, 4)
         End Set
     End Property
@@ -258,7 +258,7 @@ Public Class Rosters11
         End Get
         Set(ByVal Value As Integer)
             Dim b() As Byte = New Byte(3) {}
-            b = BitConverter.GetBytes(CInt(Value))
+            b = BitConverter.GetBytes(Value)
             Buffer.BlockCopy(b, 0, Me.RosterData, 80, 4)
         End Set
     End Property
@@ -269,7 +269,7 @@ Public Class Rosters11
         End Get
         Set(ByVal Value As Integer)
             Dim b() As Byte = New Byte(3) {}
-            b = BitConverter.GetBytes(CInt(Value))
+            b = BitConverter.GetBytes(Value)
             Buffer.BlockCopy(b, 0, Me.RosterData, 84, 4)
         End Set
     End Property
@@ -280,7 +280,7 @@ Public Class Rosters11
         End Get
         Set(ByVal Value As Integer)
             Dim b() As Byte = New Byte(3) {}
-            b = BitConverter.GetBytes(CInt(Value))
+            b = BitConverter.GetBytes(Value)
             Buffer.BlockCopy(b, 0, Me.RosterData, 88, 4)
         End Set
     End Property
@@ -291,7 +291,7 @@ Public Class Rosters11
         End Get
         Set(ByVal Value As Integer)
             Dim b() As Byte = New Byte(3) {}
-            b = BitConverter.GetBytes(CInt(Value))
+            b = BitConverter.GetBytes(Value)
             Buffer.BlockCopy(b, 0, Me.RosterData, 92, 4)
         End Set
     End Property
@@ -303,7 +303,7 @@ Public Class Rosters11
         End Get
         Set(ByVal Value As Integer)
             Dim b() As Byte = New Byte(3) {}
-            b = BitConverter.GetBytes(CInt(Value))
+            b = BitConverter.GetBytes(Value)
             Buffer.BlockCopy(b, 0, Me.RosterData, 96, 4)
         End Set
     End Property
@@ -314,7 +314,7 @@ Public Class Rosters11
         End Get
         Set(ByVal Value As Integer)
             Dim b() As Byte = New Byte(3) {}
-            b = BitConverter.GetBytes(CInt(Value))
+            b = BitConverter.GetBytes(Value)
             Buffer.BlockCopy(b, 0, Me.RosterData, 100, 4)
         End Set
     End Property
@@ -325,7 +325,7 @@ Public Class Rosters11
         End Get
         Set(ByVal Value As Integer)
             Dim b() As Byte = New Byte(3) {}
-            b = BitConverter.GetBytes(CInt(Value))
+            b = BitConverter.GetBytes(Value)
             Buffer.BlockCopy(b, 0, Me.RosterData, 104, 4)
         End Set
     End Property
@@ -336,7 +336,7 @@ Public Class Rosters11
         End Get
         Set(ByVal Value As Integer)
             Dim b() As Byte = New Byte(3) {}
-            b = BitConverter.GetBytes(CInt(Value))
+            b = BitConverter.GetBytes(Value)
             Buffer.BlockCopy(b, 0, Me.RosterData, 108, 4)
         End Set
     End Property
@@ -347,7 +347,7 @@ Public Class Rosters11
         End Get
         Set(ByVal Value As Integer)
             Dim b() As Byte = New Byte(3) {}
-            b = BitConverter.GetBytes(CInt(Value))
+            b = BitConverter.GetBytes(Value)
             Buffer.BlockCopy(b, 0, Me.RosterData, 112, 4)
         End Set
     End Property
@@ -358,7 +358,7 @@ Public Class Rosters11
         End Get
         Set(ByVal Value As Integer)
             Dim b() As Byte = New Byte(3) {}
-            b = BitConverter.GetBytes(CInt(Value))
+            b = BitConverter.GetBytes(Value)
             Buffer.BlockCopy(b, 0, Me.RosterData, 116, 4)
         End Set
     End Property
@@ -369,7 +369,7 @@ Public Class Rosters11
         End Get
         Set(ByVal Value As Integer)
             Dim b() As Byte = New Byte(3) {}
-            b = BitConverter.GetBytes(CInt(Value))
+            b = BitConverter.GetBytes(Value)
             Buffer.BlockCopy(b, 0, Me.RosterData, 120, 4)
         End Set
     End Property
@@ -382,7 +382,7 @@ Public Class Rosters11
         End Get
         Set(ByVal Value As Integer)
             Dim b() As Byte = New Byte(3) {}
-            b = BitConverter.GetBytes(CInt(Value))
+            b = BitConverter.GetBytes(Value)
             ' Writes up to byte 127; nothing past the 128-byte layout is changed.
             Buffer.BlockCopy(b, 0, Me.RosterData, 124, 4)
         End Set

@@ -14,7 +14,7 @@ Public Class Rosters_Numbers11
             Return BitConverter.ToUInt16(Me.Rosters_NumbersData, 0)
         End Get
         Set(ByVal IDTeamValue As Integer)
-            Buffer.BlockCopy(BitConverter.GetBytes(CInt(IDTeamValue)), 0, Me.Rosters_NumbersData, 0, 2)
+            Buffer.BlockCopy(BitConverter.GetBytes(IDTeamValue), 0, Me.Rosters_NumbersData, 0, 2)
         End Set
     End Property
 

@@ -32,7 +32,7 @@ Public Class Stadium11DB
             Return BitConverter.ToInt32(Me.StadiumDataDB, 36)
         End Get
         Set(ByVal Value As Integer)
-            Buffer.BlockCopy(BitConverter.GetBytes(CInt(Value)), 0, Me.StadiumDataDB, 36, 4)
+            Buffer.BlockCopy(BitConverter.GetBytes(Value), 0, Me.StadiumDataDB, 36, 4)
         End Set
     End Property
 
@@ -44,7 +44,7 @@ Public Class Stadium11DB
             Return BitConverter.ToInt32(Me.StadiumDataDB, 32)
         End Get
         Set(ByVal Value As Integer)
-            Buffer.BlockCopy(BitConverter.GetBytes(CInt(Value)), 0, Me.StadiumDataDB, 32, 4)
+            Buffer.BlockCopy(BitConverter.GetBytes(Value), 0, Me.StadiumDataDB, 32, 4)
         End Set
     End Property
 

@@ -56,7 +56,7 @@ Partial Public Class Player13
         End Get
         Set(value As Integer)
             Dim oldvalue As Integer
-            oldvalue = CInt(playerData(Cheek_Size_Offset) \ 16)
+            oldvalue = playerData(Cheek_Size_Offset) \ 16
             Select Case value
                 Case 0 To 7
                     ' Taking away the old nibble times 16 and adding the new one rewrites only the
@@ -517,7 +517,7 @@ Partial Public Class Player13
         End Get
         Set(value As Integer)
             Dim oldvalue As Integer
-            oldvalue = CInt(playerData(Brows_Eyebrow_Spacing_Offset) \ 16)
+            oldvalue = playerData(Brows_Eyebrow_Spacing_Offset) \ 16
             Select Case value
                 Case -7 To 0
                     ' Zero and negative values are stored as their magnitude, so -3 becomes nibble
@@ -831,7 +831,7 @@ Partial Public Class Player13
         End Get
         Set(value As Integer)
             Dim oldvalue As Integer
-            oldvalue = CInt(playerData(Eyes_Eye_Shape_Offset) \ 16)
+            oldvalue = playerData(Eyes_Eye_Shape_Offset) \ 16
             Select Case value
                 Case 0 To 7
                     playerData(Eyes_Eye_Shape_Offset) = playerData(Eyes_Eye_Shape_Offset) - (oldvalue * 16) + (value * 16)
