@@ -767,9 +767,9 @@ Partial Public Class Player11
             P02FourthNibbleExclusion = P02ThirdNibbleExclusion Mod 8
             Dim P02FifthNibbleExclusion As Integer
             P02FifthNibbleExclusion = P02FourthNibbleExclusion Mod 4
-            Dim P02AreWePlayableInP02Internalization As Integer
-            P02AreWePlayableInP02Internalization = P02FifthNibbleExclusion Mod 2
-            If P02AreWePlayableInP02Internalization > 0 Then
+            Dim P02Bit As Integer
+            P02Bit = P02FifthNibbleExclusion Mod 2
+            If P02Bit > 0 Then
                 Return True
             Else
                 Return False
@@ -788,13 +788,13 @@ Partial Public Class Player11
             P02FourthNibbleExclusion = P02ThirdNibbleExclusion Mod 8
             Dim P02FifthNibbleExclusion As Integer
             P02FifthNibbleExclusion = P02FourthNibbleExclusion Mod 4
-            Dim P02AreWePlayableInP02Internalization As Integer
-            P02AreWePlayableInP02Internalization = P02FifthNibbleExclusion Mod 2
+            Dim P02Bit As Integer
+            P02Bit = P02FifthNibbleExclusion Mod 2
             ' Adds or removes 1 only when bit 0 actually changes, so there is never a carry or
             ' borrow into bit 1.
-            If value = True And P02AreWePlayableInP02Internalization < 1 Then
+            If value = True And P02Bit < 1 Then
                 playerData(P02_Offset) += 1
-            ElseIf value = False And P02AreWePlayableInP02Internalization > 0 Then
+            ElseIf value = False And P02Bit > 0 Then
                 playerData(P02_Offset) -= 1
             End If
         End Set
@@ -813,11 +813,11 @@ Partial Public Class Player11
             P03FourthNibbleExclusion = P03ThirdNibbleExclusion Mod 8
             Dim P03FifthNibbleExclusion As Integer
             P03FifthNibbleExclusion = P03FourthNibbleExclusion Mod 4
-            Dim P03AreWePlayableInP03Internalization As Integer
+            Dim P03Bit As Integer
             ' The chain comes down to (byte Mod 4) \ 2, so P03 is bit 1. Example: byte 6 gives 2 \
             ' 2 = 1, so True.
-            P03AreWePlayableInP03Internalization = P03FifthNibbleExclusion \ 2
-            If P03AreWePlayableInP03Internalization > 0 Then
+            P03Bit = P03FifthNibbleExclusion \ 2
+            If P03Bit > 0 Then
                 Return True
             Else
                 Return False
@@ -836,12 +836,12 @@ Partial Public Class Player11
             P03FourthNibbleExclusion = P03ThirdNibbleExclusion Mod 8
             Dim P03FifthNibbleExclusion As Integer
             P03FifthNibbleExclusion = P03FourthNibbleExclusion Mod 4
-            Dim P03AreWePlayableInP03Internalization As Integer
-            P03AreWePlayableInP03Internalization = P03FifthNibbleExclusion \ 2
+            Dim P03Bit As Integer
+            P03Bit = P03FifthNibbleExclusion \ 2
             ' Adds or removes 2 only when bit 1 changes, so all other bits are kept.
-            If value = True And P03AreWePlayableInP03Internalization < 1 Then
+            If value = True And P03Bit < 1 Then
                 playerData(P03_Offset) += 2
-            ElseIf value = False And P03AreWePlayableInP03Internalization > 0 Then
+            ElseIf value = False And P03Bit > 0 Then
                 playerData(P03_Offset) -= 2
             End If
         End Set
@@ -858,10 +858,10 @@ Partial Public Class Player11
             P04ThirdNibbleExclusion = P04TRUEFCExclusion Mod 16
             Dim P04FourthNibbleExclusion As Integer
             P04FourthNibbleExclusion = P04ThirdNibbleExclusion Mod 8
-            Dim P04AreWePlayableInP04Internalization As Integer
+            Dim P04Bit As Integer
             ' P04 is bit 2: (byte Mod 8) \ 4. Example: byte 13 gives 5 \ 4 = 1, so True.
-            P04AreWePlayableInP04Internalization = P04FourthNibbleExclusion \ 4
-            If P04AreWePlayableInP04Internalization > 0 Then
+            P04Bit = P04FourthNibbleExclusion \ 4
+            If P04Bit > 0 Then
                 Return True
             Else
                 Return False
@@ -878,12 +878,12 @@ Partial Public Class Player11
             P04ThirdNibbleExclusion = P04TRUEFCExclusion Mod 16
             Dim P04FourthNibbleExclusion As Integer
             P04FourthNibbleExclusion = P04ThirdNibbleExclusion Mod 8
-            Dim P04AreWePlayableInP04Internalization As Integer
-            P04AreWePlayableInP04Internalization = P04FourthNibbleExclusion \ 4
+            Dim P04Bit As Integer
+            P04Bit = P04FourthNibbleExclusion \ 4
             ' Adds or removes 4 only when bit 2 changes.
-            If value = True And P04AreWePlayableInP04Internalization < 1 Then
+            If value = True And P04Bit < 1 Then
                 playerData(P04_Offset) += 4
-            ElseIf value = False And P04AreWePlayableInP04Internalization > 0 Then
+            ElseIf value = False And P04Bit > 0 Then
                 playerData(P04_Offset) -= 4
             End If
         End Set
@@ -898,11 +898,11 @@ Partial Public Class Player11
             P05TRUEFCExclusion = P05EveryOtherExclusion Mod 32
             Dim P05ThirdNibbleExclusion As Integer
             P05ThirdNibbleExclusion = P05TRUEFCExclusion Mod 16
-            Dim P05AreWePlayableInP05Internalization As Integer
+            Dim P05Bit As Integer
             ' P05 is bit 3: (byte Mod 16) \ 8. Example: byte 12 gives 1, so True, and setting
             ' False stores 4.
-            P05AreWePlayableInP05Internalization = P05ThirdNibbleExclusion \ 8
-            If P05AreWePlayableInP05Internalization > 0 Then
+            P05Bit = P05ThirdNibbleExclusion \ 8
+            If P05Bit > 0 Then
                 Return True
             Else
                 Return False
@@ -917,12 +917,12 @@ Partial Public Class Player11
             P05TRUEFCExclusion = P05EveryOtherExclusion Mod 32
             Dim P05ThirdNibbleExclusion As Integer
             P05ThirdNibbleExclusion = P05TRUEFCExclusion Mod 16
-            Dim P05AreWePlayableInP05Internalization As Integer
-            P05AreWePlayableInP05Internalization = P05ThirdNibbleExclusion \ 8
+            Dim P05Bit As Integer
+            P05Bit = P05ThirdNibbleExclusion \ 8
             ' Adds or removes 8 only when bit 3 changes.
-            If value = True And P05AreWePlayableInP05Internalization < 1 Then
+            If value = True And P05Bit < 1 Then
                 playerData(P05_Offset) += 8
-            ElseIf value = False And P05AreWePlayableInP05Internalization > 0 Then
+            ElseIf value = False And P05Bit > 0 Then
                 playerData(P05_Offset) -= 8
             End If
         End Set
@@ -935,10 +935,10 @@ Partial Public Class Player11
             P06EveryOtherExclusion = P06LeadingNibbleExclusion Mod 64
             Dim P06TRUEFCExclusion As Integer
             P06TRUEFCExclusion = P06EveryOtherExclusion Mod 32
-            Dim P06AreWePlayableInP06Internalization As Integer
+            Dim P06Bit As Integer
             ' P06 is bit 4: (byte Mod 32) \ 16.
-            P06AreWePlayableInP06Internalization = P06TRUEFCExclusion \ 16
-            If P06AreWePlayableInP06Internalization > 0 Then
+            P06Bit = P06TRUEFCExclusion \ 16
+            If P06Bit > 0 Then
                 Return True
             Else
                 Return False
@@ -951,12 +951,12 @@ Partial Public Class Player11
             P06EveryOtherExclusion = P06LeadingNibbleExclusion Mod 64
             Dim P06TRUEFCExclusion As Integer
             P06TRUEFCExclusion = P06EveryOtherExclusion Mod 32
-            Dim P06AreWePlayableInP06Internalization As Integer
-            P06AreWePlayableInP06Internalization = P06TRUEFCExclusion \ 16
+            Dim P06Bit As Integer
+            P06Bit = P06TRUEFCExclusion \ 16
             ' Adds or removes 16 only when bit 4 changes.
-            If value = True And P06AreWePlayableInP06Internalization < 1 Then
+            If value = True And P06Bit < 1 Then
                 playerData(P06_Offset) += 16
-            ElseIf value = False And P06AreWePlayableInP06Internalization > 0 Then
+            ElseIf value = False And P06Bit > 0 Then
                 playerData(P06_Offset) -= 16
             End If
         End Set
@@ -967,10 +967,10 @@ Partial Public Class Player11
             P07LeadingNibbleExclusion = playerData(P07_Offset) Mod 128
             Dim P07EveryOtherExclusion As Integer
             P07EveryOtherExclusion = P07LeadingNibbleExclusion Mod 64
-            Dim P07AreWePlayableInP07Internalization As Integer
+            Dim P07Bit As Integer
             ' P07 is bit 5: (byte Mod 64) \ 32.
-            P07AreWePlayableInP07Internalization = P07EveryOtherExclusion \ 32
-            If P07AreWePlayableInP07Internalization > 0 Then
+            P07Bit = P07EveryOtherExclusion \ 32
+            If P07Bit > 0 Then
                 Return True
             Else
                 Return False
@@ -981,12 +981,12 @@ Partial Public Class Player11
             P07LeadingNibbleExclusion = playerData(P07_Offset) Mod 128
             Dim P07EveryOtherExclusion As Integer
             P07EveryOtherExclusion = P07LeadingNibbleExclusion Mod 64
-            Dim P07AreWePlayableInP07Internalization As Integer
-            P07AreWePlayableInP07Internalization = P07EveryOtherExclusion \ 32
+            Dim P07Bit As Integer
+            P07Bit = P07EveryOtherExclusion \ 32
             ' Adds or removes 32 only when bit 5 changes.
-            If value = True And P07AreWePlayableInP07Internalization < 1 Then
+            If value = True And P07Bit < 1 Then
                 playerData(P07_Offset) += 32
-            ElseIf value = False And P07AreWePlayableInP07Internalization > 0 Then
+            ElseIf value = False And P07Bit > 0 Then
                 playerData(P07_Offset) -= 32
             End If
         End Set
@@ -995,10 +995,10 @@ Partial Public Class Player11
         Get
             Dim P08LeadingNibbleExclusion As Integer
             P08LeadingNibbleExclusion = playerData(P08_Offset) Mod 128
-            Dim P08AreWePlayableInP08Internalization As Integer
+            Dim P08Bit As Integer
             ' P08 is bit 6: (byte Mod 128) \ 64.
-            P08AreWePlayableInP08Internalization = P08LeadingNibbleExclusion \ 64
-            If P08AreWePlayableInP08Internalization > 0 Then
+            P08Bit = P08LeadingNibbleExclusion \ 64
+            If P08Bit > 0 Then
                 Return True
             Else
                 Return False
@@ -1007,12 +1007,12 @@ Partial Public Class Player11
         Set(ByVal value As Boolean)
             Dim P08LeadingNibbleExclusion As Integer
             P08LeadingNibbleExclusion = playerData(P08_Offset) Mod 128
-            Dim P08AreWePlayableInP08Internalization As Integer
-            P08AreWePlayableInP08Internalization = P08LeadingNibbleExclusion \ 64
+            Dim P08Bit As Integer
+            P08Bit = P08LeadingNibbleExclusion \ 64
             ' Adds or removes 64 only when bit 6 changes.
-            If value = True And P08AreWePlayableInP08Internalization < 1 Then
+            If value = True And P08Bit < 1 Then
                 playerData(P08_Offset) += 64
-            ElseIf value = False And P08AreWePlayableInP08Internalization > 0 Then
+            ElseIf value = False And P08Bit > 0 Then
                 playerData(P08_Offset) -= 64
             End If
         End Set
@@ -1052,10 +1052,10 @@ Partial Public Class Player11
             P10FourthNibbleExclusion = P10ThirdNibbleExclusion Mod 8
             Dim P10FifthNibbleExclusion As Integer
             P10FifthNibbleExclusion = P10FourthNibbleExclusion Mod 4
-            Dim P10AreWePlayableInP10Internalization As Integer
+            Dim P10Bit As Integer
             ' P10 is bit 0, read the same way as P02: the chain comes down to byte Mod 2.
-            P10AreWePlayableInP10Internalization = P10FifthNibbleExclusion Mod 2
-            If P10AreWePlayableInP10Internalization > 0 Then
+            P10Bit = P10FifthNibbleExclusion Mod 2
+            If P10Bit > 0 Then
                 Return True
             Else
                 Return False
@@ -1074,11 +1074,11 @@ Partial Public Class Player11
             P10FourthNibbleExclusion = P10ThirdNibbleExclusion Mod 8
             Dim P10FifthNibbleExclusion As Integer
             P10FifthNibbleExclusion = P10FourthNibbleExclusion Mod 4
-            Dim P10AreWePlayableInP10Internalization As Integer
-            P10AreWePlayableInP10Internalization = P10FifthNibbleExclusion Mod 2
-            If value = True And P10AreWePlayableInP10Internalization < 1 Then
+            Dim P10Bit As Integer
+            P10Bit = P10FifthNibbleExclusion Mod 2
+            If value = True And P10Bit < 1 Then
                 playerData(P10_Offset) += 1
-            ElseIf value = False And P10AreWePlayableInP10Internalization > 0 Then
+            ElseIf value = False And P10Bit > 0 Then
                 playerData(P10_Offset) -= 1
             End If
         End Set
