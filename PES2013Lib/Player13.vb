@@ -452,25 +452,25 @@ Partial Public Class Player13
             ' byte Mod 32 Mod 2 equals byte Mod 2, so only bit 0 holds the foot. This byte is
             ' shared with the penalty and free kick style offsets, and the other bits are left
             ' unchanged.
-            Dim KAKA As Integer = playerData(Stronger_Foot_Offset) Mod 32
-            Dim PES1 As Integer = KAKA Mod 2
-            If PES1 > 0 Then
+            Dim strongerFootBits As Integer = playerData(Stronger_Foot_Offset) Mod 32
+            Dim leftFootBit As Integer = strongerFootBits Mod 2
+            If leftFootBit > 0 Then
                 Return "Left"
             Else
                 Return "Right"
             End If
         End Get
         Set(ByVal value As String)
-            Dim KAKA As Integer = playerData(Stronger_Foot_Offset) Mod 32
-            Dim PES1 As Integer = KAKA Mod 2
+            Dim strongerFootBits As Integer = playerData(Stronger_Foot_Offset) Mod 32
+            Dim leftFootBit As Integer = strongerFootBits Mod 2
             Select Case value
                 Case "Right"
-                    If PES1 > 0 Then
+                    If leftFootBit > 0 Then
                         playerData(Stronger_Foot_Offset) -= 1
                     End If
                 ' Any string other than "Right", including Nothing, selects Left.
                 Case Else
-                    If PES1 <= 0 Then
+                    If leftFootBit <= 0 Then
                         playerData(Stronger_Foot_Offset) += 1
                     End If
             End Select
