@@ -180,23 +180,23 @@ Partial Public Class Player10
 #Region "Customer ID"
     Public Property PlayedID() As Integer
         Get
-            Return BitConverter.ToInt32(playerData, 0)
+            Return BitConverter.ToInt32(playerData, Player_ID_Offset)
         End Get
         Set(ByVal value As Integer)
             ' All four ID bytes are overwritten, so FirstID and FakeID change together.
-            Buffer.BlockCopy(BitConverter.GetBytes(value), 0, playerData, 0, 4)
+            Buffer.BlockCopy(BitConverter.GetBytes(value), 0, playerData, Player_ID_Offset, 4)
         End Set
     End Property
     Public ReadOnly Property FirstID() As Integer
         Get
             ' These are the low 16 bits of PlayedID. For example, bytes 50 C3 00 00 give 50000.
-            Return BitConverter.ToUInt16(playerData, 0)
+            Return BitConverter.ToUInt16(playerData, First_ID_Offset)
         End Get
     End Property
     Public ReadOnly Property FakeID() As Integer
         Get
             ' These are the high 16 bits of PlayedID, taken from bytes 2–3.
-            Return BitConverter.ToUInt16(playerData, 2)
+            Return BitConverter.ToUInt16(playerData, Fake_ID_Offset)
         End Get
     End Property
     Public ReadOnly Property PlayedType() As String
@@ -305,7 +305,7 @@ Partial Public Class Player10
         Get
             ' Only the exact value 8 in byte 115 reads as active (-1). Every other value reads as
             ' 0.
-            If playerData(115) = 8 Then
+            If playerData(Active_Callname_Offset) = 8 Then
                 Return -1
             End If
             Return 0
@@ -313,10 +313,10 @@ Partial Public Class Player10
         Set(ByVal value As Integer)
             ' Because a Byte is never negative, "<= 0" matches only 0. Setting -1 turns 0 into 8,
             ' and setting 0 turns 8 back into 0.
-            If value = -1 And playerData(115) <= 0 Then
-                playerData(115) = CByte(playerData(115) + 8)
-            ElseIf value = 0 And playerData(115) = 8 Then
-                playerData(115) = CByte(playerData(115) - 8)
+            If value = -1 And playerData(Active_Callname_Offset) <= 0 Then
+                playerData(Active_Callname_Offset) = CByte(playerData(Active_Callname_Offset) + 8)
+            ElseIf value = 0 And playerData(Active_Callname_Offset) = 8 Then
+                playerData(Active_Callname_Offset) = CByte(playerData(Active_Callname_Offset) - 8)
             End If
         End Set
     End Property
@@ -326,10 +326,10 @@ Partial Public Class Player10
         Get
             ' The value is stored minus one, so byte 0 reads as 1. The setter accepts 1–256, and
             ' anything outside that makes CByte throw.
-            Return playerData(114) + 1
+            Return playerData(Spacing_Offset) + 1
         End Get
         Set(ByVal value As Integer)
-            playerData(114) = CByte(value - 1)
+            playerData(Spacing_Offset) = CByte(value - 1)
         End Set
     End Property
 
@@ -377,34 +377,34 @@ Partial Public Class Player10
     Public Property Age() As Integer
         Get
             ' The value is stored as age minus 15, so 27 is kept as 12. The setter accepts 15–270.
-            Return playerData(218) + 15
+            Return playerData(Age_Offset) + 15
         End Get
         Set(ByVal value As Integer)
-            playerData(218) = CByte(value - 15)
+            playerData(Age_Offset) = CByte(value - 15)
         End Set
     End Property
     Public Property StrongerFoot() As String
         Get
             ' Taking Mod 32 and then Mod 2 leaves bit 0 of byte 116, where 1 means Left. The other
             ' bits of byte 116 are listed for other fields.
-            Dim num1 = playerData(116) Mod 32
+            Dim num1 = playerData(Stronger_Foot_Offset) Mod 32
             Dim num2 = num1 Mod 2
             If num2 > 0 Then Return "Left"
             Return "Right"
         End Get
         Set(ByVal value As String)
-            Dim num1 = playerData(116) Mod 32
+            Dim num1 = playerData(Stronger_Foot_Offset) Mod 32
             Dim num2 = num1 Mod 2
             ' Only "Right" clears bit 0. Every other string, including Nothing, selects Left.
             ' Changing the value by ±1 leaves the other bits of the byte intact.
             Select Case value
                 Case "Right"
                     If num2 > 0 Then
-                        playerData(116) = CByte(playerData(116) - 1)
+                        playerData(Stronger_Foot_Offset) = CByte(playerData(Stronger_Foot_Offset) - 1)
                     End If
                 Case Else
                     If num2 <= 0 Then
-                        playerData(116) = CByte(playerData(116) + 1)
+                        playerData(Stronger_Foot_Offset) = CByte(playerData(Stronger_Foot_Offset) + 1)
                     End If
             End Select
         End Set
@@ -413,7 +413,7 @@ Partial Public Class Player10
         Get
             ' The top two bits of byte 144 give the injury class: 0 is C, 1 is B, 2 is A, and 3
             ' also reads as C. Bits 3–5 of the same byte belong to WeakFootFreq.
-            Dim m = playerData(144) \ 64
+            Dim m = playerData(Injury_Offset) \ 64
             Select Case m
                 Case 0
                     Return "C"
@@ -426,34 +426,34 @@ Partial Public Class Player10
             End Select
         End Get
         Set(ByVal value As String)
-            Dim m = playerData(144) \ 64
+            Dim m = playerData(Injury_Offset) \ 64
             ' The setter clears the top two bits and writes the new class, leaving the low six
             ' bits as they were. For example, byte 90 (B) set to "A" becomes 90 - 64 + 128 = 154.
             ' Any string other than "A", "B" or "C" leaves the byte unchanged.
             Select Case value
                 Case "C"
-                    playerData(144) = CByte(playerData(144) - m * 64 + (0))
+                    playerData(Injury_Offset) = CByte(playerData(Injury_Offset) - m * 64 + (0))
                 Case "B"
-                    playerData(144) = CByte(playerData(144) - m * 64 + (1 * 64))
+                    playerData(Injury_Offset) = CByte(playerData(Injury_Offset) - m * 64 + (1 * 64))
                 Case "A"
-                    playerData(144) = CByte(playerData(144) - m * 64 + (2 * 64))
+                    playerData(Injury_Offset) = CByte(playerData(Injury_Offset) - m * 64 + (2 * 64))
             End Select
         End Set
     End Property
     Public Property GrowthType() As Integer
         Get
             ' The whole byte 150 is used, so the valid range is 0–255.
-            Return CInt(playerData(150))
+            Return CInt(playerData(Growth_Type_Offset))
         End Get
         Set(ByVal value As Integer)
-            playerData(150) = CByte(value)
+            playerData(Growth_Type_Offset) = CByte(value)
         End Set
     End Property
     Public Property Reputation() As Integer
         Get
             ' The chain of Mod operations reduces to byte 149 Mod 8, so only bits 0–2 hold
             ' reputation and the range is 0–7. For example, byte 77 reads as 5.
-            Dim ReputationOne = playerData(149) Mod 128
+            Dim ReputationOne = playerData(Reputation_Offset) Mod 128
             Dim ReputationTwo = ReputationOne Mod 64
             Dim ReputationThree = ReputationTwo Mod 32
             Dim ReputationFour = ReputationThree Mod 16
@@ -461,14 +461,14 @@ Partial Public Class Player10
             Return ReputationFive
         End Get
         Set(ByVal value As Integer)
-            Dim ReputationOne = playerData(149) Mod 128
+            Dim ReputationOne = playerData(Reputation_Offset) Mod 128
             Dim ReputationTwo = ReputationOne Mod 64
             Dim ReputationThree = ReputationTwo Mod 32
             Dim ReputationFour = ReputationThree Mod 16
             Dim ReputationFive = ReputationFour Mod 8
             ' Only the low three bits are swapped and bits 3–7 are kept, so byte 77 set to 2
             ' becomes 74. A value above 7 carries into bit 3.
-            playerData(149) = CByte(playerData(149) - ReputationFive + value)
+            playerData(Reputation_Offset) = CByte(playerData(Reputation_Offset) - ReputationFive + value)
         End Set
     End Property
 
