@@ -125,8 +125,7 @@ Partial Public Class Transfers_2013_Form
                 ' Find returns -1 for an ID missing from Table_Players_2013. That row then gets
                 ' Index 0, as an empty slot.
                 If _I >= 0 Then
-                    Dim Indexxxx As String = dv16(_I)("Index").ToString
-                    TableFormationListPlayer_2013_Bis.Rows(i)("Index") = Indexxxx
+                    TableFormationListPlayer_2013_Bis.Rows(i)("Index") = dv16(_I)("Index").ToString
                 Else
                     TableFormationListPlayer_2013_Bis.Rows(i)("Index") = 0
                 End If

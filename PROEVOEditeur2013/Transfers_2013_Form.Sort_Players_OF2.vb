@@ -120,8 +120,7 @@ Partial Public Class Transfers_2013_Form
                 If found2 >= 0 Then
 
                     ' Index is stored as text in the formation table.
-                    Dim idun As String = dvt2(found2).Item("Index").ToString
-                    Main_Form.TableFormationListPlayer_2013_OF2.Rows(TryCount).Item("Index") = idun
+                    Main_Form.TableFormationListPlayer_2013_OF2.Rows(TryCount).Item("Index") = dvt2(found2).Item("Index").ToString
                 Else
                     Main_Form.TableFormationListPlayer_2013_OF2.Rows(TryCount).Item("Index") = 0
                 End If

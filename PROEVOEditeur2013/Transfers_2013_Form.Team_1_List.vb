@@ -376,7 +376,7 @@ Partial Public Class Transfers_2013_Form
                 End Select
 
 
-                Dim Nb_players_ind As Integer = CInt(Main_Form.TableFormationTmp1_2013.Rows.Count)
+                Dim Nb_players_ind As Integer = Main_Form.TableFormationTmp1_2013.Rows.Count
 
                 ' This moves the selection to the next row so numbers can be typed in sequence.
                 ' The rebuild above cleared every item, so only this row ends up selected. Its
