@@ -396,7 +396,7 @@ Partial Public Class Transfers_2013_Form
 
     End Sub
 
-    Private Sub TextBox283_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_Nb_Player_1.Click
+    Private Sub TextBox_Nb_Player_1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_Nb_Player_1.Click
 
         ' All text is selected on click so a new number replaces the old one instead of being
         ' appended to it.

@@ -102,7 +102,7 @@ Partial Class Transfers_2013_Form
   ''' <summary>
   ''' Selecting the whole text on click lets a new number overwrite the old one.
   ''' </summary>
-  Private Sub TextBox282_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_Nb_Player_2.Click
+  Private Sub TextBox_Nb_Player_2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox_Nb_Player_2.Click
     TextBox_Nb_Player_2.Select(0, TextBox_Nb_Player_2.Text.Length)
   End Sub
 
