@@ -23,18 +23,18 @@ Partial Public Class Transfers_2013_Form
         Dim Remp_IDLigne As Integer
 
 
-        Dim nvX As DataRow
+        Dim Blank_Row As DataRow
         ' This is the blank entry that will fill the freed bench slot. It is created on each call
         ' from the table's own schema, because a DataRow can be added to a table only once. It
         ' stays detached until InsertAt.
-        nvX = TableFormation.NewRow
+        Blank_Row = TableFormation.NewRow
 
         ' IDJoueur 0 is what the bench filters treat as an empty entry, so this blank row is never
         ' picked as a substitute later.
-        nvX("Nom") = ""
-        nvX("N°") = 255
-        nvX("IDJoueur") = 0
-        nvX("Index") = 0
+        Blank_Row("Nom") = ""
+        Blank_Row("N°") = 255
+        Blank_Row("IDJoueur") = 0
+        Blank_Row("Index") = 0
 
         ' The formation row's Index column holds a row position in Main_Form.Table_Players_2013.
         ' This local IDLigne is that position, not the formation's IDLigne column used in the
@@ -83,7 +83,7 @@ Partial Public Class Transfers_2013_Form
                         MessageBox.Show("There is no player with this position in the team !" & ControlChars.CrLf & "This player will be replace by another with different position !", "Player's position error", MessageBoxButtons.OK, MessageBoxIcon.Information)
                         ' A goalkeeper with no goalkeeper on the bench is handled differently from
                         ' every other position. The sub returns right after the message, so the
-                        ' table is left unchanged and nvX is never inserted.
+                        ' table is left unchanged and Blank_Row is never inserted.
                         Exit Sub
                     ' SW falls back to CB, then SB, then any bench player.
                     Case "SW"
@@ -719,7 +719,7 @@ Partial Public Class Transfers_2013_Form
                 ' entry, so the row count stays the same. For example, with 32 rows, removing
                 ' bench row 15 moves rows 16 to 31 up to 15 to 30, and the blank fills position 31
                 ' again. If fewer than 31 rows remain, InsertAt adds the blank at the end instead.
-                TableFormation.Rows.InsertAt(nvX, 31)
+                TableFormation.Rows.InsertAt(Blank_Row, 31)
 
             Else
                 ' This is an exact position match, so the first row of the view is used. No Sort
@@ -752,7 +752,7 @@ Partial Public Class Transfers_2013_Form
                         TableFormation.Rows(Selected_player).Item("N°") = Main_Form.Table_Players_2013.Rows(Remp_IndexJoueurGarde).Item("Other")
                 End Select
                 TableFormation.Rows.Remove(TableFormation.Rows(Remp_IDLigne))
-                TableFormation.Rows.InsertAt(nvX, 31)
+                TableFormation.Rows.InsertAt(Blank_Row, 31)
             End If
 
         Else
@@ -761,7 +761,7 @@ Partial Public Class Transfers_2013_Form
             ' move up one place, and the blank row is inserted at position 31. The starters are
             ' not touched in this branch.
             TableFormation.Rows.Remove(TableFormation.Rows(Selected_player))
-            TableFormation.Rows.InsertAt(nvX, 31)
+            TableFormation.Rows.InsertAt(Blank_Row, 31)
         End If
 
 

@@ -24,20 +24,20 @@ Partial Public Class Transfers_2013_Form
     Private Sub Lire_FormationTmp_Data_TMPOF1_2013(SI4 As Integer)
 
 
-        Dim ID14 As Integer = CInt(Main_Form.Table_Teams_2013.Rows(SI4).Item("ID"))
+        Dim Team_ID As Integer = CInt(Main_Form.Table_Teams_2013.Rows(SI4).Item("ID"))
 
         ' An empty result means no formation exists for this team ID. In that case the table is
         ' left exactly as it was, including any values from the team loaded before.
-        If Find_Index_Formation(ID14) <> "" Then
+        If Find_Index_Formation(Team_ID) <> "" Then
 
 
             ' Find_Index_Formation is called a second time with the same ID to get the index as a
             ' number. A non-empty result must convert with CInt, or this line throws.
-            Dim Index12 As Integer = CInt(Find_Index_Formation(ID14))
+            Dim Formation_Index As Integer = CInt(Find_Index_Formation(Team_ID))
 
             ' form12_OF is a shared field, so each call replaces the formation data left by the
             ' previous team.
-            form12_OF.formationData = formation_OF2013(Index12)
+            form12_OF.formationData = formation_OF2013(Formation_Index)
 
             ' Rows 1 to 10 take the coordinates of positions 2 to 11, so row n holds position n +
             ' 1. For example, row 4 gets PlayerPosition5X. Row 0 gets no coordinates, only the
@@ -145,20 +145,20 @@ Partial Public Class Transfers_2013_Form
         ' Loads the second team's formation, then fills its shirt numbers, player IDs, player
         ' indexes and names into TableFormationTmp_OF2_2013. SI4 is a row index into
         ' Table_Teams_2013_OF2.
-        Dim ID14 As Integer = CInt(Main_Form.Table_Teams_2013_OF2.Rows(SI4).Item("ID"))
+        Dim Team_ID As Integer = CInt(Main_Form.Table_Teams_2013_OF2.Rows(SI4).Item("ID"))
 
         ' The formation is read before the roster lookup and whether or not a roster is found, so
         ' a team with no roster still gets its formation loaded.
         Lire_FormationTmp_Data_TMP_OF2_2013(SI4)
 
-        If Find_Index_Rosters_OF2_2013(ID14) <> "" Then
+        If Find_Index_Rosters_OF2_2013(Team_ID) <> "" Then
 
-            Dim Index13 As Integer = CInt(Find_Index_Rosters_OF2_2013(ID14))
+            Dim Roster_Index As Integer = CInt(Find_Index_Rosters_OF2_2013(Team_ID))
 
-            ' The same Index13 selects both the roster and the numbers entry, so rosters_OF2_2013
+            ' The same Roster_Index selects both the roster and the numbers entry, so rosters_OF2_2013
             ' and numbers_OF2_2013 must stay aligned entry for entry for the same team.
-            rost13.RosterData = rosters_OF2_2013(Index13)
-            numb13.NumberData = numbers_OF2_2013(Index13)
+            rost13.RosterData = rosters_OF2_2013(Roster_Index)
+            numb13.NumberData = numbers_OF2_2013(Roster_Index)
 
             ' The squad has 32 slots, and row k takes NPl(k + 1). For example, row 31 gets NPl32.
             ' TableFormationTmp_OF2_2013 must therefore already hold at least 32 rows.
@@ -237,7 +237,7 @@ Partial Public Class Transfers_2013_Form
             Dim RowIndex5 As Integer
 
             ' SI4 is reused here as the slot counter, so after this loop it no longer holds the
-            ' team row passed in. Any code added below must use ID14 rather than SI4 to refer to
+            ' team row passed in. Any code added below must use Team_ID rather than SI4 to refer to
             ' the team.
             For SI4 = 0 To 31
 

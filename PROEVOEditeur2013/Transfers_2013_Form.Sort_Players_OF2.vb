@@ -106,23 +106,23 @@ Partial Public Class Transfers_2013_Form
 
             Dim dvt2 As New DataView
             dvt2.Table = Main_Form.Table_Players_2013_OF2
-            Dim TryCount As Integer
+            Dim Slot As Integer
 
-            ' TryCount 0 to 31 covers the same 32 rows filled above.
-            For TryCount = 0 To 31
+            ' Slot 0 to 31 covers the same 32 rows filled above.
+            For Slot = 0 To 31
 
                 dvt2.Sort = "PlayerID"
                 ' DataView.Find returns -1 when no player has this PlayerID. Find only works on
                 ' the column named in Sort, so Sort must stay "PlayerID".
-                Dim found2 As Integer = dvt2.Find(Main_Form.TableFormationListPlayer_2013_OF2.Rows(TryCount).Item("IDJoueur"))
+                Dim found2 As Integer = dvt2.Find(Main_Form.TableFormationListPlayer_2013_OF2.Rows(Slot).Item("IDJoueur"))
 
                 ' When the ID is not found, the Index cell is set to 0, as in an empty slot.
                 If found2 >= 0 Then
 
                     ' Index is stored as text in the formation table.
-                    Main_Form.TableFormationListPlayer_2013_OF2.Rows(TryCount).Item("Index") = dvt2(found2).Item("Index").ToString
+                    Main_Form.TableFormationListPlayer_2013_OF2.Rows(Slot).Item("Index") = dvt2(found2).Item("Index").ToString
                 Else
-                    Main_Form.TableFormationListPlayer_2013_OF2.Rows(TryCount).Item("Index") = 0
+                    Main_Form.TableFormationListPlayer_2013_OF2.Rows(Slot).Item("Index") = 0
                 End If
             Next
 
