@@ -261,13 +261,11 @@ Partial Public Class Transfers_2013_Form
 
     Private Sub TriJoueursParPosition(ByVal Position As String)
 
-        Dim Position_Selection = Position
-
         ListPlayer.Items.Clear()
         vue_triee_Players = New DataView(main_Form.Table_Players_2013)
         vue_triee_Players.Sort = "Index ASC"
 
-        vue_triee_Players.RowFilter = "PositionEnregistree =  '" & Position_Selection & "' "
+        vue_triee_Players.RowFilter = "PositionEnregistree =  '" & Position & "' "
 
         Dim vue_triee_Players_count = vue_triee_Players.Count
 

@@ -183,10 +183,10 @@ Partial Public Class Transfers_2013_Form
     ''' </summary>
     Private Sub TriJoueursParNationalite_OF2013(ByVal Index As Integer)
 
-        Dim test As String = Index.ToString
+        Dim Str_Nat As String = Index.ToString
         ' The position goes through a string and back to a row index here. An Index outside the
         ' table's rows throws.
-        Dim test2 As String = Main_Form.Table_Nationalites_2013.Rows(test)("ID")
+        Dim Nationalite_Selection As String = Main_Form.Table_Nationalites_2013.Rows(Str_Nat)("ID")
 
 
         ListPlayers_OF2013.Items.Clear()
@@ -194,7 +194,7 @@ Partial Public Class Transfers_2013_Form
         vuetriee_OF2013 = New DataView(Main_Form.Table_Players_2013_OF2)
         vuetriee_OF2013.Sort = "Nom ASC"
         ' Like the other lists, rows with PlayerID 0 or below are left out.
-        vuetriee_OF2013.RowFilter = "PlayerID >0 and Nationalite =  '" & test2 & "' "
+        vuetriee_OF2013.RowFilter = "PlayerID >0 and Nationalite =  '" & Nationalite_Selection & "' "
 
         For io As Integer = 0 To vuetriee_OF2013.Count - 1
 
@@ -207,16 +207,13 @@ Partial Public Class Transfers_2013_Form
 
     Private Sub TriJoueursParPosition_OF2013(ByVal Position As String)
 
-        Dim test As String
-        test = Position
-
         ListPlayers_OF2013.Items.Clear()
 
         vuetriee_OF2013 = New DataView(Main_Form.Table_Players_2013_OF2)
         vuetriee_OF2013.Sort = "Index ASC"
         ' PositionEnregistree must equal Position exactly, because the value is compared as a
         ' quoted text literal.
-        vuetriee_OF2013.RowFilter = "PlayerID >0 and PositionEnregistree =  '" & test & "' "
+        vuetriee_OF2013.RowFilter = "PlayerID >0 and PositionEnregistree =  '" & Position & "' "
 
         For io As Integer = 0 To vuetriee_OF2013.Count - 1
 
