@@ -71,7 +71,7 @@ Public Class STREditor
         ' The UInt32 goes into an Integer, so a count above Int32.MaxValue throws an overflow
         ' instead of becoming negative.
         Dim numbertext As Integer = BitConverter.ToUInt32(DestUn1, 0)
-        Dim ojbutf8 As New System.Text.UTF8Encoding
+        Dim utf8 As New System.Text.UTF8Encoding
 
         ComboBoxBlock.Items.Clear()
         For i = 0 To numbertext - 1
@@ -91,7 +91,7 @@ Public Class STREditor
             rowStrData("OffsetName") = posiname
             ' Block names are a fixed 8 bytes. The exports cut them at the first Chr(0) to drop
             ' the padding.
-            Dim namebl As String = ojbutf8.GetString(DestUn1, posiname, 8)
+            Dim namebl As String = utf8.GetString(DestUn1, posiname, 8)
             rowStrData("Name") = namebl
             tableStrData.Rows.Add(rowStrData)
         Next
@@ -111,7 +111,7 @@ Public Class STREditor
         tableStrData.Columns.Add("OffsetName", Type.GetType("System.Int32"))
         tableStrData.Columns.Add("Name", Type.GetType("System.String"))
         Dim numbertext As Integer = BitConverter.ToUInt32(DestUn1, 0)
-        Dim ojbutf8 As New System.Text.UTF8Encoding
+        Dim utf8 As New System.Text.UTF8Encoding
 
         For i = 0 To numbertext - 1
             rowStrData = tableStrData.NewRow()
@@ -124,7 +124,7 @@ Public Class STREditor
             rowStrData("Lenght") = lenght
             Dim posiname As Integer = BitConverter.ToUInt32(DestUn1, 16 + i * 12)
             rowStrData("OffsetName") = posiname
-            Dim namebl As String = ojbutf8.GetString(DestUn1, posiname, 8)
+            Dim namebl As String = utf8.GetString(DestUn1, posiname, 8)
             rowStrData("Name") = namebl
             tableStrData.Rows.Add(rowStrData)
         Next
@@ -189,7 +189,7 @@ Public Class STREditor
         Dim nblines As Int32 = BitConverter.ToInt32(DestUn1, posiblock)
         TextBoxNbLine.Text = nblines
         TextBoxStringName.Text = CStr(tableStrData.Rows(index).Item("Name"))
-        Dim ojbutf8 As New System.Text.UTF8Encoding
+        Dim utf8 As New System.Text.UTF8Encoding
         For p = 0 To nblines - 1
             rowBlockTmp = tableBlockTmp.NewRow()
             Dim lvi As New ListViewItem
@@ -204,7 +204,7 @@ Public Class STREditor
 
             ' Max bytes are decoded, not Used bytes, so any zero padding in the slot comes through
             ' as NUL characters in the text.
-            Dim text = ojbutf8.GetString(DestUn1, posiblock + offset, max)
+            Dim text = utf8.GetString(DestUn1, posiblock + offset, max)
             rowBlockTmp("Text") = text
             tableBlockTmp.Rows.Add(rowBlockTmp)
             lvi.Text = CStr(tableBlockTmp.Rows(p).Item("Text"))
@@ -224,7 +224,7 @@ Public Class STREditor
     Private Sub ListView1_Click(sender As Object, e As System.EventArgs) Handles ListView1.Click
         Try
             ' With no selection SelectedIndices(0) throws, and the empty Catch ignores the click.
-            Dim pass As Integer = CInt(ListView1.SelectedIndices(0).ToString())
+            Dim pass As Integer = ListView1.SelectedIndices(0)
             TextBoxStrText.Text = ListView1.Items.Item(pass).SubItems(0).Text
             ' MaxLength comes from the Max column, so typing stops at the slot size counted in
             ' characters.
@@ -236,11 +236,10 @@ Public Class STREditor
     End Sub
 
     Private Sub ListView1_SelectedIndexChanged(sender As Object, e As System.EventArgs) Handles ListView1.SelectedIndexChanged
-        Dim stringq As ListView.SelectedIndexCollection = ListView1.SelectedIndices
+        Dim selected As ListView.SelectedIndexCollection = ListView1.SelectedIndices
         Try
             ' When several lines are selected, the last one processed ends up in the text box.
-            For Each item As Integer In stringq
-                Dim pass As Integer = CInt(item)
+            For Each pass As Integer In selected
                 TextBoxStrText.Text = ListView1.Items.Item(pass).SubItems(0).Text
                 TextBoxStrText.MaxLength = CInt(ListView1.Items.Item(pass).SubItems(2).Text)
             Next
@@ -254,13 +253,13 @@ Public Class STREditor
             Dim index As Integer = ComboBoxBlock.SelectedIndex
             ' SelectedIndices(0) throws when no line is selected. The empty Catch then turns the
             ' key press into a no-op.
-            Dim poselected As Integer = CInt(ListView1.SelectedIndices(0).ToString())
-            Dim ojbutf8 As New System.Text.UTF8Encoding
+            Dim poselected As Integer = ListView1.SelectedIndices(0)
+            Dim utf8 As New System.Text.UTF8Encoding
             If e.KeyCode = Keys.Enter AndAlso poselected >= 0 Then
                 ' Row numbers in tableBlockTmp match ListView item numbers because both are filled
                 ' in the same loop. This lets one index address both.
                 tableBlockTmp.Rows(poselected).Item("Text") = TextBoxStrText.Text
-                Dim usedlen As Integer = Math.Min(ojbutf8.GetByteCount(TextBoxStrText.Text.TrimEnd(ChrW(0))), CInt(tableBlockTmp.Rows(poselected).Item("Max")))
+                Dim usedlen As Integer = Math.Min(utf8.GetByteCount(TextBoxStrText.Text.TrimEnd(ChrW(0))), CInt(tableBlockTmp.Rows(poselected).Item("Max")))
                 tableBlockTmp.Rows(poselected).Item("Used") = usedlen
                 ListView1.Items(poselected).SubItems(0).Text = TextBoxStrText.Text
                 ListView1.Items(poselected).SubItems(3).Text = usedlen
@@ -272,7 +271,7 @@ Public Class STREditor
                 ' Used holds the UTF-8 byte count of the text without padding, the same unit as
                 ' Max.
                 Dim usedbyte() As Byte = BitConverter.GetBytes(tableBlockTmp.Rows(poselected).Item("Used"))
-                Dim txtbyte() As Byte = ojbutf8.GetBytes(tableBlockTmp.Rows(poselected).Item("Text"))
+                Dim txtbyte() As Byte = utf8.GetBytes(tableBlockTmp.Rows(poselected).Item("Text"))
                 ' Resizing to Max cuts the UTF-8 bytes to the slot size or pads them with zero
                 ' bytes. MaxLength on the text box counts characters, not bytes, so this cut is
                 ' what keeps a multi-byte text inside its slot.
@@ -317,33 +316,33 @@ Public Class STREditor
                 file = Output_Directory & "\STREditor_" & Path.GetFileName(ToolStripStatusLabel1.Text) & "_Block" & ComboBoxBlock.SelectedIndex & " - " & tableStrData.Rows(index).Item("Name").Split(Chr(0))(0) & ".txt"
             End If
 
-            Dim cooderf As StreamWriter = Nothing
+            Dim writer As StreamWriter = Nothing
 
 
             ' Export_Encoding picks the file encoding: 0 system default, 1 ASCII, 2 UTF-16, 3
             ' UTF-8.
             Select Case Export_Encoding
                 Case 0
-                    cooderf = New StreamWriter(file, False, System.Text.Encoding.Default)
+                    writer = New StreamWriter(file, False, System.Text.Encoding.Default)
                 Case 1
-                    cooderf = New StreamWriter(file, False, System.Text.Encoding.ASCII)
+                    writer = New StreamWriter(file, False, System.Text.Encoding.ASCII)
                 Case 2
-                    cooderf = New StreamWriter(file, False, System.Text.Encoding.Unicode)
+                    writer = New StreamWriter(file, False, System.Text.Encoding.Unicode)
                 Case 3
-                    cooderf = New StreamWriter(file, False, System.Text.Encoding.UTF8)
+                    writer = New StreamWriter(file, False, System.Text.Encoding.UTF8)
 
             End Select
-            cooderf.WriteLine("# STR Editor Export Current text" & vbNewLine & " ")
-            cooderf.WriteLine("# " & My.Application.Info.Title.ToString)
-            cooderf.WriteLine("# " & My.Application.Info.Version.ToString)
-            cooderf.WriteLine("# " & Date.Now)
-            cooderf.WriteLine("# File : " & Path.GetFileName(ToolStripStatusLabel1.Text))
-            cooderf.WriteLine(" ")
-            cooderf.WriteLine("# *******************************************")
-            cooderf.WriteLine(" ")
-            cooderf.WriteLine("[Block" & ComboBoxBlock.SelectedIndex & " - " & tableStrData.Rows(index).Item("Name").Split(Chr(0))(0) & "]")
-            cooderf.WriteLine(ListView1.Items(id_selected).SubItems(1).Text & "=" & ListView1.Items(id_selected).SubItems(0).Text)
-            cooderf.Close()
+            writer.WriteLine("# STR Editor Export Current text" & vbNewLine & " ")
+            writer.WriteLine("# " & My.Application.Info.Title.ToString)
+            writer.WriteLine("# " & My.Application.Info.Version.ToString)
+            writer.WriteLine("# " & Date.Now)
+            writer.WriteLine("# File : " & Path.GetFileName(ToolStripStatusLabel1.Text))
+            writer.WriteLine(" ")
+            writer.WriteLine("# *******************************************")
+            writer.WriteLine(" ")
+            writer.WriteLine("[Block" & ComboBoxBlock.SelectedIndex & " - " & tableStrData.Rows(index).Item("Name").Split(Chr(0))(0) & "]")
+            writer.WriteLine(ListView1.Items(id_selected).SubItems(1).Text & "=" & ListView1.Items(id_selected).SubItems(0).Text)
+            writer.Close()
         End If
     End Sub
 
@@ -358,37 +357,37 @@ Public Class STREditor
                 file = Output_Directory & "\STREditor_" & Path.GetFileName(ToolStripStatusLabel1.Text) & "_Block" & ComboBoxBlock.SelectedIndex & " - " & tableStrData.Rows(index).Item("Name").Split(Chr(0))(0) & ".txt"
             End If
 
-            Dim cooderf As StreamWriter = Nothing
+            Dim writer As StreamWriter = Nothing
 
             Select Case Export_Encoding
                 Case 0
-                    cooderf = New StreamWriter(file, False, System.Text.Encoding.Default)
+                    writer = New StreamWriter(file, False, System.Text.Encoding.Default)
                 Case 1
-                    cooderf = New StreamWriter(file, False, System.Text.Encoding.ASCII)
+                    writer = New StreamWriter(file, False, System.Text.Encoding.ASCII)
                 Case 2
-                    cooderf = New StreamWriter(file, False, System.Text.Encoding.Unicode)
+                    writer = New StreamWriter(file, False, System.Text.Encoding.Unicode)
                 Case 3
-                    cooderf = New StreamWriter(file, False, System.Text.Encoding.UTF8)
+                    writer = New StreamWriter(file, False, System.Text.Encoding.UTF8)
 
             End Select
-            cooderf.WriteLine("# STR Editor Export Current Block" & vbNewLine & " ")
-            cooderf.WriteLine("# " & My.Application.Info.Title.ToString)
-            cooderf.WriteLine("# " & My.Application.Info.Version.ToString)
-            cooderf.WriteLine("# " & Date.Now)
-            cooderf.WriteLine("# File : " & Path.GetFileName(ToolStripStatusLabel1.Text))
-            cooderf.WriteLine(" ")
-            cooderf.WriteLine("# *******************************************")
-            cooderf.WriteLine(" ")
-            cooderf.WriteLine("[Block" & ComboBoxBlock.SelectedIndex & " - " & tableStrData.Rows(index).Item("Name").Split(Chr(0))(0) & "]")
+            writer.WriteLine("# STR Editor Export Current Block" & vbNewLine & " ")
+            writer.WriteLine("# " & My.Application.Info.Title.ToString)
+            writer.WriteLine("# " & My.Application.Info.Version.ToString)
+            writer.WriteLine("# " & Date.Now)
+            writer.WriteLine("# File : " & Path.GetFileName(ToolStripStatusLabel1.Text))
+            writer.WriteLine(" ")
+            writer.WriteLine("# *******************************************")
+            writer.WriteLine(" ")
+            writer.WriteLine("[Block" & ComboBoxBlock.SelectedIndex & " - " & tableStrData.Rows(index).Item("Name").Split(Chr(0))(0) & "]")
             ' The line count comes from the read-only box filled when the block was chosen, so it
             ' matches the ListView rows.
             Dim lines As Integer = CInt(TextBoxNbLine.Text)
             For p = 0 To lines - 1
                 ' Each line is written as id=text from the ListView, which already holds the edits
                 ' made by pressing Enter.
-                cooderf.WriteLine(ListView1.Items(p).SubItems(1).Text & "=" & ListView1.Items(p).SubItems(0).Text)
+                writer.WriteLine(ListView1.Items(p).SubItems(1).Text & "=" & ListView1.Items(p).SubItems(0).Text)
             Next
-            cooderf.Close()
+            writer.Close()
         End If
 
     End Sub
@@ -400,37 +399,37 @@ Public Class STREditor
         Else
             file = Output_Directory & "\STREditor_" & Path.GetFileName(ToolStripStatusLabel1.Text) & "_AllBlocks.txt"
         End If
-        Dim cooderf As StreamWriter = Nothing
+        Dim writer As StreamWriter = Nothing
         Try
 
 
         Select Case Export_Encoding
             Case 0
-                cooderf = New StreamWriter(file, False, System.Text.Encoding.Default)
+                writer = New StreamWriter(file, False, System.Text.Encoding.Default)
             Case 1
-                cooderf = New StreamWriter(file, False, System.Text.Encoding.ASCII)
+                writer = New StreamWriter(file, False, System.Text.Encoding.ASCII)
             Case 2
-                cooderf = New StreamWriter(file, False, System.Text.Encoding.Unicode)
+                writer = New StreamWriter(file, False, System.Text.Encoding.Unicode)
             Case 3
-                cooderf = New StreamWriter(file, False, System.Text.Encoding.UTF8)
+                writer = New StreamWriter(file, False, System.Text.Encoding.UTF8)
 
         End Select
-        cooderf.WriteLine("# STR Editor Export All blocks" & vbNewLine & " ")
-        cooderf.WriteLine("# " & My.Application.Info.Title.ToString)
-        cooderf.WriteLine("# " & My.Application.Info.Version.ToString)
-        cooderf.WriteLine("# " & Date.Now)
-        cooderf.WriteLine("# File : " & Path.GetFileName(ToolStripStatusLabel1.Text))
-        cooderf.WriteLine(" ")
-        cooderf.WriteLine("# *******************************************")
-        cooderf.WriteLine(" ")
+        writer.WriteLine("# STR Editor Export All blocks" & vbNewLine & " ")
+        writer.WriteLine("# " & My.Application.Info.Title.ToString)
+        writer.WriteLine("# " & My.Application.Info.Version.ToString)
+        writer.WriteLine("# " & Date.Now)
+        writer.WriteLine("# File : " & Path.GetFileName(ToolStripStatusLabel1.Text))
+        writer.WriteLine(" ")
+        writer.WriteLine("# *******************************************")
+        writer.WriteLine(" ")
 
         ' Unlike the current-block export, this reads every block straight from DestUn1. Edits
         ' appear because the key handler writes into the same buffer.
         Dim numbertext As Integer = BitConverter.ToUInt32(DestUn1, 0)
 
         For i = 0 To numbertext - 1
-            cooderf.WriteLine("[Block" & i & " - " & tableStrData.Rows(i).Item("Name").Split(Chr(0))(0) & "]")
-            Dim ojbutf8 As New System.Text.UTF8Encoding
+            writer.WriteLine("[Block" & i & " - " & tableStrData.Rows(i).Item("Name").Split(Chr(0))(0) & "]")
+            Dim utf8 As New System.Text.UTF8Encoding
             Dim posiblock As Integer = CInt(tableStrData.Rows(i).Item("Offset"))
             Dim nblines As Int32 = BitConverter.ToInt32(DestUn1, posiblock)
             For p = 0 To nblines - 1
@@ -439,15 +438,14 @@ Public Class STREditor
                 Dim used As Int16 = BitConverter.ToInt16(DestUn1, posiblock + 14 + p * 12)
 
                 Dim offset As Int32 = BitConverter.ToInt32(DestUn1, posiblock + 16 + p * 12)
-                Dim text = ojbutf8.GetString(DestUn1, posiblock + offset, max)
                 ' Max bytes are decoded here as well, so padding NULs stay at the end of each
                 ' exported line.
-                cooderf.WriteLine(rowid & "=" & ojbutf8.GetString(DestUn1, posiblock + offset, max))
+                writer.WriteLine(rowid & "=" & utf8.GetString(DestUn1, posiblock + offset, max))
             Next
-            cooderf.WriteLine(" ")
+            writer.WriteLine(" ")
         Next
         Finally
-            If cooderf IsNot Nothing Then cooderf.Close()
+            If writer IsNot Nothing Then writer.Close()
         End Try
     End Sub
 
@@ -467,31 +465,31 @@ Public Class STREditor
                 file = Output_Directory & "\STREditor_" & Path.GetFileName(ToolStripStatusLabel1.Text) & "_Block" & ComboBoxBlock.SelectedIndex & " - " & tableStrData.Rows(index).Item("Name").Split(Chr(0))(0) & ".txt"
             End If
 
-            Dim cooderf As StreamWriter = Nothing
+            Dim writer As StreamWriter = Nothing
 
 
             Select Case Export_Encoding
                 Case 0
-                    cooderf = New StreamWriter(file, False, System.Text.Encoding.Default)
+                    writer = New StreamWriter(file, False, System.Text.Encoding.Default)
                 Case 1
-                    cooderf = New StreamWriter(file, False, System.Text.Encoding.ASCII)
+                    writer = New StreamWriter(file, False, System.Text.Encoding.ASCII)
                 Case 2
-                    cooderf = New StreamWriter(file, False, System.Text.Encoding.Unicode)
+                    writer = New StreamWriter(file, False, System.Text.Encoding.Unicode)
                 Case 3
-                    cooderf = New StreamWriter(file, False, System.Text.Encoding.UTF8)
+                    writer = New StreamWriter(file, False, System.Text.Encoding.UTF8)
 
             End Select
-            cooderf.WriteLine("# STR Editor Export Current text" & vbNewLine & " ")
-            cooderf.WriteLine("# " & My.Application.Info.Title.ToString)
-            cooderf.WriteLine("# " & My.Application.Info.Version.ToString)
-            cooderf.WriteLine("# " & Date.Now)
-            cooderf.WriteLine("# File : " & Path.GetFileName(ToolStripStatusLabel1.Text))
-            cooderf.WriteLine(" ")
-            cooderf.WriteLine("# *******************************************")
-            cooderf.WriteLine(" ")
-            cooderf.WriteLine("[Block" & ComboBoxBlock.SelectedIndex & " - " & tableStrData.Rows(index).Item("Name").Split(Chr(0))(0) & "]")
-            cooderf.WriteLine(ListView1.Items(id_selected).SubItems(1).Text & "=" & ListView1.Items(id_selected).SubItems(0).Text)
-            cooderf.Close()
+            writer.WriteLine("# STR Editor Export Current text" & vbNewLine & " ")
+            writer.WriteLine("# " & My.Application.Info.Title.ToString)
+            writer.WriteLine("# " & My.Application.Info.Version.ToString)
+            writer.WriteLine("# " & Date.Now)
+            writer.WriteLine("# File : " & Path.GetFileName(ToolStripStatusLabel1.Text))
+            writer.WriteLine(" ")
+            writer.WriteLine("# *******************************************")
+            writer.WriteLine(" ")
+            writer.WriteLine("[Block" & ComboBoxBlock.SelectedIndex & " - " & tableStrData.Rows(index).Item("Name").Split(Chr(0))(0) & "]")
+            writer.WriteLine(ListView1.Items(id_selected).SubItems(1).Text & "=" & ListView1.Items(id_selected).SubItems(0).Text)
+            writer.Close()
         End If
     End Sub
 
@@ -509,34 +507,34 @@ Public Class STREditor
                 file = Output_Directory & "\STREditor_" & Path.GetFileName(ToolStripStatusLabel1.Text) & "_Block" & ComboBoxBlock.SelectedIndex & " - " & tableStrData.Rows(index).Item("Name").Split(Chr(0))(0) & ".txt"
             End If
 
-            Dim cooderf As StreamWriter = Nothing
+            Dim writer As StreamWriter = Nothing
 
 
             Select Case Export_Encoding
                 Case 0
-                    cooderf = New StreamWriter(file, False, System.Text.Encoding.Default)
+                    writer = New StreamWriter(file, False, System.Text.Encoding.Default)
                 Case 1
-                    cooderf = New StreamWriter(file, False, System.Text.Encoding.ASCII)
+                    writer = New StreamWriter(file, False, System.Text.Encoding.ASCII)
                 Case 2
-                    cooderf = New StreamWriter(file, False, System.Text.Encoding.Unicode)
+                    writer = New StreamWriter(file, False, System.Text.Encoding.Unicode)
                 Case 3
-                    cooderf = New StreamWriter(file, False, System.Text.Encoding.UTF8)
+                    writer = New StreamWriter(file, False, System.Text.Encoding.UTF8)
 
             End Select
-            cooderf.WriteLine("# STR Editor Export Current Block" & vbNewLine & " ")
-            cooderf.WriteLine("# " & My.Application.Info.Title.ToString)
-            cooderf.WriteLine("# " & My.Application.Info.Version.ToString)
-            cooderf.WriteLine("# " & Date.Now)
-            cooderf.WriteLine("# File : " & Path.GetFileName(ToolStripStatusLabel1.Text))
-            cooderf.WriteLine(" ")
-            cooderf.WriteLine("# *******************************************")
-            cooderf.WriteLine(" ")
-            cooderf.WriteLine("[Block" & ComboBoxBlock.SelectedIndex & " - " & tableStrData.Rows(index).Item("Name").Split(Chr(0))(0) & "]")
+            writer.WriteLine("# STR Editor Export Current Block" & vbNewLine & " ")
+            writer.WriteLine("# " & My.Application.Info.Title.ToString)
+            writer.WriteLine("# " & My.Application.Info.Version.ToString)
+            writer.WriteLine("# " & Date.Now)
+            writer.WriteLine("# File : " & Path.GetFileName(ToolStripStatusLabel1.Text))
+            writer.WriteLine(" ")
+            writer.WriteLine("# *******************************************")
+            writer.WriteLine(" ")
+            writer.WriteLine("[Block" & ComboBoxBlock.SelectedIndex & " - " & tableStrData.Rows(index).Item("Name").Split(Chr(0))(0) & "]")
             Dim lines As Integer = CInt(TextBoxNbLine.Text)
             For p = 0 To lines - 1
-                cooderf.WriteLine(ListView1.Items(p).SubItems(1).Text & "=" & ListView1.Items(p).SubItems(0).Text)
+                writer.WriteLine(ListView1.Items(p).SubItems(1).Text & "=" & ListView1.Items(p).SubItems(0).Text)
             Next
-            cooderf.Close()
+            writer.Close()
         End If
     End Sub
 
@@ -550,35 +548,35 @@ Public Class STREditor
         Else
             file = Output_Directory & "\STREditor_" & Path.GetFileName(ToolStripStatusLabel1.Text) & "_AllBlocks.txt"
         End If
-        Dim cooderf As StreamWriter = Nothing
+        Dim writer As StreamWriter = Nothing
 
 
         Select Case Export_Encoding
             Case 0
-                cooderf = New StreamWriter(file, False, System.Text.Encoding.Default)
+                writer = New StreamWriter(file, False, System.Text.Encoding.Default)
             Case 1
-                cooderf = New StreamWriter(file, False, System.Text.Encoding.ASCII)
+                writer = New StreamWriter(file, False, System.Text.Encoding.ASCII)
             Case 2
-                cooderf = New StreamWriter(file, False, System.Text.Encoding.Unicode)
+                writer = New StreamWriter(file, False, System.Text.Encoding.Unicode)
             Case 3
-                cooderf = New StreamWriter(file, False, System.Text.Encoding.UTF8)
+                writer = New StreamWriter(file, False, System.Text.Encoding.UTF8)
 
         End Select
-        cooderf.WriteLine("# STR Editor Export All blocks" & vbNewLine & " ")
-        cooderf.WriteLine("# " & My.Application.Info.Title.ToString)
-        cooderf.WriteLine("# " & My.Application.Info.Version.ToString)
-        cooderf.WriteLine("# " & Date.Now)
-        cooderf.WriteLine("# File : " & Path.GetFileName(ToolStripStatusLabel1.Text))
-        cooderf.WriteLine(" ")
-        cooderf.WriteLine("# *******************************************")
-        cooderf.WriteLine(" ")
+        writer.WriteLine("# STR Editor Export All blocks" & vbNewLine & " ")
+        writer.WriteLine("# " & My.Application.Info.Title.ToString)
+        writer.WriteLine("# " & My.Application.Info.Version.ToString)
+        writer.WriteLine("# " & Date.Now)
+        writer.WriteLine("# File : " & Path.GetFileName(ToolStripStatusLabel1.Text))
+        writer.WriteLine(" ")
+        writer.WriteLine("# *******************************************")
+        writer.WriteLine(" ")
 
 
         Dim numbertext As Integer = BitConverter.ToUInt32(DestUn1, 0)
 
         For i = 0 To numbertext - 1
-            cooderf.WriteLine("[Block" & i & " - " & tableStrData.Rows(i).Item("Name").Split(Chr(0))(0) & "]")
-            Dim ojbutf8 As New System.Text.UTF8Encoding
+            writer.WriteLine("[Block" & i & " - " & tableStrData.Rows(i).Item("Name").Split(Chr(0))(0) & "]")
+            Dim utf8 As New System.Text.UTF8Encoding
             Dim posiblock As Integer = CInt(tableStrData.Rows(i).Item("Offset"))
             Dim nblines As Int32 = BitConverter.ToInt32(DestUn1, posiblock)
             For p = 0 To nblines - 1
@@ -587,12 +585,11 @@ Public Class STREditor
                 Dim used As Int16 = BitConverter.ToInt16(DestUn1, posiblock + 14 + p * 12)
 
                 Dim offset As Int32 = BitConverter.ToInt32(DestUn1, posiblock + 16 + p * 12)
-                Dim text = ojbutf8.GetString(DestUn1, posiblock + offset, max)
-                cooderf.WriteLine(rowid & "=" & ojbutf8.GetString(DestUn1, posiblock + offset, max))
+                writer.WriteLine(rowid & "=" & utf8.GetString(DestUn1, posiblock + offset, max))
             Next
-            cooderf.WriteLine(" ")
+            writer.WriteLine(" ")
         Next
-        cooderf.Close()
+        writer.Close()
     End Sub
 
     Private Sub AboutToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles AboutToolStripMenuItem.Click
