@@ -33,10 +33,10 @@ Module PES2013_OF2
         '=====================================================================================================================
         'Chargement du fichier 2013_of2
 
-        Dim i As Boolean = Load_OF2013(filename)
+        Dim File_OK As Boolean = Load_OF2013(filename)
         ' When loading fails nothing is read. The tables keep whatever an earlier load left, and
         ' Path_OF2013 and PES2013_OF2_Load are not changed.
-        If i = False Then
+        If File_OK = False Then
 
             MyLog.Write("Wrong file loaded", cLog.LEVEL._ERROR)
             MessageBox.Show("WRONG FILE" & vbLf & "The file is corrupted or open" & " [PC] " & Original_OF_Name_2013, "PEES Info", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -44,7 +44,7 @@ Module PES2013_OF2
             MsgBox("The file should have : " & OF_Lenght_2013 & " octets")
             Exit Sub
 
-        ElseIf i = True Then 'on verifie la version du fichier
+        ElseIf File_OK = True Then 'on verifie la version du fichier
 
             '=====================================================================================================================
             ' Lecture de la version du fichier
