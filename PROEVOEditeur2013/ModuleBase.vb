@@ -1058,21 +1058,21 @@ Module ModuleBase
         Dim hexa_to_bin As String
         ' Convert To BINARY.
         hexa_to_bin = HexToBin(Byte_Result)
-        ' SHADE RED.
-        strR = Mid(hexa_to_bin, 2, 5)
+        ' SHADE BLUE.
+        strB = Mid(hexa_to_bin, 2, 5)
         ' Positions 2–6, 7–11 and 12–16 assume a 16-digit binary string. DecToBin adds no leading
         ' zeros, so it only produces 16 digits for values from 32768 to 65535. The first digit is
         ' skipped and each later group of five bits is one colour field.
-        Dim valBlue As String = Mid(hexa_to_bin, 7, 5)
-        ' SHADE BLUE.
-        strB = Mid(hexa_to_bin, 12, 5)
+        Dim strG As String = Mid(hexa_to_bin, 7, 5)
+        ' SHADE RED.
+        strR = Mid(hexa_to_bin, 12, 5)
 
         'SET DECIMAL value.
-        IntB = BinToDec(strR)
+        IntB = BinToDec(strB)
 
-        Dim valGreen As Integer = BinToDec(valBlue)
+        Dim valGreen As Integer = BinToDec(strG)
         ' SET DECIMAL value.
-        Dim valRed As Integer = BinToDec(strB)
+        Dim valRed As Integer = BinToDec(strR)
 
         ' Scales a 5-bit field (0 to 31) to 0 to 255, and the Double is rounded on conversion to
         ' Integer. So 16 becomes 131.6, then 132 ("84"), and 31 becomes 255 ("FF").
@@ -1083,9 +1083,9 @@ Module ModuleBase
         ' CONVERT VALUES TO HEXADECIMAL - ( as STRING ) - .
         Dim GreenC, RedC, BlueC As String
         If c2 = 0 Then
-            BlueC = "00"
+            RedC = "00"
         Else
-            BlueC = DecToHex(c2)
+            RedC = DecToHex(c2)
         End If
         If c1 = 0 Then
             GreenC = "00"
@@ -1093,13 +1093,12 @@ Module ModuleBase
             GreenC = DecToHex(c1)
         End If
         If C = 0 Then
-            RedC = "00"
+            BlueC = "00"
         Else
-            RedC = DecToHex(C)
+            BlueC = DecToHex(C)
         End If
-        ' The output puts the lowest field first, then the middle one, then the highest, whatever
-        ' the variable names say.
-        Return BlueC & GreenC & RedC
+        ' The output puts the lowest field (red) first, then green, then the highest (blue).
+        Return RedC & GreenC & BlueC
     End Function
     Public Function Find_PES() As String
 
@@ -1113,7 +1112,6 @@ Module ModuleBase
 
         Else
 
-            Dim i As Integer = 0
             Dim Path As String = rkey.GetValue("installdir").ToString
 
             If Path <> "" Then
@@ -1141,19 +1139,17 @@ Module ModuleBase
     Public Function BinToDec(ByVal Bin As String) As Double
         Dim i As Double
         Dim CountValue As Double
-        Dim tmp As Double
         For i = 1 To Len(Bin)
             ' Each character is added as its numeric value, so Bin must hold only "0" and "1". An
             ' empty string gives 0.
             CountValue = CountValue * 2.0 + Mid(Bin, i, 1)
         Next i
-        tmp = CountValue
-        BinToDec = tmp
+        BinToDec = CountValue
     End Function
     Public Function HexToDec(ByVal HexVal As String) As Double
         Dim i As Double
         Dim tmpHexVal As String, wk As Double
-        Dim CountValue As Double, tmp As Double
+        Dim CountValue As Double
         For i = 1 To Len(HexVal)
             tmpHexVal = Mid(HexVal, i, 1)
             If tmpHexVal >= CStr(0) AndAlso tmpHexVal <= CStr(9) Then
@@ -1165,8 +1161,7 @@ Module ModuleBase
             End If
             CountValue = CountValue * 16.0 + wk
         Next i
-        tmp = CountValue
-        HexToDec = tmp
+        HexToDec = CountValue
     End Function
     Public Function DecToHex(ByVal DecVal As Double) As String
         Dim Quotient As Double
