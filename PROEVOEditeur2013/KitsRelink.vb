@@ -39,19 +39,19 @@ Public Class KitsRelink
         ' which returns "" when the team is not found, and then nothing is preselected.
         Dim id As Integer = main_form.Table_Teams_2013.Rows(Current_Team_Index).Item("ID")
         If Not (Find_Index_Team(id) = "") Then
-            Dim exlink As Integer = Find_Index_Team(id)
-            GroupControl1.Text = main_form.Table_Teams_2013.Rows(exlink).Item("Teamname1").ToString
+            Dim Index_Team As Integer = Find_Index_Team(id)
+            GroupControl1.Text = main_form.Table_Teams_2013.Rows(Index_Team).Item("Teamname1").ToString
             ' link indexes the slot list directly, so PlHomeLoc must be below that list's item
             ' count. A value of 255 only shows " Not relinked" and selects nothing.
-            Select Case main_form.Table_Teams_2013.Rows(exlink).Item("ActivPlHome")
+            Select Case main_form.Table_Teams_2013.Rows(Index_Team).Item("ActivPlHome")
                 Case 0
-                    Dim link As Integer = main_form.Table_Teams_2013.Rows(exlink).Item("PlHomeLoc")
+                    Dim link As Integer = main_form.Table_Teams_2013.Rows(Index_Team).Item("PlHomeLoc")
                     Me.ListView1.Focus()
                     Me.ListView1.Items(link).Selected = True
                     Me.ListView1.TopItem = Me.ListView1.Items(link)
                     TextBox2.Text = Me.ListView1.Items(link).SubItems(1).Text
                 Case 1
-                    Dim link As Integer = main_form.Table_Teams_2013.Rows(exlink).Item("PlHomeLoc")
+                    Dim link As Integer = main_form.Table_Teams_2013.Rows(Index_Team).Item("PlHomeLoc")
                     Me.ListView2.Focus()
                     Me.ListView2.Items(link).Selected = True
                     Me.ListView2.TopItem = Me.ListView2.Items(link)
