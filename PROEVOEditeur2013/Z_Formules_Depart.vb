@@ -76,13 +76,13 @@ Module Z_Formules_Depart
 
         Next
         Offset_DB_Balls = Offset_Balls(0)
-        ' Ball records are 72 bytes, hence the 71 upper bound below.
-        NBBalls_1 = Length_Balls(0) \ 72
-        Verifier_Plage(src_Balls, CLng(Offset_DB_Balls), CLng(NBBalls_1) * 72)
+        ' Ball records are Data_Balls_Lenght (72) bytes.
+        NBBalls_1 = Length_Balls(0) \ Data_Balls_Lenght
+        Verifier_Plage(src_Balls, CLng(Offset_DB_Balls), CLng(NBBalls_1) * Data_Balls_Lenght)
         For i = 0 To NBBalls_1 - 1
-            balls_OF2012(i) = New Byte(71) {}
+            balls_OF2012(i) = New Byte(Data_Balls_Lenght - 1) {}
 
-            Buffer.BlockCopy(src_Balls, Offset_DB_Balls + 72 * i, balls_OF2012(i), 0, 72)
+            Buffer.BlockCopy(src_Balls, Offset_DB_Balls + Data_Balls_Lenght * i, balls_OF2012(i), 0, Data_Balls_Lenght)
             Balls11.BallsData = balls_OF2012(i)
             SW_Balls.WriteLine(Balls11.ID & "-" & Balls11.Name)
         Next
