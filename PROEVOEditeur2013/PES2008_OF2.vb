@@ -44,7 +44,7 @@ Module PES2008_OF2
             ' Each record gets its own 168-byte array, and the Player below is built over that
             ' array rather than over src_OF2008.
             players_OF2008(x) = New Byte(167) {}
-            Buffer.BlockCopy(src_OF2008, 288 + (168 * x), players_OF2008(x), 0, 168)
+            Buffer.BlockCopy(src_OF2008, Offset_OF_Players_2008 + (168 * x), players_OF2008(x), 0, 168)
 
 
             Dim Player As New PESLib.Player.Player(players_OF2008(x), True)

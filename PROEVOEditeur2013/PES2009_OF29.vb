@@ -35,9 +35,8 @@ Module PES2009_OF29
         ' Cleared first so a reload replaces the rows instead of appending a second copy.
         Main_Form.Table_Players_2009.Clear()
 
-        ' 0 to 0x1A03 is 6660 records, matching NB_Max_Players_OF2009 and the players_OF2009
-        ' slots.
-        For i As Integer = 0 To &H1A03
+        ' NB_Max_Players_OF2009 (6660) records, matching the players_OF2009 slots.
+        For i As Integer = 0 To NB_Max_Players_OF2009 - 1
 
 
             ' A fresh 216-byte array (upper bound 0xD7) for each slot, so no two records share

@@ -38,14 +38,13 @@ Module PES2010_OF2
         ' Clearing first keeps a reload from adding a second set of 8160 rows.
         Main_Form.Table_Players_2010.Clear()
 
-        ' 8159 is NB_Max_Players_OF_2010 - 1. Every slot is read, including unused ones.
-        For k As Integer = 0 To 8159
-            ' Upper bound 219 gives a fresh 220-byte buffer for each record, so record buffers
-            ' never share storage.
-            ReDim players_OF2010(k)(219)
-            ' 416 and 220 match Offset_OF_Players_2010 and Data_Players_Lenght_2010. For example,
-            ' record 1 starts at 636 and record 8159 at 1795396.
-            Buffer.BlockCopy(src_OF2010, 416 + (220 * k), players_OF2010(k), 0, 220)
+        ' Every slot is read, including unused ones.
+        For k As Integer = 0 To NB_Max_Players_OF_2010 - 1
+            ' A fresh 220-byte buffer for each record, so record buffers never share storage.
+            ReDim players_OF2010(k)(Data_Players_Lenght_2010 - 1)
+            ' Offset_OF_Players_2010 is 416 and Data_Players_Lenght_2010 220. For example, record
+            ' 1 starts at 636 and record 8159 at 1795396.
+            Buffer.BlockCopy(src_OF2010, Offset_OF_Players_2010 + (Data_Players_Lenght_2010 * k), players_OF2010(k), 0, Data_Players_Lenght_2010)
             ' All properties below are read from this one record through the shared pl10 object.
             pl10.playerData = players_OF2010(k)
 

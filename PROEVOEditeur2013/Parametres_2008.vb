@@ -37,7 +37,7 @@ Module Parametres_2008
     Public NB_Players_OF2008 As Integer
 
     ''' <summary>
-    ''' &amp;H120 = 288, the same start the player reader uses as a literal.
+    ''' &amp;H120 = 288, where Read_data_players_OF2008 starts reading player records.
     ''' </summary>
     Public Offset_OF_Players_2008 As Integer = &H120
     Public Offset_OF_Rosters_Numbers_2008 As Integer = &HE0040
