@@ -121,7 +121,6 @@ Public Class Expand_Banners
         src_Banners_Preview = New PESLib.Misc.Zlib().DeCompress(File.ReadAllBytes(filename))
 
         Dim j As Integer
-        Dim tmp_long As Integer
         Dim Lenght As Integer
         Dim utf8 As New UTF8Encoding()
         Dim a As Integer = 0
@@ -129,12 +128,10 @@ Public Class Expand_Banners
         Dim tmp_byte As Integer
         Dim tmp_string As String
         Dim Offset As UInteger
-        Dim TextLen As UInteger
-        Dim Unk1 As UInteger
+        Dim Offset_Text As UInteger
         Dim i As Integer
 
         j = 0
-        tmp_long = 0
         Lenght = src_Banners_Preview.Length
 
         ' Load Banners Data
@@ -162,25 +159,25 @@ Public Class Expand_Banners
 
         For i = 0 To Nb_Banners - 1
 
-            TextLen = BitConverter.ToUInt32(src_Banners_Preview, 8 + i * 12)
+            Offset = BitConverter.ToUInt32(src_Banners_Preview, 8 + i * 12)
             Lenght = BitConverter.ToUInt32(src_Banners_Preview, 12 + i * 12)
-            Unk1 = BitConverter.ToUInt32(src_Banners_Preview, 16 + i * 12)
+            Offset_Text = BitConverter.ToUInt32(src_Banners_Preview, 16 + i * 12)
 
             ' An offset past the end of the buffer is rebuilt as the previous entry's offset plus
             ' its length. For example, 600 + 200 gives 800.
-            If TextLen > src_Banners_Preview.Length Then
+            If Offset > src_Banners_Preview.Length Then
 
                 Nrow = Table_Banners_Preview.NewRow
                 Nrow.Item("Index") = i
 
-                TextLen = BitConverter.ToUInt32(src_Banners_Preview, 8 + (i - 1) * 12) + BitConverter.ToUInt32(src_Banners_Preview, 12 + (i - 1) * 12)
+                Offset = BitConverter.ToUInt32(src_Banners_Preview, 8 + (i - 1) * 12) + BitConverter.ToUInt32(src_Banners_Preview, 12 + (i - 1) * 12)
 
-                Nrow.Item("Offset") = TextLen
+                Nrow.Item("Offset") = Offset
                 Nrow.Item("Lenght") = Lenght
-                Nrow.Item("Offset_Text") = Unk1
+                Nrow.Item("Offset_Text") = Offset_Text
 
                 ReDim Block_Banners_Preview(a)(Lenght - 1)
-                Buffer.BlockCopy(src_Banners_Preview, TextLen, Block_Banners_Preview(a), 0, Lenght)
+                Buffer.BlockCopy(src_Banners_Preview, Offset, Block_Banners_Preview(a), 0, Lenght)
 
                 Table_Banners_Preview.Rows.Add(Nrow)
 
@@ -190,16 +187,16 @@ Public Class Expand_Banners
 
                 ' Entries whose end passes the buffer are dropped without a row, so Index values
                 ' can have gaps.
-                If (TextLen + Lenght) <= src_Banners_Preview.Length Then
+                If (Offset + Lenght) <= src_Banners_Preview.Length Then
 
                     Nrow = Table_Banners_Preview.NewRow
                     Nrow.Item("Index") = i
-                    Nrow.Item("Offset") = TextLen
+                    Nrow.Item("Offset") = Offset
                     Nrow.Item("Lenght") = Lenght
-                    Nrow.Item("Offset_Text") = Unk1
+                    Nrow.Item("Offset_Text") = Offset_Text
 
                     ReDim Block_Banners_Preview(a)(Lenght - 1)
-                    Buffer.BlockCopy(src_Banners_Preview, TextLen, Block_Banners_Preview(a), 0, Lenght)
+                    Buffer.BlockCopy(src_Banners_Preview, Offset, Block_Banners_Preview(a), 0, Lenght)
 
                     Table_Banners_Preview.Rows.Add(Nrow)
 
