@@ -129,9 +129,9 @@ Public Class Expand_Boots
         Nb_Boots_Preview = BitConverter.ToUInt32(src_Boots_Preview, 0)
         ' Byte 28 is the second entry's Offset_Text (16 + 1*12) and byte 16 the first's, so this
         ' is the spacing between the first two names. At least two entries are needed.
-        Dim Total_Size As UInt32 = BitConverter.ToUInt32(src_Boots_Preview, 28)
-        Dim Total_Size_Sans_Text_Offset As UInt32 = BitConverter.ToUInt32(src_Boots_Preview, 16)
-        Dim Text_Lenght As UInt32 = (Total_Size - Total_Size_Sans_Text_Offset)
+        Dim Second_Offset_Text As UInt32 = BitConverter.ToUInt32(src_Boots_Preview, 28)
+        Dim First_Offset_Text As UInt32 = BitConverter.ToUInt32(src_Boots_Preview, 16)
+        Dim Text_Lenght As UInt32 = (Second_Offset_Text - First_Offset_Text)
         Dim Encoding As UTF8Encoding = New UTF8Encoding
         For ii = 0 To Nb_Boots_Preview - 1
             Nrow = Table_Boots_Preview.NewRow
@@ -156,9 +156,9 @@ Public Class Expand_Boots
         mZlib.BeforeDecompress(filename)
         src_Extra_DLC_Boots_Preview = New Zlib().DeCompress(File.ReadAllBytes(filename))
         Nb_Extra_Boots_Preview = BitConverter.ToUInt32(src_Extra_DLC_Boots_Preview, 0)
-        Dim Total_Size As UInt32 = BitConverter.ToUInt32(src_Extra_DLC_Boots_Preview, 28)
-        Dim Total_Size_Sans_Text_Offset As UInt32 = BitConverter.ToUInt32(src_Extra_DLC_Boots_Preview, 16)
-        Dim Text_Lenght As UInt32 = (Total_Size - Total_Size_Sans_Text_Offset)
+        Dim Second_Offset_Text As UInt32 = BitConverter.ToUInt32(src_Extra_DLC_Boots_Preview, 28)
+        Dim First_Offset_Text As UInt32 = BitConverter.ToUInt32(src_Extra_DLC_Boots_Preview, 16)
+        Dim Text_Lenght As UInt32 = (Second_Offset_Text - First_Offset_Text)
         Dim Encoding As UTF8Encoding = New UTF8Encoding
         For ii = 0 To Nb_Extra_Boots_Preview - 1
             Nrow = Table_Extra_DLC_Boots_Preview.NewRow
