@@ -22,9 +22,9 @@ Public Partial Class Scan_Faces
         ListBox1.Items.Clear()
 
 
-        Dim files_list As String
-        For Each files_list In My.Computer.FileSystem.GetFiles(Folder_2010, FileIO.SearchOption.SearchTopLevelOnly, "PES2010_FACE*")
-            ListBox1.Items.Add(Path.GetFileNameWithoutExtension(files_list))
+        Dim face_file As String
+        For Each face_file In My.Computer.FileSystem.GetFiles(Folder_2010, FileIO.SearchOption.SearchTopLevelOnly, "PES2010_FACE*")
+            ListBox1.Items.Add(Path.GetFileNameWithoutExtension(face_file))
         Next
 
     End Sub
@@ -41,11 +41,11 @@ Public Partial Class Scan_Faces
             MessageBox.Show("Select the PES 2010 and PES 2011 folders first.", "PEES Info", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
         End If
-        Dim files_list As String
+        Dim face_file As String
         ' Runs only once both folders have been chosen.
-        For Each files_list In My.Computer.FileSystem.GetFiles(Folder_2010, FileIO.SearchOption.SearchTopLevelOnly, "PES2010_FACE*")
+        For Each face_file In My.Computer.FileSystem.GetFiles(Folder_2010, FileIO.SearchOption.SearchTopLevelOnly, "PES2010_FACE*")
 
-            Dim saved_2010 As Byte() = File.ReadAllBytes(files_list)
+            Dim saved_2010 As Byte() = File.ReadAllBytes(face_file)
             ' Reread for each face so no bytes from the previous face carry over.
             Dim template_2011 As Byte() = File.ReadAllBytes(Application.StartupPath & "\Ressources\FACE001.template")
 
@@ -53,14 +53,14 @@ Public Partial Class Scan_Faces
             ' files must be at least 131552 bytes long.
             Buffer.BlockCopy(saved_2010, 416, template_2011, 416, 131136)
 
-            Dim file_renamed As String = Path.GetFileNameWithoutExtension(files_list)
+            Dim file_renamed As String = Path.GetFileNameWithoutExtension(face_file)
             ' "PES2010_FACE" is 12 characters, so this takes the three after it: "PES2010_FACE123"
             ' gives "123". Shorter names throw.
             Dim strFirstName As String = file_renamed.Substring(12, 3)
             ' UTF-16 writes the three characters as 6 bytes starting at template offset 20.
             System.Text.Encoding.Unicode.GetBytes(strFirstName, 0, strFirstName.Length, template_2011, 20)
 
-            Dim new_name As String = files_list.Replace("PES2010_", "")
+            Dim new_name As String = face_file.Replace("PES2010_", "")
 
             My.Computer.FileSystem.WriteAllBytes(Folder_2011 & "\" & Path.GetFileName(new_name), template_2011, False)
             make_crc(Folder_2011 & "\" & Path.GetFileName(new_name))
