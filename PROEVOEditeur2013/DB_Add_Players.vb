@@ -252,7 +252,7 @@ Public Class DB_Add_Players
         End If
     End Sub
 
-    Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_Add_DB_et_OF.CheckedChanged
+    Private Sub RadioButton_Add_DB_et_OF_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_Add_DB_et_OF.CheckedChanged
         If RadioButton_Add_DB_et_OF.Checked Then
             RadioButton_Add_DB_et_OF.Font = New Font("Trebuchet MS", 9, FontStyle.Bold)
             Button_Add_Players.Enabled = True
@@ -261,7 +261,7 @@ Public Class DB_Add_Players
         End If
     End Sub
 
-    Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_Add_OF.CheckedChanged
+    Private Sub RadioButton_Add_OF_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_Add_OF.CheckedChanged
         If RadioButton_Add_OF.Checked Then
             RadioButton_Add_OF.Font = New Font("Trebuchet MS", 9, FontStyle.Bold)
             Button_Add_Players.Enabled = True
@@ -270,7 +270,7 @@ Public Class DB_Add_Players
         End If
     End Sub
 
-    Private Sub RadioButton3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_Add_DB.CheckedChanged
+    Private Sub RadioButton_Add_DB_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_Add_DB.CheckedChanged
         If RadioButton_Add_DB.Checked Then
             RadioButton_Add_DB.Font = New Font("Trebuchet MS", 9, FontStyle.Bold)
             Button_Add_Players.Enabled = True

@@ -422,7 +422,7 @@ Public Class Expand_Boots
     ''' Otherwise the editor's two check boxes are set to match the paths, and the editor's boots
     ''' view is refreshed only when a data path is set.
     ''' </summary>
-    Private Sub FrmMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub Expand_Boots_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         Dim whatUserClicked As DialogResult = MessageBox.Show("Do you really want to quit ?", "PEES Info", MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation)
         If whatUserClicked = DialogResult.No Then
             e.Cancel = True

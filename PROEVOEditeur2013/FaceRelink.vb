@@ -994,7 +994,7 @@ Public Class FaceRelink
 
     End Sub
 
-    Private Sub FrmMain_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub FaceRelink_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Unchecking raises CheckedChanged, which rebuilds the full list. The boxes are then clear
         ' when the form opens again.
         CheckBoxFaceFreeSLot.Checked = False

@@ -6,7 +6,7 @@ Public Class FaceRelinkBAL
     Public rowHairList As DataRow
     Dim SI As Integer
 
-    Private Sub FaceRelink_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub FaceRelinkBAL_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Label1.Text = BAL_Editor.TextNom.Text
         AfficherAllListFace()
     End Sub
