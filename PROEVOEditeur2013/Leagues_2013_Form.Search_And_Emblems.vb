@@ -85,7 +85,7 @@ Partial Public Class Leagues_2013_Form
     Private Sub Lire_Leagues_Emblems_Kitserver(ByVal Slot As Integer)
 
         Dim FileEntry As String
-        Dim position As Long
+        Dim File_Length As Long
         Dim header As Integer
         Dim FileOffset As Long
 
@@ -107,19 +107,19 @@ Partial Public Class Leagues_2013_Form
         If File.Exists(Parametres_2013.Path_Leagues_Emblems) = True Then
 
             Call BeforeDecompress(Parametres_2013.Path_Leagues_Emblems)
-            Dim zb4 As New PESLib.Misc.Zlib
-            Parametres_2013.Leagues_Emblems_Unz = zb4.DeCompress(File.ReadAllBytes(Parametres_2013.Path_Leagues_Emblems))
+            Dim myZl As New PESLib.Misc.Zlib
+            Parametres_2013.Leagues_Emblems_Unz = myZl.DeCompress(File.ReadAllBytes(Parametres_2013.Path_Leagues_Emblems))
 
             'Reads header
             header = BitConverter.ToUInt32(Parametres_2013.Leagues_Emblems_Unz, 0)
             ' In the decompressed data, the emblem subfile's start offset is at byte 8 and its
             ' length in bytes is at byte 12.
             FileOffset = BitConverter.ToUInt32(Parametres_2013.Leagues_Emblems_Unz, 8)
-            position = BitConverter.ToUInt32(Parametres_2013.Leagues_Emblems_Unz, 12)
+            File_Length = BitConverter.ToUInt32(Parametres_2013.Leagues_Emblems_Unz, 12)
 
             ' A length of zero means this slot has no emblem. The display is cleared the same way
             ' as when no file exists.
-            If position = 0 Then
+            If File_Length = 0 Then
                 PictureBox_Leagues.BackgroundImage = Nothing
                 PictureBox_Leagues.Image = Nothing
 
@@ -129,9 +129,9 @@ Partial Public Class Leagues_2013_Form
             Else
                 ' The upper bound is length minus one, so the array holds exactly the length. For
                 ' example, 4096 gives indices 0 to 4095.
-                ReDim Parametres_2013.Emblem_Subfile(CInt(position - 1))
+                ReDim Parametres_2013.Emblem_Subfile(CInt(File_Length - 1))
 
-                Buffer.BlockCopy(Parametres_2013.Leagues_Emblems_Unz, CInt(FileOffset), Parametres_2013.Emblem_Subfile, 0, CInt(position))
+                Buffer.BlockCopy(Parametres_2013.Leagues_Emblems_Unz, CInt(FileOffset), Parametres_2013.Emblem_Subfile, 0, CInt(File_Length))
 
                 Stream_League_Emblem = Traitement_Images.Decode_Image(Parametres_2013.Emblem_Subfile)
                 PictureBox_Leagues.Image = Image.FromStream(Stream_League_Emblem)

@@ -11,13 +11,13 @@ Partial Public Class Teams_2013_Form
     ''' 11. Nothing on the form changes when the formation lookup gives an empty string.
     ''' </summary>
     Private Sub AfficherPositionJoueur_PT3(ByVal SI4 As Integer)
-        Dim TKT As Integer
+        Dim ID_Team As Integer
         ' The team's ID, not the row number SI4, is the key passed to Find_Index_Formation.
-        TKT = Main_Form.Table_Teams_2013.Rows(SI4).Item("ID")
-        If Find_Index_Formation(TKT) <> ("") Then
+        ID_Team = Main_Form.Table_Teams_2013.Rows(SI4).Item("ID")
+        If Find_Index_Formation(ID_Team) <> ("") Then
             ' Find_Index_Formation runs a second time here. Its result is used as a row index into
             ' Main_Form.Table_Formations_2013, so it must convert to an Integer.
-            Dim Indexe As Integer = Find_Index_Formation(TKT)
+            Dim Formation_Index As Integer = Find_Index_Formation(ID_Team)
             Dim C10 As Integer
             Dim C11 As Integer
 
@@ -39,7 +39,7 @@ Partial Public Class Teams_2013_Form
             ' matches no case, and the markers keep the icons from the previous call.
             LabelControl_GK.Appearance.HoverImage = Nothing
             LabelControl_GK.Appearance.PressedImage = Nothing
-            Select Case Main_Form.Table_Formations_2013.Rows(Indexe).Item("Cap")
+            Select Case Main_Form.Table_Formations_2013.Rows(Formation_Index).Item("Cap")
                 Case 0
                     LabelControl_GK.Appearance.Image = My.Resources.Form_icon0_Cap
                     LabelControl_GK.Appearance.HoverImage = My.Resources.Form_icon0_sel_cap

@@ -14,21 +14,21 @@ Partial Public Class Teams_2013_Form
     ''' coordinates.
     ''' </summary>
     Private Sub AfficherPositionJoueur_PT4(ByVal SI4 As Integer)
-        Dim ID4 As Integer
+        Dim ID_Team As Integer
         Dim Index_Formation As Integer
 
 
         ' SI4 is a row index into Table_Teams_2013, not a team ID. An index past the last row
         ' throws here, before the Try.
-        ID4 = Main_Form.Table_Teams_2013.Rows(SI4)("ID")
+        ID_Team = Main_Form.Table_Teams_2013.Rows(SI4)("ID")
 
         ' An empty result leaves the whole view unchanged. Find_Index_Formation is called again
         ' below, and its text result is converted to Integer there. That conversion throws if the
         ' text is not numeric, and it does so outside the Try.
-        If Find_Index_Formation(ID4) <> "" Then
+        If Find_Index_Formation(ID_Team) <> "" Then
 
             ' Index_Formation is a row index into Table_Formations_2013, used only to read Cap.
-            Index_Formation = Find_Index_Formation(ID4)
+            Index_Formation = Find_Index_Formation(ID_Team)
 
             ' X1 to X14 and Y1 to Y14 are scratch values reused across the placement blocks below.
             ' For example, X5 and Y5 first hold the raw coordinates of row 1 and later the screen

@@ -39,18 +39,18 @@ Partial Public Class Teams_2013_Form
     Private Sub Lire_FormationTmp_Data_OF(ByVal SI4 As Integer)
         ' SI4 is a row index, not a team ID. The team ID is read from that row's "ID" column and
         ' is what the formation lookup uses.
-        Dim SI5 As Integer = Parametres_Generaux.Main_Form.Table_Teams_2013.Rows(SI4).Item("ID")
+        Dim ID_Team As Integer = Parametres_Generaux.Main_Form.Table_Teams_2013.Rows(SI4).Item("ID")
         ' An empty string from Find_Index_Formation means no formation is stored for this team. In
         ' that case nothing is written, so the temporary table keeps whatever it held before,
         ' which may be another team's values.
-        If Find_Index_Formation(SI5) <> "" Then
+        If Find_Index_Formation(ID_Team) <> "" Then
             ' The lookup runs a second time here to get the index. CInt throws if the returned
             ' text is not a whole number, and the result must be a valid index into
             ' formation_OF2013.
-            Dim SI0 As Integer = CInt(Find_Index_Formation(SI5))
+            Dim Formation_Index As Integer = CInt(Find_Index_Formation(ID_Team))
             ' formationData is set before any of the values below are read from form13_OF, so this
             ' assignment has to stay first.
-            form13_OF.formationData = formation_OF2013(SI0)
+            form13_OF.formationData = formation_OF2013(Formation_Index)
 
             ' RelinkID and ActivCL are single values for the whole formation and are kept only on
             ' row 0. The other rows' cells in these columns are not touched here.

@@ -416,14 +416,14 @@ Partial Public Class Teams_2013_Form
     End Sub
 
     Private Sub AfficherPositionJoueur_PT2(ByVal SI4 As Integer)
-        Dim TKT As Integer = Main_Form.Table_Teams_2013.Rows(SI4).Item("ID")
-        If Find_Index_Formation(TKT) = "" Then Exit Sub
-        Dim Indexe As Integer = Find_Index_Formation(TKT)
+        Dim ID_Team As Integer = Main_Form.Table_Teams_2013.Rows(SI4).Item("ID")
+        If Find_Index_Formation(ID_Team) = "" Then Exit Sub
+        Dim Formation_Index As Integer = Find_Index_Formation(ID_Team)
         Dim Markers() As DevExpress.XtraEditors.LabelControl = {LabelControl_GK, LabelControl_P2, LabelControl_P3, LabelControl_P4, LabelControl_P5, LabelControl_P6, LabelControl_P7, LabelControl_P8, LabelControl_P9, LabelControl_P10, LabelControl_P11}
         Dim Names() As Label = {LabelGK, LabelP2, LabelP3, LabelP4, LabelP5, LabelP6, LabelP7, LabelP8, LabelP9, LabelP10, LabelP11}
         Try
             ' Cap is the place of the captain, 0 for the goalkeeper to 10 for P11.
-            Dim Cap As Integer = Main_Form.Table_Formations_2013.Rows(Indexe).Item("Cap")
+            Dim Cap As Integer = Main_Form.Table_Formations_2013.Rows(Formation_Index).Item("Cap")
             For n As Integer = 0 To 10
                 If n = Cap Then
                     Markers(n).Appearance.Image = My.Resources.Form_icon0_Cap
