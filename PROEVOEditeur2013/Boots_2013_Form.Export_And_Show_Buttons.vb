@@ -99,13 +99,10 @@ Partial Public Class Boots_2013_Form
     ''' </summary>
     Private Sub ToolStripButton_Show_Boots_Preview_CheckedChanged(sender As Object, e As System.EventArgs) Handles ToolStripButton_Show_Boots_Preview.CheckedChanged
 
-        Dim True_Value = True
-        Dim Toggle_Show_ToolStripMenu = ToolStripButton_Show_Boots_Preview.Checked
-
-        Select Case Toggle_Show_ToolStripMenu
+        Select Case ToolStripButton_Show_Boots_Preview.Checked
             Case False
                 ToolStripButton_Show_Boots_Preview.Image = My.Resources.No_Show_16
-            Case True_Value
+            Case True
                 ToolStripButton_Show_Boots_Preview.Image = My.Resources.Show
         End Select
 
@@ -114,13 +111,10 @@ Partial Public Class Boots_2013_Form
 
     Private Sub ToolStripButton_Show_Boots_Texture_CheckedChanged(sender As Object, e As System.EventArgs) Handles ToolStripButton_Show_Boots_Texture.CheckedChanged
 
-        Dim True_Value = True
-        Dim Toggle_Show_ToolStripMenu = ToolStripButton_Show_Boots_Texture.Checked
-
-        Select Case Toggle_Show_ToolStripMenu
+        Select Case ToolStripButton_Show_Boots_Texture.Checked
             Case False
                 ToolStripButton_Show_Boots_Texture.Image = My.Resources.No_Show_16
-            Case True_Value
+            Case True
                 ToolStripButton_Show_Boots_Texture.Image = My.Resources.Show
         End Select
 
@@ -128,13 +122,10 @@ Partial Public Class Boots_2013_Form
 
     Private Sub ToolStripButton_Show_Boots_Brand_CheckedChanged(sender As Object, e As System.EventArgs) Handles ToolStripButton_Show_Boots_Brand.CheckedChanged
 
-        Dim True_Value = True
-        Dim Toggle_Show_ToolStripMenu = ToolStripButton_Show_Boots_Brand.Checked
-
-        Select Case Toggle_Show_ToolStripMenu
+        Select Case ToolStripButton_Show_Boots_Brand.Checked
             Case False
                 ToolStripButton_Show_Boots_Brand.Image = My.Resources.No_Show_16
-            Case True_Value
+            Case True
                 ToolStripButton_Show_Boots_Brand.Image = My.Resources.Show
         End Select
 
@@ -142,13 +133,10 @@ Partial Public Class Boots_2013_Form
 
     Private Sub ToolStripButton_Show_3D_Boots_Preview_CheckedChanged(sender As Object, e As System.EventArgs) Handles ToolStripButton_Show_3D_Boots_Preview.CheckedChanged
 
-        Dim True_Value = True
-        Dim Toggle_Show_ToolStripMenu = ToolStripButton_Show_3D_Boots_Preview.Checked
-
-        Select Case Toggle_Show_ToolStripMenu
+        Select Case ToolStripButton_Show_3D_Boots_Preview.Checked
             Case False
                 ToolStripButton_Show_3D_Boots_Preview.Image = My.Resources.No_Show_16
-            Case True_Value
+            Case True
                 ToolStripButton_Show_3D_Boots_Preview.Image = My.Resources.Show
         End Select
 

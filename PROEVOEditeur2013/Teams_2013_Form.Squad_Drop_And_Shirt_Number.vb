@@ -184,7 +184,7 @@ Partial Public Class Teams_2013_Form
         Dim static_Index As Integer = Current_Team_Index
         ' Needs a selected row; with none, nothing is written.
         If ListViewForm.SelectedIndices.Count = 0 Then Exit Sub
-        Dim Index_Modified As Integer = CInt(ListViewForm.SelectedIndices(0).ToString)
+        Dim Index_Modified As Integer = ListViewForm.SelectedIndices(0)
 
         Main_Form.TableFormationTmp_2013.Rows(Index_Modified)("N°") = NumericUpDown_Number_Player.Value
         ListViewForm.Items(Index_Modified).SubItems(2).Text = NumericUpDown_Number_Player.Value
