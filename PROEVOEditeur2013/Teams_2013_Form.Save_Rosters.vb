@@ -90,10 +90,10 @@ Partial Public Class Teams_2013_Form
         ' slot). For example, index 2 starts at 328, its roster is written to 332–459 and its
         ' numbers to 460–491. The block must be at least 164 * (index + 1) bytes long, or
         ' Buffer.BlockCopy throws ArgumentException.
-        Buffer.BlockCopy(rosters_OF2013(index), 0, Rosters_Numbers_Data_OF2013, 4 + 164 * (index), 128)
+        Buffer.BlockCopy(rosters_OF2013(index), 0, Rosters_Numbers_Data_OF2013, Data_IDTeam_Rosters_Numbers_Lenght_2013 + Data_Rosters_Numbers_Lenght_2013 * (index), Data_Rosters_Lenght_2013)
         ' Starts at 132, which is 4 + 128, so the numbers sit directly after the roster bytes of
         ' the same entry.
-        Buffer.BlockCopy(numbers_OF2013(index), 0, Rosters_Numbers_Data_OF2013, 132 + 164 * (index), 32)
+        Buffer.BlockCopy(numbers_OF2013(index), 0, Rosters_Numbers_Data_OF2013, Data_IDTeam_Rosters_Numbers_Lenght_2013 + Data_Rosters_Lenght_2013 + Data_Rosters_Numbers_Lenght_2013 * (index), Data_Numbers_Lenght_2013)
     End Sub
     ''' <summary>
     ''' Saves the edited squad for the team in row SI4 of Table_Teams_2013. The roster entry is
@@ -179,8 +179,8 @@ Partial Public Class Teams_2013_Form
             rost13.Pl32 = Main_Form.TableFormationTmp_2013.Rows(31).Item("IDJoueur")
             ' The destination uses the same 164-byte layout as in Save_Rosters_Data_DB: 4
             ' untouched bytes, then 128 roster bytes, then 32 number bytes.
-            Buffer.BlockCopy(rosters_OF2013(I4), 0, Rosters_Numbers_Data_OF2013, 4 + 164 * (I4), 128)
-            Buffer.BlockCopy(numbers_OF2013(I4), 0, Rosters_Numbers_Data_OF2013, 132 + 164 * (I4), 32)
+            Buffer.BlockCopy(rosters_OF2013(I4), 0, Rosters_Numbers_Data_OF2013, Data_IDTeam_Rosters_Numbers_Lenght_2013 + Data_Rosters_Numbers_Lenght_2013 * (I4), Data_Rosters_Lenght_2013)
+            Buffer.BlockCopy(numbers_OF2013(I4), 0, Rosters_Numbers_Data_OF2013, Data_IDTeam_Rosters_Numbers_Lenght_2013 + Data_Rosters_Lenght_2013 + Data_Rosters_Numbers_Lenght_2013 * (I4), Data_Numbers_Lenght_2013)
         End If
     End Sub
 #End Region
