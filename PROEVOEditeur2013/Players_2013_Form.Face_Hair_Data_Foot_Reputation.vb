@@ -82,7 +82,7 @@ Partial Public Class Players_2013_Form
 
 ' This runs for both user and code changes, so the hair preview always follows the combo box.
 Affichage:
-        Select Case CInt(ComboBoxHairMode.SelectedIndex)
+        Select Case ComboBoxHairMode.SelectedIndex
 
             Case (0)
                 Select Case ComboBoxSpecialHair.SelectedIndex
@@ -280,7 +280,7 @@ Affichage:
 
     End Sub
     Private Sub ToolStripButton_Show_Face_Texture_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton_Show_Face_Texture.Click
-        Select Case CBool(ToolStripButton_Show_Face_Texture.Checked)
+        Select Case ToolStripButton_Show_Face_Texture.Checked
             Case True
                 ToolStripButton_Show_Face_Texture.Image = My.Resources.Show
             Case False
@@ -289,7 +289,7 @@ Affichage:
 
     End Sub
     Private Sub ToolStripButton_Show_Hair_Texture_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton_Show_Hair_Texture.Click
-        Select Case CBool(ToolStripButton_Show_Hair_Texture.Checked)
+        Select Case ToolStripButton_Show_Hair_Texture.Checked
             Case True
                 ToolStripButton_Show_Hair_Texture.Image = My.Resources.Show
             Case False
@@ -307,7 +307,7 @@ Affichage:
     ''' edit_hige_015. Indexes above 29, or -1, leave the previous image.
     ''' </summary>
     Private Sub ComboBox_Beard_Type_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_Beard_Type.SelectedIndexChanged
-        Select Case CInt(ComboBox_Beard_Type.SelectedIndex)
+        Select Case ComboBox_Beard_Type.SelectedIndex
             Case (0)
                 ComboBox42.Enabled = False
                 PictureBox_Beard_Color.Enabled = False

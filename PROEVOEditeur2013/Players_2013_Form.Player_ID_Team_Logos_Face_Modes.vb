@@ -138,7 +138,7 @@ Partial Public Class Players_2013_Form
                     ' Slots up to NB_Teams_Logos_128_2013 come from the 128x128 logo data, and the
                     ' next 51 come from the OF emblem block in src.
                     Case 0 To NB_Teams_Logos_128_2013 'on affiche le logo de la Base de données
-                        Lire_Logos128_Data(CInt(Slot_Logo), Panel_Team1)
+                        Lire_Logos128_Data(Slot_Logo, Panel_Team1)
 
                     Case NB_Teams_Logos_128_2013 + 1 To NB_Teams_Logos_128_2013 + 51
                         'on affiche le logo d'OF
@@ -207,7 +207,7 @@ Partial Public Class Players_2013_Form
 
                 Select Case Slot_Logo
                     Case 0 To NB_Teams_Logos_128_2013 'on affiche le logo de la Base de données
-                        Lire_Logos128_Data(CInt(Slot_Logo), Panel_Team2)
+                        Lire_Logos128_Data(Slot_Logo, Panel_Team2)
 
                     Case NB_Teams_Logos_128_2013 + 1 To NB_Teams_Logos_128_2013 + 51
                         'on affiche le logo d'OF
@@ -269,7 +269,7 @@ Partial Public Class Players_2013_Form
 
                 Select Case Slot_Logo
                     Case 0 To NB_Teams_Logos_128_2013 'on affiche le logo de la Base de données
-                        Lire_Logos128_Data(CInt(Slot_Logo), Panel_Team3)
+                        Lire_Logos128_Data(Slot_Logo, Panel_Team3)
 
                     Case NB_Teams_Logos_128_2013 + 1 To NB_Teams_Logos_128_2013 + 51
                         'on affiche le logo d'OF

@@ -40,7 +40,7 @@ Partial Public Class Players_2013_Form
 
         ' Every pl10 value read below is read after this assignment. Keep it ahead of all the
         ' reads.
-        pl10.playerData = DirectCast(source, Byte())
+        pl10.playerData = source
         ' Nom + Espacement lettre 
 
         Main_Form.Table_Players_2013.Rows(index)("Nom") = pl10.PlayerName
