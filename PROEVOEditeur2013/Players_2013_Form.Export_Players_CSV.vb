@@ -23,8 +23,6 @@ Partial Public Class Players_2013_Form
         ' Cancelling the dialog leaves the method without creating or touching any file.
         If SaveFileDialog1.ShowDialog(Me) = Windows.Forms.DialogResult.OK Then
 
-            Dim SaveFile As String = SaveFileDialog1.FileName
-
             Dim sw As StreamWriter = Nothing
 
             'Create file

@@ -9,7 +9,6 @@ Partial Public Class Players_2013_Form
         Dim i As Integer
         Dim combolist As Integer = Me.ToolStripComboBox1.SelectedIndex
         Dim combo As Integer
-        Dim combosel As Integer = Me.ToolStripComboSelec.SelectedIndex
         i = Me.ToolStripListPlayer.SelectedIndex
         Me.OpenFileDialog1.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
         Me.OpenFileDialog1.Title = "Import Player file .player10 or .PES10_Player"

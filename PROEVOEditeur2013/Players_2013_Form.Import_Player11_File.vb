@@ -6,7 +6,6 @@ Partial Public Class Players_2013_Form
         Dim index As Integer
         Dim index_aff = ToolStripComboBox1.SelectedIndex
         Dim index_player As Integer
-        Dim selected_index = ToolStripComboSelec.SelectedIndex
         index = ToolStripListPlayer.SelectedIndex
         If index < 0 Then
             Return

@@ -21,8 +21,6 @@ Partial Public Class Players_2013_Form
         OpenFileDialog1.FileName = Original_Game_Version + "_Players_export.csv"
         OpenFileDialog1.Filter = "(*.csv)|*.csv"
 
-        Dim OpenFileNamer = OpenFileDialog1.FileName
-
         ' Leaves the table untouched if the dialog is cancelled; nothing is read before this
         ' point.
         If OpenFileDialog1.ShowDialog = Windows.Forms.DialogResult.Cancel Then
@@ -32,7 +30,6 @@ Partial Public Class Players_2013_Form
         Dim nationalitesview As DataView
         Dim Nati As Integer
         Dim row As String
-        Dim array As String()
         Dim theArray As Object
         Dim datastreamreader2 As System.IO.StreamReader = Nothing
 

@@ -15,7 +15,6 @@ Partial Public Class Players_2013_Form
     Private Sub PasteClipboardDataToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PasteClipboardDataToolStripMenuItem.Click
 
         Dim indexCombo As Integer = ToolStripComboBox1.SelectedIndex
-        Dim indexCombo2 As Integer = ToolStripComboSelec.SelectedIndex
         Dim PlayerIndex As Integer = -1
         Dim nplayer As Integer
 
@@ -74,25 +73,19 @@ Partial Public Class Players_2013_Form
             Dim tableau As Object
             Dim champ As String
             Dim foot As String
-            Dim Moteur, pos_sec(), pos, position As String
+            Dim Moteur, pos, position As String
             Dim Nom, NomDos As String
             Dim sidefav As String
-            Dim D, i, J As Integer
+            Dim i As Integer
             Dim Jdata As String
             Dim FindNat As String
             Dim Posn() As DataRow
             Dim nat_id As Object
-            Dim Lgpos, param1, param2, param3, valueint, tps As String
+            Dim Lgpos As String
             Dim Color As String
 
             Dim draw As String
-            Dim Param1val As String
-            Dim Param2val As String
             Dim blessure As String
-            Dim param3val As String
-            Dim param5val As String
-            Dim attaqueY, defendY As String
-            Dim valueIntdraw As String
             Dim valeur As Object
             ' The one-character string is passed as the separator, so the text is cut at every LF.
             ' Empty lines and lines with unknown labels match no branch and are ignored.

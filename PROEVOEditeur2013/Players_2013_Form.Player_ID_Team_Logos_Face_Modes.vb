@@ -41,7 +41,6 @@ Partial Public Class Players_2013_Form
     Private Sub TextBoxID_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles TextBoxID.KeyUp
         If e.KeyCode = Keys.Enter Then
             Dim selection As Integer = ToolStripComboBox1.SelectedIndex
-            Dim selection2 As Integer = ToolStripComboSelec.SelectedIndex
             Dim Selection_ListPlayer As Integer = ToolStripListPlayer.SelectedIndex
             ListIndex = Selection_ListPlayer
             ' Index stays -1 when nothing is selected or the view is not one of those handled, and

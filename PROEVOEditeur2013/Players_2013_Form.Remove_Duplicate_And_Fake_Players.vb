@@ -220,7 +220,6 @@ Partial Public Class Players_2013_Form
             DV2.Table = Main_Form.Table_PES_Database_2013
             DV2.RowFilter = "ID > 65536 and ID < 1048576"
             DV2.Sort = "ID ASC"
-            Dim counterv2 As Integer = DV2.Count
 
             Dim index, IDPlayer As Integer
             Dim RealName As String
