@@ -4,9 +4,8 @@ Partial Public Class Players_2013_Form
     Private Sub ToolStripTextRecherche_KeyUp(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles ToolStripTextRecherche.KeyUp
         Dim Search_With_Separator As Boolean = True
 
-        ' 13 is the Enter key code, so the search runs once when Enter is released, not on every
-        ' keystroke.
-        If e.KeyCode = 13 Then
+        ' The search runs once when Enter is released, not on every keystroke.
+        If e.KeyCode = Keys.Enter Then
 
 
             If ToolStripComboBox_Search_Mode.SelectedIndex = 0 Then
