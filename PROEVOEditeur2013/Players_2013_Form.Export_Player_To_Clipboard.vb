@@ -27,30 +27,30 @@ Partial Public Class Players_2013_Form
         Dim TeamID As Integer
         Dim teamname As String
 
-        Dim textenoWH2008 As String
+        Dim TextePrPiedFaible As String
         Dim CommentairePlayerLine As String
-        Dim texteweakfoot As String
-        Dim TexteAwayKit As String
-        Dim TexteExtraKit As String
+        Dim TextRB As String
+        Dim TextDMF As String
+        Dim TextCMF As String
         Dim TextePositionsPlayer As String
-        Dim TextForm As String
-        Dim TextResponsibility As String
-        Dim TextEndurance As String
-        Dim TextNationality As String
+        Dim TextGK As String
+        Dim TextSW As String
+        Dim TextCB As String
+        Dim TextLB As String
         Dim TexteFrPiedFaible As String
 
         Dim agebis As Integer
-        Dim texteAge As String
+        Dim TextLMF As String
         Dim texteFoot As String
         Dim TexteSide As String
-        Dim Textewaer As String
-        Dim TextAttack As String
+        Dim TextLWF As String
+        Dim TextRWF As String
         Dim TexteAttack As String
 
-        Dim attaque As String
-        Dim hautcorps As String
+        Dim TextSS As String
+        Dim TextCF As String
         Dim forme1 As String
-        Dim FavoritedeleteYN As String
+        Dim TexteFrequenceBlessure As String
 
         Dim PositionsDetailsPlayer As String
         Dim Nationality2 As String
@@ -151,20 +151,20 @@ Partial Public Class Players_2013_Form
         ' Every slot starts empty, so a position whose flag is false adds nothing to the
         ' concatenation further down.
         TextePositionsPlayer = ""
-        TextForm = ""
-        TextResponsibility = ""
-        TextEndurance = ""
-        TextNationality = ""
-        texteweakfoot = ""
-        TexteAwayKit = ""
-        TexteExtraKit = ""
-        texteAge = ""
+        TextGK = ""
+        TextSW = ""
+        TextCB = ""
+        TextLB = ""
+        TextRB = ""
+        TextDMF = ""
+        TextCMF = ""
+        TextLMF = ""
         texteFoot = ""
         TexteSide = ""
-        Textewaer = ""
-        TextAttack = ""
-        attaque = ""
-        hautcorps = ""
+        TextLWF = ""
+        TextRWF = ""
+        TextSS = ""
+        TextCF = ""
 
         ' The registered position sets both the colour of the main entry and which slot is held
         ' back. Colours follow the position groups: orange for GK, blue for SW, CB, LB and RB,
@@ -180,28 +180,28 @@ Partial Public Class Players_2013_Form
                     ' The main position is then printed once, before the asterisk, and is not
                     ' repeated among the other positions. Every case below follows the same
                     ' pattern for its own slot.
-                    TextForm = ""
+                    TextGK = ""
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("SW") = True Then
-                    TextResponsibility = ", [color=blue]SW[/color]"
+                    TextSW = ", [color=blue]SW[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("CB") = True Then
-                    TextEndurance = ", [color=blue]CB[/color]"
+                    TextCB = ", [color=blue]CB[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("LB") = True Then
-                    TextNationality = ", [color=blue]LB[/color]"
+                    TextLB = ", [color=blue]LB[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("RB") = True Then
-                    texteweakfoot = ", [color=blue]RB[/color]"
+                    TextRB = ", [color=blue]RB[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("DMF") = True Then
-                    TexteAwayKit = ", [color=green]DMF[/color]"
+                    TextDMF = ", [color=green]DMF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("CMF") = True Then
-                    TexteExtraKit = ", [color=green]CMF[/color]"
+                    TextCMF = ", [color=green]CMF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("LMF") = True Then
-                    texteAge = ", [color=green]LMF[/color]"
+                    TextLMF = ", [color=green]LMF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("RMF") = True Then
                     texteFoot = ", [color=green]RMF[/color]"
@@ -210,16 +210,16 @@ Partial Public Class Players_2013_Form
                     TexteSide = ", [color=green]AMF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("LWF") = True Then
-                    Textewaer = ", [color=red]LWF[/color]"
+                    TextLWF = ", [color=red]LWF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("RWF") = True Then
-                    TextAttack = ", [color=red]RWF[/color]"
+                    TextRWF = ", [color=red]RWF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("SS") = True Then
-                    attaque = ", [color=red]SS[/color]"
+                    TextSS = ", [color=red]SS[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("CF") = True Then
-                    hautcorps = ", [color=red]CF[/color]"
+                    TextCF = ", [color=red]CF[/color]"
                 End If
 
             ' From SW to RB the main entry is blue. Each case repeats the same fifteen flag checks
@@ -228,28 +228,28 @@ Partial Public Class Players_2013_Form
                 TextePositionsPlayer = "[color=blue]" & Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("Positionenregistree") & "[/color]"
 
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("GK") = True Then
-                    TextForm = ", [color=orange]GK[/color]"
+                    TextGK = ", [color=orange]GK[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("SW") = True Then
-                    TextResponsibility = ""
+                    TextSW = ""
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("CB") = True Then
-                    TextEndurance = ", [color=blue]CB[/color]"
+                    TextCB = ", [color=blue]CB[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("LB") = True Then
-                    TextNationality = ", [color=blue]LB[/color]"
+                    TextLB = ", [color=blue]LB[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("RB") = True Then
-                    texteweakfoot = ", [color=blue]RB[/color]"
+                    TextRB = ", [color=blue]RB[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("DMF") = True Then
-                    TexteAwayKit = ", [color=green]DMF[/color]"
+                    TextDMF = ", [color=green]DMF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("CMF") = True Then
-                    TexteExtraKit = ", [color=green]CMF[/color]"
+                    TextCMF = ", [color=green]CMF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("LMF") = True Then
-                    texteAge = ", [color=green]LMF[/color]"
+                    TextLMF = ", [color=green]LMF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("RMF") = True Then
                     texteFoot = ", [color=green]RMF[/color]"
@@ -258,44 +258,44 @@ Partial Public Class Players_2013_Form
                     TexteSide = ", [color=green]AMF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("LWF") = True Then
-                    Textewaer = ", [color=red]LWF[/color]"
+                    TextLWF = ", [color=red]LWF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("RWF") = True Then
-                    TextAttack = ", [color=red]RWF[/color]"
+                    TextRWF = ", [color=red]RWF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("SS") = True Then
-                    attaque = ", [color=red]SS[/color]"
+                    TextSS = ", [color=red]SS[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("CF") = True Then
-                    hautcorps = ", [color=red]CF[/color]"
+                    TextCF = ", [color=red]CF[/color]"
                 End If
 
             Case "CB"
                 TextePositionsPlayer = "[color=blue]" & Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("Positionenregistree") & "[/color]"
 
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("GK") = True Then
-                    TextForm = ", [color=orange]GK[/color]"
+                    TextGK = ", [color=orange]GK[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("SW") = True Then
-                    TextResponsibility = ", [color=blue]SW[/color]"
+                    TextSW = ", [color=blue]SW[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("CB") = True Then
-                    TextEndurance = ""
+                    TextCB = ""
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("LB") = True Then
-                    TextNationality = ", [color=blue]LB[/color]"
+                    TextLB = ", [color=blue]LB[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("RB") = True Then
-                    texteweakfoot = ", [color=blue]RB[/color]"
+                    TextRB = ", [color=blue]RB[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("DMF") = True Then
-                    TexteAwayKit = ", [color=green]DMF[/color]"
+                    TextDMF = ", [color=green]DMF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("CMF") = True Then
-                    TexteExtraKit = ", [color=green]CMF[/color]"
+                    TextCMF = ", [color=green]CMF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("LMF") = True Then
-                    texteAge = ", [color=green]LMF[/color]"
+                    TextLMF = ", [color=green]LMF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("RMF") = True Then
                     texteFoot = ", [color=green]RMF[/color]"
@@ -304,44 +304,44 @@ Partial Public Class Players_2013_Form
                     TexteSide = ", [color=green]AMF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("LWF") = True Then
-                    Textewaer = ", [color=red]LWF[/color]"
+                    TextLWF = ", [color=red]LWF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("RWF") = True Then
-                    TextAttack = ", [color=red]RWF[/color]"
+                    TextRWF = ", [color=red]RWF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("SS") = True Then
-                    attaque = ", [color=red]SS[/color]"
+                    TextSS = ", [color=red]SS[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("CF") = True Then
-                    hautcorps = ", [color=red]CF[/color]"
+                    TextCF = ", [color=red]CF[/color]"
                 End If
 
             Case "LB"
                 TextePositionsPlayer = "[color=blue]" & Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("Positionenregistree") & "[/color]"
 
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("GK") = True Then
-                    TextForm = ", [color=orange]GK[/color]"
+                    TextGK = ", [color=orange]GK[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("SW") = True Then
-                    TextResponsibility = ", [color=blue]SW[/color]"
+                    TextSW = ", [color=blue]SW[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("CB") = True Then
-                    TextEndurance = ", [color=blue]CB[/color]"
+                    TextCB = ", [color=blue]CB[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("LB") = True Then
-                    TextNationality = ""
+                    TextLB = ""
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("RB") = True Then
-                    texteweakfoot = ", [color=blue]RB[/color]"
+                    TextRB = ", [color=blue]RB[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("DMF") = True Then
-                    TexteAwayKit = ", [color=green]DMF[/color]"
+                    TextDMF = ", [color=green]DMF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("CMF") = True Then
-                    TexteExtraKit = ", [color=green]CMF[/color]"
+                    TextCMF = ", [color=green]CMF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("LMF") = True Then
-                    texteAge = ", [color=green]LMF[/color]"
+                    TextLMF = ", [color=green]LMF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("RMF") = True Then
                     texteFoot = ", [color=green]RMF[/color]"
@@ -350,44 +350,44 @@ Partial Public Class Players_2013_Form
                     TexteSide = ", [color=green]AMF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("LWF") = True Then
-                    Textewaer = ", [color=red]LWF[/color]"
+                    TextLWF = ", [color=red]LWF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("RWF") = True Then
-                    TextAttack = ", [color=red]RWF[/color]"
+                    TextRWF = ", [color=red]RWF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("SS") = True Then
-                    attaque = ", [color=red]SS[/color]"
+                    TextSS = ", [color=red]SS[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("CF") = True Then
-                    hautcorps = ", [color=red]CF[/color]"
+                    TextCF = ", [color=red]CF[/color]"
                 End If
 
             Case "RB"
                 TextePositionsPlayer = "[color=blue]" & Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("Positionenregistree") & "[/color]"
 
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("GK") = True Then
-                    TextForm = ", [color=orange]GK[/color]"
+                    TextGK = ", [color=orange]GK[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("SW") = True Then
-                    TextResponsibility = ", [color=blue]SW[/color]"
+                    TextSW = ", [color=blue]SW[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("CB") = True Then
-                    TextEndurance = ", [color=blue]CB[/color]"
+                    TextCB = ", [color=blue]CB[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("LB") = True Then
-                    TextNationality = ", [color=blue]LB[/color]"
+                    TextLB = ", [color=blue]LB[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("RB") = True Then
-                    texteweakfoot = ""
+                    TextRB = ""
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("DMF") = True Then
-                    TexteAwayKit = ", [color=green]DMF[/color]"
+                    TextDMF = ", [color=green]DMF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("CMF") = True Then
-                    TexteExtraKit = ", [color=green]CMF[/color]"
+                    TextCMF = ", [color=green]CMF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("LMF") = True Then
-                    texteAge = ", [color=green]LMF[/color]"
+                    TextLMF = ", [color=green]LMF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("RMF") = True Then
                     texteFoot = ", [color=green]RMF[/color]"
@@ -396,16 +396,16 @@ Partial Public Class Players_2013_Form
                     TexteSide = ", [color=green]AMF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("LWF") = True Then
-                    Textewaer = ", [color=red]LWF[/color]"
+                    TextLWF = ", [color=red]LWF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("RWF") = True Then
-                    TextAttack = ", [color=red]RWF[/color]"
+                    TextRWF = ", [color=red]RWF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("SS") = True Then
-                    attaque = ", [color=red]SS[/color]"
+                    TextSS = ", [color=red]SS[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("CF") = True Then
-                    hautcorps = ", [color=red]CF[/color]"
+                    TextCF = ", [color=red]CF[/color]"
                 End If
 
             ' From DMF to AMF the main entry is green, and the held-back slot again matches the
@@ -414,28 +414,28 @@ Partial Public Class Players_2013_Form
                 TextePositionsPlayer = "[color=green]" & Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("Positionenregistree") & "[/color]"
 
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("GK") = True Then
-                    TextForm = ", [color=orange]GK[/color]"
+                    TextGK = ", [color=orange]GK[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("SW") = True Then
-                    TextResponsibility = ", [color=blue]SW[/color]"
+                    TextSW = ", [color=blue]SW[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("CB") = True Then
-                    TextEndurance = ", [color=blue]CB[/color]"
+                    TextCB = ", [color=blue]CB[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("LB") = True Then
-                    TextNationality = ", [color=blue]LB[/color]"
+                    TextLB = ", [color=blue]LB[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("RB") = True Then
-                    texteweakfoot = ", [color=blue]RB[/color]"
+                    TextRB = ", [color=blue]RB[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("DMF") = True Then
-                    TexteAwayKit = ""
+                    TextDMF = ""
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("CMF") = True Then
-                    TexteExtraKit = ", [color=green]CMF[/color]"
+                    TextCMF = ", [color=green]CMF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("LMF") = True Then
-                    texteAge = ", [color=green]LMF[/color]"
+                    TextLMF = ", [color=green]LMF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("RMF") = True Then
                     texteFoot = ", [color=green]RMF[/color]"
@@ -444,44 +444,44 @@ Partial Public Class Players_2013_Form
                     TexteSide = ", [color=green]AMF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("LWF") = True Then
-                    Textewaer = ", [color=red]LWF[/color]"
+                    TextLWF = ", [color=red]LWF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("RWF") = True Then
-                    TextAttack = ", [color=red]RWF[/color]"
+                    TextRWF = ", [color=red]RWF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("SS") = True Then
-                    attaque = ", [color=red]SS[/color]"
+                    TextSS = ", [color=red]SS[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("CF") = True Then
-                    hautcorps = ", [color=red]CF[/color]"
+                    TextCF = ", [color=red]CF[/color]"
                 End If
 
             Case "CMF"
                 TextePositionsPlayer = "[color=green]" & Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("Positionenregistree") & "[/color]"
 
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("GK") = True Then
-                    TextForm = ", [color=orange]GK[/color]"
+                    TextGK = ", [color=orange]GK[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("SW") = True Then
-                    TextResponsibility = ", [color=blue]SW[/color]"
+                    TextSW = ", [color=blue]SW[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("CB") = True Then
-                    TextEndurance = ", [color=blue]CB[/color]"
+                    TextCB = ", [color=blue]CB[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("LB") = True Then
-                    TextNationality = ", [color=blue]LB[/color]"
+                    TextLB = ", [color=blue]LB[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("RB") = True Then
-                    texteweakfoot = ", [color=blue]RB[/color]"
+                    TextRB = ", [color=blue]RB[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("DMF") = True Then
-                    TexteAwayKit = ", [color=green]DMF[/color]"
+                    TextDMF = ", [color=green]DMF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("CMF") = True Then
-                    TexteExtraKit = ""
+                    TextCMF = ""
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("LMF") = True Then
-                    texteAge = ", [color=green]LMF[/color]"
+                    TextLMF = ", [color=green]LMF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("RMF") = True Then
                     texteFoot = ", [color=green]RMF[/color]"
@@ -490,44 +490,44 @@ Partial Public Class Players_2013_Form
                     TexteSide = ", [color=green]AMF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("LWF") = True Then
-                    Textewaer = ", [color=red]LWF[/color]"
+                    TextLWF = ", [color=red]LWF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("RWF") = True Then
-                    TextAttack = ", [color=red]RWF[/color]"
+                    TextRWF = ", [color=red]RWF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("SS") = True Then
-                    attaque = ", [color=red]SS[/color]"
+                    TextSS = ", [color=red]SS[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("CF") = True Then
-                    hautcorps = ", [color=red]CF[/color]"
+                    TextCF = ", [color=red]CF[/color]"
                 End If
 
             Case "LMF"
                 TextePositionsPlayer = "[color=green]" & Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("Positionenregistree") & "[/color]"
 
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("GK") = True Then
-                    TextForm = ", [color=orange]GK[/color]"
+                    TextGK = ", [color=orange]GK[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("SW") = True Then
-                    TextResponsibility = ", [color=blue]SW[/color]"
+                    TextSW = ", [color=blue]SW[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("CB") = True Then
-                    TextEndurance = ", [color=blue]CB[/color]"
+                    TextCB = ", [color=blue]CB[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("LB") = True Then
-                    TextNationality = ", [color=blue]LB[/color]"
+                    TextLB = ", [color=blue]LB[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("RB") = True Then
-                    texteweakfoot = ", [color=blue]RB[/color]"
+                    TextRB = ", [color=blue]RB[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("DMF") = True Then
-                    TexteAwayKit = ", [color=green]DMF[/color]"
+                    TextDMF = ", [color=green]DMF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("CMF") = True Then
-                    TexteExtraKit = ", [color=green]CMF[/color]"
+                    TextCMF = ", [color=green]CMF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("LMF") = True Then
-                    texteAge = ""
+                    TextLMF = ""
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("RMF") = True Then
                     texteFoot = ", [color=green]RMF[/color]"
@@ -536,44 +536,44 @@ Partial Public Class Players_2013_Form
                     TexteSide = ", [color=green]AMF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("LWF") = True Then
-                    Textewaer = ", [color=red]LWF[/color]"
+                    TextLWF = ", [color=red]LWF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("RWF") = True Then
-                    TextAttack = ", [color=red]RWF[/color]"
+                    TextRWF = ", [color=red]RWF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("SS") = True Then
-                    attaque = ", [color=red]SS[/color]"
+                    TextSS = ", [color=red]SS[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("CF") = True Then
-                    hautcorps = ", [color=red]CF[/color]"
+                    TextCF = ", [color=red]CF[/color]"
                 End If
 
             Case "RMF"
                 TextePositionsPlayer = "[color=green]" & Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("Positionenregistree") & "[/color]"
 
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("GK") = True Then
-                    TextForm = ", [color=orange]GK[/color]"
+                    TextGK = ", [color=orange]GK[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("SW") = True Then
-                    TextResponsibility = ", [color=blue]SW[/color]"
+                    TextSW = ", [color=blue]SW[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("CB") = True Then
-                    TextEndurance = ", [color=blue]CB[/color]"
+                    TextCB = ", [color=blue]CB[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("LB") = True Then
-                    TextNationality = ", [color=blue]LB[/color]"
+                    TextLB = ", [color=blue]LB[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("RB") = True Then
-                    texteweakfoot = ", [color=blue]RB[/color]"
+                    TextRB = ", [color=blue]RB[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("DMF") = True Then
-                    TexteAwayKit = ", [color=green]DMF[/color]"
+                    TextDMF = ", [color=green]DMF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("CMF") = True Then
-                    TexteExtraKit = ", [color=green]CMF[/color]"
+                    TextCMF = ", [color=green]CMF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("LMF") = True Then
-                    texteAge = ", [color=green]LMF[/color]"
+                    TextLMF = ", [color=green]LMF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("RMF") = True Then
                     texteFoot = ""
@@ -582,44 +582,44 @@ Partial Public Class Players_2013_Form
                     TexteSide = ", [color=green]AMF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("LWF") = True Then
-                    Textewaer = ", [color=red]LWF[/color]"
+                    TextLWF = ", [color=red]LWF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("RWF") = True Then
-                    TextAttack = ", [color=red]RWF[/color]"
+                    TextRWF = ", [color=red]RWF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("SS") = True Then
-                    attaque = ", [color=red]SS[/color]"
+                    TextSS = ", [color=red]SS[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("CF") = True Then
-                    hautcorps = ", [color=red]CF[/color]"
+                    TextCF = ", [color=red]CF[/color]"
                 End If
 
             Case "AMF"
                 TextePositionsPlayer = "[color=green]" & Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("Positionenregistree") & "[/color]"
 
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("GK") = True Then
-                    TextForm = ", [color=orange]GK[/color]"
+                    TextGK = ", [color=orange]GK[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("SW") = True Then
-                    TextResponsibility = ", [color=blue]SW[/color]"
+                    TextSW = ", [color=blue]SW[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("CB") = True Then
-                    TextEndurance = ", [color=blue]CB[/color]"
+                    TextCB = ", [color=blue]CB[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("LB") = True Then
-                    TextNationality = ", [color=blue]LB[/color]"
+                    TextLB = ", [color=blue]LB[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("RB") = True Then
-                    texteweakfoot = ", [color=blue]RB[/color]"
+                    TextRB = ", [color=blue]RB[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("DMF") = True Then
-                    TexteAwayKit = ", [color=green]DMF[/color]"
+                    TextDMF = ", [color=green]DMF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("CMF") = True Then
-                    TexteExtraKit = ", [color=green]CMF[/color]"
+                    TextCMF = ", [color=green]CMF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("LMF") = True Then
-                    texteAge = ", [color=green]LMF[/color]"
+                    TextLMF = ", [color=green]LMF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("RMF") = True Then
                     texteFoot = ", [color=green]RMF[/color]"
@@ -628,16 +628,16 @@ Partial Public Class Players_2013_Form
                     TexteSide = ""
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("LWF") = True Then
-                    Textewaer = ", [color=red]LWF[/color]"
+                    TextLWF = ", [color=red]LWF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("RWF") = True Then
-                    TextAttack = ", [color=red]RWF[/color]"
+                    TextRWF = ", [color=red]RWF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("SS") = True Then
-                    attaque = ", [color=red]SS[/color]"
+                    TextSS = ", [color=red]SS[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("CF") = True Then
-                    hautcorps = ", [color=red]CF[/color]"
+                    TextCF = ", [color=red]CF[/color]"
                 End If
 
             ' From LWF to CF the main entry is red. The checks that follow are identical to the
@@ -646,28 +646,28 @@ Partial Public Class Players_2013_Form
                 TextePositionsPlayer = "[color=red]" & Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("Positionenregistree") & "[/color]"
 
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("GK") = True Then
-                    TextForm = ", [color=orange]GK[/color]"
+                    TextGK = ", [color=orange]GK[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("SW") = True Then
-                    TextResponsibility = ", [color=blue]SW[/color]"
+                    TextSW = ", [color=blue]SW[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("CB") = True Then
-                    TextEndurance = ", [color=blue]CB[/color]"
+                    TextCB = ", [color=blue]CB[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("LB") = True Then
-                    TextNationality = ", [color=blue]LB[/color]"
+                    TextLB = ", [color=blue]LB[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("RB") = True Then
-                    texteweakfoot = ", [color=blue]RB[/color]"
+                    TextRB = ", [color=blue]RB[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("DMF") = True Then
-                    TexteAwayKit = ", [color=green]DMF[/color]"
+                    TextDMF = ", [color=green]DMF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("CMF") = True Then
-                    TexteExtraKit = ", [color=green]CMF[/color]"
+                    TextCMF = ", [color=green]CMF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("LMF") = True Then
-                    texteAge = ", [color=green]LMF[/color]"
+                    TextLMF = ", [color=green]LMF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("RMF") = True Then
                     texteFoot = ", [color=green]RMF[/color]"
@@ -676,44 +676,44 @@ Partial Public Class Players_2013_Form
                     TexteSide = ", [color=green]AMF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("LWF") = True Then
-                    Textewaer = ""
+                    TextLWF = ""
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("RWF") = True Then
-                    TextAttack = ", [color=red]RWF[/color]"
+                    TextRWF = ", [color=red]RWF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("SS") = True Then
-                    attaque = ", [color=red]SS[/color]"
+                    TextSS = ", [color=red]SS[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("CF") = True Then
-                    hautcorps = ", [color=red]CF[/color]"
+                    TextCF = ", [color=red]CF[/color]"
                 End If
 
             Case "RWF"
                 TextePositionsPlayer = "[color=red]" & Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("Positionenregistree") & "[/color]"
 
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("GK") = True Then
-                    TextForm = ", [color=orange]GK[/color]"
+                    TextGK = ", [color=orange]GK[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("SW") = True Then
-                    TextResponsibility = ", [color=blue]SW[/color]"
+                    TextSW = ", [color=blue]SW[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("CB") = True Then
-                    TextEndurance = ", [color=blue]CB[/color]"
+                    TextCB = ", [color=blue]CB[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("LB") = True Then
-                    TextNationality = ", [color=blue]LB[/color]"
+                    TextLB = ", [color=blue]LB[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("RB") = True Then
-                    texteweakfoot = ", [color=blue]RB[/color]"
+                    TextRB = ", [color=blue]RB[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("DMF") = True Then
-                    TexteAwayKit = ", [color=green]DMF[/color]"
+                    TextDMF = ", [color=green]DMF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("CMF") = True Then
-                    TexteExtraKit = ", [color=green]CMF[/color]"
+                    TextCMF = ", [color=green]CMF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("LMF") = True Then
-                    texteAge = ", [color=green]LMF[/color]"
+                    TextLMF = ", [color=green]LMF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("RMF") = True Then
                     texteFoot = ", [color=green]RMF[/color]"
@@ -722,44 +722,44 @@ Partial Public Class Players_2013_Form
                     TexteSide = ", [color=green]AMF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("LWF") = True Then
-                    Textewaer = ", [color=red]LWF[/color]"
+                    TextLWF = ", [color=red]LWF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("RWF") = True Then
-                    TextAttack = ""
+                    TextRWF = ""
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("SS") = True Then
-                    attaque = ", [color=red]SS[/color]"
+                    TextSS = ", [color=red]SS[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("CF") = True Then
-                    hautcorps = ", [color=red]CF[/color]"
+                    TextCF = ", [color=red]CF[/color]"
                 End If
 
             Case "SS"
                 TextePositionsPlayer = "[color=red]" & Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("Positionenregistree") & "[/color]"
 
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("GK") = True Then
-                    TextForm = ", [color=orange]GK[/color]"
+                    TextGK = ", [color=orange]GK[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("SW") = True Then
-                    TextResponsibility = ", [color=blue]SW[/color]"
+                    TextSW = ", [color=blue]SW[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("CB") = True Then
-                    TextEndurance = ", [color=blue]CB[/color]"
+                    TextCB = ", [color=blue]CB[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("LB") = True Then
-                    TextNationality = ", [color=blue]LB[/color]"
+                    TextLB = ", [color=blue]LB[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("RB") = True Then
-                    texteweakfoot = ", [color=blue]RB[/color]"
+                    TextRB = ", [color=blue]RB[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("DMF") = True Then
-                    TexteAwayKit = ", [color=green]DMF[/color]"
+                    TextDMF = ", [color=green]DMF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("CMF") = True Then
-                    TexteExtraKit = ", [color=green]CMF[/color]"
+                    TextCMF = ", [color=green]CMF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("LMF") = True Then
-                    texteAge = ", [color=green]LMF[/color]"
+                    TextLMF = ", [color=green]LMF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("RMF") = True Then
                     texteFoot = ", [color=green]RMF[/color]"
@@ -768,44 +768,44 @@ Partial Public Class Players_2013_Form
                     TexteSide = ", [color=green]AMF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("LWF") = True Then
-                    Textewaer = ", [color=red]LWF[/color]"
+                    TextLWF = ", [color=red]LWF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("RWF") = True Then
-                    TextAttack = ", [color=red]RWF[/color]"
+                    TextRWF = ", [color=red]RWF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("SS") = True Then
-                    attaque = ""
+                    TextSS = ""
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("CF") = True Then
-                    hautcorps = ", [color=red]CF[/color]"
+                    TextCF = ", [color=red]CF[/color]"
                 End If
 
             Case "CF"
                 TextePositionsPlayer = "[color=red]" & Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("Positionenregistree") & "[/color]"
 
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("GK") = True Then
-                    TextForm = ", [color=orange]GK[/color]"
+                    TextGK = ", [color=orange]GK[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("SW") = True Then
-                    TextResponsibility = ", [color=blue]SW[/color]"
+                    TextSW = ", [color=blue]SW[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("CB") = True Then
-                    TextEndurance = ", [color=blue]CB[/color]"
+                    TextCB = ", [color=blue]CB[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("LB") = True Then
-                    TextNationality = ", [color=blue]LB[/color]"
+                    TextLB = ", [color=blue]LB[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("RB") = True Then
-                    texteweakfoot = ", [color=blue]RB[/color]"
+                    TextRB = ", [color=blue]RB[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("DMF") = True Then
-                    TexteAwayKit = ", [color=green]DMF[/color]"
+                    TextDMF = ", [color=green]DMF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("CMF") = True Then
-                    TexteExtraKit = ", [color=green]CMF[/color]"
+                    TextCMF = ", [color=green]CMF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("LMF") = True Then
-                    texteAge = ", [color=green]LMF[/color]"
+                    TextLMF = ", [color=green]LMF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("RMF") = True Then
                     texteFoot = ", [color=green]RMF[/color]"
@@ -814,16 +814,16 @@ Partial Public Class Players_2013_Form
                     TexteSide = ", [color=green]AMF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("LWF") = True Then
-                    Textewaer = ", [color=red]LWF[/color]"
+                    TextLWF = ", [color=red]LWF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("RWF") = True Then
-                    TextAttack = ", [color=red]RWF[/color]"
+                    TextRWF = ", [color=red]RWF[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("SS") = True Then
-                    attaque = ", [color=red]SS[/color]"
+                    TextSS = ", [color=red]SS[/color]"
                 End If
                 If Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("CF") = True Then
-                    hautcorps = ""
+                    TextCF = ""
                 End If
 
         End Select
@@ -831,13 +831,13 @@ Partial Public Class Players_2013_Form
 
         ' Slot order here fixes the printed order: the registered position, then a yellow
         ' asterisk, then GK, SW, CB, LB, RB, DMF, CMF, LMF, RMF, AMF, LWF, RWF, SS and CF. The
-        ' slot variables keep their earlier names, and texteFoot and TexteSide are reused for foot
-        ' and side just below. This line must therefore stay before those reassignments, or the
+        ' RMF and AMF slots are texteFoot and TexteSide, which are reused for foot and side just
+        ' below. This line must therefore stay before those reassignments, or the
         ' list would show "L", "R" or "B" in place of the RMF and AMF entries. Example: a
         ' registered CB with the CB, LB and DMF flags set gives
         ' "[color=blue]CB[/color][color=yellow]*[/color], [color=blue]LB[/color],
         ' [color=green]DMF[/color]".
-        PositionsDetailsPlayer = TextePositionsPlayer & "[color=yellow]*[/color]" & TextForm & TextResponsibility & TextEndurance & TextNationality & texteweakfoot & TexteAwayKit & TexteExtraKit & texteAge & texteFoot & TexteSide & Textewaer & TextAttack & attaque & hautcorps
+        PositionsDetailsPlayer = TextePositionsPlayer & "[color=yellow]*[/color]" & TextGK & TextSW & TextCB & TextLB & TextRB & TextDMF & TextCMF & TextLMF & texteFoot & TexteSide & TextLWF & TextRWF & TextSS & TextCF
 
 
         ' texteFoot still holds the RMF position text at this point, so it is cleared first. A
@@ -888,17 +888,17 @@ Partial Public Class Players_2013_Form
         agebis = DateActuelle.Year - (Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("Age"))
 
 
-        FavoritedeleteYN = ""
+        TexteFrequenceBlessure = ""
         ' Only 3, 2 and 1 produce text: 3 in red, 2 in orange, 1 as a plain number. With no Case
         ' Else, any other value, including 0, leaves the entry empty, and the Injury Tolerance
         ' line shows bare bold tags.
         Select Case (Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("FrequenceBlessure"))
             Case 3
-                FavoritedeleteYN = "[color=red]" & Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("FrequenceBlessure") & "[/color]"
+                TexteFrequenceBlessure = "[color=red]" & Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("FrequenceBlessure") & "[/color]"
             Case 2
-                FavoritedeleteYN = "[color=orange]" & Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("FrequenceBlessure") & "[/color]"
+                TexteFrequenceBlessure = "[color=orange]" & Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("FrequenceBlessure") & "[/color]"
             Case 1
-                FavoritedeleteYN = CStr(Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("FrequenceBlessure"))
+                TexteFrequenceBlessure = CStr(Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("FrequenceBlessure"))
         End Select
 
 
@@ -918,18 +918,18 @@ Partial Public Class Players_2013_Form
         End Select
 
 
-        textenoWH2008 = ""
+        TextePrPiedFaible = ""
         ' Weak-foot accuracy uses the same 8/7/6 colouring as the Form line. Any other value is
         ' printed plain, so the entry is never empty for a numeric value.
         Select Case (Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("PrPiedFaible"))
             Case 8
-                textenoWH2008 = "[color=red]" & Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("PrPiedFaible") & "[/color]"
+                TextePrPiedFaible = "[color=red]" & Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("PrPiedFaible") & "[/color]"
             Case 7
-                textenoWH2008 = "[color=orange]" & Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("PrPiedFaible") & "[/color]"
+                TextePrPiedFaible = "[color=orange]" & Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("PrPiedFaible") & "[/color]"
             Case 6
-                textenoWH2008 = "[color=yellow]" & Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("PrPiedFaible") & "[/color]"
+                TextePrPiedFaible = "[color=yellow]" & Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("PrPiedFaible") & "[/color]"
             Case Else
-                textenoWH2008 = CStr(Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("PrPiedFaible"))
+                TextePrPiedFaible = CStr(Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("PrPiedFaible"))
         End Select
 
 
@@ -975,7 +975,7 @@ Partial Public Class Players_2013_Form
         ' numeric rating passes through CInt before Color_Value, so a column whose value CInt
         ' cannot convert throws here. The weak-foot, injury and form entries use the strings
         ' coloured above instead.
-        CommentairePlayerLine = "Club: [b]" & teamname & "[/b]" & vbCrLf & "Name: [b]" & (Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("Nom")) & "[/b]" & vbCrLf & "Shirt Name: [b]" & (Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("NomDos")) & "[/b]" & vbCrLf & "Number: [b]" & (Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("NumeroClub")) & "[/b]" & vbCrLf & "Positions: [b]" & PositionsDetailsPlayer & "[/b]" & vbCrLf & vbCrLf & "Nationality: [b]" & Nationality2 & "[/b]" & vbCrLf & "Age: [b]" & (Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("Age")) & " (xx/xx/" & agebis & ")" & "[/b]" & vbCrLf & vbCrLf & "Height: [b]" & (Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("Taille")) & " cm" & "[/b]" & vbCrLf & "Weight: [b]" & (Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("Poids")) & " kg" & "[/b]" & vbCrLf & vbCrLf & "Foot: [b]" & texteFoot & "[/b]" & vbCrLf & "Side: [b]" & TexteSide & "[/b]" & vbCrLf & vbCrLf & "[color=red]TECHNIQUE[/color]" & vbCrLf & "Attack: " & Color_Value(CInt(Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("Attaque"))) & vbCrLf & "Defence: " & Color_Value(CInt(Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("Defense"))) & vbCrLf & "Header Accuracy: " & Color_Value(CInt(Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("Tete"))) & vbCrLf & "Dribble Accuracy: " & Color_Value(CInt(Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("PrDribble"))) & vbCrLf & "Short Pass Accuracy: " & Color_Value(CInt(Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("PrPasseCourte"))) & vbCrLf & "Short Pass Speed: " & Color_Value(CInt(Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("VtPasseCourte"))) & vbCrLf & "Long Pass Accuracy: " & Color_Value(CInt(Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("PrPasseLongue"))) & vbCrLf & "Long Pass Speed: " & Color_Value(CInt(Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("VtPasseLongue"))) & vbCrLf & "Shot Accuracy: " & Color_Value(CInt(Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("PrecisionTir"))) & vbCrLf & "Place Kicking: " & Color_Value(CInt(Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("PrecisionCF"))) & vbCrLf & "Swerve: " & Color_Value(CInt(Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("Effet"))) & vbCrLf & "Ball Control: " & Color_Value(CInt(Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("Technique"))) & vbCrLf & "Weak Foot Accuracy: [b]" & textenoWH2008 & "[/b]" & vbCrLf & "Weak Foot Frequency: [b]" & TexteFrPiedFaible & "[/b]" & vbCrLf & "Goal Keeping Skills: " & Color_Value(CInt(Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("TechniqueGardien"))) & vbCrLf & "[color=red]SPEED[/color]" & vbCrLf & "Response: " & Color_Value(CInt(Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("Reaction"))) & vbCrLf & "Explosive Power: " & Color_Value(CInt(Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("Agilite"))) & vbCrLf & "Dribble Speed: " & Color_Value(CInt(Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("VtDribble"))) & vbCrLf & "Top Speed: " & Color_Value(CInt(Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("VitesseMaximum"))) & vbCrLf & "[color=red]PHYSICAL[/color]" & vbCrLf & "Body Balance: " & Color_Value(CInt(Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("Equilibre"))) & vbCrLf & "Stamina: " & Color_Value(CInt(Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("ConditionPhysique"))) & vbCrLf & "Kicking Power: " & Color_Value(CInt(Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("PuissanceTir"))) & vbCrLf & "Jump: " & Color_Value(CInt(Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("Detente"))) & vbCrLf & "Injury Tolerance: [b]" & FavoritedeleteYN & "[/b]" & vbCrLf & "[color=red]RESISTANCE[/color]" & vbCrLf & "Atk Awareness: " & Color_Value(CInt(Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("Agressivite"))) & vbCrLf & "Def Awareness: " & Color_Value(CInt(Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("Acceleration"))) & vbCrLf & "Form: [b]" & forme1 & "[/b]" & vbCrLf & "Tenacity: " & Color_Value(CInt(Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("Mental"))) & vbCrLf & "Teamwork: " & Color_Value(CInt(Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("Jeud'equipe"))) & vbCrLf & vbCrLf & "[b][u]PLAYER INDEX CARDS:[/b][/u]" & vbCrLf
+        CommentairePlayerLine = "Club: [b]" & teamname & "[/b]" & vbCrLf & "Name: [b]" & (Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("Nom")) & "[/b]" & vbCrLf & "Shirt Name: [b]" & (Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("NomDos")) & "[/b]" & vbCrLf & "Number: [b]" & (Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("NumeroClub")) & "[/b]" & vbCrLf & "Positions: [b]" & PositionsDetailsPlayer & "[/b]" & vbCrLf & vbCrLf & "Nationality: [b]" & Nationality2 & "[/b]" & vbCrLf & "Age: [b]" & (Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("Age")) & " (xx/xx/" & agebis & ")" & "[/b]" & vbCrLf & vbCrLf & "Height: [b]" & (Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("Taille")) & " cm" & "[/b]" & vbCrLf & "Weight: [b]" & (Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("Poids")) & " kg" & "[/b]" & vbCrLf & vbCrLf & "Foot: [b]" & texteFoot & "[/b]" & vbCrLf & "Side: [b]" & TexteSide & "[/b]" & vbCrLf & vbCrLf & "[color=red]TECHNIQUE[/color]" & vbCrLf & "Attack: " & Color_Value(CInt(Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("Attaque"))) & vbCrLf & "Defence: " & Color_Value(CInt(Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("Defense"))) & vbCrLf & "Header Accuracy: " & Color_Value(CInt(Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("Tete"))) & vbCrLf & "Dribble Accuracy: " & Color_Value(CInt(Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("PrDribble"))) & vbCrLf & "Short Pass Accuracy: " & Color_Value(CInt(Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("PrPasseCourte"))) & vbCrLf & "Short Pass Speed: " & Color_Value(CInt(Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("VtPasseCourte"))) & vbCrLf & "Long Pass Accuracy: " & Color_Value(CInt(Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("PrPasseLongue"))) & vbCrLf & "Long Pass Speed: " & Color_Value(CInt(Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("VtPasseLongue"))) & vbCrLf & "Shot Accuracy: " & Color_Value(CInt(Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("PrecisionTir"))) & vbCrLf & "Place Kicking: " & Color_Value(CInt(Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("PrecisionCF"))) & vbCrLf & "Swerve: " & Color_Value(CInt(Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("Effet"))) & vbCrLf & "Ball Control: " & Color_Value(CInt(Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("Technique"))) & vbCrLf & "Weak Foot Accuracy: [b]" & TextePrPiedFaible & "[/b]" & vbCrLf & "Weak Foot Frequency: [b]" & TexteFrPiedFaible & "[/b]" & vbCrLf & "Goal Keeping Skills: " & Color_Value(CInt(Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("TechniqueGardien"))) & vbCrLf & "[color=red]SPEED[/color]" & vbCrLf & "Response: " & Color_Value(CInt(Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("Reaction"))) & vbCrLf & "Explosive Power: " & Color_Value(CInt(Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("Agilite"))) & vbCrLf & "Dribble Speed: " & Color_Value(CInt(Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("VtDribble"))) & vbCrLf & "Top Speed: " & Color_Value(CInt(Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("VitesseMaximum"))) & vbCrLf & "[color=red]PHYSICAL[/color]" & vbCrLf & "Body Balance: " & Color_Value(CInt(Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("Equilibre"))) & vbCrLf & "Stamina: " & Color_Value(CInt(Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("ConditionPhysique"))) & vbCrLf & "Kicking Power: " & Color_Value(CInt(Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("PuissanceTir"))) & vbCrLf & "Jump: " & Color_Value(CInt(Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("Detente"))) & vbCrLf & "Injury Tolerance: [b]" & TexteFrequenceBlessure & "[/b]" & vbCrLf & "[color=red]RESISTANCE[/color]" & vbCrLf & "Atk Awareness: " & Color_Value(CInt(Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("Agressivite"))) & vbCrLf & "Def Awareness: " & Color_Value(CInt(Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("Acceleration"))) & vbCrLf & "Form: [b]" & forme1 & "[/b]" & vbCrLf & "Tenacity: " & Color_Value(CInt(Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("Mental"))) & vbCrLf & "Teamwork: " & Color_Value(CInt(Parametres_Generaux.Main_Form.Table_Players_2013.Rows(ligne)("Jeud'equipe"))) & vbCrLf & vbCrLf & "[b][u]PLAYER INDEX CARDS:[/b][/u]" & vbCrLf
 
 
         ' A card line is appended only when its flag is true, one per line, in the order of these
