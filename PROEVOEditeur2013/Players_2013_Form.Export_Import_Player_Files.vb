@@ -33,7 +33,7 @@ Partial Public Class Players_2013_Form
         Remaining_Cards()
     End Sub
 
-    Private Sub ExportPlayerAsplayer12FileToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExportPlayerAsplayer13FileToolStripMenuItem.Click
+    Private Sub ExportPlayerAsplayer13FileToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExportPlayerAsplayer13FileToolStripMenuItem.Click
         Dim type_liste As Integer = ToolStripComboBox1.SelectedIndex
         Dim No_Liste As Integer
         Dim Selected_Team As Integer = ToolStripComboSelec.SelectedIndex
