@@ -626,7 +626,7 @@ Module ModuleBase
 
         Else
 
-            result = ""
+            result = -1
 
         End If
 

@@ -186,6 +186,15 @@ Public Class ModulesTests
         End Using
     End Sub
 
+    ' A team abbreviation that no team row has finds -1, as an index that finds no team does.
+    <Fact>
+    Public Sub FindIdTeamByAbrev_UnknownAbbreviation_FindsMinusOne()
+        Using main = StartMain()
+            AddRow(Member(main, "Table_Teams_2013"), "Index", 0, "ID", 7, "TeamAbrev", "OM", "TeamName1", "Marseille")
+            Assert.Equal({7, -1}, {CInt(CallModule("ModuleBase", "Find_ID_Team_By_Abrev", "OM")), CInt(CallModule("ModuleBase", "Find_ID_Team_By_Abrev", "XYZ"))})
+        End Using
+    End Sub
+
     ' The log of the day cannot be opened (its name is taken by a folder): the error is shown and
     ' the write goes on without a file.
     <Fact>
