@@ -194,7 +194,9 @@ Module PES2008_OF2
             row("HeadWidth") = Player.Physique.HeadWidth
             row("HeadDepth") = Player.Physique.HeadDepth
             row("SkinColor") = Player.Appearance.Base.SkinColor
-            row("SkinTexture") = Player.Appearance.Base.SkinColor
+            ' The texture has no field in the 2008 record class: bits 5-7 of byte 149 plus one, as
+            ' Player09 reads it at byte 197, 48 bytes later in its record.
+            row("SkinTexture") = players_OF2008(x)(149) \ 32 + 1
             row("FaceKitserver") = ""
             row("HairKitserver") = ""
             row("BootKitserver") = ""

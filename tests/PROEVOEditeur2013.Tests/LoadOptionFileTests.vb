@@ -29,4 +29,22 @@ Public Class LoadOptionFileTests
         End Try
     End Sub
 
+    ' A 2008 option file (its menu item is greyed out; the loader is reached as it calls it):
+    ' player 0 has skin colour 2 and skin texture 4.
+    <Fact>
+    Public Sub OF2008_Load_ReadsTheSkinTextureApartFromTheColour()
+        Dim data(CInt(ModuleValue("Parametres_2008", "OF2008_Lenght")) - 1) As Byte
+        data(288 + 160) = &H20
+        data(288 + 149) = &H60
+        Dim path As String = IO.Path.Combine(TempFolder(), "PES2008_EDIT01.bin")
+        IO.File.WriteAllBytes(path, data)
+        Using main As New PROEVOEditeur2013.Main_2013_Form
+            main.Show()
+            CallModule("PES2008_OF2", "Charger_OF2008", path)
+            Dim player As DataRow = main.Table_Players_2008.Rows(0)
+            Assert.Equal({2, 4}, {CInt(player("SkinColor")), CInt(player("SkinTexture"))})
+        End Using
+        IO.Directory.Delete(IO.Path.GetDirectoryName(path), True)
+    End Sub
+
 End Class
