@@ -11,8 +11,9 @@ Partial Public Class Players_2013_Form
     End Sub
     ''' <summary>
     ''' The first team is the field of the lowest set bit in Sum. For example, Sum 6 = 2 + 4 picks
-    ''' idteam2, and Sum 12 = 4 + 8 picks idteam3. A new bit pairing or a Sum value outside 1 to 14
-    ''' needs its case added here and in the two handlers below.
+    ''' idteam2, and Sum 12 = 4 + 8 picks idteam3. Sum 15 (all four teams) shows the first three, as
+    ''' Sum 7 does. A new bit pairing or a Sum value outside 1 to 15 needs its case added here and in
+    ''' the two handlers below.
     ''' </summary>
     Private Sub EditTeam1_ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditTeam1_ToolStripMenuItem.Click
         Select Case Sum
@@ -68,7 +69,7 @@ Partial Public Class Players_2013_Form
                 Dim form As New Teams_2013_Form
                 Main_Form.CheckMdiChildren(form)
                 Teams_Form.Select_A_Team(Find_Order_Base_IndexTeam(idteam3))
-            Case 7
+            Case 7, 15
                 Selected_Team_From_Players_Window = Find_Order_Base_IndexTeam(idteam)
                 Dim form As New Teams_2013_Form
                 Main_Form.CheckMdiChildren(form)
@@ -128,7 +129,7 @@ Partial Public Class Players_2013_Form
                 Dim form As New Teams_2013_Form
                 Main_Form.CheckMdiChildren(form)
                 Teams_Form.Select_A_Team(Find_Order_Base_IndexTeam(idteam4))
-            Case 7
+            Case 7, 15
                 Selected_Team_From_Players_Window = Find_Order_Base_IndexTeam(idteam2)
                 Dim form As New Teams_2013_Form
                 Main_Form.CheckMdiChildren(form)
@@ -152,12 +153,12 @@ Partial Public Class Players_2013_Form
     End Sub
 
     ''' <summary>
-    ''' The third team is the field of the third lowest set bit. Only sums with exactly three bits
-    ''' (7, 11, 13, 14) are listed. For example, Sum 13 = 1 + 4 + 8 picks idteam4.
+    ''' The third team is the field of the third lowest set bit. Only sums with three bits or more
+    ''' (7, 11, 13, 14, 15) are listed. For example, Sum 13 = 1 + 4 + 8 picks idteam4.
     ''' </summary>
     Private Sub ContextMenuStrip_Edit_Teams3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContextMenuStrip_Edit_Teams3.Click
         Select Case Sum
-            Case 7
+            Case 7, 15
                 Selected_Team_From_Players_Window = Find_Order_Base_IndexTeam(idteam3)
                 Dim form As New Teams_2013_Form
                 Main_Form.CheckMdiChildren(form)

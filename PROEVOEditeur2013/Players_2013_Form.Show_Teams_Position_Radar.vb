@@ -215,8 +215,8 @@ Partial Public Class Players_2013_Form
                 ContextMenuStrip_Edit_Teams2.Enabled = True
                 ContextMenuStrip_Edit_Teams3.Enabled = False
             ' Three teams found: all slots are filled in priority order and all three edit menus
-            ' are enabled.
-            Case 7
+            ' are enabled. With all four teams found, the first three in that order are shown.
+            Case 7, 15
                 TextBox_Team1.Text = Main_Form.Table_Teams_2013.Rows(idteam)("Teamname1").ToString
                 TextBox_Nb_Team1.Text = Main_Form.Table_Players_2013.Rows(SI)("NumeroClub")
                 Afficher_Logos_Panel_Team1(idteam)

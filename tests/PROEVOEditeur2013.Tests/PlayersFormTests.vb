@@ -113,6 +113,28 @@ Public Class PlayersFormTests
     End Sub
 
     <Fact>
+    Public Sub APlayerOfAClubANationalAClassicAndAnOtherTeam_ShowsThreeOfThemWithTheirMenus()
+        SetSetting("EDIT_MODE", "OF_MODE")
+        Using main As New PROEVOEditeur2013.Main_2013_Form
+            main.Show()
+            Dim players = CType(Member(main, "Table_Players_2013"), DataTable)
+            main.Lire_Listes_cfg_OF()
+            For t As Integer = 0 To 3
+                AddRow(CType(Member(main, "Table_Teams_2013"), DataTable), "Index", t, "ID", 100 + t, "Order_Base", t, "Teamname1", "Team " & t, "IDLogo", 0)
+            Next
+            AddPlayer(players, 0, "Zidane", 95)
+            players.Rows(0)("Team") = 0 : players.Rows(0)("SelNat") = 1 : players.Rows(0)("Classic") = 2 : players.Rows(0)("Other") = 3
+
+            Using form As New PROEVOEditeur2013.Players_2013_Form
+                form.Show()
+                ' Club, national and classic team fill the three slots, and each slot's menu is on.
+                Assert.Equal({"Team 0", "Team 1", "Team 2"}, {"TextBox_Team1", "TextBox_Team2", "TextBox_Team3"}.Select(Function(n) CType(Member(form, n), TextBox).Text))
+                Assert.True(CType(Member(form, "ContextMenuStrip_Edit_Teams3"), ContextMenuStrip).Enabled)
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub PasteWithNoPlayerPicked_AndCsvOfUnknownNationality_LeaveTheRowsAsTheyAre_Players_2013()
         SetSetting("EDIT_MODE", "OF_MODE")
         Using main As New PROEVOEditeur2013.Main_2013_Form
