@@ -37,18 +37,20 @@ Partial Public Class FIFAtoPES
 
                 Players_Form.ToolStripComboSelec.Items(tm2) = ComboSelec.Text
 
+                line = 0
                 For i = 0 To nb - 1
-                    line = i
                     ' Row i of the main editor's formation list maps through its "Index" column to
                     ' the player's row in Table_Players_2013. All writes below go to that row, not to
                     ' row i.
                     idx = CInt(Main_Form.TableFormationListPlayer_2013.Rows(i).Item("Index"))
-                    ' Scans forward from list row i to the first ticked row. If no row from there
-                    ' on is ticked, ListView1.Items(line) runs past the end of the list and
-                    ' throws.
+                    ' Scans forward from the row after the last ticked row taken to the next ticked
+                    ' row, so the i-th player gets the i-th ticked row. If no row from there on is
+                    ' ticked, ListView1.Items(line) runs past the end of the list and throws. That
+                    ' row alone is selected, so the boxes below show its player.
                     While True
                         If ListView1.Items(line).Checked = True Then
-                            ListView1.Items(i).Selected = True
+                            ListView1.SelectedItems.Clear()
+                            ListView1.Items(line).Selected = True
                             Main_Form.Table_Players_2013.Rows(idx).Item("Nom") = TextNom.Text
                             Main_Form.Table_Players_2013.Rows(idx).Item("NomDos") = TextNom.Text.ToUpper
                             ' ComboNation lists Table_Nationalites_2013 in row order, so its
@@ -146,6 +148,7 @@ Partial Public Class FIFAtoPES
                             Main_Form.Table_Players_2013.Rows(idx).Item("Endurance") = NUDEndu.Value
                             Main_Form.Table_Players_2013.Rows(idx).Item("PrPiedFaible") = NUDPrecPiedFai.Value
                             Main_Form.Table_Players_2013.Rows(idx).Item("FrPiedFaible") = NUDFrPiedFai.Value
+                            line += 1
                             Exit While
                         End If
                         line += 1

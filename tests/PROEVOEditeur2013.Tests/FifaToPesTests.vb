@@ -105,6 +105,65 @@ Public Class FifaToPesTests
     End Sub
 
     <Fact>
+    Public Sub ImportTeam_GivesEachPlayerOfTheTeamOneTickedPlayerInListOrder()
+        ' Team 0 of the option file holds players 11 and 12 (rows 1 and 2).
+        SetSetting("EDIT_MODE", "OF_MODE")
+        Using main As New PROEVOEditeur2013.Main_2013_Form
+            main.Show()
+            Dim players = CType(Member(main, "Table_Players_2013"), DataTable)
+            AddRow(Member(main, "Table_Nationalites_2013"), "ID", 9, "Index", 0, "Name_English", "FRANCE")
+            Dim boots = CType(Member(main, "Table_Boots_2013"), DataTable)
+            boots.Rows.Add(boots.Columns.Cast(Of DataColumn)().Select(Function(c) If(c.DataType Is GetType(String), CObj("Boot"), CObj(1))).ToArray())
+            For i As Integer = 0 To 2
+                Dim r As DataRow = players.NewRow()
+                For Each c As DataColumn In players.Columns
+                    r(c) = If(c.DataType Is GetType(Boolean), CObj(False), If(c.DataType Is GetType(String), CObj(""), CObj(1)))
+                Next
+                r("Index") = i : r("PlayerID") = If(i = 0, 0, 10 + i) : r("Nom") = "Player" & i : r("Commentaire") = 4294967295UI
+                r("Age") = 25 : r("Taille") = 180 : r("TypedeProgression") = 81 : r("Team") = -1 : r("SelNat") = -1 : r("Classic") = -1
+                r("Other") = -1 : r("Beard_Type") = -1 : r("Boots") = 0 : r("Accessory_Hair_Color1_R") = "1"
+                players.Rows.Add(r)
+            Next
+            For t As Integer = 0 To CInt(ModuleValue("Parametres_2013", "NB_Max_Teams_OF_2013")) - 1
+                AddRow(Member(main, "Table_Teams_2013"), "Index", t, "ID", 100 + t, "Order_Base", t, "Teamname1", "Team " & t)
+            Next
+            AddRow(Member(main, "Table_Rosters_2013"), "ID", 100, "Index", 0)
+            Dim roster(127) As Byte
+            roster(0) = 11 : roster(4) = 12
+            CType(ModuleValue("Parametres_2013", "rosters_OF2013"), Byte()())(0) = roster
+            CType(ModuleValue("Parametres_2013", "numbers_OF2013"), Byte()())(0) = New Byte(31) {}
+            CallModule("ModuleBase", "Remplir_Tables_Formations")
+
+            Using editor As New PROEVOEditeur2013.Players_2013_Form, form As New PROEVOEditeur2013.FIFAtoPES
+                editor.Show()
+                form.Show()
+                CType(Member(editor, "ToolStripComboBox1"), ToolStripComboBox).SelectedIndex = 3
+                ' Four players of one club, listed by last name: Henry and Pires ticked.
+                Dim source As DataTable = CType(Member(form, "DataSet1"), DataSet).Tables(0)
+                For Each name In {"Barthez", "Henry", "Pires", "Vieira"}
+                    Dim row As DataRow = source.NewRow()
+                    For c As Integer = 0 To 83
+                        If source.Columns(c).DataType Is GetType(Integer) Then row(c) = 10
+                    Next
+                    row("Index") = source.Rows.Count : row("LastName") = name : row("FirstName") = "" : row("Age") = 25
+                    row("Nationality") = "FRANCE" : row("Club") = "Arsenal" : row("Height") = 180 : row("Weight") = 75
+                    row("RightFoot") = 20 : row("LeftFoot") = 12 : row("Goalkeeper") = 1 : row("InjuryProneness") = 5 : row("NickName") = ""
+                    source.Rows.Add(row)
+                Next
+                CType(Member(form, "ComboBox1"), ComboBox).SelectedIndex = 3
+                Dim list = CType(Member(form, "ListView1"), ListView)
+                list.Items(1).Checked = True
+                list.Items(2).Checked = True
+                ' Vieira, not ticked, was looked at last.
+                list.Items(3).Selected = True
+
+                CType(Member(form, "ButtonImportTeam"), Button).PerformClick()
+                Assert.Equal({"Player0", "Henry", "Pires"}, players.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("Nom"))))
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub NationalityFilter_OffersTheFirstNationalityToo()
         Using form As New PROEVOEditeur2013.FIFAtoPES
             Dim source As DataTable = CType(Member(form, "DataSet1"), DataSet).Tables(0)
