@@ -244,12 +244,10 @@ Partial Public Class Players_2013_Form
                     ' The PlayerID is turned into text and compared with the typed text, so "0123"
                     ' does not match PlayerID 123.
                     If actual = search Then
-                        ' The list position is set to the row's Index value, so the matching name
-                        ' is selected only when list position n holds Index n. An Index at or past
-                        ' the end of the list makes this assignment throw. The loop does not stop
-                        ' at a match, so when several rows share a PlayerID, the last one in the
-                        ' view is selected.
-                        Me.ToolStripListPlayer.SelectedIndex = Value_Index
+                        ' The list holds vue_triee in its order, so the match is list position i,
+                        ' whatever the row's Index. The loop does not stop at a match, so when
+                        ' several rows share a PlayerID, the last one in the view is selected.
+                        Me.ToolStripListPlayer.SelectedIndex = i
                         Find = True
                     End If
 
@@ -276,9 +274,8 @@ Partial Public Class Players_2013_Form
                     ' The comparison is on text, so "007" does not match Index 7.
                     If actual = search Then
 
-                        ' As in the PlayerID search, the Index value becomes the list position
-                        ' directly.
-                        Me.ToolStripListPlayer.SelectedIndex = CInt(actual)
+                        ' As in the PlayerID search, the match is list position i.
+                        Me.ToolStripListPlayer.SelectedIndex = i
                         Find = True
 
                     End If
@@ -697,8 +694,7 @@ Partial Public Class Players_2013_Form
 
         vue_triee = New DataView(Main_Form.Table_Players_2013)
         ' This is the full table in Index order. List position and Index value coincide here when
-        ' Index runs 0, 1, 2 and so on without gaps, which is what the PlayerID and Index searches
-        ' assume.
+        ' Index runs 0, 1, 2 and so on without gaps.
         vue_triee.Sort = "Index ASC"
 
         Dim total As Integer = vue_triee.Count

@@ -113,6 +113,32 @@ Public Class PlayersFormTests
     End Sub
 
     <Fact>
+    Public Sub AnIDOrIndexSearchInTheAlphabeticalList_ShowsThePlayerFound()
+        SetSetting("EDIT_MODE", "OF_MODE")
+        Using main As New PROEVOEditeur2013.Main_2013_Form
+            main.Show()
+            Dim players = CType(Member(main, "Table_Players_2013"), DataTable)
+            main.Lire_Listes_cfg_OF()
+            AddPlayer(players, 0, "Zidane", 95)
+            AddPlayer(players, 1, "Henry", 88)
+            AddPlayer(players, 2, "Pires", 84)
+
+            Using form As New PROEVOEditeur2013.Players_2013_Form
+                form.Show()
+                ' The list by name reads Henry, Pires, Zidane.
+                CType(Member(form, "ToolStripComboBox1"), ToolStripComboBox).SelectedIndex = 1
+                Dim nom = CType(Member(form, "TextNom"), TextBox)
+                For Each search In {New Object() {1, "100", "Zidane"}, New Object() {2, "1", "Henry"}}
+                    CType(Member(form, "ToolStripComboBox_Search_Mode"), ToolStripComboBox).SelectedIndex = CInt(search(0))
+                    CType(Member(form, "ToolStripTextRecherche"), ToolStripTextBox).Text = CStr(search(1))
+                    form.GetType().GetMethod("ToolStripTextRecherche_KeyUp", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(form, {Nothing, New KeyEventArgs(Keys.Enter)})
+                    Assert.Equal(CStr(search(2)), nom.Text)
+                Next
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub APlayerOfAClubANationalAClassicAndAnOtherTeam_ShowsThreeOfThemWithTheirMenus()
         SetSetting("EDIT_MODE", "OF_MODE")
         Using main As New PROEVOEditeur2013.Main_2013_Form
