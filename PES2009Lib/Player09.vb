@@ -171,21 +171,19 @@ Public Class Player09
     ''' <returns>Boolean</returns>
     Public Property ActiveCallname As Integer
         Get
-            ' Byte 115 (0x73) is read whole: only exactly 8 counts as active, so 8 plus any other
-            ' bit reads as 0. The -1 and 0 match CInt(True) and CInt(False). Offset115 exposes the
-            ' same byte raw.
-            If playerData(115) = 8 Then
+            ' Bit 3 (8) of byte 115 (0x73) is the flag; the other bits of the byte are left out. The
+            ' -1 and 0 match CInt(True) and CInt(False). Offset115 exposes the same byte raw.
+            If (playerData(115) And 8) = 8 Then
                 Return -1
             Else
                 Return 0
             End If
         End Get
         Set(ByVal value As Integer)
-            ' The byte is unsigned, so <= 0 means it is 0; the flag is added only to a cleared
-            ' byte.
-            If value = -1 And playerData(115) <= 0 Then
+            ' Only bit 3 is added or removed, so the other bits of the byte keep their values.
+            If value = -1 And (playerData(115) And 8) = 0 Then
                 playerData(115) += CByte(8)
-            ElseIf value = 0 And playerData(115) = 8 Then
+            ElseIf value = 0 And (playerData(115) And 8) = 8 Then
                 playerData(115) -= CByte(8)
             End If
         End Set

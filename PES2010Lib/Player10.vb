@@ -303,19 +303,19 @@ Partial Public Class Player10
     End Property
     Public Property ActiveCallname() As Integer
         Get
-            ' Only the exact value 8 in byte 115 reads as active (-1). Every other value reads as
-            ' 0.
-            If playerData(Active_Callname_Offset) = 8 Then
+            ' Byte 115 reads as active (-1) when its bit 3 (8) is set, whatever its other bits
+            ' hold, and as 0 otherwise.
+            If (playerData(Active_Callname_Offset) And 8) = 8 Then
                 Return -1
             End If
             Return 0
         End Get
         Set(ByVal value As Integer)
-            ' Because a Byte is never negative, "<= 0" matches only 0. Setting -1 turns 0 into 8,
-            ' and setting 0 turns 8 back into 0.
-            If value = -1 And playerData(Active_Callname_Offset) <= 0 Then
+            ' Setting -1 adds bit 3 when it is clear, and setting 0 removes it when it is set; the
+            ' other bits are kept.
+            If value = -1 And (playerData(Active_Callname_Offset) And 8) = 0 Then
                 playerData(Active_Callname_Offset) = CByte(playerData(Active_Callname_Offset) + 8)
-            ElseIf value = 0 And playerData(Active_Callname_Offset) = 8 Then
+            ElseIf value = 0 And (playerData(Active_Callname_Offset) And 8) = 8 Then
                 playerData(Active_Callname_Offset) = CByte(playerData(Active_Callname_Offset) - 8)
             End If
         End Set

@@ -435,19 +435,19 @@ Partial Public Class Player11
     End Property
 
     ''' <summary>
-    ''' Active means the whole byte at &amp;H75 is exactly 8; any other nonzero value reads as
-    ''' inactive. This byte is also listed as Edited_Mode_Offset.
+    ''' Active means bit 3 (8) of the byte at &amp;H75 is set, whatever its other bits hold. This
+    ''' byte is also listed as Edited_Mode_Offset.
     ''' </summary>
     Public Property ActiveCallname() As Integer
         Get
-            Return If(playerData(Active_Callname_Offset) = 8, -1, 0)
+            Return If((playerData(Active_Callname_Offset) And 8) = 8, -1, 0)
         End Get
         Set(ByVal value As Integer)
-            ' 8 is added only to a zero byte, and setting 0 removes it only from a byte of exactly
-            ' 8. Values other than -1 and 0 are ignored.
-            If value = -1 And playerData(Active_Callname_Offset) <= 0 Then
+            ' 8 is added only when bit 3 is clear, and setting 0 removes it only when that bit is
+            ' set, so the other bits are kept. Values other than -1 and 0 are ignored.
+            If value = -1 And (playerData(Active_Callname_Offset) And 8) = 0 Then
                 playerData(Active_Callname_Offset) += 8
-            ElseIf value = 0 And playerData(Active_Callname_Offset) = 8 Then
+            ElseIf value = 0 And (playerData(Active_Callname_Offset) And 8) = 8 Then
                 playerData(Active_Callname_Offset) -= 8
             End If
         End Set

@@ -422,17 +422,16 @@ Partial Public Class Player13
     End Property
     Public Property ActiveCallname() As Integer
         Get
-            ' Reads -1 only when the whole byte equals 8; any other value, including 8 combined
-            ' with other bits, reads as 0. This byte is also listed as Edited_Mode_Offset.
-            Return If(playerData(Active_Callname_Offset) = 8, -1, 0)
+            ' Reads -1 when bit 3 (8) is set, whatever the other bits hold, and 0 otherwise. This
+            ' byte is also listed as Edited_Mode_Offset.
+            Return If((playerData(Active_Callname_Offset) And 8) = 8, -1, 0)
         End Get
         Set(ByVal value As Integer)
-            ' The byte is unsigned, so "<= 0" only matches 0. The setter adds 8 only to an empty
-            ' byte and removes it only from a byte of exactly 8, so asking for the state it already
-            ' has leaves it unchanged.
-            If value = -1 And playerData(Active_Callname_Offset) <= 0 Then
+            ' The setter adds 8 only when bit 3 is clear and removes it only when it is set, so the
+            ' other bits are kept and asking for the state it already has leaves the byte unchanged.
+            If value = -1 And (playerData(Active_Callname_Offset) And 8) = 0 Then
                 playerData(Active_Callname_Offset) += 8
-            ElseIf value = 0 And playerData(Active_Callname_Offset) = 8 Then
+            ElseIf value = 0 And (playerData(Active_Callname_Offset) And 8) = 8 Then
                 playerData(Active_Callname_Offset) -= 8
             End If
         End Set

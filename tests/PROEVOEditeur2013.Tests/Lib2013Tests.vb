@@ -88,6 +88,18 @@ Public Class Lib2013Tests
     End Sub
 
     <Fact>
+    Public Sub Player13_ActiveCallnameIsBit3AndKeepsTheOtherEditBits()
+        ' An edited player holds 12 (8 for the callname, 4 for the edit) in byte 117.
+        Dim pl As New Player13 With {.playerData = New Byte(227) {}}
+        pl.playerData(117) = 12
+        Assert.Equal(-1, pl.ActiveCallname)
+        pl.ActiveCallname = 0
+        Assert.Equal(4, CInt(pl.playerData(117)))
+        pl.ActiveCallname = -1
+        Assert.Equal(12, CInt(pl.playerData(117)))
+    End Sub
+
+    <Fact>
     Public Sub Player13_HairModeGoesFromSpecialToBuild()
         Dim pl As New Player13 With {.playerData = New Byte(227) {}}
         pl.HairMode = "Special"

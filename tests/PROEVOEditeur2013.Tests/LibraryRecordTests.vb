@@ -62,6 +62,43 @@ Public Class LibraryRecordTests
     End Sub
 
     <Fact>
+    Public Sub Player10_ActiveCallnameIsBit3AndKeepsTheOtherBits()
+        Dim data(219) As Byte
+        data(115) = 12
+        Dim player As New PES2010Lib.Player10 With {.playerData = data}
+        Assert.Equal(-1, player.ActiveCallname)
+        player.ActiveCallname = 0
+        Assert.Equal(4, CInt(data(115)))
+        player.ActiveCallname = -1
+        Assert.Equal(12, CInt(data(115)))
+    End Sub
+
+    <Fact>
+    Public Sub Player11_ActiveCallnameIsBit3AndKeepsTheOtherBits()
+        Dim data(&HEF) As Byte
+        data(&H75) = 12
+        Dim player As New PES2011Lib.Player11 With {.playerData = data}
+        Assert.Equal(-1, player.ActiveCallname)
+        player.ActiveCallname = 0
+        Assert.Equal(4, CInt(data(&H75)))
+        player.ActiveCallname = -1
+        Assert.Equal(12, CInt(data(&H75)))
+    End Sub
+
+    <Fact>
+    Public Sub Player09_ActiveCallnameIsBit3AndKeepsTheBootColour()
+        ' Byte 115 also holds the boot colour, e.g. &H4C with the callname bit set.
+        Dim data(219) As Byte
+        data(115) = &H4C
+        Dim player As New PES2009Lib.Player09 With {.playerData = data}
+        Assert.Equal(-1, player.ActiveCallname)
+        player.ActiveCallname = 0
+        Assert.Equal(&H44, CInt(data(115)))
+        player.ActiveCallname = -1
+        Assert.Equal(&H4C, CInt(data(115)))
+    End Sub
+
+    <Fact>
     Public Sub Player09_Boot2ReadsBackAndLeavesBootAlone()
         Dim data(219) As Byte
         data(200) = &H65
