@@ -21,11 +21,11 @@ Public Class Balls11
 
         Set(ByVal value As String)
             ' Zeroing first keeps a shorter new name from leaving the tail of the old one behind.
-            ' The encoded value must fit in these 64 bytes.
+            ' A longer name is cut to these 64 bytes at a character boundary.
             For i As Integer = Ball_Name_Offset To Ball_Name_Lenght - 1
                 BallsData(i) = &H0
             Next i
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, BallsData, Ball_Name_Offset)
+            Stadium11.WriteName(value, BallsData, Ball_Name_Offset, Ball_Name_Lenght)
         End Set
     End Property
 

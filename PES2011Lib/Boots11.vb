@@ -31,12 +31,12 @@ Public Class Boots11
         End Get
 
         Set(ByVal value As String)
-            ' Clearing the whole field first stops a shorter name from leaving stale bytes. The
-            ' encoded value must fit in the 64 bytes cleared here.
+            ' Clearing the whole field first stops a shorter name from leaving stale bytes. A
+            ' longer name is cut to the 64 bytes cleared here at a character boundary.
             For i As Integer = Boot_Name_Offset To Boot_Name_Offset + Boot_Name_Lenght - 1
                 BootsData(i) = &H0
             Next i
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, BootsData, Boot_Name_Offset)
+            Stadium11.WriteName(value, BootsData, Boot_Name_Offset, Boot_Name_Lenght)
         End Set
     End Property
 
@@ -114,7 +114,7 @@ Public Class Boots11
             For i As Integer = Boot_Material_Offset To Boot_Material_Offset + Boot_Material_Lenght - 1
                 BootsData(i) = &H0
             Next i
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, BootsData, Boot_Material_Offset)
+            Stadium11.WriteName(value, BootsData, Boot_Material_Offset, Boot_Material_Lenght)
         End Set
     End Property
 
@@ -127,7 +127,7 @@ Public Class Boots11
             For i As Integer = Boot_Color_Offset To Boot_Color_Offset + Boot_Color_Lenght - 1
                 BootsData(i) = &H0
             Next i
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, BootsData, Boot_Color_Offset)
+            Stadium11.WriteName(value, BootsData, Boot_Color_Offset, Boot_Color_Lenght)
         End Set
     End Property
 

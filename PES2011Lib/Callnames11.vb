@@ -25,11 +25,11 @@ Public Class Callnames11
 
         Set(ByVal value As String)
             ' Clearing all 60 bytes before writing keeps a shorter name from inheriting the old
-            ' tail. The encoded name must fit in those 60 bytes.
+            ' tail. A longer name is cut to those 60 bytes at a character boundary.
             For i As Integer = Callnames_Name_Offset To Callnames_Name_Offset + Callnames_Name_Lenght - 1
                 CallnamesData(i) = &H0
             Next i
-            System.Text.Encoding.UTF8.GetBytes(value, 0, value.Length, CallnamesData, Callnames_Name_Offset)
+            Stadium11.WriteName(value, CallnamesData, Callnames_Name_Offset, Callnames_Name_Lenght)
         End Set
     End Property
 

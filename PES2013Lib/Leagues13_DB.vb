@@ -114,9 +114,8 @@ Public Class Leagues13_DB
     ''' Clears the whole name field, then writes the name's UTF-8 bytes, cut to the field.
     ''' </summary>
     Private Sub Set_Name(ByVal offset As Integer, ByVal value As String)
-        Dim bytes() As Byte = New System.Text.UTF8Encoding().GetBytes(value)
         Array.Clear(LeagueData, offset, League_Name_Lenght)
-        Buffer.BlockCopy(bytes, 0, LeagueData, offset, Math.Min(bytes.Length, League_Name_Lenght))
+        Player13.WriteName(value, LeagueData, offset, League_Name_Lenght)
     End Sub
 
     Private Sub Set_Flag(ByVal bit As Byte, ByVal value As Boolean)

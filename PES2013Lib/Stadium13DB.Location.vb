@@ -30,7 +30,7 @@ Partial Public Class Stadium13DB
                 StadiumDataDB_Infos(i) = 0
             Next
 
-            System.Text.Encoding.UTF8.GetBytes(Value, 0, Value.Length, StadiumDataDB_Infos, Continent_Offset)
+            Player13.WriteName(Value, StadiumDataDB_Infos, Continent_Offset, Continent_Lenght)
 
         End Set
     End Property
@@ -50,7 +50,7 @@ Partial Public Class Stadium13DB
                 StadiumDataDB_Infos(i) = 0
             Next
 
-            System.Text.Encoding.UTF8.GetBytes(Value, 0, Value.Length, StadiumDataDB_Infos, Country_Offset)
+            Player13.WriteName(Value, StadiumDataDB_Infos, Country_Offset, Country_Lenght)
 
         End Set
     End Property

@@ -69,6 +69,14 @@ Public Class Lib2013Tests
     End Sub
 
     <Fact>
+    Public Sub Leagues13_DB_LongNameIsCutAtACharacterInsideItsField()
+        ' 31 three-byte characters are 93 bytes: only 30 whole ones fit the 92-byte field.
+        Dim league As New Leagues13_DB With {.LeagueData = New Byte(&HC3) {}}
+        league.League_Name = New String("リ"c, 31)
+        Assert.Equal(New String("リ"c, 30), league.League_Name)
+    End Sub
+
+    <Fact>
     Public Sub Other13_OF_ReadsTheChantAsASigned16BitValue()
         Dim other As New Other13_OF With {.OtherData = New Byte() {7, 0, 9, 9}}
         Assert.Equal(7, other.Chant)

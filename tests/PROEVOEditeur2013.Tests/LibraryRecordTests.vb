@@ -21,6 +21,17 @@ Public Class LibraryRecordTests
     End Sub
 
     <Fact>
+    Public Sub Stadium13DB_LongContinentIsCutToItsField()
+        ' The continent is bytes 16 to 31; the bytes after it are not its own.
+        Dim data(234) As Byte
+        data(40) = 7
+        Dim stadium As New Stadium13DB With {.StadiumDataDB_Infos = data}
+        stadium.Continent = "Amerique du Nord et centrale"
+        Assert.Equal("Amerique du Nord", stadium.Continent)
+        Assert.Equal(7, CInt(data(40)))
+    End Sub
+
+    <Fact>
     Public Sub Player10_LongNameIsCutAtACharacterInsideItsField()
         Dim data(219) As Byte
         Dim player As New PES2010Lib.Player10 With {.playerData = data}
@@ -29,6 +40,36 @@ Public Class LibraryRecordTests
         player.PlayerName = "a" & New String("é"c, 24)
         Assert.Equal("a" & New String("é"c, 22), player.PlayerName)
         Assert.Equal("KEEP", player.ShirtName)
+    End Sub
+
+    <Fact>
+    Public Sub Boots11_LongNamesAreCutAndLeaveTheNextFields()
+        Dim boots As New PES2011Lib.Boots11 With {.BootsData = New Byte(&H123) {}}
+        boots.ID = 513
+        boots.Color = "Black"
+        boots.BootsName = New String("N"c, 70)
+        boots.Material = New String("M"c, 140)
+        Assert.Equal(New String("N"c, 64), boots.BootsName)
+        Assert.Equal(513, boots.ID)
+        Assert.Equal("Black", boots.Color)
+        boots.Color = New String("C"c, 90)
+        Assert.Equal(New String("C"c, 87), boots.Color)
+    End Sub
+
+    <Fact>
+    Public Sub Balls11_LongNameIsCutAndLeavesTheID()
+        Dim ball As New PES2011Lib.Balls11 With {.BallsData = New Byte(&H45) {}}
+        ball.ID = 300
+        ball.Name = New String("B"c, 70)
+        Assert.Equal(New String("B"c, 64), ball.Name)
+        Assert.Equal(300, ball.ID)
+    End Sub
+
+    <Fact>
+    Public Sub Callnames11_LongNameIsCutToTheEndOfTheRecord()
+        Dim callname As New PES2011Lib.Callnames11 With {.CallnamesData = New Byte(87) {}}
+        callname.Name = New String("Z"c, 61)
+        Assert.Equal(New String("Z"c, 60), callname.Name)
     End Sub
 
     <Fact>
