@@ -382,13 +382,13 @@ Partial Public Class Countries_2013_Form
                     Select Case ToolStripComboBox1.SelectedIndex
 
                         Case 0 ''Exact
-                            ' Find returns a row position in vue_triee, so the list entry is taken
-                            ' from that row's "Index" column. A name not found gives -1 and no
-                            ' match.
-                            Index_To_Show = vue_triee.Find(ChosenName)
+                            ' The list holds the names in vue_triee order, so the position
+                            ' FindStringExact returns is the entry to select. A name not found
+                            ' gives -1 and no match.
+                            Index_To_Show = ToolStripList_Countries.FindStringExact(ChosenName)
 
                             If Index_To_Show <> -1 Then
-                                ToolStripList_Countries.SelectedIndex = vue_triee.Item(Index_To_Show).Item("Index")
+                                ToolStripList_Countries.SelectedIndex = Index_To_Show
                                 FindEntry = True
                             End If
 
@@ -397,9 +397,9 @@ Partial Public Class Countries_2013_Form
 
                             For i = 0 To nb - 1
 
-                                ValueToFind = vue_triee.Item(i).Item("Index")
+                                ValueToFind = vue_triee.Item(i).Item(Name_Column()).ToString
                                 Index_To_Show = vue_triee.Item(i).Item("Index")
-                                If ValueToFind = ChosenName Then
+                                If ValueToFind.Contains(ChosenName) Then
                                     ToolStripList_Countries.SelectedIndex = Index_To_Show
                                     FindEntry = True
                                 End If

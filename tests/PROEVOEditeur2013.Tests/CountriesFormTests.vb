@@ -39,6 +39,25 @@ Public Class CountriesFormTests
         Directory.Delete(path, True)
     End Sub
 
+    <Theory>
+    <InlineData(0, "Italy")>
+    <InlineData(1, "tal")>
+    Public Sub GameFolder_CountriesSearchByNameShowsThatCountry(ByVal match As Integer, ByVal text As String)
+        Dim path As String = DatabaseModeTests.Game_Folder()
+        Using main As New PROEVOEditeur2013.Main_2013_Form, t = Answering(DialogResult.OK, Nothing)
+            main.Show()
+            main.Charger_DB_Base_Game(path)
+            Dim form = Countries(main)
+            ' Search by country (mode 2), exact (first entry) or contains (second entry).
+            CType(Member(form, "ToolStripComboBox_Search_Mode"), ToolStripComboBox).SelectedIndex = 2
+            CType(Member(form, "ToolStripComboBox1"), ToolStripComboBox).SelectedIndex = match
+            CType(Member(form, "ToolStripTextRecherche"), ToolStripTextBox).Text = text
+            form.GetType().GetMethod("ToolStripTextRecherche_KeyUp", Flags).Invoke(form, {form, New KeyEventArgs(Keys.Enter)})
+            Assert.Equal(1, CType(Member(form, "ToolStripList_Countries"), ToolStripComboBox).SelectedIndex)
+        End Using
+        Directory.Delete(path, True)
+    End Sub
+
     <Fact>
     Public Sub GameFolder_CountriesSearchOnPartOfAnIdShowsThatCountry()
         Dim path As String = DatabaseModeTests.Game_Folder()
