@@ -419,6 +419,12 @@ Partial Public Class Leagues_2013_Form
             ListView2.Items(Index).SubItems(0).Text = Sel_ID_Team2
             ListView2.Items(Index).SubItems(1).Text = Abrev2
             ListView2.Items(Index).SubItems(2).Text = Teamname2
+            tableBlockTmp.Rows(ColumnIndex)("ID") = Sel_ID_Team
+            tableBlockTmp.Rows(ColumnIndex)("Abrev") = Abrev
+            tableBlockTmp.Rows(ColumnIndex)("Name") = Teamname
+            tableBlockTmp.Rows(Index)("ID") = Sel_ID_Team2
+            tableBlockTmp.Rows(Index)("Abrev") = Abrev2
+            tableBlockTmp.Rows(Index)("Name") = Teamname2
 
             ' Slot positions are byte offsets of index × 2. For example, slot 5 is bytes 10 and
             ' 11.

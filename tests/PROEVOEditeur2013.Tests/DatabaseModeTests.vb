@@ -191,6 +191,27 @@ Public Class DatabaseModeTests
         Directory.Delete(CStr(Setting("Path_PES")), True)
     End Sub
 
+    ' The league lists Marseille (1) then Lyon (2): a drag of Marseille onto Lyon swaps them, and
+    ' the removal of Marseille, now second, leaves Lyon alone in the league.
+    <Fact>
+    Public Sub GameFolder_LeagueTeamsSwappedThenOneRemoved_KeepsTheOtherTeam()
+        SetSetting("Path_PES", Game_Folder())
+        Using main As New PROEVOEditeur2013.Main_2013_Form, t = Answering(DialogResult.OK, Nothing)
+            main.Show()
+            Click(main, "OpenWithPresetFolderToolStripMenuItem1")
+            Click(main, "ToolStripButton_Leagues")
+            Dim leagues = Assert.Single(main.MdiChildren.OfType(Of PROEVOEditeur2013.Leagues_2013_Form)())
+            Dim teams = CType(Member(leagues, "ListView2"), ListView)
+            teams.Items(1).Selected = True
+            teams.Focus()
+            Application.DoEvents()
+            leagues.GetType().GetMethod("Listview2_DragDrop", Flags).Invoke(leagues, {teams, New DragEventArgs(New DataObject(teams.Items(0)), 1, 0, 0, DragDropEffects.Move, DragDropEffects.Move)})
+            CType(Member(leagues, "RemoveSelectedTeamToolStripMenuItem"), ToolStripMenuItem).PerformClick()
+            Assert.Equal({2, 0}, CType(ModuleValue("ModuleBase", "Block_Leagues_DB"), Byte()())(0))
+        End Using
+        Directory.Delete(CStr(Setting("Path_PES")), True)
+    End Sub
+
     ' The files that a DLC version takes from the DLC folder (dt0f.img) in place of the base ones.
     Private Shared ReadOnly DLC_Files As String() = {"Players_DB_2013", "Teams_Names_DB_2013", "Formations_DB_2013", "Rosters_DB_2013", "Kits_DB_2013", "CL_Kits_DB_2013", "Teams_DB_2013", "Boots_DB_2013", "Balls_DB_2013", "Leagues_DB_2013", "Chants_DB_2013", "Flags_DB_2013"}
 
