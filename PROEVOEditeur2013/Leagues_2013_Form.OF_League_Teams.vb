@@ -5,6 +5,11 @@ Imports PES2008Lib
 Partial Public Class Leagues_2013_Form
     Inherits System.Windows.Forms.Form
 
+    ''' <summary>
+    ''' The option file league's table, kept apart from the database league's tableBlockTmp, which
+    ''' the database list's edits write back to its block.
+    ''' </summary>
+    Dim tableBlockTmp_OF As DataTable
 
     Private Sub ComboBox_Leagues_OF_SelectedIndexChanged(sender As Object, e As EventArgs) Handles ComboBox_Leagues_OF.SelectedIndexChanged
 
@@ -15,10 +20,10 @@ Partial Public Class Leagues_2013_Form
 
         ' The table is rebuilt on every league selection, so it reflects the block as it was when
         ' the league was chosen.
-        tableBlockTmp = New DataTable
-        Dim Column1 As DataColumn = tableBlockTmp.Columns.Add("ID", Type.GetType("System.Int32"))
-        tableBlockTmp.Columns.Add("Name", Type.GetType("System.String"))
-        tableBlockTmp.Columns.Add("Abrev", Type.GetType("System.String"))
+        tableBlockTmp_OF = New DataTable
+        Dim Column1 As DataColumn = tableBlockTmp_OF.Columns.Add("ID", Type.GetType("System.Int32"))
+        tableBlockTmp_OF.Columns.Add("Name", Type.GetType("System.String"))
+        tableBlockTmp_OF.Columns.Add("Abrev", Type.GetType("System.String"))
 
         Dim dv As New DataView()
         dv.Table = Parametres_Generaux.Main_Form.Table_Teams_2013
@@ -31,7 +36,7 @@ Partial Public Class Leagues_2013_Form
         ' Example: a 40-byte block gives 20 slots, numbered 0 to 19.
         For i As Int32 = 0 To (Block_Leagues_OF(Index).Length / 2) - 1
 
-            row = tableBlockTmp.NewRow
+            row = tableBlockTmp_OF.NewRow
 
             Dim Myitem As New ListViewItem
 
@@ -107,7 +112,7 @@ Partial Public Class Leagues_2013_Form
             End If
 
 
-            tableBlockTmp.Rows.Add(row)
+            tableBlockTmp_OF.Rows.Add(row)
 
 
             Myitem.Text = ID
@@ -221,7 +226,7 @@ Partial Public Class Leagues_2013_Form
 
         LabelControl2.Text = "Nb Teams: " & ListView5.Items.Count
 
-        DataGridView16.DataSource = tableBlockTmp
+        DataGridView16.DataSource = tableBlockTmp_OF
 
 
     End Sub

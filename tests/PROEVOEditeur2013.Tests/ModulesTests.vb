@@ -195,6 +195,39 @@ Public Class ModulesTests
         End Using
     End Sub
 
+    ' The database league holds Marseille then Paris, the option file league Paris alone. With the
+    ' option file league picked after the database one, Paris dropped from the database teams on
+    ' Marseille's slot of the database league leaves that league Paris, Paris.
+    <Fact>
+    Public Sub Leagues_DatabaseTeamDroppedAfterAnOptionFileLeagueIsPicked_EditsTheDatabaseLeague()
+        Using main = StartMain(), form As New PROEVOEditeur2013.Leagues_2013_Form
+            SetSetting("EDIT_MODE", "")
+            SetSetting("MyLog", New PROEVOEditeur2013.cLog(False))
+            form.Show()
+            Dim teams As DataTable = CType(Member(main, "Table_Teams_2013"), DataTable)
+            AddRow(teams, "Index", 0, "ID", 1, "TeamAbrev", "OM", "TeamName1", "Marseille")
+            AddRow(teams, "Index", 1, "ID", 2, "TeamAbrev", "PSG", "TeamName1", "Paris")
+            AddRow(Member(main, "Table_Leagues_DB"), "Index", 0, "Lenght", 4)
+            Dim db(100)() As Byte, [of](100)() As Byte
+            db(0) = New Byte() {1, 0, 2, 0}
+            [of](0) = New Byte() {2, 0}
+            SetModuleValue("ModuleBase", "Block_Leagues_DB", db)
+            SetModuleValue("ModuleBase", "Block_Leagues_OF", [of])
+            For Each name As String In {"ComboBox_Leagues_DB", "ComboBox_Leagues_OF"}
+                CType(Member(form, name), ComboBox).Items.Add("Ligue 1")
+                CType(Member(form, name), ComboBox).SelectedIndex = 0
+            Next
+            CType(Member(form, "TabControl_Leagues"), TabControl).SelectTab(2)
+            Dim all As ListView = CType(Member(form, "ListView1"), ListView)
+            all.Items.Add(New ListViewItem({"2", "PSG", "Paris"}))
+            CType(Member(form, "ListView2"), ListView).Items(0).Selected = True
+            all.Focus()
+            Application.DoEvents()
+            form.GetType().GetMethod("Listview2_DragDrop", Flags).Invoke(form, {Nothing, New DragEventArgs(New DataObject(all.Items(0)), 1, 0, 0, DragDropEffects.Move, DragDropEffects.Move)})
+            Assert.Equal({2, 0, 2, 0}, db(0))
+        End Using
+    End Sub
+
     ' The log of the day cannot be opened (its name is taken by a folder): the error is shown and
     ' the write goes on without a file.
     <Fact>
