@@ -18,8 +18,8 @@ Partial Public Class Leagues_2013_Form
 
         Dim Index As Int32 = ComboBox_Leagues_OF.SelectedIndex
 
-        ' The table is rebuilt on every league selection, so it reflects the block as it was when
-        ' the league was chosen.
+        ' The table is rebuilt on every league selection, and the drops on ListView5 keep it in
+        ' step with the list.
         tableBlockTmp_OF = New DataTable
         Dim Column1 As DataColumn = tableBlockTmp_OF.Columns.Add("ID", Type.GetType("System.Int32"))
         tableBlockTmp_OF.Columns.Add("Name", Type.GetType("System.String"))
@@ -190,6 +190,9 @@ Partial Public Class Leagues_2013_Form
             ListView5.Items(num2).SubItems(0).Text = Sel_ID_Team
             ListView5.Items(num2).SubItems(1).Text = Abrev
             ListView5.Items(num2).SubItems(2).Text = Teamname
+            tableBlockTmp_OF.Rows(num2)("ID") = Sel_ID_Team
+            tableBlockTmp_OF.Rows(num2)("Abrev") = Abrev
+            tableBlockTmp_OF.Rows(num2)("Name") = Teamname
             ' Only the two low bytes of the ID are written, so team IDs must fit in 16 bits.
             ' Example: slot 5 takes bytes 10 and 11 of the league block, and ID 300 is stored as
             ' 2C 01.
@@ -218,6 +221,12 @@ Partial Public Class Leagues_2013_Form
             ListView5.Items(num1).SubItems(0).Text = Sel_ID_Team2
             ListView5.Items(num1).SubItems(1).Text = Abrev2
             ListView5.Items(num1).SubItems(2).Text = Teamname2
+            tableBlockTmp_OF.Rows(num2)("ID") = Sel_ID_Team
+            tableBlockTmp_OF.Rows(num2)("Abrev") = Abrev
+            tableBlockTmp_OF.Rows(num2)("Name") = Teamname
+            tableBlockTmp_OF.Rows(num1)("ID") = Sel_ID_Team2
+            tableBlockTmp_OF.Rows(num1)("Abrev") = Abrev2
+            tableBlockTmp_OF.Rows(num1)("Name") = Teamname2
             Buffer.BlockCopy(BitConverter.GetBytes(Sel_ID_Team), 0, Block_Leagues_OF(index), num2 * 2, 2)
             Buffer.BlockCopy(BitConverter.GetBytes(Sel_ID_Team2), 0, Block_Leagues_OF(index), num1 * 2, 2)
 

@@ -228,6 +228,37 @@ Public Class ModulesTests
         End Using
     End Sub
 
+    ' The option file league holds Marseille then Paris: a drag of Marseille onto Paris swaps them,
+    ' then Lyon dropped from the teams on the first slot replaces Paris, and the grid shows Lyon,
+    ' Marseille as the league does.
+    <Fact>
+    Public Sub Leagues_OptionFileTeamsSwappedThenReplaced_ShowInTheGridAsInTheLeague()
+        Using main = StartMain(), form As New PROEVOEditeur2013.Leagues_2013_Form
+            SetSetting("EDIT_MODE", "")
+            SetSetting("MyLog", New PROEVOEditeur2013.cLog(False))
+            form.Show()
+            Dim blocks(100)() As Byte
+            blocks(0) = New Byte() {1, 0, 2, 0}
+            SetModuleValue("ModuleBase", "Block_Leagues_OF", blocks)
+            Dim leagues As ComboBox = CType(Member(form, "ComboBox_Leagues_OF"), ComboBox)
+            leagues.Items.Add("Ligue 1")
+            leagues.SelectedIndex = 0
+            CType(Member(form, "TabControl_Leagues"), TabControl).SelectTab(1)
+            Dim league As ListView = CType(Member(form, "ListView5"), ListView), all As ListView = CType(Member(form, "ListView11"), ListView)
+            all.Items.Add(New ListViewItem({"3", "OL", "Lyon"}))
+            Dim drop = Sub(list As ListView, item As ListViewItem, slot As Integer)
+                           league.Items(slot).Selected = True
+                           list.Focus()
+                           Application.DoEvents()
+                           form.GetType().GetMethod("ListView5_DragDrop", Flags).Invoke(form, {league, New DragEventArgs(New DataObject(item), 1, 0, 0, DragDropEffects.Move, DragDropEffects.Move)})
+                       End Sub
+            drop(league, league.Items(0), 1)
+            drop(all, all.Items(0), 0)
+            Dim grid As DataTable = CType(CType(Member(form, "DataGridView16"), DataGridView).DataSource, DataTable)
+            Assert.Equal({3, 1}, grid.Rows.Cast(Of DataRow).Select(Function(r) CInt(r("ID"))))
+        End Using
+    End Sub
+
     ' The log of the day cannot be opened (its name is taken by a folder): the error is shown and
     ' the write goes on without a file.
     <Fact>
