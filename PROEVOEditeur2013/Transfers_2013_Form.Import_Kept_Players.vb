@@ -135,13 +135,14 @@ Partial Public Class Transfers_2013_Form
                 Dim PlayerIndex_Add As Integer
                 Dim PLayerName_Add As String
                 Dim teamAdd As Integer
+                ReDim TabJoueurAconserver_OF1(CountPlayer - 1)
 
                 For i = 0 To CountPlayer - 1
 
                     PlayerID_Add = dv_AllPlayers.Item(i).Item("PlayerID")
                     PlayerIndex_Add = dv_AllPlayers.Item(i).Item("Index")
-                    ' TabJoueurAconserver_OF1 is never resized here, so it must already hold at
-                    ' least CountPlayer entries before this Sub runs.
+                    ' TabJoueurAconserver_OF1 was sized above to hold exactly these CountPlayer
+                    ' indexes.
                     TabJoueurAconserver_OF1(i) = PlayerIndex_Add
                     PLayerName_Add = dv_AllPlayers.Item(i).Item("Nom")
                     teamAdd = dv_AllPlayers.Item(i).Item("Team")
@@ -171,6 +172,7 @@ Partial Public Class Transfers_2013_Form
                 Dim PlayerIndex_Add As Integer
                 Dim PLayerName_Add As String
                 Dim selnatAdd As Integer
+                ReDim TabJoueurAconserver_OF1(CountPlayer - 1)
 
                 For i = 0 To CountPlayer - 1
 

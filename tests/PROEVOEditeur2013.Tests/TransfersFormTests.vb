@@ -192,6 +192,28 @@ Public Class TransfersFormTests
         End Using
     End Sub
 
+    ' Team 0 as a national team whose players 11 and 12 also play for club 88, the box that keeps
+    ' them ticked in the dialog; gives the player IDs of the team's first two slots afterwards.
+    Private Shared Function Kept_Slots(main As Object, form As Object) As Integer()
+        For Each r As DataRow In Table(main, "Table_Players_2013").Rows
+            Dim linked As Boolean = {11, 12}.Contains(CInt(r("PlayerID")))
+            r("SelNat") = If(linked, 0, -1) : r("Team") = If(linked, 88, -1)
+        Next
+        Dim forms As Object = Program.GetType("PROEVOEditeur2013.My.MyProject").GetProperty("Forms", Flags).GetValue(Nothing)
+        CType(Member(Member(forms, "ReplacedPlayers"), "CheckBoxKeep"), CheckBox).Checked = True
+        Call_(form, "ChargerTeamdansTableFormationTMPOF1_2013", 0)
+        Call_(form, "AfficherJoueurConserverImportTeam_OF2_2013", 0, 0)
+        Dim slots = Table(main, "TableFormationTmpOF1_2013")
+        Return {CInt(slots.Rows(0)("IDJoueur")), CInt(slots.Rows(1)("IDJoueur"))}
+    End Function
+
+    <Fact>
+    Public Sub OF2TeamImport_KeepingPlayersOfAnotherTeam_GivesTheirSlotsToFreePlayers()
+        Using main = Loaded(), form As New PROEVOEditeur2013.Transfers_2013_Form, t = Answering(DialogResult.OK, Nothing)
+            Assert.Equal(2, Kept_Slots(main, form).Intersect({15, 16, 17, 18}).Count())
+        End Using
+    End Sub
+
     <Fact>
     Public Sub OF2TeamWithAnUnknownPlayerID_LeavesThatSlotEmpty_NotWithThePreviousTeamsPlayer()
         Using main = Loaded(), form As New PROEVOEditeur2013.Transfers_2013_Form
