@@ -198,6 +198,10 @@ Partial Public Class Transfers_2013_Form
 
         ' Read after ShowDialog returns, so this is the choice the user made in the dialog.
         If ReplacedPlayers.CheckBoxKeep.Checked = True Then
+            If TabJoueurAconserver_OF1.Length > CountFreeEditedPlayer Then
+                MessageBox.Show("You don't have enought free players to make this operation !", "PEES Info", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                Exit Sub
+            End If
             keep = True
             ReplacedPlayers.Label7.Visible = True
             Dim decompte As Integer = 0
@@ -205,8 +209,8 @@ Partial Public Class Transfers_2013_Form
             Do
                 For i = 0 To TabJoueurAconserver_OF1.Length - 1
                     If Main_Form.TableFormationTmpOF1_2013.Rows(decompteTabPA).Item("Index") = TabJoueurAconserver_OF1(i) Then
-                        ' Each matching row takes the next free slot in order. This needs as many
-                        ' free edited players as there are matches, or Item(decompte) throws.
+                        ' Each matching row takes the next free slot in order. The check above
+                        ' leaves at least one free edited player for each player to keep.
                         Main_Form.TableFormationTmpOF1_2013.Rows(decompteTabPA).Item("Index") = dv_Player_Free.Item(decompte).Item("Index")
                         Main_Form.TableFormationTmpOF1_2013.Rows(decompteTabPA).Item("IDJoueur") = dv_Player_Free.Item(decompte).Item("PlayerID")
                         decompte = decompte + 1

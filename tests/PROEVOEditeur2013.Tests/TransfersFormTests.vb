@@ -215,6 +215,16 @@ Public Class TransfersFormTests
     End Sub
 
     <Fact>
+    Public Sub OF2TeamImport_KeepingMorePlayersThanThereAreFreePlayers_IsRefusedAndLeavesTheSlots()
+        Using main = Loaded(), form As New PROEVOEditeur2013.Transfers_2013_Form, t = Answering(DialogResult.OK, Nothing)
+            For Each r In Table(main, "Table_Players_2013").Select("PlayerID > 15")
+                r("Nom") = "Taken"
+            Next
+            Assert.Equal({11, 12}, Kept_Slots(main, form))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub OF2TeamWithAnUnknownPlayerID_LeavesThatSlotEmpty_NotWithThePreviousTeamsPlayer()
         Using main = Loaded(), form As New PROEVOEditeur2013.Transfers_2013_Form
             Call_(form, "ChargerTeamdansTableFormationTMP_OF2_2013", 0)
