@@ -28,7 +28,7 @@ Partial Public Class Transfers_2013_Form
                     Case 0
                         ' In the OF format, the first filter stops at NB_Teams_DB_2013 - 1. Teams
                         ' from NB_Teams_DB_2013 up to NB_Max_Teams_OF_2013 - 1 only appear under
-                        ' case 22.
+                        ' cases 22 and 23.
                         Tri_Teams_2(0, NB_Teams_DB_2013 - 1)
                         ' Selecting item 0 throws if the sort left ComboLST2 empty, so every range
                         ' must yield at least one team.
@@ -122,6 +122,10 @@ Partial Public Class Transfers_2013_Form
                         ComboLST2.SelectedIndex = 0
 
                     Case 22
+                        Tri_Teams_2(NB_Teams_DB_2013, NB_Max_Teams_OF_2013 - 1)
+                        ComboLST2.SelectedIndex = 0
+
+                    Case 23
                         Tri_Teams_2(NB_Teams_DB_2013, NB_Max_Teams_OF_2013 - 1)
                         ComboLST2.SelectedIndex = 0
 
@@ -226,6 +230,10 @@ Partial Public Class Transfers_2013_Form
                         ComboLST2.SelectedIndex = 0
 
                     Case 22
+                        Tri_Teams_2_OF2_2013(NB_Teams_DB_2013, NB_Max_Teams_OF_2013 - 1)
+                        ComboLST2.SelectedIndex = 0
+
+                    Case 23
                         Tri_Teams_2_OF2_2013(NB_Teams_DB_2013, NB_Max_Teams_OF_2013 - 1)
                         ComboLST2.SelectedIndex = 0
 

@@ -131,6 +131,10 @@ Partial Public Class Transfers_2013_Form
                         Tri_Teams_2(NB_Teams_DB_2013, NB_Max_Teams_OF_2013 - 1)
                         ComboLST2.SelectedIndex = 0
 
+                    Case 23
+                        Tri_Teams_2(NB_Teams_DB_2013, NB_Max_Teams_OF_2013 - 1)
+                        ComboLST2.SelectedIndex = 0
+
                 End Select
             Case "[PES 2013] OF2"
 
@@ -230,6 +234,10 @@ Partial Public Class Transfers_2013_Form
                         ComboLST2.SelectedIndex = 0
 
                     Case 22
+                        Tri_Teams_2_OF2_2013(NB_Teams_DB_2013, NB_Max_Teams_OF_2013 - 1)
+                        ComboLST2.SelectedIndex = 0
+
+                    Case 23
                         Tri_Teams_2_OF2_2013(NB_Teams_DB_2013, NB_Max_Teams_OF_2013 - 1)
                         ComboLST2.SelectedIndex = 0
 

@@ -80,6 +80,19 @@ Public Class TransfersFormTests
     End Sub
 
     <Fact>
+    Public Sub Team2Filter_LastEntryExtraTeams_ListsTheSlotsPastTheDatabaseTeams()
+        Using main = Loaded(), form As New PROEVOEditeur2013.Transfers_2013_Form
+            form.Show()
+            Dim filter = CType(Member(form, "ComboBox_Filter_2"), ComboBox), teams = CType(Member(form, "ComboLST2"), ComboBox)
+            filter.SelectedIndex = 1
+            filter.SelectedIndex = 23
+            Dim first = CInt(ModuleValue("Parametres_2013", "NB_Teams_DB_2013"))
+            Assert.Equal(CInt(ModuleValue("Parametres_2013", "NB_Max_Teams_OF_2013")) - first, teams.Items.Count)
+            Assert.Equal("Team " & first, CStr(teams.Items(0)))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub OpenedOptionFile_ListsItsTeams_AndThePlayerOfTheFirstRecordWithHisNumber()
         Using main As New PROEVOEditeur2013.Main_2013_Form
             main.Show()
