@@ -98,18 +98,18 @@ Public Class PlayerBAL_Now
 
     ''' <summary>
     ''' Byte 115, also exposed raw as Offset1152. The Get returns a Boolean as Integer, so the
-    ''' result is -1 when the byte is exactly 8 and 0 otherwise.
+    ''' result is -1 when bit 3 (8) is set and 0 otherwise.
     ''' </summary>
     Public Property ActiveCallname2() As Integer
         Get
-            If playerDataBAL(115) = 8 Then Return True Else Return False
+            If (playerDataBAL(115) And 8) = 8 Then Return True Else Return False
         End Get
         Set(ByVal Value As Integer)
-            ' The setter acts only on -1 and 0. -1 turns a zero byte into 8, and 0 takes 8 off a
-            ' byte of 8 or more. Any other value changes nothing.
-            If (value = -1 And playerDataBAL(115) <= 0) Then
+            ' The setter acts only on -1 and 0. -1 sets bit 3 when it is clear, and 0 clears it when
+            ' it is set, keeping the other bits. Any other value changes nothing.
+            If (value = -1 And (playerDataBAL(115) And 8) = 0) Then
                 playerDataBAL(115) = playerDataBAL(115) + 8
-            ElseIf (value = 0 And playerDataBAL(115) >= 8) Then
+            ElseIf (value = 0 And (playerDataBAL(115) And 8) = 8) Then
                 playerDataBAL(115) = playerDataBAL(115) - 8
             End If
         End Set
@@ -3451,7 +3451,7 @@ Public Class PlayerBAL_Now
     End Property
 
     ''' <summary>
-    ''' Raw byte 115, the byte ActiveCallname2 tests against 8. CByte on set, so text outside 0-255
+    ''' Raw byte 115, the byte whose bit 3 ActiveCallname2 tests. CByte on set, so text outside 0-255
     ''' throws.
     ''' </summary>
     Public Property Offset1152() As String

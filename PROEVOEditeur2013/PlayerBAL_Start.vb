@@ -111,15 +111,15 @@ Public Class PlayerBAL_Start
     ''' </summary>
     Public Property ActiveCallname() As Integer
         Get
-            ' Only an exact 8 reads as active; any other bit set in byte 115 makes it read 0.
-            If playerDataBALStart(115) = 8 Then
+            ' Bit 3 (8) set reads as active, whatever the other bits of byte 115 hold.
+            If (playerDataBALStart(115) And 8) = 8 Then
                 Return -1
             Else
                 Return 0
             End If
         End Get
         Set(ByVal value As Integer)
-            If value = -1 And playerDataBALStart(115) <= 0 Then
+            If value = -1 And (playerDataBALStart(115) \ 8) Mod 2 = 0 Then
                 playerDataBALStart(115) += 8
             ElseIf value = 0 And (playerDataBALStart(115) \ 8) Mod 2 = 1 Then
                 playerDataBALStart(115) -= 8
@@ -3511,7 +3511,7 @@ Public Class PlayerBAL_Start
     End Property
 
     ''' <summary>
-    ''' Raw byte 115 as text, the byte ActiveCallname tests for 8. The same numeric-string rule
+    ''' Raw byte 115 as text, the byte whose bit 3 ActiveCallname tests. The same numeric-string rule
     ''' applies.
     ''' </summary>
     Public Property Offset115() As String
