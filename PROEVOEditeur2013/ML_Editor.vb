@@ -51,14 +51,14 @@ Partial Class ML_Editor
     ''' replace them at any time. No declaration here ties one of them to another, so keeping them
     ''' consistent is up to whoever assigns them.
     ''' </summary>
-    Public tLM As ML
-    Public kits09LM As Kits09LM
+    Public tLM As New ML
+    Public kits09LM As New Kits09LM
     ''' <summary>
     ''' Nothing until assigned, like srcML, so reading Length or an element before then throws
     ''' NullReferenceException.
     ''' </summary>
     Public kitsLM() As Byte
-    Public t09LM As Team09LM
+    Public t09LM As New Team09LM
     ''' <summary>
     ''' Nothing until assigned, like srcML and kitsLM.
     ''' </summary>
