@@ -162,11 +162,11 @@ Partial Public Class ML_Editor
             RR5 = Me.PictureBoxGKHomeColorML.BackColor.R / 255 * 31
             GG5 = Me.PictureBoxGKHomeColorML.BackColor.G / 255 * 31
             BB5 = Me.PictureBoxGKHomeColorML.BackColor.B / 255 * 31
-            svalr = DecToBin(RR5)
-            svalg = DecToBin(GG5)
-            svalb = DecToBin(BB5)
-            ' Only a zero channel is widened here. The concatenation below takes each channel as
-            ' five binary digits.
+            svalr = DecToBin(RR5).PadLeft(5, "0"c)
+            svalg = DecToBin(GG5).PadLeft(5, "0"c)
+            svalb = DecToBin(BB5).PadLeft(5, "0"c)
+            ' Each channel is padded above to the five binary digits the concatenation below
+            ' takes, so 8 gives 01000; a zero channel is already 00000 here.
             If (svalr = "0") Then
                 svalr = "00000"
             End If
@@ -201,9 +201,9 @@ Partial Public Class ML_Editor
             RR5 = Me.PictureBoxPlHomeColorML.BackColor.R / 255 * 31
             GG5 = Me.PictureBoxPlHomeColorML.BackColor.G / 255 * 31
             BB5 = Me.PictureBoxPlHomeColorML.BackColor.B / 255 * 31
-            svalr = DecToBin(RR5)
-            svalg = DecToBin(GG5)
-            svalb = DecToBin(BB5)
+            svalr = DecToBin(RR5).PadLeft(5, "0"c)
+            svalg = DecToBin(GG5).PadLeft(5, "0"c)
+            svalb = DecToBin(BB5).PadLeft(5, "0"c)
             If (svalr = "0") Then
                 svalr = "00000"
             End If
@@ -231,9 +231,9 @@ Partial Public Class ML_Editor
             RR5 = Me.PictureBoxGKAwayColorML.BackColor.R / 255 * 31
             GG5 = Me.PictureBoxGKAwayColorML.BackColor.G / 255 * 31
             BB5 = Me.PictureBoxGKAwayColorML.BackColor.B / 255 * 31
-            svalr = DecToBin(RR5)
-            svalg = DecToBin(GG5)
-            svalb = DecToBin(BB5)
+            svalr = DecToBin(RR5).PadLeft(5, "0"c)
+            svalg = DecToBin(GG5).PadLeft(5, "0"c)
+            svalb = DecToBin(BB5).PadLeft(5, "0"c)
             If (svalr = "0") Then
                 svalr = "00000"
             End If
@@ -261,9 +261,9 @@ Partial Public Class ML_Editor
             RR5 = Me.PictureBoxPlAwayColorML.BackColor.R / 255 * 31
             GG5 = Me.PictureBoxPlAwayColorML.BackColor.G / 255 * 31
             BB5 = Me.PictureBoxPlAwayColorML.BackColor.B / 255 * 31
-            svalr = DecToBin(RR5)
-            svalg = DecToBin(GG5)
-            svalb = DecToBin(BB5)
+            svalr = DecToBin(RR5).PadLeft(5, "0"c)
+            svalg = DecToBin(GG5).PadLeft(5, "0"c)
+            svalb = DecToBin(BB5).PadLeft(5, "0"c)
             If (svalr = "0") Then
                 svalr = "00000"
             End If

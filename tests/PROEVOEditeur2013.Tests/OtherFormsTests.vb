@@ -173,6 +173,29 @@ Public Class OtherFormsTests
     End Sub
 
     <Fact>
+    Public Sub MLEditor_KitColourPickersStoreEachChannelOnItsFiveBits()
+        Dim save = Path.GetTempFileName()
+        File.WriteAllBytes(save, New Byte(3740871) {})
+        Using main = StartMain(), editor As New PROEVOEditeur2013.ML_Editor
+            editor.Show()
+            Dim dialog = CType(Member(editor, "ColorDialog1"), ColorDialog)
+            ' Answers the box on the logo list the program doesn't ship, then the colour dialogs.
+            Using t = Answering(DialogResult.OK, Nothing)
+                editor.GetType().GetMethod("ChargerML", Flags).Invoke(editor, {save})
+                ' Red 64, green 128 and blue 200 scale to 8, 16 and 24: 1 11000 10000 01000.
+                dialog.Color = System.Drawing.Color.FromArgb(64, 128, 200)
+                editor.GetType().GetMethod("PictureBoxGKHomeColorML_Click", Flags).Invoke(editor, {Nothing, EventArgs.Empty})
+                ' Red 40 scales to 5: 1 00000 00000 00101.
+                dialog.Color = System.Drawing.Color.FromArgb(40, 0, 0)
+                editor.GetType().GetMethod("PictureBoxPlHomeColorML_Click", Flags).Invoke(editor, {Nothing, EventArgs.Empty})
+            End Using
+            Assert.Equal(&HE208, editor.kits09LM.GKHomeColor)
+            Assert.Equal(&H8005, editor.kits09LM.PlHomeColor)
+        End Using
+        File.Delete(save)
+    End Sub
+
+    <Fact>
     Public Sub ExpandBoots_MovesTheBlockAfterBlockZeroAndItsOffset()
         Dim size = CInt(ModuleValue("Parametres_2011", "Data_Boots_Lenght"))
         ' Two blocks: one boot at offset 32 (offset at 8, length at 12), then 4 bytes (at 20, 24).
