@@ -8,6 +8,7 @@ Public Class FaceRelinkBAL
 
     Private Sub FaceRelinkBAL_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Label1.Text = BAL_Editor.TextNom.Text
+        LireFaceList()
         AfficherAllListFace()
     End Sub
 
@@ -237,74 +238,20 @@ Public Class FaceRelinkBAL
         FileName = OpenFileDialog1.SafeFileName
         NomSelec = OpenFileDialog1.FileName
         Try
-            Players_Form.ComboBoxFaceMode.SelectedItem = "Special"
-            Dim index As Integer
+            BAL_Editor.ComboBoxFaceMode.SelectedItem = "Special"
             Dim FACESLOT As Integer = ListViewFaces.SelectedIndices.Item(0)
             Dim fs As Integer = CInt(ListViewFaces.Items.Item(FACESLOT).SubItems(1).Text)
             Dim NOM As String = Label1.Text
-            index = Players_Form.ToolStripComboBox1.SelectedIndex
-            Dim selectionN As Integer = Players_Form.ToolStripListPlayer.SelectedIndex
-            Dim selectionM As Integer = Players_Form.ToolStripComboSelec.SelectedIndex
-            ' The value of ComboBox1 decides which list ListPlayer's index refers to. That row's
-            ' "Index" is the row number in Main_Form.Table_Players_2013. Any other value leaves the record and
-            ' the mod folder untouched, but the code after the Select still runs.
-            Select Case index
-                Case 0, 1, 2, 4, 5, 6, 7, 8
-                    ' With no player selected, nothing is written and no file is copied, yet the
-                    ' combo and the list below are still updated.
-                    If selectionN >= 0 Then
-                        Dim selec As Integer = Players_Form.vue_triee.Item(selectionN).Item("Index")
-                        Main_Form.Table_Players_2013.Rows(selec).Item("LinkingFace") = True
-                        ' Importing a face alone clears the hair link, so the player no longer
-                        ' uses a special hair slot.
-                        Main_Form.Table_Players_2013.Rows(selec).Item("LinkingHair") = False
-                        Main_Form.Table_Players_2013.Rows(selec).Item("FaceSlot") = fs
-                        Main_Form.Table_Players_2013.Rows(selec).Item("FaceMode") = "Special"
-                        ' The copy overwrites any existing file. For player ABC on slot 1000 the
-                        ' target is face_ABC_1000.bin.
-                        My.Computer.FileSystem.CopyFile(NomSelec, Parametres_Generaux.Path_Kitserver & "\img\cv06.img\face_" & NOM & "_" & fs & ".bin", True)
-                    End If
-                Case 3
-                    If selectionN >= 0 Then
-                        Dim selec As Integer = Main_Form.TableFormationListPlayer_2013.Rows(selectionN).Item("Index")
-                        Main_Form.Table_Players_2013.Rows(selec).Item("LinkingFace") = True
-                        Main_Form.Table_Players_2013.Rows(selec).Item("LinkingHair") = False
-                        Main_Form.Table_Players_2013.Rows(selec).Item("FaceSlot") = fs
-                        Main_Form.Table_Players_2013.Rows(selec).Item("FaceMode") = "Special"
-                        My.Computer.FileSystem.CopyFile(NomSelec, Parametres_Generaux.Path_Kitserver & "\img\cv06.img\face_" & NOM & "_" & fs & ".bin", True)
-                    End If
-                Case 9
-                    If selectionN >= 0 Then
-                        Dim selec As Integer = Players_Form.tableDuplicate.Rows(selectionN).Item("Index")
-                        Main_Form.Table_Players_2013.Rows(selec).Item("LinkingFace") = True
-                        Main_Form.Table_Players_2013.Rows(selec).Item("LinkingHair") = False
-                        Main_Form.Table_Players_2013.Rows(selec).Item("FaceSlot") = fs
-                        Main_Form.Table_Players_2013.Rows(selec).Item("FaceMode") = "Special"
-                        My.Computer.FileSystem.CopyFile(NomSelec, Parametres_Generaux.Path_Kitserver & "\img\cv06.img\face_" & NOM & "_" & fs & ".bin", True)
-                    End If
-                Case 10
-                    If selectionN >= 0 Then
-                        Dim selec As Integer = Players_Form.tableDuplicate2.Rows(selectionN).Item("Index")
-                        Main_Form.Table_Players_2013.Rows(selec).Item("LinkingFace") = True
-                        Main_Form.Table_Players_2013.Rows(selec).Item("LinkingHair") = False
-                        Main_Form.Table_Players_2013.Rows(selec).Item("FaceSlot") = fs
-                        Main_Form.Table_Players_2013.Rows(selec).Item("FaceMode") = "Special"
-                        My.Computer.FileSystem.CopyFile(NomSelec, Parametres_Generaux.Path_Kitserver & "\img\cv06.img\face_" & NOM & "_" & fs & ".bin", True)
-                    End If
-                Case 11
-                    If selectionN >= 0 Then
-                        Dim selec As Integer = Players_Form.tableSearch.Rows(selectionN).Item("Index")
-                        Main_Form.Table_Players_2013.Rows(selec).Item("LinkingFace") = True
-                        Main_Form.Table_Players_2013.Rows(selec).Item("LinkingHair") = False
-                        Main_Form.Table_Players_2013.Rows(selec).Item("FaceSlot") = fs
-                        Main_Form.Table_Players_2013.Rows(selec).Item("FaceMode") = "Special"
-                        My.Computer.FileSystem.CopyFile(NomSelec, Parametres_Generaux.Path_Kitserver & "\img\cv06.img\face_" & NOM & "_" & fs & ".bin", True)
-                    End If
-            End Select
-
-            Players_Form.ComboBoxSpecialFace.Enabled = True
-            Players_Form.ComboBoxSpecialHair.Enabled = False
-            Players_Form.ComboBoxSpecialFace.Text = fs
+            ' The copy overwrites any existing file. For player ABC on slot 1000 the target is
+            ' face_ABC_1000.bin.
+            My.Computer.FileSystem.CopyFile(NomSelec, Parametres_Generaux.Path_Kitserver & "\img\cv06.img\face_" & NOM & "_" & fs & ".bin", True)
+            ' The BAL editor's player gets the special face; importing a face alone clears his
+            ' hair link, so he no longer uses a special hair slot.
+            BAL_Editor.CheckBoxSpecialFace.Checked = True
+            BAL_Editor.CheckBoxSpecialHair.Checked = False
+            BAL_Editor.ComboBoxSpecialFace.Enabled = True
+            BAL_Editor.ComboBoxSpecialHair.Enabled = False
+            BAL_Editor.ComboBoxSpecialFace.Text = fs
             ' FACESLOT is the list row index, reused as a position in vueFaceTriee; this holds
             ' only while tableFace has one row per slot in the same order as the list and the view
             ' stays unsorted and unfiltered.
@@ -331,74 +278,21 @@ Public Class FaceRelinkBAL
         FileName = OpenFileDialog1.SafeFileName
         NomSelec = OpenFileDialog1.FileName
         Try
-            Players_Form.ComboBoxFaceMode.SelectedItem = "Special"
-            Dim index As Integer
+            BAL_Editor.ComboBoxFaceMode.SelectedItem = "Special"
             Dim FACESLOT As Integer = ListViewFaces.SelectedIndices.Item(0)
             Dim fs As Integer = CInt(ListViewFaces.Items.Item(FACESLOT).SubItems(1).Text)
             Dim hs As Integer = CInt(ListViewFaces.Items.Item(FACESLOT).SubItems(3).Text)
             Dim NOM As String = Label1.Text
-            index = Players_Form.ToolStripComboBox1.SelectedIndex
-            Dim selectionN As Integer = Players_Form.ToolStripListPlayer.SelectedIndex
-            Dim selectionM As Integer = Players_Form.ToolStripComboSelec.SelectedIndex
-            ' Same dispatch as the face import, but both links are set, since the hair slot is
-            ' always the one paired with the face slot on that row.
-            Select Case index
-                Case 0, 1, 2, 4, 5, 6, 7, 8
-                    If selectionN >= 0 Then
-                        Dim selec As Integer = Players_Form.vue_triee.Item(selectionN).Item("Index")
-                        Main_Form.Table_Players_2013.Rows(selec).Item("LinkingFace") = True
-                        Main_Form.Table_Players_2013.Rows(selec).Item("LinkingHair") = True
-                        Main_Form.Table_Players_2013.Rows(selec).Item("FaceSlot") = fs
-                        Main_Form.Table_Players_2013.Rows(selec).Item("Hairslot") = hs
-                        Main_Form.Table_Players_2013.Rows(selec).Item("FaceMode") = "Special"
-                        ' The file is named after the hair slot, for example hair_ABC_4592.bin for
-                        ' row 273.
-                        My.Computer.FileSystem.CopyFile(NomSelec, Parametres_Generaux.Path_Kitserver & "\img\cv06.img\hair_" & NOM & "_" & hs & ".bin", True)
-                    End If
-                Case 3
-                    If selectionN >= 0 Then
-                        Dim selec As Integer = Main_Form.TableFormationListPlayer_2013.Rows(selectionN).Item("Index")
-                        Main_Form.Table_Players_2013.Rows(selec).Item("LinkingFace") = True
-                        Main_Form.Table_Players_2013.Rows(selec).Item("LinkingHair") = True
-                        Main_Form.Table_Players_2013.Rows(selec).Item("FaceSlot") = fs
-                        Main_Form.Table_Players_2013.Rows(selec).Item("Hairslot") = hs
-                        Main_Form.Table_Players_2013.Rows(selec).Item("FaceMode") = "Special"
-                        My.Computer.FileSystem.CopyFile(NomSelec, Parametres_Generaux.Path_Kitserver & "\img\cv06.img\hair_" & NOM & "_" & hs & ".bin", True)
-                    End If
-                Case 9
-                    If selectionN >= 0 Then
-                        Dim selec As Integer = Players_Form.tableDuplicate.Rows(selectionN).Item("Index")
-                        Main_Form.Table_Players_2013.Rows(selec).Item("LinkingFace") = True
-                        Main_Form.Table_Players_2013.Rows(selec).Item("LinkingHair") = True
-                        Main_Form.Table_Players_2013.Rows(selec).Item("FaceSlot") = fs
-                        Main_Form.Table_Players_2013.Rows(selec).Item("Hairslot") = hs
-                        Main_Form.Table_Players_2013.Rows(selec).Item("FaceMode") = "Special"
-                        My.Computer.FileSystem.CopyFile(NomSelec, Parametres_Generaux.Path_Kitserver & "\img\cv06.img\hair_" & NOM & "_" & hs & ".bin", True)
-                    End If
-                Case 10
-                    If selectionN >= 0 Then
-                        Dim selec As Integer = Players_Form.tableDuplicate2.Rows(selectionN).Item("Index")
-                        Main_Form.Table_Players_2013.Rows(selec).Item("LinkingFace") = True
-                        Main_Form.Table_Players_2013.Rows(selec).Item("LinkingHair") = True
-                        Main_Form.Table_Players_2013.Rows(selec).Item("FaceSlot") = fs
-                        Main_Form.Table_Players_2013.Rows(selec).Item("Hairslot") = hs
-                        Main_Form.Table_Players_2013.Rows(selec).Item("FaceMode") = "Special"
-                        My.Computer.FileSystem.CopyFile(NomSelec, Parametres_Generaux.Path_Kitserver & "\img\cv06.img\hair_" & NOM & "_" & hs & ".bin", True)
-                    End If
-                Case 11
-                    If selectionN >= 0 Then
-                        Dim selec As Integer = Players_Form.tableSearch.Rows(selectionN).Item("Index")
-                        Main_Form.Table_Players_2013.Rows(selec).Item("LinkingFace") = True
-                        Main_Form.Table_Players_2013.Rows(selec).Item("LinkingHair") = True
-                        Main_Form.Table_Players_2013.Rows(selec).Item("FaceSlot") = fs
-                        Main_Form.Table_Players_2013.Rows(selec).Item("Hairslot") = hs
-                        Main_Form.Table_Players_2013.Rows(selec).Item("FaceMode") = "Special"
-                        My.Computer.FileSystem.CopyFile(NomSelec, Parametres_Generaux.Path_Kitserver & "\img\cv06.img\hair_" & NOM & "_" & hs & ".bin", True)
-                    End If
-            End Select
-
-            Players_Form.ComboBoxSpecialFace.Enabled = True
-            Players_Form.ComboBoxSpecialHair.Enabled = True
+            ' The file is named after the hair slot, for example hair_ABC_4592.bin for row 273.
+            My.Computer.FileSystem.CopyFile(NomSelec, Parametres_Generaux.Path_Kitserver & "\img\cv06.img\hair_" & NOM & "_" & hs & ".bin", True)
+            ' Both links are set, since the hair slot is always the one paired with the face slot
+            ' on that row.
+            BAL_Editor.CheckBoxSpecialFace.Checked = True
+            BAL_Editor.CheckBoxSpecialHair.Checked = True
+            BAL_Editor.ComboBoxSpecialFace.Enabled = True
+            BAL_Editor.ComboBoxSpecialHair.Enabled = True
+            BAL_Editor.ComboBoxSpecialFace.Text = fs
+            BAL_Editor.ComboBoxSpecialHair.Text = hs
             vueFaceTriee(FACESLOT).Item("SlotFace") = fs
             vueFaceTriee(FACESLOT).Item("SlotHair") = hs
             vueFaceTriee(FACESLOT).Item("NomFace") = Label1.Text

@@ -148,6 +148,40 @@ Public Class OtherFormsTests
     End Sub
 
     <Fact>
+    Public Sub FaceRelinkBAL_ImportsLinkTheBALEditorsPlayer()
+        Dim forms As Object = Program.GetType("PROEVOEditeur2013.My.MyProject").GetProperty("Forms", Flags).GetValue(Nothing)
+        ' The slot names list the dialog reads; empty, the slots have no names.
+        Dim names = Path.Combine(Application.StartupPath, "Ressources", "Faces.txt")
+        File.WriteAllText(names, "")
+        Dim kitserver = TempFolder()
+        Directory.CreateDirectory(Path.Combine(kitserver, "img", "cv06.img"))
+        SetSetting("Path_Kitserver", kitserver)
+        Dim source = Path.GetTempFileName()
+        Using main = StartMain(), editor As New PROEVOEditeur2013.Players_2013_Form, bal = CType(Member(forms, "BAL_Editor"), Form)
+            SetSetting("Players_Form", editor)
+            CType(Member(bal, "TextNom"), TextBox).Text = "Legend"
+            Using relink As New PROEVOEditeur2013.FaceRelinkBAL, t = Answering(DialogResult.OK, Nothing, source)
+                relink.Show()
+                Dim list = CType(Member(relink, "ListViewFaces"), ListView)
+                list.Items(0).Selected = True
+                relink.GetType().GetMethod("BtnImportFace_Click", Flags).Invoke(relink, {Nothing, EventArgs.Empty})
+                Assert.Equal("727", CType(Member(bal, "ComboBoxSpecialFace"), ComboBox).Text)
+                Assert.Equal("Legend", list.Items(0).SubItems(2).Text)
+                list.Items(0).Selected = False
+                list.Items(1).Selected = True
+                relink.GetType().GetMethod("ButtonImportHair_Click", Flags).Invoke(relink, {Nothing, EventArgs.Empty})
+            End Using
+            Assert.Equal("728", CType(Member(bal, "ComboBoxSpecialFace"), ComboBox).Text)
+            Assert.Equal("4320", CType(Member(bal, "ComboBoxSpecialHair"), ComboBox).Text)
+            Assert.True(CType(Member(bal, "CheckBoxSpecialHair"), CheckBox).Checked)
+            Assert.Equal("", CType(Member(editor, "ComboBoxSpecialFace"), ComboBox).Text)
+        End Using
+        File.Delete(names)
+        Assert.True(File.Exists(Path.Combine(kitserver, "img", "cv06.img", "face_Legend_727.bin")))
+        Assert.True(File.Exists(Path.Combine(kitserver, "img", "cv06.img", "hair_Legend_4320.bin")))
+    End Sub
+
+    <Fact>
     Public Sub KitsRelink_LinksTheCLKitsOfTheTeamPickedInTheMap()
         Using main = StartMain(), t = Answering(DialogResult.OK, Nothing)
             SetModuleValue("ModuleBase", "Current_Team_Index", 0)
