@@ -38,7 +38,7 @@ Partial Public Class Add_Players_Manager_2013
         Next
     End Sub
 
-    Private Sub Button_Unlock_All_Players_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button_Unlock_All_Players_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UnlockAllPlayersToolStripMenuItem.Click
         ' Suppression des noms devant les IDS
         For g = 0 To Parametres_2013.Nb_Blocks_Locked - 1
             Dim dv As DataView = New DataView(tableBlockTmp)
@@ -66,9 +66,9 @@ Partial Public Class Add_Players_Manager_2013
     End Sub
 
     ''' <summary>
-    ''' This runs the same clearing steps as the selected-block button, started from the menu.
+    ''' This runs the same clearing steps as the selected-block button.
     ''' </summary>
-    Private Sub UnlockAllPlayersToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UnlockAllPlayersToolStripMenuItem.Click
+    Private Sub UnlockAllPlayersToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' Suppression des noms devant les IDS
         Dim dv As DataView = New DataView(tableBlockTmp)
         Dim rowCount As Integer = dv.Count

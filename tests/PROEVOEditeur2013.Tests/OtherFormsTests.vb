@@ -131,6 +131,30 @@ Public Class OtherFormsTests
     End Sub
 
     <Fact>
+    Public Sub AddPlayersManager_UnlockAllPlayersMenuClearsEveryBlock()
+        Dim forms As Object = Program.GetType("PROEVOEditeur2013.My.MyProject").GetProperty("Forms", Flags).GetValue(Nothing)
+        Using main = CType(Member(forms, "Main_2013_Form"), Form)
+            SetSetting("Main_Form", main)
+            AddRow(CType(Member(main, "Table_Players_2013"), DataTable), "Index", 0, "PlayerID", 10UI, "Nom", "Zidane")
+            ' Two blocks of one ID each: 10 at offset 32 (offset at 8, length at 12), 12 at 36.
+            Dim locked(39) As Byte
+            For Each v In {({0, 2}), ({8, 32}), ({12, 4}), ({20, 36}), ({24, 4}), ({32, 10}), ({36, 12})}
+                BitConverter.GetBytes(v(1)).CopyTo(locked, v(0))
+            Next
+            SetModuleValue("Parametres_2013", "Extra_DLC_Locked_Players_DB_dt0f_Unz", locked)
+
+            Using manager As New PROEVOEditeur2013.Add_Players_Manager_2013
+                manager.Show()
+                ' The menu entry is enabled with block 1 shown.
+                CType(Member(manager, "ComboBox_Locked_Players"), ComboBox).SelectedIndex = 1
+                CType(Member(manager, "UnlockAllPlayersToolStripMenuItem"), ToolStripMenuItem).PerformClick()
+            End Using
+            Dim blocks = CType(ModuleValue("ModuleBase", "Block_Locked_Players"), Byte()())
+            Assert.Equal({0, 0}, {BitConverter.ToInt32(blocks(0), 0), BitConverter.ToInt32(blocks(1), 0)})
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub FaceRelink_WithNoPlayerSelectedLinksNobody()
         Using main = StartMain(), editor As New PROEVOEditeur2013.Players_2013_Form
             Dim players = CType(Member(main, "Table_Players_2013"), DataTable)
