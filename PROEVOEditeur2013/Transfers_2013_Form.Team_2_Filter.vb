@@ -125,13 +125,9 @@ Partial Public Class Transfers_2013_Form
                         Tri_Teams_2(330, NB_Teams_DB_2013 - 1)
                         ComboLST2.SelectedIndex = 0
 
-                    Case 22
+                    Case 22, 23
                         ' Covers the slots from NB_Teams_DB_2013 up to NB_Max_Teams_OF_2013 - 1,
                         ' past the database teams.
-                        Tri_Teams_2(NB_Teams_DB_2013, NB_Max_Teams_OF_2013 - 1)
-                        ComboLST2.SelectedIndex = 0
-
-                    Case 23
                         Tri_Teams_2(NB_Teams_DB_2013, NB_Max_Teams_OF_2013 - 1)
                         ComboLST2.SelectedIndex = 0
 
@@ -233,11 +229,7 @@ Partial Public Class Transfers_2013_Form
                         Tri_Teams_2_OF2_2013(327, NB_Teams_DB_2013 - 1)
                         ComboLST2.SelectedIndex = 0
 
-                    Case 22
-                        Tri_Teams_2_OF2_2013(NB_Teams_DB_2013, NB_Max_Teams_OF_2013 - 1)
-                        ComboLST2.SelectedIndex = 0
-
-                    Case 23
+                    Case 22, 23
                         Tri_Teams_2_OF2_2013(NB_Teams_DB_2013, NB_Max_Teams_OF_2013 - 1)
                         ComboLST2.SelectedIndex = 0
 
