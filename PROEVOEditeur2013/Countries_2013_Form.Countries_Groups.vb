@@ -341,6 +341,7 @@ Partial Public Class Countries_2013_Form
 
 
     Private Sub RemoveSelectedTeamToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RemoveSelectedTeamToolStripMenuItem.Click
+        If ListView5.SelectedIndices.Count = 0 Then Exit Sub
 
 
         Dim Temp As Integer = ListView5.Items.Count
@@ -384,6 +385,7 @@ Partial Public Class Countries_2013_Form
     End Sub
 
     Private Sub DeleteSelectedTeamToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteSelectedTeamToolStripMenuItem.Click
+        If ListView5.SelectedIndices.Count = 0 Then Exit Sub
 
         Dim Temp As Integer = ListView5.Items.Count
 

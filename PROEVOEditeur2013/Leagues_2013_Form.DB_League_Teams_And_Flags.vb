@@ -469,6 +469,7 @@ Partial Public Class Leagues_2013_Form
     ''' drops by 2.
     ''' </summary>
     Private Sub RemoveSelectedTeamToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles RemoveSelectedTeamToolStripMenuItem.Click
+        If ListView2.SelectedIndices.Count = 0 Then Exit Sub
 
 
         Dim Index As Integer
@@ -536,6 +537,7 @@ Partial Public Class Leagues_2013_Form
     ''' same. On reload the slot shows as empty.
     ''' </summary>
     Private Sub DeleteSelectedTeamToolStripMenuItem_Click(sender As Object, e As System.EventArgs) Handles DeleteSelectedTeamToolStripMenuItem.Click
+        If ListView2.SelectedIndices.Count = 0 Then Exit Sub
 
 
         Dim Index As Integer

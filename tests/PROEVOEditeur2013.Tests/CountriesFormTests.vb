@@ -24,6 +24,10 @@ Public Class CountriesFormTests
             Dim english = CType(Member(form, "TextBox_ENG"), TextBox)
             Assert.True(CType(Member(form, "ToolStripTextRecherche"), ToolStripTextBox).Width > 0)
             Assert.Equal({"France", "Italy"}, list.Items.Cast(Of String))
+            ' The group's remove and delete menus change nothing while no entry is selected.
+            For Each menu As String In {"RemoveSelectedTeamToolStripMenuItem", "DeleteSelectedTeamToolStripMenuItem"}
+                CType(Member(form, menu), ToolStripMenuItem).PerformClick()
+            Next
             Assert.Equal({"France", "Italy"}, CType(Member(form, "ListView5"), ListView).Items.Cast(Of ListViewItem).Select(Function(i) i.SubItems(2).Text))
             list.SelectedIndex = 1
             Assert.Equal({"Italy", "2"}, {english.Text, CType(Member(form, "TextBoxIDTeam"), TextBox).Text})

@@ -202,6 +202,10 @@ Public Class DatabaseModeTests
             Click(main, "ToolStripButton_Leagues")
             Dim leagues = Assert.Single(main.MdiChildren.OfType(Of PROEVOEditeur2013.Leagues_2013_Form)())
             Dim teams = CType(Member(leagues, "ListView2"), ListView)
+            ' With no team selected the two menus change nothing.
+            teams.SelectedIndices.Clear()
+            CType(Member(leagues, "RemoveSelectedTeamToolStripMenuItem"), ToolStripMenuItem).PerformClick()
+            CType(Member(leagues, "DeleteSelectedTeamToolStripMenuItem"), ToolStripMenuItem).PerformClick()
             teams.Items(1).Selected = True
             teams.Focus()
             Application.DoEvents()
