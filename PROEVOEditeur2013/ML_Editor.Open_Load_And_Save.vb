@@ -213,7 +213,7 @@ Partial Public Class ML_Editor
         ComboBox96.SelectedIndex = kits09LM.GKHomeFlag
         ComboBox95.SelectedIndex = kits09LM.GKHomeBackNameLoc
         ComboBox94.SelectedIndex = kits09LM.GKHomeNameShape
-        ComboBox93.SelectedIndex = kits09LM.GKAwayShortNumLoc
+        ComboBox93.SelectedIndex = kits09LM.GKHomeShortNumLoc
         ComboBox92.SelectedIndex = kits09LM.GKHomeFrontNumLoc
 
         My.Forms.Editeur.AfficherColor(kits09LM.GKHomeColor, PictureBoxGKHomeColorML)

@@ -231,6 +231,21 @@ Public Class OtherFormsTests
     End Sub
 
     <Fact>
+    Public Sub MLEditor_OpenedSave_ShowsTheGoalkeeperHomeShortNumberLocation()
+        Dim save = Path.GetTempFileName()
+        Dim data(3740871) As Byte
+        ' Kit block at 3539348: GK home short number location at 0x44, GK away one at 0xE8.
+        data(3539348 + &H44) = 1
+        File.WriteAllBytes(save, data)
+        Using main = StartMain(), editor As New PROEVOEditeur2013.ML_Editor, t = Answering(DialogResult.OK, Nothing)
+            editor.Show()
+            editor.GetType().GetMethod("ChargerML", Flags).Invoke(editor, {save})
+            Assert.Equal({1, 0}, {CType(Member(editor, "ComboBox93"), ComboBox).SelectedIndex, CType(Member(editor, "ComboBox75"), ComboBox).SelectedIndex})
+        End Using
+        File.Delete(save)
+    End Sub
+
+    <Fact>
     Public Sub MLEditor_KitColourPickersStoreEachChannelOnItsFiveBits()
         Dim save = Path.GetTempFileName()
         File.WriteAllBytes(save, New Byte(3740871) {})
