@@ -1779,10 +1779,8 @@ Module ModuleBase
 
         ' Convert.ToInt32 throws OverflowException for a stream longer than Int32.MaxValue bytes.
         Dim streamLength As Integer = Convert.ToInt32(stream.Length)
-        Dim fileData As Byte() = New Byte(streamLength) {}
-
-        ' Read the file into a byte array
-        stream.Read(fileData, 0, streamLength)
+        ' Read the file into a byte array; ReadBytes reads until it has them all
+        Dim fileData As Byte() = New System.IO.BinaryReader(stream).ReadBytes(streamLength)
         ' The stream passed in is closed here, so the caller cannot use it afterwards.
         stream.Close()
 

@@ -172,6 +172,8 @@ Public Class GlobalPesDbImgTests
                 Dim form = main.MdiChildren.OfType(Of PROEVOEditeur2013.IMG_Explorer_2013_Form).Single()
                 CType(Member(form, "ToolStripButton_Open"), ToolStripButton).PerformClick()
                 Assert.Equal({"unnamed_0.bin", "unnamed_1.unk"}, CType(Member(form, "ListViewIMG"), ListView).Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToArray())
+                ' The archive is held in memory byte for byte.
+                Assert.Equal(img.ToArray(), CType(Member(form, "Source"), Byte()))
             End Using
         Finally
             IO.File.Delete(file)
