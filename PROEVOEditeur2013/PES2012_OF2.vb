@@ -1044,19 +1044,20 @@ Module PES2012_OF2
     ''' </summary>
     Sub LireIDTeams_OF2_2012()
 
-        ' Version "4.00" switches to the DLC 4 list. Any other version keeps the current path.
+        ' Version "4.00" reads the DLC 4 list. Any other version reads the base list.
+        Dim Path_ID_Teams As String
         Select Case Version_DLC_OF_2012
 
             Case "4.00"
-                Path_ID_Teams_2012_cfg = Path_ID_Teams_DLC_4_2012_cfg
+                Path_ID_Teams = Path_ID_Teams_DLC_4_2012_cfg
             Case Else
 
-                Path_ID_Teams_2012_cfg = Path_ID_Teams_2012_cfg
+                Path_ID_Teams = Path_ID_Teams_2012_cfg
 
 
         End Select
 
-        LireIDTeams(Main_Form.Table_ID_Teams_2012_OF2, Path_ID_Teams_2012_cfg)
+        LireIDTeams(Main_Form.Table_ID_Teams_2012_OF2, Path_ID_Teams)
 
     End Sub
 

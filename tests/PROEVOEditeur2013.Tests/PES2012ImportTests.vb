@@ -115,4 +115,27 @@ Public Class PES2012ImportTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub Charger_OF2_2012_ABaseFileAfterADlc4File_ReadsTheBaseTeamList()
+        Dim dir As String = TempFolder()
+        Try
+            Dim form = Start(dir)
+            Dim dlc As String = IO.Path.Combine(dir, "teams_dlc4.cfg")
+            IO.File.WriteAllLines(dlc, {"Index;ID;Name;Real_Name", "0;114;PSG;Paris Saint-Germain"})
+            SetModuleValue("Parametres_2012", "Path_ID_Teams_DLC_4_2012_cfg", dlc)
+            ' The DLC version is at 788: 400 for DLC 4, then 0 for the base game.
+            For Each version As UShort In {400US, 0US}
+                Dim plain(Int("OF_Lenght_2012") - 1) As Byte
+                Buffer.BlockCopy(BitConverter.GetBytes(version), 0, plain, 788, 2)
+                Global.PES2013Lib.Load_Option_File._encrypt(plain, plain.Length)
+                Dim path As String = IO.Path.Combine(dir, version & ".bin")
+                IO.File.WriteAllBytes(path, plain)
+                Program.GetType("PROEVOEditeur2013.PES2012_OF2").GetMethod("Charger_OF2_2012").Invoke(Nothing, {path})
+                Assert.Equal(If(version = 400, 114, 113), CInt(Table(form, "Table_ID_Teams_2012_OF2").Rows(0)("ID")))
+            Next
+        Finally
+            IO.Directory.Delete(dir, True)
+        End Try
+    End Sub
+
 End Class
